@@ -1,0 +1,55 @@
+Partial Class ExamDataLinkage
+    Inherits DevExpress.XtraEditors.XtraUserControl
+
+    Friend WithEvents pnlDataLinkage As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents grpSugumSearch As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents PanelControl1 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents lbSugumCount As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl5 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents pnlSugumTop As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents lbFileGubun As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtName As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents chkCreate As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents btnSearch As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents chkNoCreate As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents lbGumJinYmd As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents chkAll As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents cmbResultYn As DevExpressLib.ComboBoxEditL.ComboBoxEditL
+    Friend WithEvents lbTarget As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lbResultYn As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl9 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents cmbGumJin As DevExpressLib.ComboBoxEditL.ComboBoxEditL
+    Friend WithEvents SuGumSymd As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents lbGumJin As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents SuGumEymd As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents cmbTarget As DevExpressLib.ComboBoxEditL.ComboBoxEditL
+    Friend WithEvents sprSuGum As FarPoint.Win.Spread.FpSpread
+    Friend WithEvents sprSuGum_Sheet1 As FarPoint.Win.Spread.SheetView
+    Friend WithEvents pnlFileDownLoad As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents btnFileCreate As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents grpFileList As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents sprFile As FarPoint.Win.Spread.FpSpread
+    Friend WithEvents sprFile_Sheet1 As FarPoint.Win.Spread.SheetView
+    Friend WithEvents PanelControl3 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents btnFileDownLoad As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents lbFileCount As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl7 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents PanelControl4 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents btnFileYmd As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents lbFileYmd As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl13 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents FileSymd As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents FileEymd As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents SplitterControl1 As DevExpress.XtraEditors.SplitterControl
+    Friend WithEvents GroupControl1 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents sprFileInfo As FarPoint.Win.Spread.FpSpread
+    Friend WithEvents sprFileInfo_Sheet1 As FarPoint.Win.Spread.SheetView
+    Friend WithEvents PanelControl2 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents SplitterControl2 As DevExpress.XtraEditors.SplitterControl
+    Friend WithEvents ctmsFile As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents ctmsFileList As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents DeleteFile As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DeleteSelectFileList As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents lbFileList As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents sprFile_Sheet2 As FarPoint.Win.Spread.SheetView
+End Class

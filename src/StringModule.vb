@@ -1,0 +1,12 @@
+Public Module StringModule
+    ''' <summary>
+    ''' 문자열 체크
+    ''' </summary>
+    ''' <param name="input"></param>
+    ''' <returns></returns>
+    Public Function IsEmpty(input As String) As Boolean
+        ' Nothing, "" and whitespace-only text all count as empty.
+        Return String.IsNullOrWhiteSpace(input)
+    End Function
+
+End Module

@@ -1,0 +1,3 @@
+Public Class StringUtils
+
+End Class

@@ -1,0 +1,4 @@
+Partial Class Sub대장암
+    Inherits DevExpress.XtraEditors.XtraUserControl
+
+End Class

@@ -1,0 +1,49 @@
+Partial Class Sub간암
+    Inherits DevExpress.XtraEditors.XtraUserControl
+
+    Friend WithEvents chkUp1_7 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents chkUp1_8 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents txtUp2_1 As DevExpressLib.TextEditL.TextEditCst
+    Friend WithEvents lbunit As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtUp2_2 As DevExpressLib.TextEditL.TextEditCst
+    Friend WithEvents LabelControl6 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtUp2_3 As DevExpressLib.TextEditL.TextEditCst
+    Friend WithEvents LabelControl7 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtUpkita7 As DevExpressLib.TextEditL.TextEditCst
+    Friend WithEvents txtUpkita6 As DevExpressLib.TextEditL.TextEditCst
+    Friend WithEvents chkUpKita7 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents chkUpKita6 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents chkUpKita5 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents chkUpKita1 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents chkUpKita4 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents chkUpKita3 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents chkUpKita2 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents PanelControl4 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents LabelControl5 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents Toolpwd As ToolItems
+    Friend WithEvents PanelControl5 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents ToolAdvisory상반기 As ToolAdvisory
+    Friend WithEvents ToolPanJeungGubun상반기 As CancerTools
+    Friend WithEvents spnlTop As DevExpress.Utils.Layout.StackPanel
+    Friend WithEvents ToolFee As Toolcheckup
+    Friend WithEvents PanelControl21 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents ToolAdvisory하반기 As ToolAdvisory
+    Friend WithEvents ToolPanJeungGubun하반기 As CancerTools
+    Friend WithEvents PanelControl6 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents PanelControl8 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents txtUnkita7 As DevExpressLib.TextEditL.TextEditCst
+    Friend WithEvents txtUnkita6 As DevExpressLib.TextEditL.TextEditCst
+    Friend WithEvents chkUnKita7 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents chkUnKita6 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents chkUnKita5 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents chkUnKita1 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents chkUnKita4 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents chkUnKita3 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents chkUnKita2 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents PanelControl13 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents LabelControl8 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents PanelControl14 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents StackPanel5 As DevExpress.Utils.Layout.StackPanel
+    Friend WithEvents PanelControl15 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents LabelControl9 As DevExpress.XtraEditors.LabelControl
+End Class
