@@ -1,5 +1,5 @@
 Imports tallaLia.Models
-Imports pelnodexModCommon.modCommon
+Imports cspModCommon.modCommon
 Public Class DoctorRepository
     Private Shared ReadOnly 의사등록 As String = "doctor"
     Public Shared ReadOnly Property Ymd As String

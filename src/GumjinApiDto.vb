@@ -1,6 +1,6 @@
 Imports System.Xml.Serialization
 Imports Newtonsoft.Json
-Imports pelnodexModCommon
+Imports cspModCommon
 
 Public Class GumjinApiDto
     <JsonProperty("SVC_TKN_KEY")>

@@ -6,10 +6,10 @@ Partial Class Sub간암
     '코드 편집기를 사용하여 수정하지 마십시오.
     <System.Diagnostics.DebuggerStepThrough()>
     Private Sub InitializeComponent()
-        Dim Items1 As DevExpressLib.ItemsCollection = New DevExpressLib.ItemsCollection()
-        Dim Items2 As DevExpressLib.ItemsCollection = New DevExpressLib.ItemsCollection()
-        Dim Items3 As DevExpressLib.ItemsCollection = New DevExpressLib.ItemsCollection()
-        Dim Items4 As DevExpressLib.ItemsCollection = New DevExpressLib.ItemsCollection()
+        Dim Items1 As tallaLia.ItemsCollection = New tallaLia.ItemsCollection()
+        Dim Items2 As tallaLia.ItemsCollection = New tallaLia.ItemsCollection()
+        Dim Items3 As tallaLia.ItemsCollection = New tallaLia.ItemsCollection()
+        Dim Items4 As tallaLia.ItemsCollection = New tallaLia.ItemsCollection()
         Me.Tab간암 = New DevExpress.XtraBars.Navigation.TabPane()
         Me.Tab간암상반기 = New DevExpress.XtraBars.Navigation.TabNavigationPage()
         Me.pnl간암상반기 = New DevExpress.XtraEditors.PanelControl()

@@ -28,7 +28,7 @@ Public Class Sub자궁경부암
     ''' run its handler twice. Calling it with a new controller leaves the old one still driving
     ''' this panel.
     ''' </summary>
-    Public Sub SetController(controller As CancerController)
+    Public Sub SetController(controller As CancerController) Implements ICancerView.SetController
         _cont = controller
         AddHandler _cont.OnwombLoaded, AddressOf HandleWombLoaded
         AddHandler _cont.OnWombValidate, AddressOf HandleValidate
@@ -136,10 +136,10 @@ Public Class Sub자궁경부암
     End Sub
 
     ''' <summary>
-    ''' Wired to the interface member as declared, despite the different name. Only a status that
+    ''' Only a status that
     ''' parses to exactly 40 locks the panel; every other value leaves it editable.
     ''' </summary>
-    Public Sub IsTabPageEnabled자궁경부암(status As String) Implements ICancerView.IsTabPageEnabled대장암
+    Public Sub IsTabPageEnabled자궁경부암(status As String)
         Dim isFinalized As Boolean = ConvertModule.ParseInteger(status) = 40
         ToolFee.Enabled = Not isFinalized
         chkPrior.Enabled = Not isFinalized

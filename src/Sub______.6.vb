@@ -12,7 +12,7 @@ Public Class Sub음주관련문항
         AddComboBoxItems()
     End Sub
 
-    Public Sub Clear()
+    Public Sub Clear() Implements Models.ISetModel(Of Models.ExamGenQuestionnaireModel).Clear
         cmb7.SetValue(0)
         txt횟수7.Text = Nothing
         Tool음주량7_1.Clear()

@@ -1,7 +1,7 @@
 Imports tallaLia.Models
-Imports pelnodexModCommon.modCommon
-Imports pelnodexModComSpread.modCommSpread
-Imports pelnodexVarSetup
+Imports cspModCommon.modCommon
+Imports cspModComSpread.modComSpread
+Imports cspVarSetup
 Imports DevExpress.Utils.Frames
 Imports DevExpress.XtraEditors
 

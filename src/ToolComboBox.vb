@@ -10,7 +10,7 @@ Public Class ToolComboBox
     ''' <summary>
     ''' The sender passed on is the inner editor, not this control.
     ''' </summary>
-    Public Event ChangedCmbValue(sender, e As EventArgs)
+    Public Event ChangedCmbValue(sender As Object, e As EventArgs)
     Public Property UnderlineColor As Color = Color.Silver
     Private _CustomSize As Size = New Size(100, 30)
     Private _headerSize As Size = New Size(128, 36)

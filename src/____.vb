@@ -19,7 +19,6 @@ Partial Public Class Tool종합판정
     ''' False until the first Load, so the parent-box handlers ignore check changes made while the
     ''' control is built. It is never set back to False.
     ''' </summary>
-    Private Property _isLoaded As Boolean
 
     Friend WithEvents txt의심질환 As DevExpress.XtraEditors.MemoEdit
     Friend WithEvents txt기타 As DevExpress.XtraEditors.MemoEdit

@@ -22,42 +22,42 @@ Partial Class Sub생활습관영양
     '코드 편집기를 사용하여 수정하지 마십시오.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
-        Dim ItemsCollection9 As cspModCommon.ItemsCollection = New cspModCommon.ItemsCollection()
-        Dim ItemsCollection10 As cspModCommon.ItemsCollection = New cspModCommon.ItemsCollection()
-        Dim ItemsCollection11 As cspModCommon.ItemsCollection = New cspModCommon.ItemsCollection()
-        Dim ItemsCollection12 As cspModCommon.ItemsCollection = New cspModCommon.ItemsCollection()
-        Dim ItemsCollection13 As cspModCommon.ItemsCollection = New cspModCommon.ItemsCollection()
-        Dim ItemsCollection14 As cspModCommon.ItemsCollection = New cspModCommon.ItemsCollection()
-        Dim ItemsCollection15 As cspModCommon.ItemsCollection = New cspModCommon.ItemsCollection()
-        Dim ItemsCollection16 As cspModCommon.ItemsCollection = New cspModCommon.ItemsCollection()
-        Dim ItemsCollection17 As cspModCommon.ItemsCollection = New cspModCommon.ItemsCollection()
-        Dim ItemsCollection18 As cspModCommon.ItemsCollection = New cspModCommon.ItemsCollection()
-        Dim ItemsCollection1 As cspModCommon.ItemsCollection = New cspModCommon.ItemsCollection()
-        Dim ItemsCollection2 As cspModCommon.ItemsCollection = New cspModCommon.ItemsCollection()
-        Dim ItemsCollection3 As cspModCommon.ItemsCollection = New cspModCommon.ItemsCollection()
-        Dim ItemsCollection4 As cspModCommon.ItemsCollection = New cspModCommon.ItemsCollection()
-        Dim ItemsCollection5 As cspModCommon.ItemsCollection = New cspModCommon.ItemsCollection()
-        Dim ItemsCollection6 As cspModCommon.ItemsCollection = New cspModCommon.ItemsCollection()
-        Dim ItemsCollection7 As cspModCommon.ItemsCollection = New cspModCommon.ItemsCollection()
-        Dim ItemsCollection8 As cspModCommon.ItemsCollection = New cspModCommon.ItemsCollection()
-        Dim ItemsCollection19 As cspModCommon.ItemsCollection = New cspModCommon.ItemsCollection()
-        Dim ItemsCollection20 As cspModCommon.ItemsCollection = New cspModCommon.ItemsCollection()
-        Dim ItemsCollection21 As cspModCommon.ItemsCollection = New cspModCommon.ItemsCollection()
-        Dim ItemsCollection22 As cspModCommon.ItemsCollection = New cspModCommon.ItemsCollection()
-        Dim ItemsCollection23 As cspModCommon.ItemsCollection = New cspModCommon.ItemsCollection()
-        Dim ItemsCollection24 As cspModCommon.ItemsCollection = New cspModCommon.ItemsCollection()
-        Dim ItemsCollection25 As cspModCommon.ItemsCollection = New cspModCommon.ItemsCollection()
-        Dim ItemsCollection26 As cspModCommon.ItemsCollection = New cspModCommon.ItemsCollection()
-        Dim ItemsCollection27 As cspModCommon.ItemsCollection = New cspModCommon.ItemsCollection()
-        Dim ItemsCollection28 As cspModCommon.ItemsCollection = New cspModCommon.ItemsCollection()
-        Dim ItemsCollection29 As cspModCommon.ItemsCollection = New cspModCommon.ItemsCollection()
-        Dim ItemsCollection30 As cspModCommon.ItemsCollection = New cspModCommon.ItemsCollection()
-        Dim ItemsCollection31 As cspModCommon.ItemsCollection = New cspModCommon.ItemsCollection()
-        Dim ItemsCollection32 As cspModCommon.ItemsCollection = New cspModCommon.ItemsCollection()
-        Dim ItemsCollection33 As cspModCommon.ItemsCollection = New cspModCommon.ItemsCollection()
-        Dim ItemsCollection34 As cspModCommon.ItemsCollection = New cspModCommon.ItemsCollection()
-        Dim ItemsCollection35 As cspModCommon.ItemsCollection = New cspModCommon.ItemsCollection()
-        Dim ItemsCollection36 As cspModCommon.ItemsCollection = New cspModCommon.ItemsCollection()
+        Dim ItemsCollection9 As tallaLia.ItemsCollection = New tallaLia.ItemsCollection()
+        Dim ItemsCollection10 As tallaLia.ItemsCollection = New tallaLia.ItemsCollection()
+        Dim ItemsCollection11 As tallaLia.ItemsCollection = New tallaLia.ItemsCollection()
+        Dim ItemsCollection12 As tallaLia.ItemsCollection = New tallaLia.ItemsCollection()
+        Dim ItemsCollection13 As tallaLia.ItemsCollection = New tallaLia.ItemsCollection()
+        Dim ItemsCollection14 As tallaLia.ItemsCollection = New tallaLia.ItemsCollection()
+        Dim ItemsCollection15 As tallaLia.ItemsCollection = New tallaLia.ItemsCollection()
+        Dim ItemsCollection16 As tallaLia.ItemsCollection = New tallaLia.ItemsCollection()
+        Dim ItemsCollection17 As tallaLia.ItemsCollection = New tallaLia.ItemsCollection()
+        Dim ItemsCollection18 As tallaLia.ItemsCollection = New tallaLia.ItemsCollection()
+        Dim ItemsCollection1 As tallaLia.ItemsCollection = New tallaLia.ItemsCollection()
+        Dim ItemsCollection2 As tallaLia.ItemsCollection = New tallaLia.ItemsCollection()
+        Dim ItemsCollection3 As tallaLia.ItemsCollection = New tallaLia.ItemsCollection()
+        Dim ItemsCollection4 As tallaLia.ItemsCollection = New tallaLia.ItemsCollection()
+        Dim ItemsCollection5 As tallaLia.ItemsCollection = New tallaLia.ItemsCollection()
+        Dim ItemsCollection6 As tallaLia.ItemsCollection = New tallaLia.ItemsCollection()
+        Dim ItemsCollection7 As tallaLia.ItemsCollection = New tallaLia.ItemsCollection()
+        Dim ItemsCollection8 As tallaLia.ItemsCollection = New tallaLia.ItemsCollection()
+        Dim ItemsCollection19 As tallaLia.ItemsCollection = New tallaLia.ItemsCollection()
+        Dim ItemsCollection20 As tallaLia.ItemsCollection = New tallaLia.ItemsCollection()
+        Dim ItemsCollection21 As tallaLia.ItemsCollection = New tallaLia.ItemsCollection()
+        Dim ItemsCollection22 As tallaLia.ItemsCollection = New tallaLia.ItemsCollection()
+        Dim ItemsCollection23 As tallaLia.ItemsCollection = New tallaLia.ItemsCollection()
+        Dim ItemsCollection24 As tallaLia.ItemsCollection = New tallaLia.ItemsCollection()
+        Dim ItemsCollection25 As tallaLia.ItemsCollection = New tallaLia.ItemsCollection()
+        Dim ItemsCollection26 As tallaLia.ItemsCollection = New tallaLia.ItemsCollection()
+        Dim ItemsCollection27 As tallaLia.ItemsCollection = New tallaLia.ItemsCollection()
+        Dim ItemsCollection28 As tallaLia.ItemsCollection = New tallaLia.ItemsCollection()
+        Dim ItemsCollection29 As tallaLia.ItemsCollection = New tallaLia.ItemsCollection()
+        Dim ItemsCollection30 As tallaLia.ItemsCollection = New tallaLia.ItemsCollection()
+        Dim ItemsCollection31 As tallaLia.ItemsCollection = New tallaLia.ItemsCollection()
+        Dim ItemsCollection32 As tallaLia.ItemsCollection = New tallaLia.ItemsCollection()
+        Dim ItemsCollection33 As tallaLia.ItemsCollection = New tallaLia.ItemsCollection()
+        Dim ItemsCollection34 As tallaLia.ItemsCollection = New tallaLia.ItemsCollection()
+        Dim ItemsCollection35 As tallaLia.ItemsCollection = New tallaLia.ItemsCollection()
+        Dim ItemsCollection36 As tallaLia.ItemsCollection = New tallaLia.ItemsCollection()
         Me.lbTop = New DevExpress.XtraEditors.LabelControl()
         Me.pnlBody = New DevExpress.XtraEditors.PanelControl()
         Me.PanelControl8 = New DevExpress.XtraEditors.PanelControl()
@@ -75,19 +75,19 @@ Partial Class Sub생활습관영양
         Me.chkAdvice3 = New DevExpress.XtraEditors.CheckEdit()
         Me.chkAdvice2 = New DevExpress.XtraEditors.CheckEdit()
         Me.chkAdvice1 = New DevExpress.XtraEditors.CheckEdit()
-        Me.ToolEvaluation = New cspModCommon.Toolcheckup()
-        Me.ToolScore = New cspModCommon.Toolcheckup()
-        Me.ToolItems11 = New cspModCommon.ToolItems()
-        Me.ToolItems10 = New cspModCommon.ToolItems()
-        Me.ToolItems9 = New cspModCommon.ToolItems()
-        Me.ToolItems8 = New cspModCommon.ToolItems()
-        Me.ToolItems7 = New cspModCommon.ToolItems()
-        Me.ToolItems6 = New cspModCommon.ToolItems()
-        Me.ToolItems5 = New cspModCommon.ToolItems()
-        Me.ToolItems4 = New cspModCommon.ToolItems()
-        Me.ToolItems3 = New cspModCommon.ToolItems()
-        Me.ToolItems2 = New cspModCommon.ToolItems()
-        Me.ToolItems1 = New cspModCommon.ToolItems()
+        Me.ToolEvaluation = New tallaLia.Toolcheckup()
+        Me.ToolScore = New tallaLia.Toolcheckup()
+        Me.ToolItems11 = New tallaLia.ToolItems()
+        Me.ToolItems10 = New tallaLia.ToolItems()
+        Me.ToolItems9 = New tallaLia.ToolItems()
+        Me.ToolItems8 = New tallaLia.ToolItems()
+        Me.ToolItems7 = New tallaLia.ToolItems()
+        Me.ToolItems6 = New tallaLia.ToolItems()
+        Me.ToolItems5 = New tallaLia.ToolItems()
+        Me.ToolItems4 = New tallaLia.ToolItems()
+        Me.ToolItems3 = New tallaLia.ToolItems()
+        Me.ToolItems2 = New tallaLia.ToolItems()
+        Me.ToolItems1 = New tallaLia.ToolItems()
         CType(Me.pnlBody, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.pnlBody.SuspendLayout()
         CType(Me.PanelControl8, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -994,17 +994,17 @@ Partial Class Sub생활습관영양
 End Sub
     Friend WithEvents lbTop As DevExpress.XtraEditors.LabelControl
     Friend WithEvents pnlBody As DevExpress.XtraEditors.PanelControl
-    Friend WithEvents ToolItems1 As cspModCommon.ToolItems
-    Friend WithEvents ToolItems11 As cspModCommon.ToolItems
-    Friend WithEvents ToolItems10 As cspModCommon.ToolItems
-    Friend WithEvents ToolItems9 As cspModCommon.ToolItems
-    Friend WithEvents ToolItems8 As cspModCommon.ToolItems
-    Friend WithEvents ToolItems7 As cspModCommon.ToolItems
-    Friend WithEvents ToolItems6 As cspModCommon.ToolItems
-    Friend WithEvents ToolItems5 As cspModCommon.ToolItems
-    Friend WithEvents ToolItems4 As cspModCommon.ToolItems
-    Friend WithEvents ToolItems3 As cspModCommon.ToolItems
-    Friend WithEvents ToolItems2 As cspModCommon.ToolItems
+    Friend WithEvents ToolItems1 As tallaLia.ToolItems
+    Friend WithEvents ToolItems11 As tallaLia.ToolItems
+    Friend WithEvents ToolItems10 As tallaLia.ToolItems
+    Friend WithEvents ToolItems9 As tallaLia.ToolItems
+    Friend WithEvents ToolItems8 As tallaLia.ToolItems
+    Friend WithEvents ToolItems7 As tallaLia.ToolItems
+    Friend WithEvents ToolItems6 As tallaLia.ToolItems
+    Friend WithEvents ToolItems5 As tallaLia.ToolItems
+    Friend WithEvents ToolItems4 As tallaLia.ToolItems
+    Friend WithEvents ToolItems3 As tallaLia.ToolItems
+    Friend WithEvents ToolItems2 As tallaLia.ToolItems
     Friend WithEvents LabelControl5 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents chkLinkage As DevExpress.XtraEditors.CheckEdit
     Friend WithEvents PanelControl7 As DevExpress.XtraEditors.PanelControl
@@ -1020,6 +1020,6 @@ End Sub
     Friend WithEvents chkGoodHabits1 As DevExpress.XtraEditors.CheckEdit
     Friend WithEvents chkRestraint1 As DevExpress.XtraEditors.CheckEdit
     Friend WithEvents LabelControl8 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents ToolEvaluation As cspModCommon.Toolcheckup
-    Friend WithEvents ToolScore As cspModCommon.Toolcheckup
+    Friend WithEvents ToolEvaluation As tallaLia.Toolcheckup
+    Friend WithEvents ToolScore As tallaLia.Toolcheckup
 End Class

@@ -1,6 +1,6 @@
 Imports System.Data.OleDb
 Imports System.ComponentModel.DataAnnotations.Schema
-Imports pelnodexModels
+Imports cspModels
 
 Namespace Models
 Public Class CombinedFileCreation

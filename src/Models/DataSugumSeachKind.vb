@@ -4,7 +4,7 @@ Imports Dapper
 Imports System.Windows.Forms
 Imports DevExpress.Utils
 Imports System.Security
-Imports pelnodexModels
+Imports cspModels
 
 Namespace Models
 Public Class DataSugumSeachKind

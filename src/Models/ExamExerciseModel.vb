@@ -1,3 +1,4 @@
+Imports System.ComponentModel
 Imports tallaLia.Models
 
 Namespace Models

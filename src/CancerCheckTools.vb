@@ -1,0 +1,3 @@
+Public Class CancerCheckTools
+    Inherits DevExpress.XtraEditors.XtraUserControl
+End Class

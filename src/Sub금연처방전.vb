@@ -1,0 +1,3 @@
+Public Class Sub금연처방전
+    Inherits DevExpress.XtraEditors.XtraUserControl
+End Class

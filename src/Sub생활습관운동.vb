@@ -1,0 +1,3 @@
+Public Class Sub생활습관운동
+    Inherits DevExpress.XtraEditors.XtraUserControl
+End Class

@@ -1,0 +1,3 @@
+Public Class Sub운동처방전
+    Inherits DevExpress.XtraEditors.XtraUserControl
+End Class

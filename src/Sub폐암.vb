@@ -1,0 +1,3 @@
+Public Class Sub폐암
+    Inherits DevExpress.XtraEditors.XtraUserControl
+End Class

@@ -1,0 +1,3 @@
+Public Class ToolGeneral
+    Inherits DevExpress.XtraEditors.XtraUserControl
+End Class
