@@ -155,8 +155,7 @@ Public Class clsStartMain
     End Sub
 
     Public Sub CreateTables()
-        ' The database is named "exams", while each table record below uses "exam".
-        CreateDataBase("exams")
+        CreateDataBase("exam")
 
         Dim tablelist As New List(Of CreateTableRecord)
         For Each table In examTable
@@ -190,7 +189,7 @@ Public Class clsStartMain
     ''' Runs on every new window open through InitializeMain.
     ''' </summary>
     Public Sub CheckInsertHealthClaim2024()
-        If (ExamHealthClaimRepository.Exist("20240101")) Then
+        If Not ExamHealthClaimRepository.Exist("20240101") Then
             ExamHealthClaimRepository.InsertQuery("20240101")
         End If
     End Sub

@@ -1,0 +1,25 @@
+#!/usr/bin/env bash
+# Installs what a fresh Debian machine lacks (as root) and starts MariaDB with the program's user.
+set -e
+need=()
+command -v mono >/dev/null || need+=(mono-complete)
+command -v xvfb-run >/dev/null || need+=(xvfb xauth)
+command -v mariadbd >/dev/null || command -v mysqld >/dev/null || need+=(mariadb-server)
+command -v chromium >/dev/null || need+=(chromium)
+command -v chromedriver >/dev/null || need+=(chromium-driver)
+if [ ${#need[@]} -gt 0 ]; then
+  if [ "$(id -u)" = 0 ]; then
+    apt-get update -qq && DEBIAN_FRONTEND=noninteractive apt-get install -y -qq "${need[@]}" >/dev/null
+  else
+    echo "missing: ${need[*]} (run as root or install them)" >&2; exit 1
+  fi
+fi
+# MariaDB on 127.0.0.1:3306, unless one already answers there.
+if ! mysqladmin -h127.0.0.1 -P"${TALLALIA_DB_PORT:-3306}" ping >/dev/null 2>&1; then
+  service mariadb start >/dev/null 2>&1 || (mysqld_safe >/dev/null 2>&1 &)
+  for i in $(seq 1 30); do mysqladmin ping >/dev/null 2>&1 && break; sleep 1; done
+fi
+u="${TALLALIA_DB_USER:-tallalia}"; p="${TALLALIA_DB_PASSWORD:-tallalia}"
+if [ "$(id -u)" = 0 ]; then
+  mysql -e "CREATE USER IF NOT EXISTS '$u'@'127.0.0.1' IDENTIFIED BY '$p'; CREATE USER IF NOT EXISTS '$u'@'localhost' IDENTIFIED BY '$p'; GRANT ALL ON *.* TO '$u'@'127.0.0.1' WITH GRANT OPTION; GRANT ALL ON *.* TO '$u'@'localhost' WITH GRANT OPTION;"
+fi
