@@ -1,0 +1,26 @@
+-- exam_coglmp: columns of Models/ExamCoglmpModel.vb
+CREATE TABLE IF NOT EXISTS exam_coglmp (
+    cl_auto INT AUTO_INCREMENT PRIMARY KEY,
+    cl_eiauto INT DEFAULT 0,
+    cl_1 VARCHAR(100) DEFAULT '',
+    cl_2 VARCHAR(100) DEFAULT '',
+    cl_3 VARCHAR(100) DEFAULT '',
+    cl_4 VARCHAR(100) DEFAULT '',
+    cl_5 VARCHAR(100) DEFAULT '',
+    cl_6 VARCHAR(100) DEFAULT '',
+    cl_7 VARCHAR(100) DEFAULT '',
+    cl_8 VARCHAR(100) DEFAULT '',
+    cl_9 VARCHAR(100) DEFAULT '',
+    cl_10 VARCHAR(100) DEFAULT '',
+    cl_11 VARCHAR(100) DEFAULT '',
+    cl_12 VARCHAR(100) DEFAULT '',
+    cl_13 VARCHAR(100) DEFAULT '',
+    cl_14 VARCHAR(100) DEFAULT '',
+    cl_15 VARCHAR(100) DEFAULT '',
+    cl_score VARCHAR(100) DEFAULT '',
+    cl_evaluation VARCHAR(100) DEFAULT '',
+    cl_inuser VARCHAR(100) DEFAULT '',
+    cl_indate DATETIME DEFAULT NULL,
+    cl_upuser VARCHAR(100) DEFAULT '',
+    cl_update DATETIME DEFAULT NULL
+) DEFAULT CHARSET=utf8mb4;

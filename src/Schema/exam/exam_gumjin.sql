@@ -1,0 +1,28 @@
+-- exam_gumjin: columns of Models/ExamGumJinModel.vb
+CREATE TABLE IF NOT EXISTS exam_gumjin (
+    eg_auto INT AUTO_INCREMENT PRIMARY KEY,
+    eg_eiauto INT DEFAULT 0,
+    eg_yyyy VARCHAR(100) DEFAULT '',
+    eg_yuhyung VARCHAR(100) DEFAULT '',
+    eg_yuhyung_name VARCHAR(100) DEFAULT '',
+    eg_pyam_pay_pttn_cd VARCHAR(100) DEFAULT '',
+    eg_sba_rat_cd VARCHAR(100) DEFAULT '',
+    eg_sugumyn VARCHAR(100) DEFAULT '',
+    eg_symd VARCHAR(8) DEFAULT '',
+    eg_eymd VARCHAR(8) DEFAULT '',
+    eg_health_center_name VARCHAR(100) DEFAULT '',
+    eg_limit_yn VARCHAR(100) DEFAULT '',
+    eg_progress VARCHAR(100) DEFAULT '',
+    eg_question TINYINT(1) NOT NULL DEFAULT 0,
+    eg_ctype VARCHAR(100) DEFAULT '',
+    eg_btype VARCHAR(100) DEFAULT '',
+    eg_a101 VARCHAR(100) DEFAULT '',
+    eg_a102 VARCHAR(100) DEFAULT '',
+    eg_a103 VARCHAR(100) DEFAULT '',
+    eg_a104 VARCHAR(100) DEFAULT '',
+    eg_a105 VARCHAR(100) DEFAULT '',
+    eg_a106 VARCHAR(100) DEFAULT '',
+    eg_a107 VARCHAR(100) DEFAULT '',
+    eg_a108 VARCHAR(100) DEFAULT '',
+    eg_a109 VARCHAR(100) DEFAULT ''
+) DEFAULT CHARSET=utf8mb4;

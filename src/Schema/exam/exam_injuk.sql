@@ -1,0 +1,25 @@
+-- exam_injuk: columns of Models/ExamInjukModel.vb
+CREATE TABLE IF NOT EXISTS exam_injuk (
+    ei_auto INT AUTO_INCREMENT PRIMARY KEY,
+    ei_yyyy VARCHAR(100) DEFAULT '',
+    ei_saup VARCHAR(100) DEFAULT '',
+    ei_name VARCHAR(100) DEFAULT '',
+    ei_jumin VARCHAR(200) DEFAULT '',
+    ei_birth VARCHAR(8) DEFAULT '',
+    ei_sex VARCHAR(100) DEFAULT '',
+    ei_chart VARCHAR(100) DEFAULT '',
+    ei_jisa VARCHAR(100) DEFAULT '',
+    ei_jungno VARCHAR(100) DEFAULT '',
+    ei_gubun VARCHAR(100) DEFAULT '',
+    ei_jindan_target VARCHAR(100) DEFAULT '',
+    ei_health_center_name VARCHAR(100) DEFAULT '',
+    ei_health_center_kiho VARCHAR(100) DEFAULT '',
+    ei_searchdate VARCHAR(14) DEFAULT '',
+    ei_zipcode VARCHAR(100) DEFAULT '',
+    ei_juso TEXT,
+    ei_detailjuso TEXT,
+    ei_email VARCHAR(100) DEFAULT '',
+    ei_phone VARCHAR(100) DEFAULT '',
+    ei_mobile VARCHAR(100) DEFAULT '',
+    ei_susin VARCHAR(100) DEFAULT ''
+) DEFAULT CHARSET=utf8mb4;

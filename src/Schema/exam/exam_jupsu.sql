@@ -1,0 +1,17 @@
+-- exam_jupsu: columns of Models/ExamJupsuModel.vb
+CREATE TABLE IF NOT EXISTS exam_jupsu (
+    ej_auto INT AUTO_INCREMENT PRIMARY KEY,
+    ej_eiauto INT DEFAULT 0,
+    ej_ymd VARCHAR(8) DEFAULT '',
+    ej_state VARCHAR(100) DEFAULT '',
+    ej_chart VARCHAR(100) DEFAULT '',
+    ej_yuhyung VARCHAR(100) DEFAULT '',
+    ej_jupsuyn VARCHAR(100) DEFAULT '',
+    ej_dc VARCHAR(100) DEFAULT '',
+    ej_dcuser VARCHAR(100) DEFAULT '',
+    ej_dcdate VARCHAR(14) DEFAULT '',
+    ej_inuser VARCHAR(100) DEFAULT '',
+    ej_indate VARCHAR(14) DEFAULT '',
+    ej_upuser VARCHAR(100) DEFAULT '',
+    ej_update VARCHAR(14) DEFAULT ''
+) DEFAULT CHARSET=utf8mb4;

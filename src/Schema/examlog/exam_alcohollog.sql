@@ -1,0 +1,27 @@
+-- exam_alcohollog: columns of Models/ExamAlcoholModel.vb plus the log columns CsLog.Save writes
+CREATE TABLE IF NOT EXISTS exam_alcohollog (
+    ac_auto INT DEFAULT 0,
+    ac_eiauto INT DEFAULT 0,
+    ac_1 VARCHAR(100) DEFAULT '',
+    ac_2_1 VARCHAR(100) DEFAULT '',
+    ac_2_2 VARCHAR(100) DEFAULT '',
+    ac_3 VARCHAR(100) DEFAULT '',
+    ac_4 VARCHAR(100) DEFAULT '',
+    ac_5 VARCHAR(100) DEFAULT '',
+    ac_6 VARCHAR(100) DEFAULT '',
+    ac_7 VARCHAR(100) DEFAULT '',
+    ac_8 VARCHAR(100) DEFAULT '',
+    ac_9 VARCHAR(100) DEFAULT '',
+    ac_10 VARCHAR(100) DEFAULT '',
+    ac_score VARCHAR(100) DEFAULT '0',
+    ac_evaluation VARCHAR(100) DEFAULT '',
+    ac_presc VARCHAR(100) DEFAULT '',
+    ac_inuser VARCHAR(100) DEFAULT '',
+    ac_indate DATETIME DEFAULT NULL,
+    ac_upuser VARCHAR(100) DEFAULT '',
+    ac_update DATETIME DEFAULT NULL,
+    log_auto INT AUTO_INCREMENT PRIMARY KEY,
+    log_kind VARCHAR(20) DEFAULT '',
+    log_user VARCHAR(50) DEFAULT '',
+    log_time DATETIME DEFAULT NULL
+) DEFAULT CHARSET=utf8mb4;

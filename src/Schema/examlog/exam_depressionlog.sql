@@ -1,0 +1,26 @@
+-- exam_depressionlog: columns of Models/ExamDepressionModel.vb plus the log columns CsLog.Save writes
+CREATE TABLE IF NOT EXISTS exam_depressionlog (
+    dp_auto INT DEFAULT 0,
+    dp_eiauto INT DEFAULT 0,
+    dp_1 VARCHAR(100) DEFAULT '',
+    dp_2 VARCHAR(100) DEFAULT '',
+    dp_3 VARCHAR(100) DEFAULT '',
+    dp_4 VARCHAR(100) DEFAULT '',
+    dp_5 VARCHAR(100) DEFAULT '',
+    dp_6 VARCHAR(100) DEFAULT '',
+    dp_7 VARCHAR(100) DEFAULT '',
+    dp_8 VARCHAR(100) DEFAULT '',
+    dp_9 VARCHAR(100) DEFAULT '',
+    dp_9_result VARCHAR(100) DEFAULT '',
+    dp_score VARCHAR(100) DEFAULT '',
+    dp_evaluation VARCHAR(100) DEFAULT '',
+    dp_guidestatus VARCHAR(100) DEFAULT '',
+    dp_inuser VARCHAR(100) DEFAULT '',
+    dp_indate DATETIME DEFAULT NULL,
+    dp_upuser VARCHAR(100) DEFAULT '',
+    dp_update DATETIME DEFAULT NULL,
+    log_auto INT AUTO_INCREMENT PRIMARY KEY,
+    log_kind VARCHAR(20) DEFAULT '',
+    log_user VARCHAR(50) DEFAULT '',
+    log_time DATETIME DEFAULT NULL
+) DEFAULT CHARSET=utf8mb4;

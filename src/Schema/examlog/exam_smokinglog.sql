@@ -1,0 +1,25 @@
+-- exam_smokinglog: columns of Models/ExamSmokingModel.vb plus the log columns CsLog.Save writes
+CREATE TABLE IF NOT EXISTS exam_smokinglog (
+    sk_auto INT DEFAULT 0,
+    sk_eiauto INT DEFAULT 0,
+    sk_1 VARCHAR(100) DEFAULT '',
+    sk_2 VARCHAR(100) DEFAULT '',
+    sk_3 VARCHAR(100) DEFAULT '',
+    sk_4 VARCHAR(100) DEFAULT '',
+    sk_5 VARCHAR(100) DEFAULT '',
+    sk_6 VARCHAR(100) DEFAULT '',
+    sk_7 VARCHAR(100) DEFAULT '',
+    sk_8 VARCHAR(100) DEFAULT '',
+    sk_score VARCHAR(100) DEFAULT '0',
+    sk_evaluation VARCHAR(100) DEFAULT '',
+    sk_nicdep VARCHAR(100) DEFAULT '',
+    sk_presc VARCHAR(100) DEFAULT '',
+    sk_inuser VARCHAR(100) DEFAULT '',
+    sk_indate DATETIME DEFAULT NULL,
+    sk_upuser VARCHAR(100) DEFAULT '',
+    sk_update DATETIME DEFAULT NULL,
+    log_auto INT AUTO_INCREMENT PRIMARY KEY,
+    log_kind VARCHAR(20) DEFAULT '',
+    log_user VARCHAR(50) DEFAULT '',
+    log_time DATETIME DEFAULT NULL
+) DEFAULT CHARSET=utf8mb4;
