@@ -45,7 +45,7 @@ Public Module DatabaseModule
     Public TABLE암문진표 As String = "exam_cancerquestionnaire"
     Public TABLE위암 As String = "exam_wi"
     Public TABLE간암 As String = "exam_gan"
-    Public TABLE대장암 As String = "exam_daeJang"
+    Public TABLE대장암 As String = "exam_daejang"
     Public TABLE유방암 As String = "exam_yubang"
     Public TABLE자궁경부암 As String = "exam_womb"
     Public TABLE폐암 As String = "exam_pye"
