@@ -1,7 +1,7 @@
 Imports AutoIt  '키다운시 tab
-Imports pelnodexCommonModule
-Imports pelnodexVariableClass
-Imports pelnodexVariableData
+Imports cspModCommon.modCommon
+Imports cspVarSetup.clsVarSetup
+Imports cspVarSetup
 Imports DevExpress.XtraEditors
 Imports tallaLia.Models
 
