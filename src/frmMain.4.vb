@@ -1,4 +1,4 @@
-Imports cspModCommon.modCommon
+Imports cspModCommon
 Imports tallaLia.Models
 
 Partial Public Class frmMain
