@@ -1,9 +1,9 @@
 ' Stand-in for the maker's host library cspModCommon (common functions of the hospital program): the shared
 ' MySQL connection, messages, MariaDB AES encryption, host settings (baselist table), age/sex/format helpers.
 ' Settings (environment variables): TALLALIA_DB_HOST (127.0.0.1), TALLALIA_DB_PORT (3306), TALLALIA_DB_USER and
+' TALLALIA_DB_PASSWORD (tallalia), TALLALIA_DB_NAME (hospital, = WSREC.DBDir), TALLALIA_AES_KEY, TALLALIA_MSG_ANSWER.
 ' AuthChk/authReadFromID stand in for the host's sign-in/permission service: a plain stand-in that allows everything unless
 ' TALLALIA_AUTH_DENY (comma list of program names, modes I/D/R, or *) denies it.
-' TALLALIA_DB_PASSWORD (tallalia), TALLALIA_DB_NAME (hospital, = WSREC.DBDir), TALLALIA_AES_KEY, TALLALIA_MSG_ANSWER.
 Imports System.IO
 Imports MySql.Data.MySqlClient
 Imports cspVarSetup.clsVarSetup
