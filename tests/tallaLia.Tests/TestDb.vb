@@ -1,0 +1,51 @@
+Imports MySql.Data.MySqlClient
+Imports cspModCommon
+
+''' <summary>
+''' Brings the program's database path up once for all tests, on fresh databases: the host's
+''' DbConLoad, then clsStartMain.InitializeMain as Sub Main runs it.
+''' </summary>
+Public Module TestDb
+    Private _started As Boolean
+
+    Public Sub Start()
+        If _started Then Return
+        Environment.SetEnvironmentVariable("TALLALIA_MSG_ANSWER", "Yes")
+        Using con As New MySqlConnection(ConnectionString())
+            con.Open()
+            For Each db In {"exam", "examlog", WSREC.DBDir}
+                Using cmd As New MySqlCommand($"DROP DATABASE IF EXISTS `{db}`", con)
+                    cmd.ExecuteNonQuery()
+                End Using
+            Next
+        End Using
+        DbConLoad(True)
+        Call New tallaLia.clsStartMain().InitializeMain()
+        _started = True
+    End Sub
+
+    Private Function ConnectionString() As String
+        Dim env = Function(n As String, d As String) If(Environment.GetEnvironmentVariable(n), d)
+        Return $"Server={env("TALLALIA_DB_HOST", "127.0.0.1")};Port={env("TALLALIA_DB_PORT", "3306")};User ID={env("TALLALIA_DB_USER", "tallalia")};Password={env("TALLALIA_DB_PASSWORD", "tallalia")};CharSet=utf8mb4;SslMode=None"
+    End Function
+
+    ''' <summary>Runs SQL on the program's shared connection, in the given database.</summary>
+    Public Function Exec(db As String, sql As String, Optional param As Object = Nothing) As Integer
+        Start()
+        Return tallaLia.DatabaseModule.Execute(db, sql, param)
+    End Function
+
+    Public Function Scalar(Of T)(db As String, sql As String, Optional param As Object = Nothing) As T
+        Start()
+        Return tallaLia.DatabaseModule.QueryFirstOrDefault(Of T)(db, sql, param)
+    End Function
+
+    ''' <summary>Messages the host's Msg answered since the last call.</summary>
+    Public Function TakeMessages() As List(Of String)
+        SyncLock LastMessages
+            Dim list = LastMessages.ToList()
+            LastMessages.Clear()
+            Return list
+        End SyncLock
+    End Function
+End Module
