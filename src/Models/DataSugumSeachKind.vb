@@ -1,5 +1,4 @@
 Imports System.Data.OleDb
-Imports AutoItX3Lib
 Imports Dapper
 Imports System.Windows.Forms
 Imports DevExpress.Utils
