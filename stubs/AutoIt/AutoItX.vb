@@ -17,7 +17,21 @@ Namespace AutoIt
                 If c = "}"c Then inBrace = False
                 sb.Append(If(inBrace, Char.ToUpperInvariant(c), If(c = "!"c, "%"c, c)))
             Next
-            SendKeys.Send(sb.ToString())
+            Dim keys = sb.ToString()
+            ' Without a window manager (e.g. plain Xvfb) no window is active and SendKeys reaches
+            ' nothing; a Tab is then carried out on the focused form the way WinForms handles Tab.
+            If Form.ActiveForm Is Nothing AndAlso (keys = "{TAB}" OrElse keys = "+{TAB}") Then
+                For Each f As Form In Application.OpenForms
+                    If Not f.ContainsFocus Then Continue For
+                    Dim leaf As Control = f
+                    While TypeOf leaf Is ContainerControl AndAlso DirectCast(leaf, ContainerControl).ActiveControl IsNot Nothing
+                        leaf = DirectCast(leaf, ContainerControl).ActiveControl
+                    End While
+                    f.BeginInvoke(New Action(Sub() f.SelectNextControl(leaf, keys = "{TAB}", True, True, True)))
+                    Return 1
+                Next
+            End If
+            SendKeys.Send(keys)
             Return 1
         End Function
     End Class
