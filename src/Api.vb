@@ -21,13 +21,13 @@ Public Class Api
         Dim data = dto.ToDict()
         ' This lambda runs only after an expired-session reply and posts the same DTO's fields
         ' again.
-        Return Await HandleApiRequest(Of QuestionnaireDataList)("https://sis.nhis.or.kr/openapi/hpte100/selectWebMunjinList.do", data, Function() RetryLogin(Of QuestionnaireDataList)("https://sis.nhis.or.kr/openapi/hpte100/selectWebMunjinList.do", dto.ToDict()))
+        Return Await HandleApiRequest(Of QuestionnaireDataList)(ApiPaths.MUNJIN_URL, data, Function() RetryLogin(Of QuestionnaireDataList)(ApiPaths.MUNJIN_URL, dto.ToDict()))
     End Function
 
     Public Async Function FetchGumjinAPI(wj As WjModel, gumjinRequest As String, gumjinType As String) As Task(Of GumjinDataList)
         Dim dto As New GumjinApiDto(wj, gumjinRequest, gumjinType)
         Dim data = dto.ToDict()
-        Return Await HandleApiRequest(Of GumjinDataList)("https://sis.nhis.or.kr/openapi/hpte100/provideHccInfo.do", data, Function() RetryLogin(Of GumjinDataList)("https://sis.nhis.or.kr/openapi/hpte100/provideHccInfo.do", dto.ToDict()))
+        Return Await HandleApiRequest(Of GumjinDataList)(ApiPaths.GUMJIN_URL, data, Function() RetryLogin(Of GumjinDataList)(ApiPaths.GUMJIN_URL, dto.ToDict()))
     End Function
 
     Private Async Function HandleApiRequest(Of T)(url As String, data As Dictionary(Of String, String), retryLoginFunc As Func(Of Task(Of T))) As Task(Of T)
