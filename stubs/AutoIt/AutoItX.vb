@@ -21,18 +21,23 @@ Namespace AutoIt
             ' Without a window manager (e.g. plain Xvfb) no window is active and SendKeys reaches
             ' nothing; a Tab is then carried out on the focused form the way WinForms handles Tab.
             If Form.ActiveForm Is Nothing AndAlso (keys = "{TAB}" OrElse keys = "+{TAB}") Then
-                For Each f As Form In Application.OpenForms
-                    If Not f.ContainsFocus Then Continue For
-                    Dim leaf As Control = f
-                    While TypeOf leaf Is ContainerControl AndAlso DirectCast(leaf, ContainerControl).ActiveControl IsNot Nothing
-                        leaf = DirectCast(leaf, ContainerControl).ActiveControl
-                    End While
-                    f.BeginInvoke(New Action(Sub() f.SelectNextControl(leaf, keys = "{TAB}", True, True, True)))
+                Dim owner = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.ContainsFocus)
+                If owner IsNot Nothing Then
+                    ' Queued like a real keystroke; the focused control is looked up when it is handled.
+                    owner.BeginInvoke(New Action(Sub() TabFrom(owner, keys = "{TAB}")))
                     Return 1
-                Next
+                End If
             End If
             SendKeys.Send(keys)
             Return 1
         End Function
+
+        Private Shared Sub TabFrom(f As Form, forward As Boolean)
+            Dim leaf As Control = f
+            While TypeOf leaf Is ContainerControl AndAlso DirectCast(leaf, ContainerControl).ActiveControl IsNot Nothing
+                leaf = DirectCast(leaf, ContainerControl).ActiveControl
+            End While
+            f.SelectNextControl(leaf, forward, True, True, True)
+        End Sub
     End Class
 End Namespace
