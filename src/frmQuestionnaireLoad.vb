@@ -43,7 +43,7 @@ Public Class frmQuestionnaireLoad
     End Sub
 
     Private Sub txtPwd_KeyDown(sender As Object, e As KeyEventArgs) Handles txtPwd.KeyDown
-        If e.KeyCode = Keys.Enter Then btnLoad.PerformClick()
+        If e.KeyCode = Keys.Enter AndAlso btnLoad.Enabled Then btnLoad_Click(btnLoad, EventArgs.Empty)
     End Sub
 
     Private Sub btnExit_Click(sender As Object, e As EventArgs) Handles btnExit.Click
