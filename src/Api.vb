@@ -3,16 +3,14 @@ Imports cspModCommon
 
 Public Class Api
     Private Sub HandleException(ex As MyException, ByRef isNotLogin As Boolean)
-        If ex.ErrorResponse.StatusCode = 200 Then
-            ' An HTTP 200 reply with this error code means the session expired; the flag lets the
-            ' caller log in again and repeat the request.
-            If ex.ErrorResponse.ErrorCode = "api.t.e.0015" Then
-                isNotLogin = True
-            ElseIf ex.ErrorResponse.StatusCode >= 400 Then
-                Msg(ex.ErrorResponse.ErrorMessage, MessageBoxButtons.OK, 1, "")
-            Else
-                ErrLog2($"API Error - Code: {ex.ErrorResponse.ErrorCode}, Message: {ex.ErrorResponse.ErrorMessage}", False)
-            End If
+        ' An HTTP 200 reply with this error code means the session expired; the flag lets the
+        ' caller log in again and repeat the request. Any other error reply shows its message.
+        If ex.ErrorResponse.StatusCode = 200 AndAlso ex.ErrorResponse.ErrorCode = "api.t.e.0015" Then
+            isNotLogin = True
+        ElseIf Not String.IsNullOrEmpty(ex.ErrorResponse.ErrorMessage) Then
+            Msg(ex.ErrorResponse.ErrorMessage, MessageBoxButtons.OK, 1, "")
+        Else
+            ErrLog2($"API Error - Code: {ex.ErrorResponse.ErrorCode}, Message: {ex.ErrorResponse.ErrorMessage}", False)
         End If
     End Sub
 
