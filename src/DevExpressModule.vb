@@ -4,6 +4,7 @@ Imports DevExpress.XtraEditors
 Imports DevExpress.XtraTab
 Imports tallaLia.Models
 Imports DevExpressLib.ComboBoxEditL.Extensions
+Imports Tool일반검진 = tallaLia.ToolGeneral
 
 Public Module DevExpressModule
 
