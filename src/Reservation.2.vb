@@ -404,7 +404,7 @@ Partial Public Class Reservation
         For Each item As KeyValuePair(Of String, String) In selectedItems
             Dim sebu = item.Key
             Dim yuhyung = item.Value
-            ExamYkRepository.Save(New ExamYk() With {
+            ExamYkRepository.Save(New ExamYkModel() With {
                 .YkAuto = ykItem.Auto,
                 .Ymd = Ymd,
                 .Yuhyung = yuhyung,
