@@ -4,6 +4,7 @@ Module ConvertModule
     ''' <summary>
     ''' Flags are kept as the strings "1" and "0".
     ''' </summary>
+    <Runtime.CompilerServices.Extension>
     Public Function GetChk(check As DevExpress.XtraEditors.CheckEdit) As String
         Return If(check.Checked, "1", "0")
     End Function
@@ -15,6 +16,7 @@ Module ConvertModule
     ''' <summary>
     ''' Only exactly "1" is True; "Y", " 1" or Nothing give False.
     ''' </summary>
+    <Runtime.CompilerServices.Extension>
     Public Function SetChk(check As String) As Boolean
         Return If(check = "1", True, False)
     End Function
@@ -89,6 +91,7 @@ Module ConvertModule
     ''' <summary>
     ''' Unparseable text gives 0, as in ParseInteger.
     ''' </summary>
+    <Runtime.CompilerServices.Extension>
     Public Function ParseDecimal(value As String) As Decimal
         Dim intValue As Decimal
         If Decimal.TryParse(value, intValue) Then
@@ -124,6 +127,7 @@ Module ConvertModule
     ''' and, matching no case, comes back without dashes. Spaces and brackets are not removed and
     ''' count toward the length.
     ''' </summary>
+    <Runtime.CompilerServices.Extension>
     Public Function FormatPhoneNumber(phoneNumber As String) As String
         'foreach To avoid Extra Characters
         phoneNumber = phoneNumber.Replace("-", "").Replace(",", "").Replace(".", "").Replace("/", "").Replace("\", "")

@@ -327,11 +327,9 @@ Partial Public Class Reservation
             Return False
         End If
 
-        ' The initializer assigns Jinchal twice. The later assignment wins, so the booking takes
-        ' the doctor chosen in ToolDoctor rather than the patient's stored one.
+        ' The booking takes the doctor chosen in ToolDoctor rather than the patient's stored one.
         Dim ykItem As New YkModel() With {
             .SuName = wjItem.csuname,
-            .Jinchal = wjItem.jinchal,
             .Chart = chart,
             .Sayu = txtSayu.Text,
             .RTF = sqlStr(txtSayu.Rtf, 0),

@@ -4,6 +4,7 @@ Public Module StringModule
     ''' </summary>
     ''' <param name="input"></param>
     ''' <returns></returns>
+    <Runtime.CompilerServices.Extension>
     Public Function IsEmpty(input As String) As Boolean
         ' Nothing, "" and whitespace-only text all count as empty.
         Return String.IsNullOrWhiteSpace(input)

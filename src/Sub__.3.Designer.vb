@@ -1,6 +1,5 @@
 Imports DevExpress.XtraEditors
 Imports tallaLia.Models
-Imports tallaLia.ViewModels
 
 Partial Class Sub간암
     Inherits DevExpress.XtraEditors.XtraUserControl

@@ -3,7 +3,7 @@ Imports tallaLia.Models
 Imports cspVarSetup
 Imports DevExpress.XtraEditors
 Imports DevExpressLib.ComboBoxEditL.Extensions
-Imports ConvertModule
+Imports tallaLia.ConvertModule
 
 Partial Public Class Sub간암
     Inherits XtraUserControl

@@ -250,6 +250,7 @@ End Class
 ''' </summary>
 Public Module Sub간암Extensions
 
+    <Runtime.CompilerServices.Extension>
     Public Function ToSubCode(selPage As Sub간암SelPage) As String
         Dim Code = ""
         Select Case selPage

@@ -13,6 +13,7 @@ End Class
 
 Public Module Sub위암Extensions
 
+    <Runtime.CompilerServices.Extension>
     Public Function ToSubCode(selPage As Sub위암SelPage) As String
         Select Case selPage
             Case Sub위암SelPage.조영 : Return "04"

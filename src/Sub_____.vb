@@ -122,10 +122,10 @@ Public Class Sub대장암판정
         pnlCancer.Enabled = val암
         pnlKita.Enabled = val기타
 
-        ' SetDaejang takes its values by position. After the page value come 96 slots, and this
-        ' view fills only slots 75 to 96. 판정 goes in slot 75 and 포셉 in 76. The thirteen 6.x boxes
-        ' go in 77 to 89, the 6.11 text in 90, the five 7.x boxes in 91 to 95 and the 7.5 text in
-        ' 96. Every other slot is passed as Nothing, so adding or dropping a single Nothing moves
+        ' SetDaejang takes its values by position. After the page value come 95 slots, and this
+        ' view fills only slots 74 to 95. 판정 goes in slot 74 and 포셉 in 75. The thirteen 6.x boxes
+        ' go in 76 to 88, the 6.11 text in 89, the five 7.x boxes in 90 to 94 and the 7.5 text in
+        ' 95. Every other slot is passed as Nothing, so adding or dropping a single Nothing moves
         ' the value onto a different field.
         _cont?.SetDaejang(Sub대장암SelPage.내시경,
             Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing,
@@ -135,7 +135,7 @@ Public Class Sub대장암판정
             Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing,
             Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing,
             Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing,
-            Nothing, Nothing, Nothing, Nothing,
+            Nothing, Nothing, Nothing,
             Tool판정.CmbValue, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing,
             Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing,
             Nothing, Nothing)
@@ -144,7 +144,7 @@ Public Class Sub대장암판정
     '포셉
     Private Sub Tool포셉_ChangedCmbValue(sender As Object, e As EventArgs) Handles Tool포셉.ChangedCmbValue
         ' The designer's items give 포셉 the values "0", "1" or "9", and it holds "" after Clear.
-        ' Whatever value is current goes into slot 76 as it is.
+        ' Whatever value is current goes into slot 75 as it is.
         _cont?.SetDaejang(Sub대장암SelPage.내시경,
             Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing,
             Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing,
@@ -153,7 +153,7 @@ Public Class Sub대장암판정
             Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing,
             Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing,
             Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing,
-            Nothing, Nothing, Nothing, Nothing,
+            Nothing, Nothing, Nothing,
             Nothing, Tool포셉.CmbValue, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing,
             Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing,
             Nothing, Nothing)
@@ -162,8 +162,8 @@ Public Class Sub대장암판정
     '판정6
     '6.1.1
     Private Sub chk6_1_1_CheckedChanged(sender As Object, e As EventArgs) Handles chk6_1_1.CheckedChanged
-        ' The 6.x handlers differ only in which slot carries the value. 6_1_1 uses slot 77 and
-        ' each following box takes the next slot, up to 6_11 in slot 89. The slot follows the item
+        ' The 6.x handlers differ only in which slot carries the value. 6_1_1 uses slot 76 and
+        ' each following box takes the next slot, up to 6_11 in slot 88. The slot follows the item
         ' number, not the screen layout, even though 6_7 sits beside 6_6 and 6_9 beside 6_8.
         _cont?.SetDaejang(Sub대장암SelPage.내시경,
             Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing,
@@ -173,7 +173,7 @@ Public Class Sub대장암판정
             Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing,
             Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing,
             Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing,
-            Nothing, Nothing, Nothing, Nothing,
+            Nothing, Nothing, Nothing,
             Nothing, Nothing, ConvertModule.GetChk(chk6_1_1), Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing,
             Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing,
             Nothing, Nothing)
@@ -190,7 +190,7 @@ Public Class Sub대장암판정
             Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing,
             Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing,
             Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing,
-            Nothing, Nothing, Nothing, Nothing,
+            Nothing, Nothing, Nothing,
             Nothing, Nothing, Nothing, ConvertModule.GetChk(chk6_1_2), Nothing, Nothing, Nothing, Nothing, Nothing, Nothing,
             Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing,
             Nothing, Nothing)
@@ -207,7 +207,7 @@ Public Class Sub대장암판정
             Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing,
             Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing,
             Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing,
-            Nothing, Nothing, Nothing, Nothing,
+            Nothing, Nothing, Nothing,
             Nothing, Nothing, Nothing, Nothing, ConvertModule.GetChk(chk6_1_3), Nothing, Nothing, Nothing, Nothing, Nothing,
             Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing,
             Nothing, Nothing)
@@ -223,7 +223,7 @@ Public Class Sub대장암판정
             Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing,
             Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing,
             Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing,
-            Nothing, Nothing, Nothing, Nothing,
+            Nothing, Nothing, Nothing,
             Nothing, Nothing, Nothing, Nothing, Nothing, ConvertModule.GetChk(chk6_2), Nothing, Nothing, Nothing, Nothing,
             Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing,
             Nothing, Nothing)
@@ -240,7 +240,7 @@ Public Class Sub대장암판정
             Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing,
             Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing,
             Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing,
-            Nothing, Nothing, Nothing, Nothing,
+            Nothing, Nothing, Nothing,
             Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, ConvertModule.GetChk(chk6_3), Nothing, Nothing, Nothing,
             Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing,
             Nothing, Nothing)
@@ -256,7 +256,7 @@ Public Class Sub대장암판정
             Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing,
             Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing,
             Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing,
-            Nothing, Nothing, Nothing, Nothing,
+            Nothing, Nothing, Nothing,
             Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, ConvertModule.GetChk(chk6_4), Nothing, Nothing,
             Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing,
             Nothing, Nothing)
@@ -273,7 +273,7 @@ Public Class Sub대장암판정
             Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing,
             Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing,
             Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing,
-            Nothing, Nothing, Nothing, Nothing,
+            Nothing, Nothing, Nothing,
             Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, ConvertModule.GetChk(chk6_5), Nothing,
             Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing,
             Nothing, Nothing)
@@ -290,7 +290,7 @@ Public Class Sub대장암판정
             Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing,
             Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing,
             Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing,
-            Nothing, Nothing, Nothing, Nothing,
+            Nothing, Nothing, Nothing,
             Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, ConvertModule.GetChk(chk6_6),
             Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing,
             Nothing, Nothing)
@@ -306,7 +306,7 @@ Public Class Sub대장암판정
             Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing,
             Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing,
             Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing,
-            Nothing, Nothing, Nothing, Nothing,
+            Nothing, Nothing, Nothing,
             Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing,
             ConvertModule.GetChk(chk6_7), Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing,
             Nothing, Nothing)
@@ -323,7 +323,7 @@ Public Class Sub대장암판정
             Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing,
             Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing,
             Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing,
-            Nothing, Nothing, Nothing, Nothing,
+            Nothing, Nothing, Nothing,
             Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing,
             Nothing, ConvertModule.GetChk(chk6_8), Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing,
             Nothing, Nothing)
@@ -340,7 +340,7 @@ Public Class Sub대장암판정
             Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing,
             Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing,
             Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing,
-            Nothing, Nothing, Nothing, Nothing,
+            Nothing, Nothing, Nothing,
             Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing,
             Nothing, Nothing, ConvertModule.GetChk(chk6_9), Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing,
             Nothing, Nothing)
@@ -357,7 +357,7 @@ Public Class Sub대장암판정
             Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing,
             Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing,
             Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing,
-            Nothing, Nothing, Nothing, Nothing,
+            Nothing, Nothing, Nothing,
             Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing,
             Nothing, Nothing, Nothing, ConvertModule.GetChk(chk6_10), Nothing, Nothing, Nothing, Nothing, Nothing, Nothing,
             Nothing, Nothing)
@@ -369,7 +369,7 @@ Public Class Sub대장암판정
         Dim val = chk6_11.Checked
         ' When the box is unticked, the text is emptied before the controller call below. If the
         ' box held text, that change raises txt6_11.EditValueChanged. The controller then receives
-        ' the empty text in slot 90 first and the unticked box in slot 89 second.
+        ' the empty text in slot 89 first and the unticked box in slot 88 second.
         If val = False Then txt6_11.Text = ""
         ' The text box can be edited only while the box is ticked. The designer creates it
         ' disabled, so it stays disabled until the first tick.
@@ -382,7 +382,7 @@ Public Class Sub대장암판정
             Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing,
             Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing,
             Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing,
-            Nothing, Nothing, Nothing, Nothing,
+            Nothing, Nothing, Nothing,
             Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing,
             Nothing, Nothing, Nothing, Nothing, ConvertModule.GetChk(chk6_11), Nothing, Nothing, Nothing, Nothing, Nothing,
             Nothing, Nothing)
@@ -391,7 +391,7 @@ Public Class Sub대장암판정
     '6.11 text
     Private Sub txtkita7_11_EditValueChanged(sender As Object, e As EventArgs) Handles txt6_11.EditValueChanged
         ' This handler is wired to txt6_11, not to the 7.5 box, and sends the 6.11 free text in
-        ' slot 90. It runs on every text change, including the emptying done by
+        ' slot 89. It runs on every text change, including the emptying done by
         ' chk6_11_CheckedChanged, and also while loading or clearing.
         _cont?.SetDaejang(Sub대장암SelPage.내시경,
             Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing,
@@ -401,7 +401,7 @@ Public Class Sub대장암판정
             Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing,
             Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing,
             Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing,
-            Nothing, Nothing, Nothing, Nothing,
+            Nothing, Nothing, Nothing,
             Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing,
             Nothing, Nothing, Nothing, Nothing, Nothing, txt6_11.Text, Nothing, Nothing, Nothing, Nothing,
             Nothing, Nothing)
@@ -410,8 +410,8 @@ Public Class Sub대장암판정
     '판정7
     '7.1
     Private Sub chk7_1_CheckedChanged(sender As Object, e As EventArgs) Handles chk7_1.CheckedChanged
-        ' The 7.x boxes continue after the 6.11 text. 7_1 uses slot 91, and each following box
-        ' takes the next slot, up to 7_4 in 94.
+        ' The 7.x boxes continue after the 6.11 text. 7_1 uses slot 90, and each following box
+        ' takes the next slot, up to 7_4 in 93.
         _cont?.SetDaejang(Sub대장암SelPage.내시경,
             Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing,
             Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing,
@@ -420,7 +420,7 @@ Public Class Sub대장암판정
             Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing,
             Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing,
             Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing,
-            Nothing, Nothing, Nothing, Nothing,
+            Nothing, Nothing, Nothing,
             Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing,
             Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, ConvertModule.GetChk(chk7_1), Nothing, Nothing, Nothing,
             Nothing, Nothing)
@@ -436,7 +436,7 @@ Public Class Sub대장암판정
             Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing,
             Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing,
             Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing,
-            Nothing, Nothing, Nothing, Nothing,
+            Nothing, Nothing, Nothing,
             Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing,
             Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, ConvertModule.GetChk(chk7_2), Nothing, Nothing,
             Nothing, Nothing)
@@ -452,7 +452,7 @@ Public Class Sub대장암판정
             Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing,
             Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing,
             Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing,
-            Nothing, Nothing, Nothing, Nothing,
+            Nothing, Nothing, Nothing,
             Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing,
             Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, ConvertModule.GetChk(chk7_3), Nothing,
             Nothing, Nothing)
@@ -468,7 +468,7 @@ Public Class Sub대장암판정
             Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing,
             Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing,
             Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing,
-            Nothing, Nothing, Nothing, Nothing,
+            Nothing, Nothing, Nothing,
             Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing,
             Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, ConvertModule.GetChk(chk7_4),
             Nothing, Nothing)
@@ -478,7 +478,7 @@ Public Class Sub대장암판정
     Private Sub chk7_5_CheckedChanged(sender As Object, e As EventArgs) Handles chk7_5.CheckedChanged
         Dim val = chk7_5.Checked
         ' This works like 6.11. Unticking empties txtkita7_5 first, which sends the empty text in
-        ' slot 96 before the unticked box goes in slot 95.
+        ' slot 95 before the unticked box goes in slot 94.
         If val = False Then txtkita7_5.Text = ""
         ' txtkita7_5 also starts disabled from the designer and opens only once 7.5 is ticked.
         txtkita7_5.Enabled = val
@@ -490,7 +490,7 @@ Public Class Sub대장암판정
             Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing,
             Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing,
             Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing,
-            Nothing, Nothing, Nothing, Nothing,
+            Nothing, Nothing, Nothing,
             Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing,
             Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing,
             ConvertModule.GetChk(chk7_5), Nothing)
@@ -498,7 +498,7 @@ Public Class Sub대장암판정
 
     '7.5 text
     Private Sub txtkita7_5_EditValueChanged(sender As Object, e As EventArgs) Handles txtkita7_5.EditValueChanged
-        ' This sends the 7.5 free text in slot 96, the last slot. It also runs when
+        ' This sends the 7.5 free text in slot 95, the last slot. It also runs when
         ' chk7_5_CheckedChanged empties the box.
         _cont?.SetDaejang(Sub대장암SelPage.내시경,
             Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing,
@@ -508,7 +508,7 @@ Public Class Sub대장암판정
             Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing,
             Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing,
             Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing,
-            Nothing, Nothing, Nothing, Nothing,
+            Nothing, Nothing, Nothing,
             Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing,
             Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing,
             Nothing, txtkita7_5.Text)

@@ -1,4 +1,3 @@
-Imports tallaLia.Repositories
 Imports cspModCommon
 Public Class Sub생활습관처방전
     Dim _doctor As Models.DoctorModel

@@ -1,5 +1,4 @@
 Imports tallaLia.Models
-Imports tallaLia.Repositories
 Imports tallaLia.Shareds
 
 Public Class User암검진문진표

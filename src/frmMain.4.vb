@@ -121,7 +121,7 @@ Partial Public Class frmMain
             SaveStatusPr(_info.Injuk.Auto, "ZZ", 10)
         End If
 
-        GeneralCost(_info.Injuk, _gumJin.Yuhyung)
+        GeneralCost(_info.Injuk, _gumJin.Yuhyung, "")
         ExaMineeSearch1.ListLoadExaminee()
         PatientinfoTools1.ListLoad(_info.Injuk, _gumJin.Yuhyung)
         ' Refreshes the cached status so later checks such as the download lock in btnLoad_Click

@@ -97,7 +97,7 @@ Namespace Models
         Public Sub DaejangValidate(page As Sub대장암SelPage, eiAuto As Integer, ymd As String, cancerInfo As ExamCancerInfoModel)
             ' Both 대장암 pages check the same DaejangFee field. The page value only picks the
             ' message label.
-            Dim msgName As String = If(page = Sub대장암SelPage.분변잠혈검사, "대장암(분변잠혈검사)", "대장암(내시경)")
+            Dim msgName As String = If(page = Sub대장암SelPage.분변잠혈, "대장암(분변잠혈검사)", "대장암(내시경)")
 
             If StringModule.IsEmpty(DaejangFee) Then Throw New CancerException($"{msgName} [상담료]를 확인해주세요.", CancerException.WiEErrorType.판정일자)
             If CostModule.CheckCancerYmdAndFee(eiAuto, ymd, cancerInfo) Then Throw New CancerException($"암 항목 중에 같은 날짜의 [상담료]가 중복입니다 다시 확인해주세요.", CancerException.WiEErrorType.판정일자)

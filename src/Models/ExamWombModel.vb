@@ -1,4 +1,3 @@
-Imports tallaLia.common
 Imports Dapper
 Imports System.ComponentModel.DataAnnotations.Schema
 Imports System.Net.Http

@@ -16,5 +16,13 @@ Namespace Models
         Public Property Jinsu As String
         <Column("gh_username")>
         Public Property Username As String
+        ''' <summary>
+        ''' Ymd (yyyyMMdd) as a date.
+        ''' </summary>
+        Public ReadOnly Property [Date] As Date
+            Get
+                Return Date.ParseExact(Ymd, "yyyyMMdd", Nothing)
+            End Get
+        End Property
     End Class
 End Namespace
