@@ -135,7 +135,6 @@ Public Module DrawModule
         End If
     End Sub
 
-    <Runtime.CompilerServices.Extension>
     Public Sub SetFocusBorderColorEvents(control As Control)
         For Each abm As Control In control.Controls
             ' 자식 컨트롤도 찾아서 이벤트 등록

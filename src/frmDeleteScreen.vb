@@ -36,7 +36,7 @@ Public Class frmDeleteScreen
                 _일반검진.Dock = DockStyle.Fill
                 _일반검진.BackColor = Color.Transparent
 
-                _일반검진.SetFocusBorderColorEvents()
+                SetFocusBorderColorEvents(_일반검진)
                 pnlBody.Controls.Add(_일반검진)
 
                 LockWindowUpdate(IntPtr.Zero)
@@ -54,7 +54,7 @@ Public Class frmDeleteScreen
                 _암검진 = New CancerDelete(_info, _gumJin)
                 _암검진.Dock = DockStyle.Fill
                 _암검진.BackColor = Color.Transparent
-                _암검진.SetFocusBorderColorEvents()
+                SetFocusBorderColorEvents(_암검진)
                 pnlBody.Controls.Add(_암검진)
 
                 LockWindowUpdate(IntPtr.Zero)
