@@ -150,13 +150,12 @@ Public Class clsStartMain
     End Sub
     Private Sub CreateDataBase(dataBaseName As String)
         ' IF NOT EXISTS lets this run on every start without error. The name is placed directly
-        ' into the SQL text.
-        tallaLia.DatabaseModule.Execute($"CREATE DATABASE IF NOT EXISTS {dataBaseName}", Nothing, Nothing, Nothing, Nothing)
+        ' into the SQL text. It runs on the host's database, which exists before this one does.
+        tallaLia.DatabaseModule.Execute(WSREC.DBDir, $"CREATE DATABASE IF NOT EXISTS {dataBaseName}")
     End Sub
 
     Public Sub CreateTables()
-        ' The database is named "exams", while each table record below uses "exam".
-        CreateDataBase("exams")
+        CreateDataBase("exam")
 
         Dim tablelist As New List(Of CreateTableRecord)
         For Each table In examTable
@@ -190,7 +189,7 @@ Public Class clsStartMain
     ''' Runs on every new window open through InitializeMain.
     ''' </summary>
     Public Sub CheckInsertHealthClaim2024()
-        If (ExamHealthClaimRepository.Exist("20240101")) Then
+        If Not ExamHealthClaimRepository.Exist("20240101") Then
             ExamHealthClaimRepository.InsertQuery("20240101")
         End If
     End Sub

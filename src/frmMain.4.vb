@@ -1,3 +1,4 @@
+Imports cspModCommon
 Imports tallaLia.Models
 
 Partial Public Class frmMain
