@@ -26,16 +26,11 @@ WHERE hc_ymd = @ymd", New With {.ymd = ymd}) > 0
     End Function
 
     ''' <summary>
-    ''' Inserts the fee rows of the year ymd from the data file Schema\exam\exam_healthclaim_{ymd}.csv
-    ''' beside the program: one "gubun,code,kumak" line per item, an empty kumak stored as NULL.
+    ''' Runs the fee rows file of ymd's year, Schema\healthclaim{yyyy}.sql beside the program. Its
+    ''' INSERT IGNORE leaves rows already there as they are.
     ''' </summary>
     Public Shared Sub InsertQuery(ymd As String)
-        Dim file = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Schema", "exam", $"{DatabaseModule.TABLE검진비용}_{ymd}.csv")
-        Dim rows = IO.File.ReadAllLines(file).Where(Function(line) line.Trim() <> "").Select(Function(line) line.Split(","c)).
-            Select(Function(f) New ExamHealthClaimModel With {.Ymd = ymd, .Gubun = f(0).Trim(), .Code = f(1).Trim(),
-                                                              .Kumak = If(f(2).Trim() = "", CType(Nothing, Integer?), CInt(f(2)))}).ToList()
-        DatabaseModule.Execute($"INSERT INTO {DatabaseModule.TABLE검진비용}(hc_ymd, hc_gubun, hc_code, hc_kumak)
-VALUES (@Ymd, @Gubun, @Code, @Kumak)", rows)
+        DatabaseModule.Execute(IO.File.ReadAllText(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Schema", $"healthclaim{Strings.Left(ymd, 4)}.sql")))
         LogManager.SaveLog(SaveLogKind.Insert, DatabaseModule.TABLE검진비용, "hc_ymd", ymd, MUsrR.ID)
     End Sub
 End Class

@@ -1,3 +1,4 @@
+Imports cspModCommon.modCommon
 Imports tallaLia.Models
 
 ''' <summary>
