@@ -151,7 +151,7 @@ Public Class clsStartMain
     Private Sub CreateDataBase(dataBaseName As String)
         ' IF NOT EXISTS lets this run on every start without error. The name is placed directly
         ' into the SQL text. It runs on the host's database, which exists before this one does.
-        tallaLia.DatabaseModule.Execute(WSREC.DBDir, $"CREATE DATABASE IF NOT EXISTS {dataBaseName}")
+        tallaLia.DatabaseModule.Execute(modCommon.WSREC.DBDir, $"CREATE DATABASE IF NOT EXISTS {dataBaseName}")
     End Sub
 
     Public Sub CreateTables()
