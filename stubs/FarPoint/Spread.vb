@@ -1,14 +1,396 @@
-' Stand-in for FarPoint (GrapeCity) Spread for WinForms, a working grid on System.Windows.Forms.
+' Stand-in for FarPoint (GrapeCity) Spread for WinForms: FpSpread, a working grid on System.Windows.Forms. The active
+' sheet is shown in a DataGridView (virtual mode, reading the sheet model), with a strip of sheet tabs when there
+' are several sheets; clicks raise CellClick/CellDoubleClick with the sheet's row and column; sheets print through
+' a PrintDocument.
+Imports System.ComponentModel
+Imports System.Drawing.Printing
+Imports System.Text.RegularExpressions
+Imports FarPoint.Win.Spread.CellType
+
 Namespace FarPoint.Win.Spread
+    Public Class CellClickEventArgs
+        Inherits EventArgs
+        Public ReadOnly Property Row As Integer
+        Public ReadOnly Property Column As Integer
+        Public ReadOnly Property X As Integer
+        Public ReadOnly Property Y As Integer
+        Public ReadOnly Property Button As MouseButtons
+        Public ReadOnly Property ColumnHeader As Boolean
+        Public ReadOnly Property RowHeader As Boolean
+        Public Property Cancel As Boolean
+        Public Sub New(row As Integer, column As Integer, x As Integer, y As Integer, button As MouseButtons, columnHeader As Boolean, rowHeader As Boolean)
+            Me.Row = row : Me.Column = column : Me.X = x : Me.Y = y : Me.Button = button
+            Me.ColumnHeader = columnHeader : Me.RowHeader = rowHeader
+        End Sub
+    End Class
+
+    Public Class SheetViewCollection
+        Inherits ObjectModel.Collection(Of SheetView)
+        Private ReadOnly _owner As FpSpread
+        Friend Sub New(owner As FpSpread)
+            _owner = owner
+        End Sub
+        Default Public Overloads ReadOnly Property Item(name As String) As SheetView
+            Get
+                Return Me.FirstOrDefault(Function(s) s.SheetName = name)
+            End Get
+        End Property
+        Public Sub AddRange(sheets As SheetView())
+            For Each s In sheets
+                Add(s)
+            Next
+        End Sub
+        Protected Overrides Sub InsertItem(index As Integer, item As SheetView)
+            MyBase.InsertItem(index, item)
+            item.Parent = _owner
+            _owner.RefreshLater(Nothing)
+        End Sub
+    End Class
+
     Public Class FpSpread
         Inherits Control
+        Implements ISupportInitialize
+
         Public Event CellClick(sender As Object, e As CellClickEventArgs)
         Public Event CellDoubleClick(sender As Object, e As CellClickEventArgs)
         Public Event ActiveSheetChanged As EventHandler
-    End Class
-    Public Class SheetView
-    End Class
-    Public Class CellClickEventArgs
-        Inherits EventArgs
+
+        Private WithEvents Grid As New DataGridView
+        Private ReadOnly Tabs As New ToolStrip With {.Dock = DockStyle.Bottom, .GripStyle = ToolStripGripStyle.Hidden}
+        Private _activeIndex As Integer
+        Private _pending, _updating As Boolean
+
+        Public ReadOnly Property Sheets As SheetViewCollection
+        Public ReadOnly Property NamedStyles As New NamedStyleCollection
+        Public ReadOnly Property TabStrip As New TabStripInfo
+        Public ReadOnly Property HorizontalScrollBar As New ScrollBarInfo
+        Public ReadOnly Property VerticalScrollBar As New ScrollBarInfo
+        Public Property TabStripPolicy As TabStripPolicy
+        Public Property TabStripInsertTab As Boolean
+        Public Property TabStripRatio As Double
+        Public Property TextTipPolicy As TextTipPolicy
+        Public Property TouchSelectionGripperLineColor As Color
+        Public Property HorizontalScrollBarPolicy As ScrollBarPolicy
+        Public Property VerticalScrollBarPolicy As ScrollBarPolicy
+        Public Property PaintActiveCellInSelection As Boolean
+        Public Property Skin As SpreadSkin
+        Public Property FocusRenderer As Object
+
+        Public Sub New()
+            Sheets = New SheetViewCollection(Me)
+            Grid.Dock = DockStyle.Fill
+            Grid.VirtualMode = True
+            Grid.AllowUserToAddRows = False
+            Grid.AllowUserToDeleteRows = False
+            Grid.AllowUserToResizeRows = False
+            Grid.ColumnHeadersHeightSizeMode = DataGridViewColumnHeadersHeightSizeMode.EnableResizing
+            Grid.RowHeadersWidthSizeMode = DataGridViewRowHeadersWidthSizeMode.EnableResizing
+            Grid.BackgroundColor = Color.White
+            Controls.Add(Grid)
+            Controls.Add(Tabs)
+        End Sub
+
+        Public Property BorderStyle As BorderStyle
+            Get
+                Return Grid.BorderStyle
+            End Get
+            Set(value As BorderStyle)
+                Grid.BorderStyle = value
+            End Set
+        End Property
+
+        Public Property ActiveSheetIndex As Integer
+            Get
+                Return _activeIndex
+            End Get
+            Set(value As Integer)
+                If value = _activeIndex Then Return
+                _activeIndex = value
+                RefreshLater(Nothing)
+                RaiseEvent ActiveSheetChanged(Me, EventArgs.Empty)
+            End Set
+        End Property
+        Public Property ActiveSheet As SheetView
+            Get
+                Return If(_activeIndex < Sheets.Count, Sheets(_activeIndex), Nothing)
+            End Get
+            Set(value As SheetView)
+                ActiveSheetIndex = Sheets.IndexOf(value)
+            End Set
+        End Property
+
+        Public Sub SetActiveViewport(row As Integer, column As Integer, Optional third As Integer = 0)
+        End Sub
+        Public Sub SetViewportLeftColumn(viewport As Integer, column As Integer, Optional third As Integer = 0)
+        End Sub
+
+        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
+        End Sub
+        Public Sub EndInit() Implements ISupportInitialize.EndInit
+            RefreshLater(Nothing)
+        End Sub
+
+#Region "Display"
+        ''' <summary>Redraws once, after the code that changed the model has run.</summary>
+        Friend Sub RefreshLater(sheet As SheetView)
+            If _pending OrElse (sheet IsNot Nothing AndAlso sheet IsNot ActiveSheet) Then Return
+            _pending = True
+            If IsHandleCreated Then BeginInvoke(New MethodInvoker(AddressOf RefreshNow))
+        End Sub
+        Protected Overrides Sub OnHandleCreated(e As EventArgs)
+            MyBase.OnHandleCreated(e)
+            _pending = True
+            BeginInvoke(New MethodInvoker(AddressOf RefreshNow))
+        End Sub
+
+        Private Sub RefreshNow()
+            _pending = False
+            _updating = True
+            Dim names = Sheets.Select(Function(s) s.SheetName).ToList
+            If Tabs.Items.Count <> names.Count OrElse Enumerable.Range(0, names.Count).Any(Function(i) Tabs.Items(i).Text <> names(i)) Then
+                Tabs.Items.Clear()
+                For i = 0 To names.Count - 1
+                    Dim index = i
+                    Tabs.Items.Add(New ToolStripButton(names(i), Nothing, Sub() ActiveSheetIndex = index))
+                Next
+            End If
+            For i = 0 To Tabs.Items.Count - 1
+                CType(Tabs.Items(i), ToolStripButton).Checked = i = _activeIndex
+            Next
+            Tabs.Visible = TabStripPolicy = TabStripPolicy.Always OrElse (TabStripPolicy = TabStripPolicy.AsNeeded AndAlso Sheets.Count > 1)
+            Dim sv = ActiveSheet
+            If sv Is Nothing Then
+                Grid.RowCount = 0
+                Grid.ColumnCount = 0
+                _updating = False
+                Return
+            End If
+            Dim ro = sv.OperationMode = OperationMode.ReadOnly OrElse sv.OperationMode = OperationMode.RowMode OrElse sv.OperationMode = OperationMode.SingleSelect
+            Grid.SelectionMode = If(ro OrElse sv.SelectionUnit = Model.SelectionUnit.Row, DataGridViewSelectionMode.FullRowSelect, DataGridViewSelectionMode.CellSelect)
+            Grid.MultiSelect = sv.OperationMode = OperationMode.ExtendedSelect OrElse sv.OperationMode = OperationMode.MultiSelect
+            If Grid.ColumnCount <> sv.ColumnCount Then Grid.RowCount = 0 : Grid.ColumnCount = sv.ColumnCount
+            Dim hrows = sv.ColumnHeader.Rows.List
+            For c = 0 To sv.ColumnCount - 1
+                Dim col = sv.Columns.List(c), gc = Grid.Columns(c)
+                Dim w = CInt(If(col.Width < 0, sv.Columns.Default.Width, col.Width))
+                gc.SortMode = DataGridViewColumnSortMode.NotSortable
+                gc.HeaderText = String.Join(vbLf, hrows.Select(Function(r) sv.ColumnHeader.Cells.Peek(r.Index, c)?.Text).Where(Function(t) Not String.IsNullOrEmpty(t)).Select(Function(t) t.Trim))
+                gc.Visible = col.Visible AndAlso w > 0
+                gc.Width = Math.Max(w, 5)
+            Next
+            Grid.ColumnHeadersVisible = sv.ColumnHeader.Visible AndAlso hrows.Count > 0
+            If Grid.ColumnHeadersVisible Then Grid.ColumnHeadersHeight = Math.Max(CInt(hrows.Sum(Function(r) If(r.Height < 0, sv.ColumnHeader.Rows.Default.Height, r.Height))), 4)
+            Grid.RowHeadersVisible = sv.RowHeader.Visible AndAlso sv.RowHeader.ColumnCount > 0
+            If Grid.RowHeadersVisible Then Grid.RowHeadersWidth = Math.Max(CInt(sv.RowHeader.Columns.List.Sum(Function(c) If(c.Width < 0, 40, c.Width))), 4)
+            If Grid.RowCount <> sv.RowCount Then Grid.RowCount = sv.RowCount
+            For r = 0 To sv.RowCount - 1
+                Dim row = sv.Rows.List(r), gr = Grid.Rows(r)
+                Dim h = CInt(If(row.Height < 0, sv.Rows.Default.Height, row.Height))
+                If gr.Height <> Math.Max(h, 3) Then gr.Height = Math.Max(h, 3)
+                If gr.Visible <> (row.Visible AndAlso h > 0) Then gr.Visible = row.Visible AndAlso h > 0
+                If Grid.RowHeadersVisible Then
+                    Dim head = sv.RowHeader.Cells.Peek(r, 0)
+                    gr.HeaderCell.Value = If(head?.Value Is Nothing, (r + 1).ToString, head.Text)
+                End If
+            Next
+            Dim ar = sv.ActiveRowIndex, ac = Math.Max(sv.ActiveColumnIndex, 0)
+            If ar >= 0 AndAlso ar < Grid.RowCount AndAlso ac < Grid.ColumnCount AndAlso Grid.Rows(ar).Visible Then
+                If Not Grid.Columns(ac).Visible Then ac = Grid.Columns.Cast(Of DataGridViewColumn).Where(Function(g) g.Visible).Select(Function(g) g.Index).DefaultIfEmpty(-1).First
+                If ac >= 0 Then Grid.CurrentCell = Grid(ac, ar)
+            ElseIf ar < 0 Then
+                Grid.ClearSelection()
+            End If
+            Grid.Invalidate()
+            _updating = False
+        End Sub
+
+        Private Function CellOf(r As Integer, c As Integer) As Cell
+            Return ActiveSheet.Cells.Peek(r, c)
+        End Function
+
+        ''' <summary>The first set value among the cell, its row, its column and the sheet's default style.</summary>
+        Private Function Pick(Of T)(r As Integer, c As Integer, f As Func(Of Styled, T), unset As T) As T
+            Dim sv = ActiveSheet
+            For Each s As Styled In {CellOf(r, c), sv.Rows.List(r), sv.Columns.List(c)}
+                If s IsNot Nothing AndAlso Not Equals(f(s), unset) Then Return f(s)
+            Next
+            Return unset
+        End Function
+
+        Private Function TypeOfCell(r As Integer, c As Integer) As BaseCellType
+            Return Pick(r, c, Function(s) s.CellType, Nothing)
+        End Function
+
+        Private Function IsLocked(r As Integer, c As Integer) As Boolean
+            Dim sv = ActiveSheet
+            For Each s As Styled In {CellOf(r, c), sv.Rows.List(r), sv.Columns.List(c)}
+                If s IsNot Nothing AndAlso s._locked.HasValue Then Return s._locked.Value
+            Next
+            Return sv.DefaultStyle.Locked
+        End Function
+
+        Private Sub Grid_CellValueNeeded(sender As Object, e As DataGridViewCellValueEventArgs) Handles Grid.CellValueNeeded
+            Dim sv = ActiveSheet
+            If sv Is Nothing OrElse e.RowIndex >= sv.RowCount OrElse e.ColumnIndex >= sv.ColumnCount Then Return
+            Dim v = CellOf(e.RowIndex, e.ColumnIndex)?.Value
+            If TypeOf v Is Image Then Return
+            Dim ct = TypeOfCell(e.RowIndex, e.ColumnIndex)
+            Dim text = If(ct Is Nothing, Convert.ToString(v), ct.Format(v))
+            ' A merged column shows a value once over the rows that repeat it.
+            If sv.Columns.List(e.ColumnIndex).MergePolicy <> MergePolicy.None AndAlso e.RowIndex > 0 AndAlso Equals(v, CellOf(e.RowIndex - 1, e.ColumnIndex)?.Value) Then text = ""
+            e.Value = text
+        End Sub
+
+        Private Sub Grid_CellFormatting(sender As Object, e As DataGridViewCellFormattingEventArgs) Handles Grid.CellFormatting
+            Dim sv = ActiveSheet
+            If sv Is Nothing OrElse e.RowIndex < 0 OrElse e.ColumnIndex < 0 OrElse e.RowIndex >= sv.RowCount OrElse e.ColumnIndex >= sv.ColumnCount Then Return
+            Dim r = e.RowIndex, c = e.ColumnIndex
+            Dim bc = Pick(r, c, Function(s) s.BackColor, Color.Empty)
+            Dim fc = Pick(r, c, Function(s) s.ForeColor, Color.Empty)
+            Dim f = Pick(r, c, Function(s) s.Font, Nothing)
+            If bc <> Color.Empty Then e.CellStyle.BackColor = bc
+            If fc <> Color.Empty Then e.CellStyle.ForeColor = fc
+            If f IsNot Nothing Then e.CellStyle.Font = f
+            Dim ha = Pick(r, c, Function(s) s.HorizontalAlignment, CellHorizontalAlignment.General)
+            Dim va = Pick(r, c, Function(s) s.VerticalAlignment, CellVerticalAlignment.General)
+            If TypeOf TypeOfCell(r, c) Is CheckBoxCellType AndAlso ha = CellHorizontalAlignment.General Then ha = CellHorizontalAlignment.Center
+            Dim hi = Array.IndexOf({CellHorizontalAlignment.Left, CellHorizontalAlignment.Center, CellHorizontalAlignment.Right}, ha)
+            Dim vi = Array.IndexOf({CellVerticalAlignment.Top, CellVerticalAlignment.Center, CellVerticalAlignment.Bottom}, va)
+            e.CellStyle.Alignment = CType(CInt(2 ^ (Math.Max(hi, 0) + 4 * If(vi < 0, 1, vi))), DataGridViewContentAlignment)
+            e.CellStyle.WrapMode = DataGridViewTriState.True
+        End Sub
+
+        ''' <summary>Images held as cell values are drawn into the cell.</summary>
+        Private Sub Grid_CellPainting(sender As Object, e As DataGridViewCellPaintingEventArgs) Handles Grid.CellPainting
+            If e.RowIndex < 0 OrElse e.ColumnIndex < 0 OrElse ActiveSheet Is Nothing OrElse e.RowIndex >= ActiveSheet.RowCount Then Return
+            Dim img = TryCast(CellOf(e.RowIndex, e.ColumnIndex)?.Value, Image)
+            If img Is Nothing Then Return
+            e.Paint(e.CellBounds, DataGridViewPaintParts.All)
+            e.Graphics.DrawImage(img, e.CellBounds)
+            e.Handled = True
+        End Sub
+
+        Private Sub Grid_CellBeginEdit(sender As Object, e As DataGridViewCellCancelEventArgs) Handles Grid.CellBeginEdit
+            Dim sv = ActiveSheet
+            e.Cancel = sv.OperationMode = OperationMode.ReadOnly OrElse sv.OperationMode = OperationMode.RowMode OrElse sv.OperationMode = OperationMode.SingleSelect OrElse
+                (sv.Protect AndAlso IsLocked(e.RowIndex, e.ColumnIndex)) OrElse TypeOf TypeOfCell(e.RowIndex, e.ColumnIndex) Is CheckBoxCellType OrElse
+                TypeOf TypeOfCell(e.RowIndex, e.ColumnIndex) Is ButtonCellType
+        End Sub
+
+        Private Sub Grid_CellValuePushed(sender As Object, e As DataGridViewCellValueEventArgs) Handles Grid.CellValuePushed
+            Dim ct = TypeOfCell(e.RowIndex, e.ColumnIndex)
+            ActiveSheet.Cells(e.RowIndex, e.ColumnIndex).Value = If(TypeOf ct Is NumberCellType AndAlso IsNumeric(e.Value), CObj(CDbl(e.Value)), e.Value)
+        End Sub
+
+        Private Sub Grid_CurrentCellChanged(sender As Object, e As EventArgs) Handles Grid.CurrentCellChanged
+            If _updating OrElse Grid.CurrentCell Is Nothing OrElse ActiveSheet Is Nothing Then Return
+            ActiveSheet.SetActive(Grid.CurrentCell.RowIndex, Grid.CurrentCell.ColumnIndex)
+        End Sub
+
+        Private Function ClickArgs(e As DataGridViewCellMouseEventArgs) As CellClickEventArgs
+            Dim sv = ActiveSheet
+            If e.RowIndex >= 0 AndAlso e.ColumnIndex >= 0 Then sv.SetActive(e.RowIndex, e.ColumnIndex)
+            Return New CellClickEventArgs(Math.Max(e.RowIndex, 0), Math.Max(e.ColumnIndex, 0), e.X, e.Y, e.Button, e.RowIndex < 0, e.ColumnIndex < 0)
+        End Function
+
+        Private Sub Grid_CellMouseClick(sender As Object, e As DataGridViewCellMouseEventArgs) Handles Grid.CellMouseClick
+            If ActiveSheet Is Nothing Then Return
+            Dim sv = ActiveSheet
+            ' An editable check box cell flips on a left click.
+            If e.Button = MouseButtons.Left AndAlso e.RowIndex >= 0 AndAlso e.ColumnIndex >= 0 AndAlso TypeOf TypeOfCell(e.RowIndex, e.ColumnIndex) Is CheckBoxCellType AndAlso
+                Not (sv.Protect AndAlso IsLocked(e.RowIndex, e.ColumnIndex)) AndAlso sv.OperationMode = OperationMode.Normal Then
+                Dim cell = sv.Cells(e.RowIndex, e.ColumnIndex)
+                cell.Value = Not (cell.Value IsNot Nothing AndAlso CBool(cell.Value))
+            End If
+            RaiseEvent CellClick(Me, ClickArgs(e))
+        End Sub
+
+        Private Sub Grid_CellMouseDoubleClick(sender As Object, e As DataGridViewCellMouseEventArgs) Handles Grid.CellMouseDoubleClick
+            If ActiveSheet Is Nothing Then Return
+            RaiseEvent CellDoubleClick(Me, ClickArgs(e))
+        End Sub
+
+        Private Sub Grid_KeyDown(sender As Object, e As KeyEventArgs) Handles Grid.KeyDown
+            OnKeyDown(e)
+        End Sub
+#End Region
+
+#Region "Printing"
+        ''' <summary>Prints a sheet (or shows its preview when PrintInfo.Preview) fitted to the page width.</summary>
+        Public Sub SafePrint(spread As FpSpread, sheetIndex As Integer)
+            Dim sv = spread.Sheets(sheetIndex)
+            Dim info = sv.PrintInfo
+            Dim cols = sv.Columns.List.Where(Function(c) c.Visible AndAlso c.Width <> 0).ToList
+            Dim widthOf = Function(c As Column) If(c.Width < 0, sv.Columns.Default.Width, c.Width)
+            Dim heightOf = Function(r As Row) If(r.Height < 0, sv.Rows.Default.Height, r.Height)
+            Dim nextRow = 0, page = 0
+            Using doc As New PrintDocument
+                doc.DefaultPageSettings.Landscape = info.Orientation = PrintOrientation.Landscape
+                If info.Margin IsNot Nothing Then doc.DefaultPageSettings.Margins = New Margins(info.Margin.Left, info.Margin.Right, info.Margin.Top, info.Margin.Bottom)
+                AddHandler doc.BeginPrint, Sub()
+                                                  nextRow = 0
+                                                  page = 0
+                                              End Sub
+                AddHandler doc.PrintPage,
+                    Sub(s, e)
+                        page += 1
+                        Dim b = e.MarginBounds, g = e.Graphics, y As Single = b.Top
+                        For Each line In HeaderLines(info.Header, page)
+                            Using f As New Font(Font.FontFamily, line.Item2)
+                                For Each part In line.Item1
+                                    Dim sz = g.MeasureString(part.Value, f)
+                                    Dim x = If(part.Key = "c", b.Left + (b.Width - sz.Width) / 2, If(part.Key = "r", b.Right - sz.Width, b.Left))
+                                    g.DrawString(part.Value, f, Brushes.Black, x, y)
+                                Next
+                                y += f.GetHeight(g)
+                            End Using
+                        Next
+                        Dim scale = Math.Min(1.0F, b.Width / Math.Max(1.0F, cols.Sum(widthOf)))
+                        Dim drawRow = Sub(text As Func(Of Column, String), h As Single)
+                                          Dim x As Single = b.Left
+                                          For Each c In cols
+                                              Dim rc As New RectangleF(x, y, widthOf(c) * scale, h * scale)
+                                              g.DrawRectangle(Pens.Gray, rc.X, rc.Y, rc.Width, rc.Height)
+                                              g.DrawString(text(c), Font, Brushes.Black, rc)
+                                              x += rc.Width
+                                          Next
+                                          y += h * scale
+                                      End Sub
+                        If info.ShowColumnHeader Then drawRow(Function(c) c.Label, sv.ColumnHeader.Rows.Default.Height)
+                        While nextRow < sv.RowCount AndAlso y + heightOf(sv.Rows.List(nextRow)) * scale <= b.Bottom
+                            Dim r = nextRow
+                            If sv.Rows.List(r).Visible Then drawRow(Function(c) sv.Cells.Peek(r, c.Index)?.Text, heightOf(sv.Rows.List(r)))
+                            nextRow += 1
+                        End While
+                        e.HasMorePages = nextRow < sv.RowCount
+                    End Sub
+                If info.Preview Then
+                    Using dlg As New PrintPreviewDialog With {.Document = doc}
+                        dlg.ShowDialog()
+                    End Using
+                Else
+                    doc.Print()
+                End If
+            End Using
+        End Sub
+
+        ''' <summary>Header codes: /n new line, /l /c /r left/centre/right, /p page number, /fz"size" font size,
+        ''' other /f.. codes dropped.</summary>
+        Private Shared Function HeaderLines(header As String, page As Integer) As List(Of Tuple(Of List(Of KeyValuePair(Of String, String)), Single))
+            Dim result As New List(Of Tuple(Of List(Of KeyValuePair(Of String, String)), Single))
+            For Each line In If(header, "").Split({"/n"}, StringSplitOptions.None)
+                Dim size = 10.0F
+                Dim m = Regex.Match(line, "/fz""(\d+)""")
+                If m.Success Then size = CSng(m.Groups(1).Value)
+                line = Regex.Replace(line, "/f[a-z]""[^""]*""|/f[a-z]?\d", "").Replace("/p", page.ToString)
+                Dim parts As New List(Of KeyValuePair(Of String, String))
+                For Each seg As Match In Regex.Matches("/l" & line, "/([lcr])((?:(?!/[lcr]).)*)")
+                    If seg.Groups(2).Value.Trim <> "" Then parts.Add(New KeyValuePair(Of String, String)(seg.Groups(1).Value, seg.Groups(2).Value))
+                Next
+                result.Add(Tuple.Create(parts, size))
+            Next
+            Return result
+        End Function
+#End Region
     End Class
 End Namespace
