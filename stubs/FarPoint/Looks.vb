@@ -229,6 +229,7 @@ Namespace FarPoint.Win.Spread
     Public Class EnhancedInterfaceRenderer
         Inherits LookRenderer
         Public Enum ButtonStyles
+            [Default]
             Normal
             Flat
         End Enum
@@ -251,7 +252,7 @@ Namespace FarPoint.Win.Spread
         Public Property SplitBoxBorderColor As Color
         Public Property TabStripBackgroundColor As Color
         Public Property TabStripButtonBorderColor As Color
-        Public Property TabStripButtonFlatStyle As Boolean
+        Public Property TabStripButtonFlatStyle As FlatStyle
         Public Property TabStripButtonLowerActiveColor As Color
         Public Property TabStripButtonLowerNormalColor As Color
         Public Property TabStripButtonLowerPressedColor As Color

@@ -112,8 +112,10 @@ Namespace FarPoint.Win.Spread
         Friend Sub New(sheet As SheetView)
             Me.Sheet = sheet
         End Sub
+        ''' <summary>A row past the end (set up by a designer before the count) extends the rows.</summary>
         Default Public ReadOnly Property Item(index As Integer) As Row
             Get
+                If index >= List.Count Then Resize(index + 1)
                 Sheet.Changed()
                 Return List(index)
             End Get
@@ -154,6 +156,7 @@ Namespace FarPoint.Win.Spread
         End Sub
         Default Public ReadOnly Property Item(index As Integer) As Column
             Get
+                If index >= List.Count Then Resize(index + 1)
                 Sheet.Changed()
                 Return List(index)
             End Get
@@ -197,8 +200,7 @@ Namespace FarPoint.Win.Spread
         End Function
         Default Public ReadOnly Property Item(row As Integer, col As Integer) As Cell
             Get
-                _rows.Sheet.Changed()
-                Return _rows.List(row).GetCell(col, _head)
+                Return _rows(row).GetCell(col, _head)
             End Get
         End Property
         Default Public ReadOnly Property Item(row As Integer, col As Integer, row2 As Integer, col2 As Integer) As Cell
@@ -316,7 +318,9 @@ Namespace FarPoint.Win.Spread
             RowHeader = New SheetHeader(Rows, New ColumnList(Me), True)
             RowHeader.ColumnCount = 1
             ColumnFooter = New SheetHeader(New RowList(Me), Columns, False)
+            ColumnFooter.RowCount = 1
             FilterBar = New SheetHeader(New RowList(Me), Columns, False)
+            FilterBar.RowCount = 1
             DefaultStyle = New NamedStyle
             SheetCornerStyle = New NamedStyle
             ColumnFooterSheetCornerStyle = New NamedStyle

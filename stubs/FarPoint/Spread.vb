@@ -78,6 +78,7 @@ Namespace FarPoint.Win.Spread
 
         Public Sub New()
             Sheets = New SheetViewCollection(Me)
+            SetStyle(ControlStyles.SupportsTransparentBackColor, True)
             Grid.Dock = DockStyle.Fill
             Grid.VirtualMode = True
             Grid.AllowUserToAddRows = False
@@ -287,27 +288,34 @@ Namespace FarPoint.Win.Spread
             ActiveSheet.SetActive(Grid.CurrentCell.RowIndex, Grid.CurrentCell.ColumnIndex)
         End Sub
 
-        Private Function ClickArgs(e As DataGridViewCellMouseEventArgs) As CellClickEventArgs
-            Dim sv = ActiveSheet
-            If e.RowIndex >= 0 AndAlso e.ColumnIndex >= 0 Then sv.SetActive(e.RowIndex, e.ColumnIndex)
-            Return New CellClickEventArgs(Math.Max(e.RowIndex, 0), Math.Max(e.ColumnIndex, 0), e.X, e.Y, e.Button, e.RowIndex < 0, e.ColumnIndex < 0)
-        End Function
-
+        ' A header click comes as a header event (and, on .NET, as a cell event too): data cells are taken from the
+        ' cell events and headers from the header events, so each click is raised once.
         Private Sub Grid_CellMouseClick(sender As Object, e As DataGridViewCellMouseEventArgs) Handles Grid.CellMouseClick
-            If ActiveSheet Is Nothing Then Return
+            If e.RowIndex >= 0 AndAlso e.ColumnIndex >= 0 Then Clicked(e, False)
+        End Sub
+        Private Sub Grid_HeaderMouseClick(sender As Object, e As DataGridViewCellMouseEventArgs) Handles Grid.ColumnHeaderMouseClick, Grid.RowHeaderMouseClick
+            Clicked(e, False)
+        End Sub
+        Private Sub Grid_CellMouseDoubleClick(sender As Object, e As DataGridViewCellMouseEventArgs) Handles Grid.CellMouseDoubleClick
+            If e.RowIndex >= 0 AndAlso e.ColumnIndex >= 0 Then Clicked(e, True)
+        End Sub
+        Private Sub Grid_HeaderMouseDoubleClick(sender As Object, e As DataGridViewCellMouseEventArgs) Handles Grid.ColumnHeaderMouseDoubleClick, Grid.RowHeaderMouseDoubleClick
+            Clicked(e, True)
+        End Sub
+
+        Private Sub Clicked(e As DataGridViewCellMouseEventArgs, isDouble As Boolean)
             Dim sv = ActiveSheet
+            If sv Is Nothing Then Return
+            Dim cellClick = e.RowIndex >= 0 AndAlso e.ColumnIndex >= 0
+            If cellClick Then sv.SetActive(e.RowIndex, e.ColumnIndex)
             ' An editable check box cell flips on a left click.
-            If e.Button = MouseButtons.Left AndAlso e.RowIndex >= 0 AndAlso e.ColumnIndex >= 0 AndAlso TypeOf TypeOfCell(e.RowIndex, e.ColumnIndex) Is CheckBoxCellType AndAlso
+            If Not isDouble AndAlso cellClick AndAlso e.Button = MouseButtons.Left AndAlso TypeOf TypeOfCell(e.RowIndex, e.ColumnIndex) Is CheckBoxCellType AndAlso
                 Not (sv.Protect AndAlso IsLocked(e.RowIndex, e.ColumnIndex)) AndAlso sv.OperationMode = OperationMode.Normal Then
                 Dim cell = sv.Cells(e.RowIndex, e.ColumnIndex)
                 cell.Value = Not (cell.Value IsNot Nothing AndAlso CBool(cell.Value))
             End If
-            RaiseEvent CellClick(Me, ClickArgs(e))
-        End Sub
-
-        Private Sub Grid_CellMouseDoubleClick(sender As Object, e As DataGridViewCellMouseEventArgs) Handles Grid.CellMouseDoubleClick
-            If ActiveSheet Is Nothing Then Return
-            RaiseEvent CellDoubleClick(Me, ClickArgs(e))
+            Dim args As New CellClickEventArgs(Math.Max(e.RowIndex, 0), Math.Max(e.ColumnIndex, 0), e.X, e.Y, e.Button, e.RowIndex < 0, e.ColumnIndex < 0)
+            If isDouble Then RaiseEvent CellDoubleClick(Me, args) Else RaiseEvent CellClick(Me, args)
         End Sub
 
         Private Sub Grid_KeyDown(sender As Object, e As KeyEventArgs) Handles Grid.KeyDown
