@@ -59,6 +59,7 @@ Namespace FarPoint.Win.Spread
         Private ReadOnly Tabs As New ToolStrip With {.Dock = DockStyle.Bottom, .GripStyle = ToolStripGripStyle.Hidden}
         Private _activeIndex As Integer
         Private _pending, _updating As Boolean
+        Private _spans As New List(Of Point)
 
         Public ReadOnly Property Sheets As SheetViewCollection
         Public ReadOnly Property NamedStyles As New NamedStyleCollection
@@ -183,8 +184,10 @@ Namespace FarPoint.Win.Spread
             If Grid.ColumnHeadersVisible Then Grid.ColumnHeadersHeight = Math.Max(CInt(hrows.Sum(Function(r) If(r.Height < 0, sv.ColumnHeader.Rows.Default.Height, r.Height))), 4)
             Grid.RowHeadersVisible = sv.RowHeader.Visible AndAlso sv.RowHeader.ColumnCount > 0
             If Grid.RowHeadersVisible Then Grid.RowHeadersWidth = Math.Max(CInt(sv.RowHeader.Columns.List.Sum(Function(c) If(c.Width < 0, 40, c.Width))), 4)
-            If Grid.RowCount <> sv.RowCount Then Grid.RowCount = sv.RowCount
-            For r = 0 To sv.RowCount - 1
+            ' A grid without columns holds no rows.
+            Dim rowCount = If(sv.ColumnCount = 0, 0, sv.RowCount)
+            If Grid.RowCount <> rowCount Then Grid.RowCount = rowCount
+            For r = 0 To rowCount - 1
                 Dim row = sv.Rows.List(r), gr = Grid.Rows(r)
                 Dim h = CInt(If(row.Height < 0, sv.Rows.Default.Height, row.Height))
                 If gr.Height <> Math.Max(h, 3) Then gr.Height = Math.Max(h, 3)
@@ -198,11 +201,40 @@ Namespace FarPoint.Win.Spread
             If ar >= 0 AndAlso ar < Grid.RowCount AndAlso ac < Grid.ColumnCount AndAlso Grid.Rows(ar).Visible Then
                 If Not Grid.Columns(ac).Visible Then ac = Grid.Columns.Cast(Of DataGridViewColumn).Where(Function(g) g.Visible).Select(Function(g) g.Index).DefaultIfEmpty(-1).First
                 If ac >= 0 Then Grid.CurrentCell = Grid(ac, ar)
-            ElseIf ar < 0 Then
-                Grid.ClearSelection()
+            ElseIf Grid.CurrentCell IsNot Nothing Then
+                sv.SetActive(Grid.CurrentCell.RowIndex, Grid.CurrentCell.ColumnIndex)
             End If
+            _spans = sv.Rows.List.SelectMany(Function(row, r) row.Data.Where(Function(kv) kv.Value.ColumnSpan > 1 OrElse kv.Value.RowSpan > 1).Select(Function(kv) New Point(kv.Key, r))).ToList
             Grid.Invalidate()
             _updating = False
+        End Sub
+
+        ''' <summary>A cell spanning several cells is drawn over them, after the grid has drawn its cells.</summary>
+        Private Sub Grid_Paint(sender As Object, e As PaintEventArgs) Handles Grid.Paint
+            Dim sv = ActiveSheet
+            If sv Is Nothing Then Return
+            For Each p In _spans
+                If p.Y >= sv.RowCount OrElse p.X >= sv.ColumnCount OrElse Not Grid.Columns(p.X).Visible OrElse Not Grid.Rows(p.Y).Visible Then Continue For
+                Dim cell = CellOf(p.Y, p.X)
+                Dim x = Grid.GetColumnDisplayRectangle(p.X, False), y = Grid.GetRowDisplayRectangle(p.Y, False)
+                If x.Width = 0 OrElse y.Height = 0 Then Continue For
+                Dim w = Enumerable.Range(p.X, Math.Min(cell.ColumnSpan, sv.ColumnCount - p.X)).Where(Function(c) Grid.Columns(c).Visible).Sum(Function(c) Grid.Columns(c).Width)
+                Dim h = Enumerable.Range(p.Y, Math.Min(cell.RowSpan, sv.RowCount - p.Y)).Where(Function(r) Grid.Rows(r).Visible).Sum(Function(r) Grid.Rows(r).Height)
+                Dim rc As New Rectangle(x.X, y.Y, w - 1, h - 1)
+                Dim style As New DataGridViewCellStyle(Grid.DefaultCellStyle)
+                Grid_CellFormatting(Grid, New DataGridViewCellFormattingEventArgs(p.X, p.Y, Nothing, GetType(String), style))
+                Using b As New SolidBrush(If(style.BackColor.IsEmpty, Color.White, style.BackColor))
+                    e.Graphics.FillRectangle(b, rc)
+                End Using
+                e.Graphics.DrawRectangle(Pens.LightGray, rc)
+                Dim img = TryCast(cell.Value, Image)
+                If img IsNot Nothing Then e.Graphics.DrawImage(img, rc) : Continue For
+                Dim a = CInt(style.Alignment)
+                Dim flags = TextFormatFlags.WordBreak Or If((a And &H444) <> 0, TextFormatFlags.Right, If((a And &H222) <> 0, TextFormatFlags.HorizontalCenter, TextFormatFlags.Left)) Or
+                    If(a >= &H100, TextFormatFlags.Bottom, If(a >= &H10, TextFormatFlags.VerticalCenter, TextFormatFlags.Top))
+                Dim ct = TypeOfCell(p.Y, p.X)
+                TextRenderer.DrawText(e.Graphics, If(ct Is Nothing, Convert.ToString(cell.Value), ct.Format(cell.Value)), If(style.Font, Font), rc, If(style.ForeColor.IsEmpty, Color.Black, style.ForeColor), flags)
+            Next
         End Sub
 
         Private Function CellOf(r As Integer, c As Integer) As Cell
