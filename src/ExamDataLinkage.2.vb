@@ -118,7 +118,8 @@ Partial Class ExamDataLinkage
         For Each info In _SearchList.Where(Function(s) _injukInfo.Contains(s.Injuk.Auto))
             Dim cf As New CombinedFileCreation
             cf.Add(info.Injuk, info.jupsu, info.FileJupsuOrder(info))
-            For Each g In cf.GumJinList
+            ' One pass per exam type: its orders give the exams (and cancer sub-exams) to link.
+            For Each g In cf.GumJinList.GroupBy(Function(x) x.Yuhyung).Select(Function(x) x.First)
                 If Not {"11", "12", "30"}.Contains(ChangeGumJinYuhyung(g.Yuhyung)) OrElse (g.Yuhyung = "ZZ" AndAlso Not g.IsLifestyle) Then Continue For
                 For Each o In info.OrderList.Where(Function(x) x.Yuhyung = g.Yuhyung AndAlso x.Dc <> "1" AndAlso info.Status.ConvertStatusValue(x.Yuhyung, CancerPrStatus.RESULT, x.SebuYuhyung))
                     Dim fio = FileInfoObject.Create(cf.Injuk, g, cf.IsZZ)
