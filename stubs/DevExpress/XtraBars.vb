@@ -109,6 +109,7 @@ Namespace DevExpress.XtraBars.FluentDesignSystem
     Public Class FluentDesignForm
         Inherits DevExpress.XtraEditors.XtraForm
         Public Property FluentDesignFormControl As FluentDesignFormControl
+        Public Property ControlContainer As FluentDesignFormContainer
     End Class
     Public Class FluentDesignFormContainer
         Inherits DevExpress.XtraEditors.XtraScrollableControl
