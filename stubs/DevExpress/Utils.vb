@@ -187,7 +187,7 @@ Namespace DevExpress.Utils
         End Sub
         Public Sub ShowBeakForm()
             If OwnerControl IsNot Nothing AndAlso Parent IsNot Nothing Then
-                Location = Parent.PointToClient(OwnerControl.Parent.PointToScreen(New Point(OwnerControl.Left, OwnerControl.Bottom)))
+                Location = Parent.PointToClient(OwnerControl.PointToScreen(New Point(0, OwnerControl.Height)))
             End If
             Visible = True
             BringToFront()

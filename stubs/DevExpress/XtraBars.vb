@@ -233,12 +233,12 @@ Namespace DevExpress.XtraBars.Navigation
             End Set
         End Property
         Protected Overrides Function OnPageChanging(oldPage As Control, newPage As Control) As Boolean
-            Dim e As New SelectedPageChangingEventArgs(DirectCast(oldPage, NavigationPageBase), DirectCast(newPage, NavigationPageBase))
+            Dim e As New SelectedPageChangingEventArgs(DirectCast(newPage, NavigationPageBase))
             RaiseEvent SelectedPageChanging(Me, e)
             Return e.Cancel
         End Function
         Protected Overrides Sub OnPageChanged(oldPage As Control, newPage As Control)
-            RaiseEvent SelectedPageChanged(Me, New SelectedPageChangedEventArgs(DirectCast(oldPage, NavigationPageBase), DirectCast(newPage, NavigationPageBase)))
+            RaiseEvent SelectedPageChanged(Me, New SelectedPageChangedEventArgs(DirectCast(newPage, NavigationPageBase)))
             RaiseEvent SelectedPageIndexChanged(Me, EventArgs.Empty)
         End Sub
     End Class
@@ -259,18 +259,16 @@ Namespace DevExpress.XtraBars.Navigation
     End Class
     Public Class SelectedPageChangedEventArgs
         Inherits EventArgs
-        Public ReadOnly Property OldPage As NavigationPageBase
         Public ReadOnly Property Page As NavigationPageBase
-        Public Sub New(oldPage As NavigationPageBase, page As NavigationPageBase)
-            Me.OldPage = oldPage : Me.Page = page
+        Public Sub New(page As NavigationPageBase)
+            Me.Page = page
         End Sub
     End Class
     Public Class SelectedPageChangingEventArgs
         Inherits CancelEventArgs
-        Public ReadOnly Property OldPage As NavigationPageBase
         Public ReadOnly Property Page As NavigationPageBase
-        Public Sub New(oldPage As NavigationPageBase, page As NavigationPageBase)
-            Me.OldPage = oldPage : Me.Page = page
+        Public Sub New(page As NavigationPageBase)
+            Me.Page = page
         End Sub
     End Class
 
@@ -326,7 +324,7 @@ Namespace DevExpress.XtraBars.Navigation
                     c = b
                 End If
                 c.Margin = New Padding(0)
-                c.Width = ClientSize.Width - SystemInformation.VerticalScrollBarWidth
+                c.Width = Math.Max(0, ClientSize.Width - SystemInformation.VerticalScrollBarWidth)
                 Controls.Add(c)
                 If el.Style = ElementStyle.Group AndAlso el.Expanded Then AddElements(el.Elements, depth + 1)
             Next
@@ -340,7 +338,7 @@ Namespace DevExpress.XtraBars.Navigation
         Protected Overrides Sub OnResize(eventargs As EventArgs)
             MyBase.OnResize(eventargs)
             For Each c As Control In Controls
-                c.Width = ClientSize.Width - SystemInformation.VerticalScrollBarWidth
+                c.Width = Math.Max(0, ClientSize.Width - SystemInformation.VerticalScrollBarWidth)
             Next
         End Sub
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit

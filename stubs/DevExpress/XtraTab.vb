@@ -156,14 +156,6 @@ Namespace DevExpress.XtraTab
                 SelectControl(value)
             End Set
         End Property
-        Public Property SelectedTabPageIndex As Integer
-            Get
-                Return TabPages.IndexOf(SelectedTabPage)
-            End Get
-            Set(value As Integer)
-                SelectControl(TabPages(value))
-            End Set
-        End Property
         Protected Overrides Function OnPageChanging(oldPage As Control, newPage As Control) As Boolean
             If newPage IsNot Nothing AndAlso Not DirectCast(newPage, XtraTabPage).PageEnabled Then Return True
             Dim e As New TabPageChangingEventArgs(DirectCast(oldPage, XtraTabPage), DirectCast(newPage, XtraTabPage))

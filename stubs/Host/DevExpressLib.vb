@@ -115,13 +115,13 @@ Namespace DevExpressLib.ComboBoxEditL
         ''' <summary>Adds an entry with its value, the text shown and attached data.</summary>
         <Extension>
         Public Sub AddItem(cmb As ComboBoxEdit, value As String, text As String, Optional data As Object = Nothing)
-            cmb.Properties.Items.Add(New ComboItem With {.Value = value, .Text = text, .Data = data})
+            cmb.Items.Add(New ComboItem With {.Value = value, .Text = text, .Data = data})
         End Sub
         ''' <summary>Selects the entry whose value is given; no entry selected when none has it.</summary>
         <Extension>
         Public Sub SetValue(cmb As ComboBoxEdit, value As String)
-            For i = 0 To cmb.Properties.Items.Count - 1
-                Dim item = TryCast(cmb.Properties.Items(i), ComboItem)
+            For i = 0 To cmb.Items.Count - 1
+                Dim item = TryCast(cmb.Items(i), ComboItem)
                 If item IsNot Nothing AndAlso item.Value = value Then
                     cmb.SelectedIndex = i
                     Return
