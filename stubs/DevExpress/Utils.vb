@@ -172,7 +172,16 @@ Namespace DevExpress.Utils
         Public Property SvgImage As Svg.SvgImage
         Public Property SvgImageSize As Size
         Public Property SvgImageColorizationMode As SvgImageColorizationMode
+        Private _alignment As ContentAlignment
         Public Property Alignment As ContentAlignment
+            Get
+                Return _alignment
+            End Get
+            Set(value As ContentAlignment)
+                _alignment = value
+                If TypeOf _owner Is Label Then DirectCast(_owner, Label).ImageAlign = value
+            End Set
+        End Property
         Public Property ImageToTextAlignment As XtraEditors.ImageAlignToText
         Public Property AllowGlyphSkinning As DefaultBoolean
     End Class

@@ -124,6 +124,9 @@ Namespace DevExpress.XtraBars.FluentDesignSystem
         Implements ISupportInitialize
         Public ReadOnly Property RepositoryItems As New List(Of DevExpress.XtraEditors.Repository.RepositoryItem)
         Private _form As FluentDesignForm
+        Public Sub New()
+            Dock = DockStyle.Top
+        End Sub
         Public Property FluentDesignForm As FluentDesignForm
             Get
                 Return _form
