@@ -62,6 +62,7 @@ Public Module DevExpressModule
     ''' <param name="textBox"></param>
     ''' <param name="e"></param>
     ''' <param name="maxValue"></param>
+    <Runtime.CompilerServices.Extension>
     Sub MaxValue(textBox As DevExpress.XtraEditors.TextEdit, e As KeyPressEventArgs, maxValue As Integer)
         ' Only digit keys are checked, so Backspace and other control keys always pass. The new
         ' digit is added to the end of the current text, so with "12" typed and key "3" the value

@@ -196,7 +196,7 @@ Public Class ExaMineeSearch
 				CellX(sv, rowIndex, "주민등록번호").Tag = orderlist
 				' Only the first 7 characters are shown, split 6-1. For example "1234567..." is
 				' shown as "123456-7".
-				CellX(sv, rowIndex, "주민등록번호").Value = sFormat(Left(g.Injuk.Jumin, 7), "000000-0")
+				CellX(sv, rowIndex, "주민등록번호").Value = sFormat(Strings.Left(g.Injuk.Jumin, 7), "000000-0")
 				CellX(sv, rowIndex, "검진구분").Tag = gumjin
 				CellX(sv, rowIndex, "검진구분").Value = ConvertGumJinName(o.Yuhyung, o.SebuYuhyung)
 				CellX(sv, rowIndex, "상태(일반)").Tag = g.Status

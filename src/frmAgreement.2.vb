@@ -52,7 +52,7 @@ Partial Public Class frmAgreement
         _wjJumin = model.etc1  '#제출용 주민번호 DB에서 옴
         ' Only the first seven characters reach the mask, so "9001011234567" shows as
         ' "900101-1******" and the rest of the number never reaches the sheet.
-        Sv.Cells("주민번호").Value = sFormat(Left(model.jumin, 7), "000000-0******")
+        Sv.Cells("주민번호").Value = sFormat(Strings.Left(model.jumin, 7), "000000-0******")
 
         Dim yokiho As String = GetYkiho(saup)  '#사업자번호를 요양기관기호로 가져오기
         Sv.Cells("검진기관명").Value = yokiho
@@ -103,9 +103,9 @@ Partial Public Class frmAgreement
             Sv.Cells("전체동의").Value = allCheckYN
 
             ' Expects Symd as the eight-character yyyyMMdd string that SYmd writes.
-            Dim Year As String = Left(AgreementModel.Symd, 4)
+            Dim Year As String = Strings.Left(AgreementModel.Symd, 4)
             Dim Month As String = Mid(AgreementModel.Symd, 5, 2)
-            Dim Day As String = Right(AgreementModel.Symd, 2)
+            Dim Day As String = Strings.Right(AgreementModel.Symd, 2)
 
             Sv.Cells("년").Value = Year
             Sv.Cells("월").Value = Month
@@ -119,7 +119,7 @@ Partial Public Class frmAgreement
             txtDName.Text = AgreementModel.Infantname
             PicDName.Image = AgreementModel.ProxySign?.ToBitmap()
 
-            Sv.Cells("주민번호").Value = sFormat(Left(model.jumin, 7), "000000-0******")
+            Sv.Cells("주민번호").Value = sFormat(Strings.Left(model.jumin, 7), "000000-0******")
 
             AgreementModel.Jumin = model.etc1
             txtRelationship.Text = AgreementModel.Relationship
