@@ -149,9 +149,9 @@ Module Main
     Friend Sub InitializeDapper()
         ' 프로젝트 내의 메모리 상에 있는 모든 클래스 가져오기
         Dim types = Assembly.GetExecutingAssembly.GetTypes()
-        ' Types with no namespace give Nothing through ?., and "= True" turns that into False.
+        ' Types with no namespace give Nothing through ?., which If turns into False.
         ' StartsWith also accepts a namespace such as "tallaLia.ModelsX".
-        Dim modelTypes = types.Where(Function(t) t.Namespace?.StartsWith("tallaLia.Models") = True)
+        Dim modelTypes = types.Where(Function(t) If(t.Namespace?.StartsWith("tallaLia.Models"), False))
 
         ' 순환(반복)
         For Each modelType In modelTypes

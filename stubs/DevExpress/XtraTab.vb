@@ -199,6 +199,10 @@ Namespace DevExpress.XtraTab
                 TryCast(Parent, PageHost)?.UpdatePages()
             End Set
         End Property
+        ' A page tells of its visibility once its tab control is on screen, not while the designer builds it.
+        Protected Overrides Sub OnVisibleChanged(e As EventArgs)
+            If Parent IsNot Nothing AndAlso Parent.IsHandleCreated Then MyBase.OnVisibleChanged(e)
+        End Sub
     End Class
 
     Public Class TabPageChangedEventArgs
