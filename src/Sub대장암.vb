@@ -48,8 +48,9 @@ Partial Public Class Sub대장암
             {daeJang.Sogyeon2_1, daeJang.Sogyeon2_2, daeJang.Sogyeon2_3, daeJang.Sogyeon2_4, daeJang.Sogyeon2_5, daeJang.Sogyeon2_6, daeJang.Sogyeon2_7, daeJang.Sogyeon2_8, daeJang.Sogyeon2_9},
             {daeJang.Sogyeon3_1, daeJang.Sogyeon3_2, daeJang.Sogyeon3_3, daeJang.Sogyeon3_4, daeJang.Sogyeon3_5, daeJang.Sogyeon3_6, daeJang.Sogyeon3_7, daeJang.Sogyeon3_8, daeJang.Sogyeon3_9}}
         For i = 0 To 2
-            sogyeons(i).CmbValue = values(i)
-            SetCheckValues(sogyeons(i), Enumerable.Range(0, 9).Select(Function(k) checks(i, k)).ToArray())
+            Dim row = i
+            sogyeons(row).CmbValue = values(row)
+            SetCheckValues(sogyeons(row), Enumerable.Range(0, 9).Select(Function(k) checks(row, k)).ToArray())
         Next
         SetCheckValues(Tool관찰소견기타, {daeJang.Etc5_1, daeJang.Etc5_2, daeJang.Etc5_3, daeJang.Etc5_4, daeJang.Etc5_5, daeJang.Etc5_6, daeJang.Etc5_7, daeJang.Etc5_8, daeJang.Etc5_9})
         Tool관찰소견기타.CheckValueKita = daeJang.Etc5_10
