@@ -137,10 +137,28 @@ Namespace cspModCommon
 
         ''' <summary>Decrypts a stored (hex) value; a value that is not a ciphertext of the key comes back as it is.</summary>
         Public Function DecryptValue(value As String, key As String) As String
-            If String.IsNullOrEmpty(value) Then Return value
+            If String.IsNullOrEmpty(value) OrElse value.Length Mod 32 <> 0 OrElse Not value.All(AddressOf Uri.IsHexDigit) Then Return value
             If String.IsNullOrEmpty(key) Then key = Setting("TALLALIA_AES_KEY", "tallaLia-host-key")
-            Dim plain = Scalar("SELECT CAST(AES_DECRYPT(UNHEX(@p0), @p1) AS CHAR)", value, key)
-            Return If(plain Is Nothing OrElse IsDBNull(plain), value, plain.ToString())
+            ' MariaDB's AES_ENCRYPT: AES-128-ECB, PKCS7, the key folded into 16 bytes by XOR. Done here, not on
+            ' myCon, because callers decrypt while a reader is still open on it.
+            Dim k(15) As Byte
+            Dim kb = Text.Encoding.UTF8.GetBytes(key)
+            For i = 0 To kb.Length - 1
+                k(i Mod 16) = k(i Mod 16) Xor kb(i)
+            Next
+            Dim data = Enumerable.Range(0, value.Length \ 2).Select(Function(i) Convert.ToByte(value.Substring(i * 2, 2), 16)).ToArray()
+            Try
+                Using aes = Security.Cryptography.Aes.Create()
+                    aes.Mode = Security.Cryptography.CipherMode.ECB
+                    aes.Padding = Security.Cryptography.PaddingMode.PKCS7
+                    aes.Key = k
+                    Using dec = aes.CreateDecryptor()
+                        Return Text.Encoding.UTF8.GetString(dec.TransformFinalBlock(data, 0, data.Length))
+                    End Using
+                End Using
+            Catch ex As Security.Cryptography.CryptographicException
+                Return value
+            End Try
         End Function
 
         Public Function My_SELECT(con As MySqlConnection, sql As String, db As String) As DataTable
