@@ -447,12 +447,14 @@ Namespace cspModCommon
         End Function
     End Class
 
-    ''' <summary>Stands in for the signature pad: there is no pad, so the buffer is a blank (white) image.</summary>
+    ''' <summary>Stands in for the signature pad: there is no pad, so the buffer is a blank (white) image, or
+    ''' Nothing (nothing signed) when TALLALIA_SIGNPAD is "none".</summary>
     Public Class clsSign
         Public Shared Sub SetupSignpad()
         End Sub
 
         Public Shared Function GetSignBuffer() As Byte()
+            If Setting("TALLALIA_SIGNPAD", "") = "none" Then Return Nothing
             Using bmp As New Bitmap(300, 100), g = Graphics.FromImage(bmp), ms As New MemoryStream
                 g.Clear(Color.White)
                 bmp.Save(ms, Imaging.ImageFormat.Png)

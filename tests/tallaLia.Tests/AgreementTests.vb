@@ -1,0 +1,116 @@
+Imports cspModCommon
+Imports cspModComSpread.modComSpread
+
+''' <summary>Jobs 46, 61–63: the consent form and the fee table, as the hospital program opens them.</summary>
+<Collection("db")>
+Public Class AgreementTests
+    Private Shared _chart As Integer = 5000
+
+    ''' <summary>A patient in the host's wj table, resident number encrypted as the host stores it.</summary>
+    Private Shared Function Patient(name As String, jumin As String) As String
+        TestDb.Start()
+        _chart += 1
+        Exec(WSREC.DBDir, $"INSERT INTO wj (wj_chart, wj_csuname, wj_jumin) VALUES (@chart, @name, {modCommon.Encryptsql(jumin)})", New With {.chart = CStr(_chart), name})
+        Return CStr(_chart)
+    End Function
+
+    ''' <summary>CallSetting as the hospital calls it; item 2 and 영유아 not agreed; signed; 저장.</summary>
+    Private Shared Function SaveConsent(chart As String) As tallaLia.frmAgreement
+        Dim frm As New tallaLia.frmAgreement()
+        frm.CallSetting(chart, "01")
+        frm.Show()
+        frm.chkAll.Checked = True
+        frm.chk3.Checked = False
+        frm.chk4.Checked = True
+        frm.chkInfant.Checked = False
+        frm.txtDName.Text = "대리인"
+        frm.btnSign.PerformClick()
+        frm.btnNameSign.PerformClick()
+        frm.btnDSign.PerformClick()
+        frm.cmdSave.PerformClick()
+        Return frm
+    End Function
+
+    Private Shared Function Row(name As String) As Dictionary(Of String, Object)
+        Dim d = CType(tallaLia.DatabaseModule.QueryFirstOrDefault(Of Object)("exam", "SELECT * FROM exam_form WHERE ef_name = @name", New With {name}), IDictionary(Of String, Object))
+        Return If(d Is Nothing, Nothing, New Dictionary(Of String, Object)(d))
+    End Function
+
+    ''' <summary>Job 61: the patient and institution fill the form; 저장 keeps the consents as ticked, today for two
+    ''' years, with the signatures, and closes.</summary>
+    <Fact>
+    Public Sub SaveKeepsTheTickedConsentsForTwoYears()
+        Dim chart = Patient("동의갑", "8101011234567")
+        Using frm = SaveConsent(chart)
+            Assert.Equal("동의갑", frm.txtName.Text)
+            Assert.Equal("810101-1******", frm.spr18.ActiveSheet.Cells("주민번호").Value)
+            Assert.Equal(tallaLia.GetYkiho("01"), frm.spr18.ActiveSheet.Cells("검진기관명").Value)
+            Assert.False(frm.Visible)
+        End Using
+        Dim r = Row("동의갑")
+        Assert.Equal({True, True, False, True, False, True}, {"general", "cancer", "infant", "num1", "num2", "num3"}.Select(Function(c) CBool(r("ef_" & c))))
+        Assert.Equal(Format(Date.Now, "yyyyMMdd"), r("ef_symd"))
+        Assert.Equal(Format(Date.Now.AddYears(2), "yyyyMMdd"), r("ef_eymd"))
+        Assert.Equal("대리인", r("ef_infantname"))
+        Assert.NotNull(r("ef_nameSign"))
+        Assert.NotNull(r("ef_proxySign"))
+    End Sub
+
+    ''' <summary>Job 61: without the examinee's signature nothing is saved and the form stays open.</summary>
+    <Fact>
+    Public Sub ConsentWithoutSignatureIsRefused()
+        Dim chart = Patient("동의을", "8202022345678")
+        Environment.SetEnvironmentVariable("TALLALIA_SIGNPAD", "none")
+        Try
+            TakeMessages()
+            Using frm = SaveConsent(chart)
+                Assert.True(frm.Visible)
+                Assert.Contains("수검자 사인이 없습니다..!!", TakeMessages())
+            End Using
+        Finally
+            Environment.SetEnvironmentVariable("TALLALIA_SIGNPAD", Nothing)
+        End Try
+        Assert.Null(Row("동의을"))
+    End Sub
+
+    ''' <summary>Job 62: ListLoad finds the saved consent of the chart (and none for a patient without one).</summary>
+    <Fact>
+    Public Sub ListLoadShowsTheSavedConsent()
+        Dim chart = Patient("동의병", "8303031234567")
+        SaveConsent(chart).Dispose()
+        Using frm As New tallaLia.frmAgreement()
+            Assert.False(frm.ListLoad(Patient("동의정", "8404042345678")))
+            Assert.True(frm.ListLoad(chart))
+            Assert.Equal({True, True, False, True, False, True}, {frm.chkGen, frm.chkcancer, frm.chkInfant, frm.chk1, frm.chk3, frm.chk5}.Select(Function(c) c.Checked))
+            Assert.Equal("동의병", frm.txtName.Text)
+            Assert.Equal("대리인", frm.txtDName.Text)
+            Assert.NotNull(frm.PicName.Image)
+            Assert.Equal(CStr(Date.Now.Year), frm.spr18.ActiveSheet.Cells("년").Value)
+        End Using
+    End Sub
+
+    ''' <summary>Job 63: 출력 prints the filled form.</summary>
+    <Fact>
+    Public Sub PrintPrintsTheForm()
+        Using frm As New tallaLia.frmAgreement()
+            frm.CallSetting(Patient("동의무", "8505051234567"), "01")
+            frm.Show()
+            TakeMessages()
+            frm.btnPrint.PerformClick()
+            Assert.Empty(TakeMessages())
+        End Using
+    End Sub
+
+    ''' <summary>Job 46: frmHealthClaim lists the 2024 fee rows.</summary>
+    <Fact>
+    Public Sub FeeTableListsThe2024Fees()
+        Dim fees = Scalar(Of Long)("exam", "SELECT COUNT(*) FROM exam_healthclaim WHERE hc_ymd = '20240101'")
+        Using frm As New tallaLia.frmHealthClaim()
+            frm.Show()
+            Dim sv = frm.sprCost.ActiveSheet
+            Assert.Equal(fees, CLng(sv.RowCount))
+            Dim auto = CInt(CellX(sv, 0, "Auto").Value)
+            Assert.Equal(Scalar(Of String)("exam", "SELECT hc_code FROM exam_healthclaim WHERE hc_auto = @auto", New With {auto}), CStr(CellX(sv, 0, "코드").Value))
+        End Using
+    End Sub
+End Class
