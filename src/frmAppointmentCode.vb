@@ -105,6 +105,10 @@ Public Class frmAppointmentCode
 
     Private Sub sprSpread_CellClick(sender As Object, e As FarPoint.Win.Spread.CellClickEventArgs) Handles sprSpread.CellClick
         If e.ColumnHeader = True Then Exit Sub
+        If Not CBool(CellX(Sv, e.Row, "Chk").Value) AndAlso CountCheckedItems(Sv) >= 3 Then
+            modCommon.Msg("3개까지만 선택가능합니다..!!", MessageBoxButtons.OK, 1, "")
+            Exit Sub
+        End If
 
         ' 체크박스 상태 업데이트
         Dim isChecked As Boolean = CType(CellX(Sv, e.Row, "Chk").Value, Boolean)
