@@ -309,7 +309,7 @@ Partial Public Class Reservation
     End Sub
 
     Private Function ProcessReservation(chart As String)
-        If Not YkRepository.IsExist(Ymd, chart) Then
+        If YkRepository.IsExist(Ymd, chart) Then
             If Msg("오늘 일자에 예약되어 있습니다. 다시 예약 하시겠습니까?", MessageBoxButtons.YesNo, 1, "") = DialogResult.Yes Then
                 Dim model = YkRepository.Find(Ymd, chart)
                 YkRepository.UpdateDc(model)

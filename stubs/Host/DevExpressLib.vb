@@ -146,8 +146,9 @@ Namespace DevExpressLib.ComboBoxEditL
         Public Sub AddItem(value As String, text As String, Optional data As Object = Nothing)
             Extensions.AddItem(Me, value, text, data)
         End Sub
+        ''' <summary>The selected entry; an empty entry (no value, no data) when none is selected.</summary>
         Public Function GetItem() As ComboItem
-            Return TryCast(SelectedItem, ComboItem)
+            Return If(TryCast(SelectedItem, ComboItem), New ComboItem)
         End Function
         Public Function GetValue() As String
             Return Extensions.GetValue(Me)

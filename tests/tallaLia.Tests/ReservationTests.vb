@@ -1,0 +1,164 @@
+Imports System.Reflection
+Imports cspModCommon
+Imports cspModComSpread.modComSpread
+
+''' <summary>Jobs 53–60: the Reservation control of the 메인화면 page.</summary>
+<Collection("db")>
+Public Class ReservationTests
+    Private Shared _chart As Integer = 7000
+
+    Public Sub New()
+        NhisStandIn.Start()
+        NhisStandIn.SignIn()
+        ' The screening room's hours (labbase 'U' rows) and two screening doctors.
+        Exec(WSREC.DBDir, "REPLACE INTO labbase (lb_index, lb_code, lb_subcode, lb_myung) VALUES ('U', '01', '0900', '검진실'), ('U', '01', '1800', '검진실')")
+        Exec(WSREC.DBDir, "REPLACE INTO doctor (doctor_code, doctor_ymd, doctor_myung, doctor_name, doctor_meonheo, doctor_etc2, doctor_etc4, doctor_gumjin)
+VALUES ('D1', '20000101', '1진료실', '김의사', '11111', '1', '1', 1), ('D2', '20000101', '2진료실', '이의사', '22222', '1', '1', 1)")
+    End Sub
+
+    ''' <summary>A patient in the host's wj table, with the targets the insurer holds for them.</summary>
+    Private Shared Function Patient(name As String, jumin As String, doctor As String, ParamArray targets As String()) As String
+        _chart += 1
+        Exec(WSREC.DBDir, $"INSERT INTO wj (wj_chart, wj_csuname, wj_birthday, wj_jumin, wj_hptel, wj_juso, wj_jinchal)
+VALUES (@chart, @name, @birth, {Encryptsql(jumin)}, '01012345678', '서울', @doctor)", New With {.chart = CStr(_chart), name, .birth = "19" & jumin.Substring(0, 6), doctor})
+        NhisStandIn.Targets(jumin, targets)
+        Return CStr(_chart)
+    End Function
+
+    Private Shared Function Open() As tallaLia.Reservation
+        Dim f As New Form With {.Width = 1400, .Height = 900, .ShowInTaskbar = False}
+        Dim r As New tallaLia.Reservation With {.Dock = DockStyle.Fill}
+        f.Controls.Add(r)
+        f.Show()
+        Application.DoEvents()
+        Return r
+    End Function
+
+    Private Shared Sub WaitFor(cond As Func(Of Boolean))
+        Dim sw = Stopwatch.StartNew()
+        While Not cond() AndAlso sw.ElapsedMilliseconds < 15000
+            Application.DoEvents()
+            Threading.Thread.Sleep(20)
+        End While
+    End Sub
+
+    ''' <summary>Searches the patient with 조회 (the host's search dialog, answered with the chart) and waits for the insurer's answer.</summary>
+    Private Shared Sub Search(r As tallaLia.Reservation, chart As String)
+        Dim t As New Timer With {.Interval = 50}
+        AddHandler t.Tick, Sub()
+                               Dim dlg = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(f) f.Text = "환자 검색")
+                               If dlg Is Nothing Then Return
+                               t.Stop()
+                               dlg.Controls.OfType(Of TextBox).Single().Text = chart
+                               dlg.DialogResult = DialogResult.OK
+                           End Sub
+        t.Start()
+        r.BtnSearch.PerformClick()
+        t.Dispose()
+        WaitFor(Function() r.chk일반검진.Enabled OrElse r.chk위암조영.Enabled OrElse r.chk대장암잠혈.Enabled OrElse r.chk유방암.Enabled)
+    End Sub
+
+    ''' <summary>Searches, ticks the boxes, sets day and time and presses 예약.</summary>
+    Private Shared Sub Book(r As tallaLia.Reservation, chart As String, day As Date, hhmm As String, ParamArray boxes As String())
+        Search(r, chart)
+        For Each b In boxes
+            r.Controls.Find(b, True).OfType(Of CheckBox).Single().Checked = True
+        Next
+        r.dateYmd.EditValue = day
+        r.Time1.EditValue = Date.ParseExact(hhmm, "HHmm", Nothing)
+        r.btnYeyag.PerformClick()
+    End Sub
+
+    Private Shared Function Ymd(d As Date) As String
+        Return d.ToString("yyyyMMdd")
+    End Function
+
+    Private Shared Function Exams(chart As String, day As Date) As String()
+        Return DatabaseModule.Query(Of String)(WSREC.DBDir, "SELECT CONCAT(ey_yuhyung, '/', ey_sebu) FROM exam.exam_yk JOIN yk ON ey_ykauto = yk_auto
+WHERE yk_chart = @chart AND yk_ykymd = @ymd AND yk_dc <> '1' ORDER BY ey_sebu", New With {chart, .ymd = Ymd(day)}).ToArray()
+    End Function
+
+    Private Shared Function Row(sv As FarPoint.Win.Spread.SheetView, chart As String) As Integer
+        Return Enumerable.Range(0, sv.RowCount).First(Function(i) CStr(CellX(sv, i, "차트번호").Value) = chart)
+    End Function
+
+    Private Shared Function DayCharts(r As tallaLia.Reservation) As List(Of String)
+        Dim sv = r.sprDay.ActiveSheet
+        Return Enumerable.Range(0, sv.RowCount).Select(Function(i) CStr(CellX(sv, i, "차트번호").Value)).Where(Function(c) c <> "").ToList()
+    End Function
+
+    <Fact>
+    Public Sub SearchFillsTheForm()
+        Dim chart = Patient("박예약", "8001011234567", "D2", "일반")
+        Dim r = Open()
+        Search(r, chart)
+        Assert.Equal({chart, "박예약", "1980·01·01", "010-1234-5678", "서울"}, {r.txtChart.Text, r.txtName.Text, r.txtBirth.Text, r.txtNumber.Text, r.txtJuso.Text})
+        Assert.StartsWith("M / ", r.txtAgeSex.Text)
+        Assert.Equal("D2", CType(r.ToolDoctor.CmbGetItem().Data, tallaLia.Models.DoctorModel).Code)
+        r.ParentForm.Close()
+    End Sub
+
+    <Fact>
+    Public Sub SearchEnablesTheExamsTheInsurerLists()
+        Dim chart = Patient("최자격", "7502022345678", "D1", "생애검진", "위암", "간암하반기")
+        Dim r = Open()
+        Search(r, chart)
+        Assert.Equal({True, True, True, True}, {r.chk일반검진.Enabled, r.chk위암조영.Enabled, r.chk위암내시경.Enabled, r.chk간암.Enabled})
+        Assert.Equal({"생애검진", "간암하반기"}, {r.chk일반검진.Text, r.chk간암.Text})
+        Assert.Equal({False, False, False, False}, {r.chk대장암잠혈.Enabled, r.chk유방암.Enabled, r.chk자궁경부암.Enabled, r.chk폐암.Enabled})
+        r.ParentForm.Close()
+    End Sub
+
+    <Fact>
+    Public Sub BookingWritesTheReservationAndItsExams()
+        Dim chart = Patient("정예약", "7003031234567", "D1", "생애검진", "위암", "간암하반기")
+        Dim day = Date.Today.AddDays(3)
+        Dim r = Open()
+        TakeMessages()
+        Book(r, chart, day, "1000", "chk일반검진", "chk위암내시경", "chk간암")
+        Assert.Equal({"예약이 완료되었습니다..!!"}, TakeMessages())
+        Assert.Equal("100000/D1/01/정예약", Scalar(Of String)(WSREC.DBDir, "SELECT CONCAT(yk_yktime, '/', yk_jinchal, '/', yk_gubun, '/', yk_suname) FROM yk WHERE yk_chart = @chart AND yk_dc <> '1'", New With {chart}))
+        Assert.Equal({"A5/01", "D6/11", "D1/15"}, Exams(chart, day))
+        Assert.Equal("", r.txtChart.Text)
+        r.ParentForm.Close()
+    End Sub
+
+    <Fact>
+    Public Sub BookingRefusesPastDayNoExamNoDoctorAndReplacesTheSameDay()
+        Dim chart = Patient("한규칙", "6804041234567", "D1", "일반", "유방암")
+        Dim day = Date.Today.AddDays(4)
+        Dim r = Open()
+        TakeMessages()
+        Book(r, chart, Date.Today.AddDays(-1), "1000", "chk유방암")
+        Book(r, chart, day, "1000")
+        r.chk유방암.Checked = True
+        r.ToolDoctor.CmbValue = ""
+        r.btnYeyag.PerformClick()
+        Assert.Equal({"과거날짜로 예약은 불가능합니다.", "검사항목을 한개이상 체크해주세요.", "검진의를 확인해주세요..!!"}, TakeMessages())
+        Assert.Equal(0L, Scalar(Of Long)(WSREC.DBDir, "SELECT COUNT(*) FROM yk WHERE yk_chart = @chart", New With {chart}))
+
+        Book(r, chart, day, "1000", "chk유방암")
+        Book(r, chart, day, "1130", "chk일반검진")
+        Assert.Contains("오늘 일자에 예약되어 있습니다. 다시 예약 하시겠습니까?", TakeMessages())
+        Assert.Equal("113000", Scalar(Of String)(WSREC.DBDir, "SELECT GROUP_CONCAT(yk_yktime) FROM yk WHERE yk_chart = @chart AND yk_dc <> '1'", New With {chart}))
+        Assert.Equal(1L, Scalar(Of Long)(WSREC.DBDir, "SELECT COUNT(*) FROM yk WHERE yk_chart = @chart AND yk_dc = '1'", New With {chart}))
+        Assert.Equal({"A0/01"}, Exams(chart, day))
+        r.ParentForm.Close()
+    End Sub
+
+    <Fact>
+    Public Sub CancelFromTheDayList()
+        Dim chart = Patient("윤취소", "7105051234567", "D1", "유방암")
+        Dim day = Date.Today.AddDays(5)
+        Dim r = Open()
+        Book(r, chart, day, "0930", "chk유방암")
+        r.dateYmd.EditValue = day
+        Dim sv = r.sprDay.ActiveSheet
+        sv.SetActiveCell(Row(sv, chart), 0)
+        r.예약취소.PerformClick()
+        Assert.Equal("1", Scalar(Of String)(WSREC.DBDir, "SELECT yk_dc FROM yk WHERE yk_chart = @chart", New With {chart}))
+        Assert.Equal(0L, Scalar(Of Long)(WSREC.DBDir, "SELECT COUNT(*) FROM exam.exam_yk JOIN yk ON ey_ykauto = yk_auto WHERE yk_chart = @chart", New With {chart}))
+        Assert.DoesNotContain(chart, DayCharts(r))
+        r.ParentForm.Close()
+    End Sub
+End Class
