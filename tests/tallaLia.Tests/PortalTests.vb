@@ -22,29 +22,35 @@ Public Module NhisStandIn
         Setting("접수실", "certCode", CertSubject)
         Setting("접수실", "certPwd", CertPw)
         If _proc IsNot Nothing Then Return
-        Url = "http://127.0.0.1:" & If(Environment.GetEnvironmentVariable("NHISAPI_PORT"), "8096")
-        Environment.SetEnvironmentVariable("TALLALIA_NHIS_URL", Url)
         _data = Path.Combine(Path.GetTempPath(), "nhisapi-test-" & Process.GetCurrentProcess().Id)
         Directory.CreateDirectory(_data)
-        Dim exe = Path.GetFullPath(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "../../../../../stubs/NhisApi/bin/Debug/net48/NhisApi.exe"))
-        Dim psi As New ProcessStartInfo("mono", $"""{exe}""") With {.UseShellExecute = False, .RedirectStandardOutput = True, .RedirectStandardError = True}
-        For Each kv In {("PORT", Url.Split(":"c).Last()), ("DATA", _data), ("SVC_KEY", SvcKey), ("HCC_NO", HccNo), ("PORTAL_ID", PortalId),
-                        ("PORTAL_PW", PortalPw), ("CERT_SUBJECT", CertSubject), ("CERT_PW", CertPw)}
-            psi.EnvironmentVariables("NHISAPI_" & kv.Item1) = kv.Item2
-        Next
-        _proc = Process.Start(psi)
-        AddHandler _proc.OutputDataReceived, Sub(o, e) IO.File.AppendAllText(Path.Combine(_data, "nhisapi.log"), e.Data & vbLf)
-        AddHandler _proc.ErrorDataReceived, Sub(o, e) IO.File.AppendAllText(Path.Combine(_data, "nhisapi.log"), e.Data & vbLf)
-        _proc.BeginOutputReadLine()
-        _proc.BeginErrorReadLine()
-        AddHandler AppDomain.CurrentDomain.ProcessExit, Sub() If Not _proc.HasExited Then _proc.Kill()
-        For i = 1 To 100
-            Try
-                Post("/nhisapi/expire", "x=1")
-                Return
-            Catch ex As Exception
-                Threading.Thread.Sleep(100)
-            End Try
+        ' The port of a run just ended may still be held: the next ones are tried.
+        Dim port = CInt(If(Environment.GetEnvironmentVariable("NHISAPI_PORT"), "8096"))
+        For attempt = 0 To 9
+            Url = $"http://127.0.0.1:{port + attempt}"
+            Dim exe = Path.GetFullPath(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "../../../../../stubs/NhisApi/bin/Debug/net48/NhisApi.exe"))
+            Dim psi As New ProcessStartInfo("mono", $"""{exe}""") With {.UseShellExecute = False, .RedirectStandardOutput = True, .RedirectStandardError = True}
+            For Each kv In {("PORT", CStr(port + attempt)), ("DATA", _data), ("SVC_KEY", SvcKey), ("HCC_NO", HccNo), ("PORTAL_ID", PortalId),
+                            ("PORTAL_PW", PortalPw), ("CERT_SUBJECT", CertSubject), ("CERT_PW", CertPw)}
+                psi.EnvironmentVariables("NHISAPI_" & kv.Item1) = kv.Item2
+            Next
+            _proc = Process.Start(psi)
+            AddHandler _proc.OutputDataReceived, Sub(o, e) File.AppendAllText(Path.Combine(_data, "nhisapi.log"), e.Data & vbLf)
+            AddHandler _proc.ErrorDataReceived, Sub(o, e) File.AppendAllText(Path.Combine(_data, "nhisapi.log"), e.Data & vbLf)
+            _proc.BeginOutputReadLine()
+            _proc.BeginErrorReadLine()
+            While Not _proc.HasExited
+                Try
+                    Post("/nhisapi/expire", "x=1")
+                    Dim p = _proc
+                    AddHandler AppDomain.CurrentDomain.ProcessExit, Sub() If Not p.HasExited Then p.Kill()
+                    ' Read once by the program (ApiPaths), so set before its first request.
+                    Environment.SetEnvironmentVariable("TALLALIA_NHIS_URL", Url)
+                    Return
+                Catch ex As Exception
+                    Threading.Thread.Sleep(100)
+                End Try
+            End While
         Next
     End Sub
 

@@ -10,6 +10,8 @@ Public Class ReservationTests
     Public Sub New()
         NhisStandIn.Start()
         NhisStandIn.SignIn()
+        ' The user the host signs in with (InitializeMainForm's usrR).
+        tallaLia.Main.MUsrR = New cspVarSetup.clsVarSetup.userRecord With {.ID = "tester"}
         ' The screening room's hours (labbase 'U' rows) and two screening doctors.
         Exec(WSREC.DBDir, "REPLACE INTO labbase (lb_index, lb_code, lb_subcode, lb_myung) VALUES ('U', '01', '0900', '검진실'), ('U', '01', '1800', '검진실')")
         Exec(WSREC.DBDir, "REPLACE INTO doctor (doctor_code, doctor_ymd, doctor_myung, doctor_name, doctor_meonheo, doctor_etc2, doctor_etc4, doctor_gumjin)
