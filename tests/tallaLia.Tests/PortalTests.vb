@@ -35,8 +35,6 @@ Public Module NhisStandIn
                 psi.EnvironmentVariables("NHISAPI_" & kv.Item1) = kv.Item2
             Next
             _proc = Process.Start(psi)
-            AddHandler _proc.OutputDataReceived, Sub(o, e) File.AppendAllText(Path.Combine(_data, "nhisapi.log"), e.Data & vbLf)
-            AddHandler _proc.ErrorDataReceived, Sub(o, e) File.AppendAllText(Path.Combine(_data, "nhisapi.log"), e.Data & vbLf)
             _proc.BeginOutputReadLine()
             _proc.BeginErrorReadLine()
             While Not _proc.HasExited

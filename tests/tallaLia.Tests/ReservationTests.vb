@@ -84,6 +84,14 @@ WHERE yk_chart = @chart AND yk_ykymd = @ymd AND yk_dc <> '1' ORDER BY ey_sebu", 
         Return Enumerable.Range(0, sv.RowCount).First(Function(i) CStr(CellX(sv, i, "차트번호").Value) = chart)
     End Function
 
+    ''' <summary>A double click on a cell of the grid, as the mouse gives it.</summary>
+    Private Shared Sub DoubleClick(spread As FarPoint.Win.Spread.FpSpread, row As Integer, col As Integer)
+        Application.DoEvents()
+        Dim grid = CType(GetType(FarPoint.Win.Spread.FpSpread).GetField("_Grid", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(spread), DataGridView)
+        GetType(DataGridView).GetMethod("OnCellMouseDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grid,
+            {New DataGridViewCellMouseEventArgs(col, row, 0, 0, New MouseEventArgs(MouseButtons.Left, 2, 0, 0, 0))})
+    End Sub
+
     Private Shared Function DayCharts(r As tallaLia.Reservation) As List(Of String)
         Dim sv = r.sprDay.ActiveSheet
         Return Enumerable.Range(0, sv.RowCount).Select(Function(i) CStr(CellX(sv, i, "차트번호").Value)).Where(Function(c) c <> "").ToList()
@@ -161,6 +169,85 @@ WHERE yk_chart = @chart AND yk_ykymd = @ymd AND yk_dc <> '1' ORDER BY ey_sebu", 
         Assert.Equal("1", Scalar(Of String)(WSREC.DBDir, "SELECT yk_dc FROM yk WHERE yk_chart = @chart", New With {chart}))
         Assert.Equal(0L, Scalar(Of Long)(WSREC.DBDir, "SELECT COUNT(*) FROM exam.exam_yk JOIN yk ON ey_ykauto = yk_auto WHERE yk_chart = @chart", New With {chart}))
         Assert.DoesNotContain(chart, DayCharts(r))
+        r.ParentForm.Close()
+    End Sub
+
+    <Fact>
+    Public Sub DayScheduleByTheRoomsHoursWithDoctorFilterAndTimer()
+        Dim a = Patient("오일정", "6906061234567", "D1", "유방암")
+        Dim b = Patient("구일정", "6907072234567", "D2", "유방암")
+        Dim day = Date.Today.AddDays(6)
+        Dim r = Open()
+        Book(r, a, day, "0910", "chk유방암")
+        Book(r, b, day, "1400", "chk유방암")
+        r.dateYmd.EditValue = day
+        Dim sv = r.sprDay.ActiveSheet
+        ' Half-hour rows from the room's first hour (09:00) to 30 minutes past its last (18:00).
+        Assert.Equal(20, sv.RowCount)
+        Assert.Equal({"09:00", "18:30", "09:00", "14:00"}, {sv.RowHeader.Cells(0, 0).Value, sv.RowHeader.Cells(19, 0).Value,
+                     sv.RowHeader.Cells(Row(sv, a), 0).Value, sv.RowHeader.Cells(Row(sv, b), 0).Value}.Select(Function(v) CStr(v)).ToArray())
+        Assert.Equal({"09:10", "오일정", "1진료실"}, {CStr(CellX(sv, Row(sv, a), "시간").Value), CStr(CellX(sv, Row(sv, a), "이름").Value), CStr(CellX(sv, Row(sv, a), "진료실").Value)})
+        r.ToolCalJinchal.CmbValue = "22222"
+        Assert.Equal({b}, DayCharts(r))
+        r.ToolCalJinchal.CmbValue = ""
+        Assert.Equal({a, b}, DayCharts(r))
+        ' The timer reloads: a booking cancelled elsewhere leaves the list.
+        Exec(WSREC.DBDir, "UPDATE yk SET yk_dc = '1' WHERE yk_chart = @a", New With {a})
+        GetType(Timer).GetMethod("OnTick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(r.Timer1, {EventArgs.Empty})
+        Assert.Equal({b}, DayCharts(r))
+        r.ParentForm.Close()
+    End Sub
+
+    <Fact>
+    Public Sub MonthCalendarShowsHolidaysAndBookings()
+        Dim c = Patient("월간예", "7208081234567", "D1", "유방암")
+        Dim month = New Date(Date.Today.Year, Date.Today.Month, 1).AddMonths(2)
+        Dim day = month.AddDays((10 - month.DayOfWeek) Mod 7)
+        Exec(WSREC.DBDir, "REPLACE INTO gh (gh_saup, gh_ymd) VALUES ('01', @ymd)", New With {.ymd = Ymd(day.AddDays(1))})
+        Dim r = Open()
+        Book(r, c, day, "1000", "chk유방암")
+        r.TabTop.SelectedPageIndex = 1
+        r.btnNext.PerformClick()
+        r.btnNext.PerformClick()
+        Assert.Equal($"{month.Year}년{month.Month}월", r.lbYmd.Text)
+        Dim sv = r.sprSchedule.ActiveSheet
+        Dim at = Function(d As Date) Enumerable.Range(0, sv.RowCount).SelectMany(Function(i) Enumerable.Range(0, 7).Select(Function(k) (i, k * 4))).
+                     First(Function(p) TypeOf sv.Cells(p.Item1, p.Item2).Tag Is String AndAlso CStr(sv.Cells(p.Item1, p.Item2).Tag) = Ymd(d))
+        Dim cell = at(day)
+        Assert.Equal({"검진실", "1명", "10:00", "월간예", "대기"}, {sv.Cells(cell.Item1, cell.Item2 + 1).Value, sv.Cells(cell.Item1, cell.Item2 + 2).Value,
+                     sv.Cells(cell.Item1 + 1, cell.Item2).Value, sv.Cells(cell.Item1 + 1, cell.Item2 + 1).Value, sv.Cells(cell.Item1 + 1, cell.Item2 + 2).Value}.Select(Function(v) CStr(v)).ToArray())
+        Assert.Equal(Color.Blue, sv.Cells(cell.Item1, cell.Item2 + 2).ForeColor)
+        ' Wednesday in black, the holiday after it in red.
+        Assert.Equal({Color.Black, Color.Red}, {sv.Cells(cell.Item1, cell.Item2).ForeColor, sv.Cells(at(day.AddDays(1)).Item1, at(day.AddDays(1)).Item2).ForeColor})
+        r.btnPost.PerformClick()
+        Assert.Equal($"{month.AddMonths(-1).Year}년{month.AddMonths(-1).Month}월", r.lbYmd.Text)
+        r.btnToday.PerformClick()
+        Assert.Equal($"{Date.Today.Year}년{Date.Today.Month}월", r.lbYmd.Text)
+        r.ParentForm.Close()
+    End Sub
+
+    <Fact>
+    Public Sub DoubleClickOpensTheBookingWithItsExamsAndHistory()
+        Dim d = Patient("재열람", "7309091234567", "D2", "위암", "유방암")
+        Dim day = Date.Today.AddDays(7)
+        Dim r = Open()
+        Book(r, d, day.AddDays(1), "0900", "chk유방암")
+        Book(r, d, day, "1030", "chk위암조영", "chk유방암")
+        Assert.Equal("위암(조영), 유방암", Scalar(Of String)(WSREC.DBDir, "SELECT yk_sayu FROM yk WHERE yk_chart = @d AND yk_ykymd = @ymd", New With {d, .ymd = Ymd(day)}))
+        r.dateYmd.EditValue = day
+        DoubleClick(r.sprDay, Row(r.sprDay.ActiveSheet, d), 0)
+        WaitFor(Function() r.chk위암내시경.Enabled)
+        Assert.Equal({d, "재열람", "10:30", "D2"}, {r.txtChart.Text, r.txtName.Text, CDate(r.Time1.EditValue).ToString("HH:mm"), CType(r.ToolDoctor.CmbGetItem().Data, tallaLia.Models.DoctorModel).Code})
+        Assert.Equal({True, True, False, False}, {r.chk위암조영.Checked, r.chk유방암.Checked, r.chk위암내시경.Checked, r.chk일반검진.Checked})
+        Dim hsv = r.sprHistory.ActiveSheet
+        Assert.Equal({Ymd(day), Ymd(day.AddDays(1))}, Enumerable.Range(0, hsv.RowCount).Select(Function(i) CStr(CellX(hsv, i, "예약일자").Value).Replace("-", "")).ToArray())
+        r.ParentForm.Close()
+    End Sub
+
+    <Fact>
+    Public Sub PrintPrintsTheDaySchedule()
+        Dim r = Open()
+        r.Print(True)
         r.ParentForm.Close()
     End Sub
 End Class
