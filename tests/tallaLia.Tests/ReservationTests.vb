@@ -33,13 +33,30 @@ VALUES (@chart, @name, @birth, {Encryptsql(jumin)}, '01012345678', '서울', @do
         f.Controls.Add(r)
         f.Show()
         Application.DoEvents()
+        Threading.SynchronizationContext.SetSynchronizationContext(Pump)
         Return r
     End Function
 
+    ''' <summary>
+    ''' The control's awaits come back on the test's thread, as in the program's message loop (Mono's
+    ''' WinForms context posts to the thread that made its first control, which may be another test's).
+    ''' </summary>
+    Private Class PumpContext : Inherits Threading.SynchronizationContext
+        Public ReadOnly Queue As New Concurrent.ConcurrentQueue(Of Action)
+        Public Overrides Sub Post(d As Threading.SendOrPostCallback, state As Object)
+            Queue.Enqueue(Sub() d(state))
+        End Sub
+    End Class
+    Private Shared ReadOnly Pump As New PumpContext
+
     Private Shared Sub WaitFor(cond As Func(Of Boolean))
         Dim sw = Stopwatch.StartNew()
+        Dim a As Action = Nothing
         While Not cond() AndAlso sw.ElapsedMilliseconds < 15000
             Application.DoEvents()
+            While Pump.Queue.TryDequeue(a)
+                a()
+            End While
             Threading.Thread.Sleep(20)
         End While
     End Sub
@@ -53,6 +70,7 @@ VALUES (@chart, @name, @birth, {Encryptsql(jumin)}, '01012345678', '서울', @do
                                t.Stop()
                                dlg.Controls.OfType(Of TextBox).Single().Text = chart
                                dlg.DialogResult = DialogResult.OK
+                               Threading.SynchronizationContext.SetSynchronizationContext(Pump)
                            End Sub
         t.Start()
         r.BtnSearch.PerformClick()
