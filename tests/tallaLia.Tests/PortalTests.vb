@@ -41,6 +41,7 @@ Public Module NhisStandIn
                 Try
                     Post("/nhisapi/expire", "x=1")
                     Dim p = _proc
+                    AddHandler AppDomain.CurrentDomain.DomainUnload, Sub() If Not p.HasExited Then p.Kill()
                     AddHandler AppDomain.CurrentDomain.ProcessExit, Sub() If Not p.HasExited Then p.Kill()
                     ' Read once by the program (ApiPaths), so set before its first request.
                     Environment.SetEnvironmentVariable("TALLALIA_NHIS_URL", Url)
