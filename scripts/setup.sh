@@ -8,12 +8,20 @@ command -v mariadbd >/dev/null || command -v mysqld >/dev/null || need+=(mariadb
 command -v chromium >/dev/null || need+=(chromium)
 command -v chromedriver >/dev/null || need+=(chromium-driver)
 fc-list 2>/dev/null | grep -qi nanum || need+=(fonts-nanum)
+command -v cupsd >/dev/null || need+=(cups printer-driver-cups-pdf)
 if [ ${#need[@]} -gt 0 ]; then
   if [ "$(id -u)" = 0 ]; then
     apt-get update -qq && DEBIAN_FRONTEND=noninteractive apt-get install -y -qq "${need[@]}" >/dev/null
   else
     echo "missing: ${need[*]} (run as root or install them)" >&2; exit 1
   fi
+fi
+# A printer (PDF files in ~/PDF) for the program's print jobs.
+if [ "$(id -u)" = 0 ] && ! lpstat -d >/dev/null 2>&1 | grep -q PDF; then
+  lpstat -r >/dev/null 2>&1 || service cups start >/dev/null 2>&1 || true
+  for i in $(seq 1 10); do lpstat -r >/dev/null 2>&1 && break; sleep 1; done
+  lpstat -p PDF >/dev/null 2>&1 || lpadmin -p PDF -E -v cups-pdf:/ -P /usr/share/ppd/cups-pdf/CUPS-PDF_opt.ppd 2>/dev/null || true
+  lpadmin -d PDF 2>/dev/null || true
 fi
 # MariaDB on 127.0.0.1:3306, unless one already answers there.
 if ! mysqladmin -h127.0.0.1 -P"${TALLALIA_DB_PORT:-3306}" ping >/dev/null 2>&1; then
