@@ -17,7 +17,7 @@ if [ ${#need[@]} -gt 0 ]; then
   fi
 fi
 # A printer (PDF files in ~/PDF) for the program's print jobs.
-if [ "$(id -u)" = 0 ] && ! lpstat -d >/dev/null 2>&1 | grep -q PDF; then
+if [ "$(id -u)" = 0 ]; then
   lpstat -r >/dev/null 2>&1 || service cups start >/dev/null 2>&1 || true
   for i in $(seq 1 10); do lpstat -r >/dev/null 2>&1 && break; sleep 1; done
   lpstat -p PDF >/dev/null 2>&1 || lpadmin -p PDF -E -v cups-pdf:/ -P /usr/share/ppd/cups-pdf/CUPS-PDF_opt.ppd 2>/dev/null || true
