@@ -149,9 +149,8 @@ Public Class CancerDelete
                 ExamYubangRepository.DeleteByEiauto(_info.Injuk.Auto)
                 SaveStatusPr(_info.Injuk.Auto, "D3", "0", "")
 
-                ExamCancerInfoRepository.SaveDaejangCheonggu(_info.Injuk.Auto, "0")
-                ExamCancerInfoRepository.SaveDaejangFee(_info.Injuk.Auto, "")
-                ExamCancerInfoRepository.SaveDaejangPrior(_info.Injuk.Auto, "0")
+                ExamCancerInfoRepository.SaveYubangFee(_info.Injuk.Auto, "")
+                ExamCancerInfoRepository.SaveYubangPrior(_info.Injuk.Auto, "0")
             End If
 
             '자궁경부암

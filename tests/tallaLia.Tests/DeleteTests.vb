@@ -1,0 +1,87 @@
+''' <summary>Jobs 51–52: 삭제 on the 일반검진 and 암 검진 pages through frmDeleteScreen.</summary>
+<Collection("db")>
+Public Class DeleteTests
+    ''' <summary>Presses 삭제 on frmMain and, once frmDeleteScreen is up, lets tick tick its parts and presses its 삭제.</summary>
+    Private Shared Sub PressDelete(frm As tallaLia.frmMain, tick As Action(Of tallaLia.frmDeleteScreen))
+        Dim onIdle As EventHandler = Nothing
+        onIdle = Sub(s, e)
+                     Dim dlg = Application.OpenForms.OfType(Of tallaLia.frmDeleteScreen)().FirstOrDefault()
+                     If dlg Is Nothing OrElse Not dlg.Visible Then Return
+                     RemoveHandler Application.Idle, onIdle
+                     tick(dlg)
+                     dlg.btnDelete.PerformClick()
+                 End Sub
+        AddHandler Application.Idle, onIdle
+        frm.btnDelete.PerformClick()
+        RemoveHandler Application.Idle, onIdle
+    End Sub
+
+    Private Shared Function Count(table As String, col As String, r As Reception.Entered) As Long
+        Return Scalar(Of Long)("exam", $"SELECT COUNT(*) FROM {table} WHERE {col} = @ei", New With {.ei = r.EiAuto})
+    End Function
+
+    ''' <summary>Job 51: the ticked 일반검진 part is deleted and its status reset; the unticked questionnaire stays.</summary>
+    <Fact>
+    Public Sub GeneralDeleteRemovesTickedParts()
+        Dim r = Reception.Enter("삭제일", "6801011234567", "20261208", {"A0"})
+        GeneralTests.Questionnaire(r)
+        Using frm = GeneralTests.OpenMain(r)
+            frm.Tab일반.SelectedTabPage = frm.TabPage일반검진
+            Find(frm).Sub계측검사1.계측검사신장.Value1 = "160"
+            frm.cmdSave.PerformClick()
+            Exec("exam", "UPDATE exam_status SET es_gen_qn = 1 WHERE es_eiauto = @ei", New With {.ei = r.EiAuto})
+            TakeMessages()
+        End Using
+        Using frm = GeneralTests.OpenMain(r)
+            PressDelete(frm, Sub(dlg) GeneralTests.Find(Of tallaLia.GeneralDelete)(dlg).chk일반추가.Checked = True)
+            Assert.Equal(0L, Count("exam_general", "eg_eiauto", r))
+            Assert.Equal(1L, Count("exam_genquestionnaire", "gq_eiauto", r))
+            Assert.Equal("0", GeneralTests.Status(r))
+            Assert.Equal("", Find(frm).Sub계측검사1.계측검사신장.Value1)
+        End Using
+    End Sub
+
+    Private Shared Function Find(frm As tallaLia.frmMain) As tallaLia.User일반검진
+        Return GeneralTests.Find(Of tallaLia.User일반검진)(frm)
+    End Function
+
+    ''' <summary>Job 51's gates: status 40 refuses the deletion, 20 asks first.</summary>
+    <Fact>
+    Public Sub GeneralDeleteRefusedAtFortyAskedAtTwenty()
+        Dim r = Reception.Enter("확정삭", "6902021234567", "20261209", {"A0"})
+        Exec("exam", "INSERT INTO exam_general (eg_eiauto) VALUES (@ei)", New With {.ei = r.EiAuto})
+        Exec("exam", "INSERT INTO exam_status (es_eiauto, es_gen_pr) VALUES (@ei, '40')", New With {.ei = r.EiAuto})
+        Using frm = GeneralTests.OpenMain(r)
+            TakeMessages()
+            PressDelete(frm, Sub(dlg) GeneralTests.Find(Of tallaLia.GeneralDelete)(dlg).chk일반추가.Checked = True)
+            Assert.Contains("이미 파일을 다운로드한 수검자입니다. 자료연계파일을 취소하고 수정해주세요..!!", TakeMessages())
+            Assert.Equal(1L, Count("exam_general", "eg_eiauto", r))
+        End Using
+        Exec("exam", "UPDATE exam_status SET es_gen_pr = '20' WHERE es_eiauto = @ei", New With {.ei = r.EiAuto})
+        Using frm = GeneralTests.OpenMain(r)
+            TakeMessages()
+            PressDelete(frm, Sub(dlg) GeneralTests.Find(Of tallaLia.GeneralDelete)(dlg).chk일반추가.Checked = True)
+            Assert.Contains("이미 확정이 완료된 수검자 입니다. 계속해서 삭제를 진행 하시겠습니까?", TakeMessages())
+            Assert.Equal(0L, Count("exam_general", "eg_eiauto", r))
+        End Using
+    End Sub
+
+    ''' <summary>Job 52: deleting 유방암 removes its record and clears its own fee; the unticked 대장암 keeps record and fee.</summary>
+    <Fact>
+    Public Sub CancerDeleteKeepsUntickedTypesAndTheirFees()
+        Dim r = Reception.Enter("암삭제", "6503032234567", "20261210", {"D3", "D2:05"})
+        Exec("exam", "INSERT INTO exam_yubang (yb_eiauto) VALUES (@ei)", New With {.ei = r.EiAuto})
+        Exec("exam", "INSERT INTO exam_daejang (dj_eiauto) VALUES (@ei)", New With {.ei = r.EiAuto})
+        Exec("exam", "INSERT INTO exam_status (es_eiauto, es_yubang, es_daegang_bunbyeon) VALUES (@ei, '10', '10')", New With {.ei = r.EiAuto})
+        Exec("exam", "INSERT INTO exam_cancerinfo (ci_eiauto, ci_yubang_fee, ci_daejang_fee, ci_daejang_cheonggu) VALUES (@ei, '1', '1', '1')", New With {.ei = r.EiAuto})
+        Using frm = GeneralTests.OpenMain(r, "D3")
+            PressDelete(frm, Sub(dlg) GeneralTests.Find(Of tallaLia.CancerDelete)(dlg).chk유방암.Checked = True)
+            TakeMessages()
+        End Using
+        Assert.Equal(0L, Count("exam_yubang", "yb_eiauto", r))
+        Assert.Equal(1L, Count("exam_daejang", "dj_eiauto", r))
+        Dim ci = $"SELECT CONCAT_WS('/', ci_yubang_fee, ci_daejang_fee, ci_daejang_cheonggu) FROM exam_cancerinfo WHERE ci_eiauto = {r.EiAuto}"
+        Assert.Equal("/1/1", Scalar(Of String)("exam", ci))
+        Assert.Equal("0", Scalar(Of String)("exam", "SELECT es_yubang FROM exam_status WHERE es_eiauto = @ei", New With {.ei = r.EiAuto}))
+    End Sub
+End Class
