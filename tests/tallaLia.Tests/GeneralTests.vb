@@ -131,4 +131,117 @@ Public Class GeneralTests
             TakeMessages()
         End Using
     End Sub
+
+    ''' <summary>Jobs 17 and 16: the depression answers saved with their score (추가검진 저장), status dep 1, and 불러오기 brings them back.</summary>
+    <Fact>
+    Public Sub DepressionSavesScoreAndReloads()
+        Dim r = Reception.Enter("우울검", "6704041234567", "20261211", {"A0", "ZZ"}, "00011")
+        Questionnaire(r)
+        Using frm = OpenMain(r)
+            frm.Tab일반.SelectedTabPage = frm.TabPage일반추가검진
+            frm.tabSub추가검진.SelectedTabPage = frm.TabPage정신건강검사
+            Dim dep = Find(Of tallaLia.Sub정신건강검사)(frm)
+            dep.ToolItems1.CmbValue = "4"
+            dep.ToolItems2.CmbValue = "3"
+            dep.ToolItems9.CmbValue = "2"
+            frm.cmdSave.PerformClick()
+            Assert.Contains("정신건강검사[우울증]가 저장되었습니다..!!", TakeMessages())
+            Assert.Equal("6", Scalar(Of String)("exam", "SELECT dp_score FROM exam_depression WHERE dp_eiauto = @ei", New With {.ei = r.EiAuto}))
+            Assert.Equal("1", Scalar(Of String)("exam", "SELECT es_dep_pr FROM exam_status WHERE es_eiauto = @ei", New With {.ei = r.EiAuto}))
+            dep.Clear()
+            frm.btnLoad.PerformClick()
+            Assert.Equal("3", dep.ToolItems2.CmbValue)
+        End Using
+    End Sub
+
+    ''' <summary>Job 18: the cognition answers saved with their score, status cog 1.</summary>
+    <Fact>
+    Public Sub CognitionSavesScore()
+        Dim r = Reception.Enter("인지검", "4505051234567", "20261211", {"A0", "ZZ"}, "00011")
+        Questionnaire(r)
+        Using frm = OpenMain(r)
+            frm.Tab일반.SelectedTabPage = frm.TabPage일반추가검진
+            frm.tabSub추가검진.SelectedTabPage = frm.TabPage인지기능장애
+            Dim cog = Find(Of tallaLia.Sub인지기능장애)(frm)
+            cog.ToolItems1.CmbValue = "3"
+            cog.ToolItems15.CmbValue = "2"
+            frm.cmdSave.PerformClick()
+            Assert.Contains("[인지기능장애]가 저장되었습니다..!!", TakeMessages())
+            Assert.Equal("3", Scalar(Of String)("exam", "SELECT cl_score FROM exam_coglmp WHERE cl_eiauto = @ei", New With {.ei = r.EiAuto}))
+            Assert.Equal("1", Scalar(Of String)("exam", "SELECT es_cog_pr FROM exam_status WHERE es_eiauto = @ei", New With {.ei = r.EiAuto}))
+        End Using
+    End Sub
+
+    ''' <summary>Job 19 on the screen: LDL from total cholesterol, triglycerides and HDL as they are typed.</summary>
+    <Fact>
+    Public Sub LdlFollowsTheTypedLipids()
+        Dim r = Reception.Enter("지질값", "6606061234567", "20261211", {"A0", "ZZ"}, "1")
+        Using frm = OpenMain(r)
+            Dim b = Find(Of tallaLia.User일반검진)(frm).Sub혈액검사1
+            b.혈액검사총콜레스테롤.Value1 = "200"
+            b.혈액검사HDL.Value1 = "50"
+            b.혈액검사중성지방.Value1 = "150"
+            Assert.Equal("120", b.혈액검사LDL.Value1)
+        End Using
+    End Sub
+
+    ''' <summary>Job 19's formulas (CalculateModule) against worked values.</summary>
+    <Fact>
+    Public Sub CalculateModuleFormulas()
+        Assert.Equal(22.9D, tallaLia.CalculateModule.CalculateBMI(70D, 175D))
+        Assert.Equal(0D, tallaLia.CalculateModule.CalculateBMI(70D, 0D))
+        Assert.Equal(120, tallaLia.CalculateModule.CalculateLDL(200D, 150D, 50D))
+        Assert.Equal(0, tallaLia.CalculateModule.CalculateLDL(100D, 400D, 60D))
+        ' CKD-EPI 2009: 141 × (1.0/0.9)^-1.209 × 0.993^50 = 87.4; 144 × 0.993^40 = 108.7 (floored).
+        Assert.Equal(87, tallaLia.CalculateModule.CalculateCKD_EPI2009(1D, 50, "M"))
+        Assert.Equal(108, tallaLia.CalculateModule.CalculateCKD_EPI2009(0.7D, 40, "F"))
+        Dim dep As New tallaLia.Models.ExamDepressionModel With {.Item1 = "4", .Item2 = "4", .Item3 = "2", .Item9 = "1"}
+        Assert.Equal("7", tallaLia.CalculateModule.DepressionCalculateTotalScore(dep))
+        Assert.Equal({"1", "2", "3", "4"}, {"4", "5", "19", "27"}.Select(Function(v) CStr(tallaLia.CalculateModule.DepressionEvaluationValue(v))))
+        Assert.Equal({"1", "2"}, {"5", "6"}.Select(Function(v) CStr(tallaLia.CalculateModule.CoglmpEvaluationValue(v))))
+    End Sub
+
+    ''' <summary>Job 20: entering the reading opens the popup; a picked cell writes its code and closes it.</summary>
+    <Fact>
+    Public Sub ChestXrayReadingPickedFromPopup()
+        Dim r = Reception.Enter("흉부검", "6407071234567", "20261211", {"A0"})
+        Using frm = OpenMain(r)
+            frm.Tab일반.SelectedTabPage = frm.TabPage일반검진
+            Dim user = Find(Of tallaLia.User일반검진)(frm)
+            Dim reading = user.Sub흉부방사선검사1.흉부방사선검사판독결과2
+            reading.Focus()
+            GetType(Control).GetMethod("OnEnter", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(reading, {EventArgs.Empty})
+            Assert.True(user.FlyoutPanel1.Visible)
+            Application.DoEvents()
+            Dim grid = user.ToolThoraxGubun1.sprSpread.Controls.OfType(Of DataGridView)().First()
+            GetType(DataGridView).GetMethod("OnCellMouseClick", BindingFlags.Instance Or BindingFlags.NonPublic).
+                Invoke(grid, {New DataGridViewCellMouseEventArgs(0, 1, 1, 1, New MouseEventArgs(MouseButtons.Left, 1, 1, 1, 0))})
+            Assert.Equal("02", reading.CmbValue)
+            Assert.False(user.FlyoutPanel1.Visible)
+        End Using
+    End Sub
+
+    ''' <summary>Job 42: the group header button proposes the judgment from the values on screen (blood pressure bands).</summary>
+    <Fact>
+    Public Sub OverallJudgmentFromScreenValues()
+        Dim r = Reception.Enter("판정검", "6308081234567", "20261211", {"A0"})
+        Questionnaire(r)
+        Using frm = OpenMain(r)
+            Dim user = Find(Of tallaLia.User일반검진)(frm)
+            Dim tool = user.Tool종합판정1
+            frm.Tab일반.SelectedTabPage = frm.TabPage일반검진
+            Application.DoEvents()
+            Dim press = Sub(max As String, min As String)
+                            user.Sub계측검사1.계측검사혈압Max.Value1 = max
+                            user.Sub계측검사1.계측검사혈압Min.Value1 = min
+                            Find(Of Button)(tool.grp종합판정).PerformClick()
+                        End Sub
+            press("150", "95")
+            Assert.True(tool.chk고혈압4_1.Checked)
+            Assert.False(tool.chk혈압2_2.Checked)
+            press("130", "85")
+            Assert.True(tool.chk혈압2_2.Checked)
+            Assert.False(tool.chk고혈압4_1.Checked)
+        End Using
+    End Sub
 End Class
