@@ -117,12 +117,12 @@ Namespace DevExpressLib.ComboBoxEditL
         Public Sub AddItem(cmb As ComboBoxEdit, value As String, text As String, Optional data As Object = Nothing)
             cmb.Items.Add(New ComboItem With {.Value = value, .Text = text, .Data = data})
         End Sub
-        ''' <summary>Selects the entry whose value (or whole "value, text, data", as cell tags hold it) is given; no entry selected when none has it.</summary>
+        ''' <summary>Selects the entry whose value is given; no entry selected when none has it.</summary>
         <Extension>
         Public Sub SetValue(cmb As ComboBoxEdit, value As String)
             For i = 0 To cmb.Items.Count - 1
                 Dim item = TryCast(cmb.Items(i), ComboItem)
-                If item IsNot Nothing AndAlso (item.Value = value OrElse $"{item.Value}, {item.Text}, {item.Data}" = value) Then
+                If item IsNot Nothing AndAlso item.Value = value Then
                     cmb.SelectedIndex = i
                     Return
                 End If

@@ -81,7 +81,7 @@ Public Class GeneralTests
         Assert.Equal(1000, Scalar(Of Integer)("exam", "SELECT ct_jinlyo FROM exam_cost WHERE ct_eiauto = @ei", New With {.ei = r.EiAuto}))
     End Sub
 
-    ''' <summary>The gates of 저장 (14) and 결과확정 (40): no questionnaire, status 0 (nothing to confirm), status 40 (blocks both).</summary>
+    ''' <summary>The gates of 저장 (14) and 결과확정 (40): no questionnaire, status 0 (nothing to confirm), 40 (blocks both), 20 (저장 asks).</summary>
     <Fact>
     Public Sub StatusGatesOfSaveAndConfirm()
         Dim r = Reception.Enter("관문", "7203031234567", "20261206", {"A0"})
@@ -99,6 +99,11 @@ Public Class GeneralTests
             Dim msgs = TakeMessages()
             Assert.Equal(2, msgs.Where(Function(t) t.Contains("파일 다운로드까지")).Count())
             Assert.Equal(0L, Scalar(Of Long)("exam", "SELECT COUNT(*) FROM exam_general WHERE eg_eiauto = @ei", New With {.ei = r.EiAuto}))
+            ' At 20 (confirmed) 저장 asks first, and the save sends the record back to 10.
+            Exec("exam", "UPDATE exam_status SET es_gen_pr = '20' WHERE es_eiauto = @ei", New With {.ei = r.EiAuto})
+            frm.cmdSave.PerformClick()
+            Assert.Contains("이미 결과확인이 확인된 환자입니다.", String.Join("|", TakeMessages()))
+            Assert.Equal("10", Status(r))
         End Using
     End Sub
 
@@ -201,23 +206,22 @@ Public Class GeneralTests
         Assert.Equal({"1", "2"}, {"5", "6"}.Select(Function(v) CStr(tallaLia.CalculateModule.CoglmpEvaluationValue(v))))
     End Sub
 
-    ''' <summary>Job 20: entering the reading opens the popup; a picked cell writes its code and closes it.</summary>
+    ''' <summary>Job 20: clicking the reading opens its popup; a picked cell writes its code and closes it.</summary>
     <Fact>
     Public Sub ChestXrayReadingPickedFromPopup()
         Dim r = Reception.Enter("흉부검", "6407071234567", "20261211", {"A0"})
         Using frm = OpenMain(r)
             frm.Tab일반.SelectedTabPage = frm.TabPage일반검진
-            Dim user = Find(Of tallaLia.User일반검진)(frm)
-            Dim reading = user.Sub흉부방사선검사1.흉부방사선검사판독결과2
-            reading.Focus()
-            GetType(Control).GetMethod("OnEnter", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(reading, {EventArgs.Empty})
-            Assert.True(user.FlyoutPanel1.Visible)
+            Dim x = Find(Of tallaLia.User일반검진)(frm).Sub흉부방사선검사1
+            Dim reading = x.흉부방사선검사판독결과
+            GetType(Control).GetMethod("OnClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(reading.txtPopUp, {EventArgs.Empty})
+            Assert.True(reading.PopupControl.Visible)
             Application.DoEvents()
-            Dim grid = user.ToolThoraxGubun1.sprSpread.Controls.OfType(Of DataGridView)().First()
+            Dim grid = x.ToolThoraxGubun1.sprSpread.Controls.OfType(Of DataGridView)().First()
             GetType(DataGridView).GetMethod("OnCellMouseClick", BindingFlags.Instance Or BindingFlags.NonPublic).
                 Invoke(grid, {New DataGridViewCellMouseEventArgs(0, 1, 1, 1, New MouseEventArgs(MouseButtons.Left, 1, 1, 1, 0))})
-            Assert.Equal("02", reading.CmbValue)
-            Assert.False(user.FlyoutPanel1.Visible)
+            Assert.Equal("02", reading.Value1)
+            Assert.False(reading.PopupControl.Visible)
         End Using
     End Sub
 
@@ -242,6 +246,69 @@ Public Class GeneralTests
             press("130", "85")
             Assert.True(tool.chk혈압2_2.Checked)
             Assert.False(tool.chk고혈압4_1.Checked)
+        End Using
+    End Sub
+
+    ''' <summary>Job 40: 결과확정 saves with validation, sets status 20 and clears the page; </summary>
+    <Fact>
+    Public Sub ConfirmSetsTwentyAndClearsThePage()
+        Dim r = Reception.Enter("확정일", "6209091234567", "20261212", {"A0"})
+        Using frm = OpenMain(r)
+            Dim q = Find(Of tallaLia.User문진표)(frm)
+            q.Sub질환력1.ToolItems3.CmbValue = "1"
+            q.Sub흡연및전자담배관련문항1.ToolItems4.CmbValue = "1"
+            q.Sub흡연및전자담배관련문항1.ToolItems5.CmbValue = "1"
+            q.Sub흡연및전자담배관련문항1.ToolItems6.CmbValue = "1"
+            q.Sub음주관련문항1.cmb7.SetValue("4")
+            With q.Sub신체활동관련문항1
+                .ToolTextYmd8_1.txtDay.Text = "3"
+                .ToolTextYmd8_2.txtTime.Text = "1"
+                .ToolTextYmd9_1.txtDay.Text = "2"
+                .ToolTextYmd9_2.txtMinute.Text = "30"
+                .ToolTextYmd10.txtDay.Text = "1"
+            End With
+            frm.Tab일반.SelectedTabPage = frm.TabPage일반문진표
+            frm.cmdSave.PerformClick()
+            frm.Tab일반.SelectedTabPage = frm.TabPage일반검진
+            Dim user = Find(Of tallaLia.User일반검진)(frm)
+            With user.Sub계측검사1
+                .계측검사신장.Value1 = "170" : .계측검사체중.Value1 = "65" : .계측검사허리둘레.Value1 = "80"
+                .계측검사시력좌.Value1 = "1.0" : .계측검사시력우.Value1 = "1.0"
+                .계측검사청력좌.CmbValue = "1" : .계측검사청력우.CmbValue = "1"
+                .계측검사혈압Max.Value1 = "120" : .계측검사혈압Min.Value1 = "80"
+            End With
+            With user.Sub혈액검사1
+                .혈액검사혈색소.Value1 = "14" : .혈액검사공복혈당.Value1 = "90" : .혈액검사혈청크레아티닌.Value1 = "1.0"
+                .혈액검사AST.Value1 = "20" : .혈액검사ALT.Value1 = "20" : .혈액검사GTP.Value1 = "30" : .혈액검사신사구체여과율.CmbValue = "3"
+            End With
+            user.Sub흉부방사선검사1.흉부방사선검사촬영구분.CmbValue = "1"
+            user.Sub요검사1.요검사요단백.CmbValue = "1"
+            user.Sub흉부방사선검사1.흉부방사선검사판독결과.Value1 = "01"
+            frm.cmdSave.PerformClick()
+            TakeMessages()
+        End Using
+        ' The doctors' lists of 진찰및상담 are filled when a saved record is loaded.
+        Exec(cspModCommon.WSREC.DBDir, "REPLACE INTO doctor (doctor_code, doctor_ymd, doctor_name, doctor_meonheo, doctor_etc2, doctor_etc4, doctor_gumjin)
+VALUES ('D78', '20200101', '박의사', '23456', '6801011234567', 'Q1', 1)")
+        Using frm = OpenMain(r)
+            frm.Tab일반.SelectedTabPage = frm.TabPage일반검진
+            Dim user = Find(Of tallaLia.User일반검진)(frm)
+            With user.Sub진찰및상담1
+                For Each c In { .과거병력진단여부, .과거병력약물치료여부, .생활습관금연필요, .생활습관절주필요, .생활습관신체활동필요, .생활습관근력운동필요, .검진정보검진장소, .검진정보결과통보방법}
+                    c.CmbValue = "1"
+                Next
+                .검진정보검진일자.YmdValue = r.Ymd
+                .검진정보판정일자.YmdValue = r.Ymd
+                .검진정보결과통보방법.CmbValue = "2"
+                .검진정보문진의사.CmbValue = "23456"
+                .검진정보판정의사.CmbValue = "23456"
+            End With
+            frm.btnPanjeung.PerformClick()
+            Dim msgs = TakeMessages()
+            Assert.Contains("[결과]가 확정되었습니다..!!", msgs)
+            Assert.Equal("20", Status(r))
+            Assert.Equal("2", Scalar(Of String)("exam", "SELECT eg_status FROM exam_general WHERE eg_eiauto = @ei", New With {.ei = r.EiAuto}))
+            Assert.Equal("", user.Sub계측검사1.계측검사신장.Value1)
         End Using
     End Sub
 End Class
