@@ -45,7 +45,7 @@ Public Class DeleteTests
         Return GeneralTests.Find(Of tallaLia.User일반검진)(frm)
     End Function
 
-    ''' <summary>Job 51's gates: status 40 refuses the deletion, 20 asks first.</summary>
+    ''' <summary>Job 51's gates: status 40 refuses the deletion, 20 asks first (No keeps the record).</summary>
     <Fact>
     Public Sub GeneralDeleteRefusedAtFortyAskedAtTwenty()
         Dim r = Reception.Enter("확정삭", "6902021234567", "20261209", {"A0"})
@@ -59,6 +59,13 @@ Public Class DeleteTests
         End Using
         Exec("exam", "UPDATE exam_status SET es_gen_pr = '20' WHERE es_eiauto = @ei", New With {.ei = r.EiAuto})
         Using frm = GeneralTests.OpenMain(r)
+            Environment.SetEnvironmentVariable("TALLALIA_MSG_ANSWER", "No")
+            Try
+                PressDelete(frm, Sub(dlg) GeneralTests.Find(Of tallaLia.GeneralDelete)(dlg).chk일반추가.Checked = True)
+            Finally
+                Environment.SetEnvironmentVariable("TALLALIA_MSG_ANSWER", "Yes")
+            End Try
+            Assert.Equal(1L, Count("exam_general", "eg_eiauto", r))
             TakeMessages()
             PressDelete(frm, Sub(dlg) GeneralTests.Find(Of tallaLia.GeneralDelete)(dlg).chk일반추가.Checked = True)
             Assert.Contains("이미 확정이 완료된 수검자 입니다. 계속해서 삭제를 진행 하시겠습니까?", TakeMessages())
@@ -83,5 +90,19 @@ Public Class DeleteTests
         Dim ci = $"SELECT CONCAT_WS('/', ci_yubang_fee, ci_daejang_fee, ci_daejang_cheonggu) FROM exam_cancerinfo WHERE ci_eiauto = {r.EiAuto}"
         Assert.Equal("/1/1", Scalar(Of String)("exam", ci))
         Assert.Equal("0", Scalar(Of String)("exam", "SELECT es_yubang FROM exam_status WHERE es_eiauto = @ei", New With {.ei = r.EiAuto}))
+    End Sub
+
+    ''' <summary>Job 52's gate: a cancer type downloaded (40) on the current tab refuses the deletion.</summary>
+    <Fact>
+    Public Sub CancerDeleteRefusedAtFortyOnItsTab()
+        Dim r = Reception.Enter("암사십", "6604042234567", "20261210", {"D3"})
+        Exec("exam", "INSERT INTO exam_yubang (yb_eiauto) VALUES (@ei)", New With {.ei = r.EiAuto})
+        Exec("exam", "INSERT INTO exam_status (es_eiauto, es_yubang) VALUES (@ei, '40')", New With {.ei = r.EiAuto})
+        Using frm = GeneralTests.OpenMain(r, "D3")
+            TakeMessages()
+            PressDelete(frm, Sub(dlg) GeneralTests.Find(Of tallaLia.CancerDelete)(dlg).chk유방암.Checked = True)
+            Assert.Contains("이미 파일을 다운로드한 수검자입니다. 자료연계파일을 취소하고 수정해주세요..!!", TakeMessages())
+        End Using
+        Assert.Equal(1L, Count("exam_yubang", "yb_eiauto", r))
     End Sub
 End Class
