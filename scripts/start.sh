@@ -14,4 +14,4 @@ if [ -n "$NHISAPI_SVC_KEY" ]; then
   trap 'kill $api 2>/dev/null' EXIT
 fi
 if [ -n "$DISPLAY" ]; then mono src/bin/Debug/net48/tallaLia.exe
-else xvfb-run -a -s "-screen 0 1600x1000x24" mono src/bin/Debug/net48/tallaLia.exe; fi
+else xvfb-run -a -s "-screen 0 1920x1080x24" mono src/bin/Debug/net48/tallaLia.exe; fi
