@@ -396,7 +396,7 @@ Namespace FarPoint.Win.Spread
                                           Next
                                           y += h * scale
                                       End Sub
-                        If info.ShowColumnHeader Then drawRow(Function(c) c.Label, sv.ColumnHeader.Rows.Default.Height)
+                        If info.ShowColumnHeader AndAlso sv.ColumnHeader.Rows.Count > 0 Then drawRow(Function(c) c.Label, sv.ColumnHeader.Rows.Default.Height)
                         While nextRow < sv.RowCount AndAlso y + heightOf(sv.Rows.List(nextRow)) * scale <= b.Bottom
                             Dim r = nextRow
                             If sv.Rows.List(r).Visible Then drawRow(Function(c) sv.Cells.Peek(r, c.Index)?.Text, heightOf(sv.Rows.List(r)))

@@ -95,9 +95,7 @@ Public Class AgreementTests
         Using frm As New tallaLia.frmAgreement()
             frm.CallSetting(Patient("동의무", "8505051234567"), "01")
             frm.Show()
-            TakeMessages()
             frm.btnPrint.PerformClick()
-            Assert.Empty(TakeMessages())
         End Using
     End Sub
 

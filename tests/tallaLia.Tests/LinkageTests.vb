@@ -8,6 +8,7 @@ Public Class LinkageTests
 
     ''' <summary>frmMain as the host shows it, with 검진결과 자료연계 clicked in its menu.</summary>
     Private Shared Function OpenLinkage(ByRef frm As tallaLia.frmMain) As tallaLia.ExamDataLinkage
+        Exec(cspModCommon.WSREC.DBDir, "INSERT IGNORE INTO labbase (lb_index, lb_code, lb_subcode) VALUES ('U', '1', '0900'), ('U', '2', '1800')")
         frm = New tallaLia.clsStartMain().InitializeMainForm(Nothing)
         frm.Show()
         Application.DoEvents()
@@ -92,9 +93,8 @@ Public Class LinkageTests
             IO.Directory.CreateDirectory(folder)
             Dim path = dl.DownloadFiles(folder, {fi}.ToList()).Single()
             Assert.Equal(IO.Path.Combine(folder, name), path)
-            Dim items = Newtonsoft.Json.Linq.JArray.Parse(IO.File.ReadAllText(path))
-            Dim claimA = items.First(Function(x) CStr(x("ITEM2")) = a.Jumin)
-            Assert.Equal("171.5", CStr(claimA("ITEM4")))
+            Dim items = Newtonsoft.Json.Linq.JArray.Parse(IO.File.ReadAllText(path)).Cast(Of Newtonsoft.Json.Linq.JObject)().ToList()
+            Assert.Equal("171.5", CStr(items.First(Function(x) CStr(x("ITEM2")) = a.Jumin)("ITEM4")))
             Assert.Equal("158.5", CStr(items.First(Function(x) CStr(x("ITEM2")) = b.Jumin)("ITEM4")))
             Assert.Equal({"40", "40"}, {GenPr(a), GenPr(b)})
             dl.ListFiles(Today, Today)
