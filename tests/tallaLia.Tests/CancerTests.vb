@@ -51,17 +51,58 @@ Public Class CancerTests
         Return Scalar(Of String)("exam", $"SELECT {col} FROM exam_status WHERE es_eiauto = @ei", New With {.ei = r.EiAuto})
     End Function
 
+    ''' <summary>Selects the entry of the given value, as the user picks it from the list.</summary>
+    Private Shared Sub Choose(cmb As DevExpress.XtraEditors.ComboBoxEdit, value As String)
+        Dim values = cmb.Items.OfType(Of DevExpressLib.ComboBoxEditL.ComboItem)().Select(Function(x) x.Value).ToList()
+        Assert.True(values.Contains(value), $"{cmb.Parent?.Name}: {String.Join(",", values)}")
+        DevExpressLib.ComboBoxEditL.SetValue(cmb, value)
+    End Sub
+
+    Private Shared Function Db(Of T)(sql As String, r As Reception.Entered) As T
+        Return Scalar(Of T)("exam", sql, New With {.ei = r.EiAuto})
+    End Function
+
+    ''' <summary>Confirms through 결과확정 and gives the messages shown.</summary>
+    Private Shared Function Confirm(f As frmMain) As String
+        TakeMessages()
+        f.btnPanjeung.PerformClick()
+        Return String.Join("|", TakeMessages())
+    End Function
+
+    ''' <summary>Job 34 (with 33, 41, 44): 위 내시경 on D1 "15".</summary>
     <Fact>
     Public Sub StomachEndoscopySavesReloadsRefusesAndConfirms()
         Dim r = Reception.Enter("위내시경", "7001011234567", "20261105", {"D1:15", "D2:05", "D4:08"})
+        Questionnaire(r)
         Using f = Open(r, "D1")
             Assert.Same(f.TabPage위암, f.Tab암.SelectedTabPage)
+            Assert.True(f.TabPage대장암.PageEnabled AndAlso f.TabPage간암.PageEnabled AndAlso Not f.TabPage유방암.PageEnabled)
             Dim p = Panel(Of Sub위암)(f.TabPage위암)
             p.Tool검진일자내시경.YmdValue = "20261105"
+            Choose(p.Tool검진장소내시경.cmb, "2")
             f.cmdSave.PerformClick()
-            Assert.Equal("", String.Join("|", TakeMessages()) & f.Navpage & "/" & f.CanTab & "/" & p.SelPage.ToString())
             Assert.Equal("10", Status(r, "es_wi_naesigyeong"))
-            TakeMessages()
+        End Using
+        Using f = Open(r, "D1")
+            Dim p = Panel(Of Sub위암)(f.TabPage위암)
+            Assert.Equal("20261105", p.Tool검진일자내시경.YmdValue)
+            Assert.Equal("2", p.Tool검진장소내시경.CmbValue)
+            Assert.Contains("상담료", Confirm(f))
+            Assert.True(p.ToolFee.cmbvalue1.Focused)
+            Choose(p.ToolFee.cmbvalue1, "1")
+            Choose(p.ToolPanJeungGubun내시경.cmb1, "1")
+            PickDoctor(p.ToolDoctors내시경)
+            p.Tool판정일자내시경.YmdValue = "20261106"
+            PickDoctor(p.ToolPDoctors내시경)
+            Choose(p.Tool관찰소견내시경1.cmb, "1")
+            Assert.Contains("권고사항", Confirm(f))
+            Assert.True(p.ToolAdvisory내시경.txtValue.Focused)
+            p.ToolAdvisory내시경.Value = "정기검진 권고"
+            Choose(p.Tool조직검사내시경.cmb, "0")
+            Assert.Contains("결과 확정", Confirm(f))
+            Assert.Equal("20", Status(r, "es_wi_naesigyeong"))
+            Assert.Equal("1", Db(Of String)("SELECT ec_wi_fee FROM exam_cancerinfo WHERE ec_eiauto = @ei", r))
+            Assert.NotEqual("", p.ToolClaim내시경.Tool총액.Value)
         End Using
     End Sub
 End Class
