@@ -49,6 +49,7 @@ Partial Public Class Sub위암
     Private Sub ToolFee_ComboBoxEditValueChanged(sender As Object, e As EventArgs) Handles ToolFee.ComboBoxEditValueChanged
         If Not _isLoaded Then Exit Sub
         _cont.SetWi_Fee(ToolFee.CmbValue)
+        If SelPage = Sub위암SelPage.내시경 Then _cont.SetWiIndex0_Fee(ToolFee.CmbValue) Else _cont.SetWiIndex1_Fee(ToolFee.CmbValue)
     End Sub
 
 

@@ -98,10 +98,10 @@ Public Class CancerTests
             Assert.Contains("권고사항", Confirm(f))
             Assert.True(p.ToolAdvisory내시경.txtValue.Focused)
             p.ToolAdvisory내시경.Value = "정기검진 권고"
-            Choose(p.Tool조직검사내시경.cmb, "0")
+            Choose(p.Tool조직검사내시경.cmb, "2")
             Assert.Contains("결과 확정", Confirm(f))
             Assert.Equal("20", Status(r, "es_wi_naesigyeong"))
-            Assert.Equal("1", Db(Of String)("SELECT ec_wi_fee FROM exam_cancerinfo WHERE ec_eiauto = @ei", r))
+            Assert.Equal("1", Db(Of String)("SELECT ci_wi_fee FROM exam_cancerinfo WHERE ci_eiauto = @ei", r))
             Assert.NotEqual("", p.ToolClaim내시경.Tool총액.Value)
         End Using
     End Sub
