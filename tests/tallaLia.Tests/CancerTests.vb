@@ -105,4 +105,51 @@ Public Class CancerTests
             Assert.NotEqual("", p.ToolClaim내시경.Tool총액.Value)
         End Using
     End Sub
+    ''' <summary>Job 36 (with 33, 41, 44): 대장 내시경 on D2 "17", the panel's own load and change handlers.</summary>
+    <Fact>
+    Public Sub ColonoscopySavesReloadsRefusesAndConfirms()
+        Dim r = Reception.Enter("대장내시경", "6502022345678", "20261105", {"D2:17"})
+        Questionnaire(r)
+        Using f = Open(r, "D2")
+            Assert.Same(f.TabPage대장암, f.Tab암.SelectedTabPage)
+            Dim p = Panel(Of Sub대장암)(f.TabPage대장암)
+            Assert.Equal(Sub대장암SelPage.내시경, p.SelPage)
+            Assert.False(p.Tab분변잠혈검사.Enabled)
+            p.Tool검진일자내시경.YmdValue = "20261105"
+            Choose(p.Tool장정결도내시경.cmb, "1")
+            p.Tool관찰소견1.CheckValue1 = "1"
+            f.cmdSave.PerformClick()
+            Assert.Equal("10", Status(r, "es_daegang_naesigyeong"))
+        End Using
+        Using f = Open(r, "D2")
+            Dim p = Panel(Of Sub대장암)(f.TabPage대장암)
+            Assert.Equal("20261105", p.Tool검진일자내시경.YmdValue)
+            Assert.Equal("1", p.Tool장정결도내시경.CmbValue)
+            Assert.Equal("1", p.Tool관찰소견1.CheckValue1)
+            Assert.Contains("상담료", Confirm(f))
+            Assert.True(p.ToolFee.cmbvalue1.Focused)
+            Choose(p.ToolFee.cmbvalue1, "1")
+            Choose(p.Tool검진장소내시경.cmb, "2")
+            p.Tool판정일자내시경.YmdValue = "20261106"
+            PickDoctor(p.Tool검사의사내시경)
+            PickDoctor(p.Tool판정의사내시경)
+            Choose(p.Tool판정구분내시경.cmb1, "1")
+            Assert.Contains("진단의사", Confirm(f))
+            Assert.True(p.Tool병리진단내시경.btnsearch.Focused)
+            PickDoctor(p.Tool병리진단내시경)
+            Choose(p.Tool조직검사내시경.cmb, "2")
+            Choose(p.Tool맹장삽입여부내시경.cmb, "1")
+            Choose(p.Tool관찰소견1.cmb, "2")
+            p.txt대장용종.Text = "1개"
+            Choose(p.Tool절제처치내시경.cmb, "1")
+            Choose(p.Tool전처치재료내시경.cmb, "1")
+            Choose(p.Sub대장암판정1.Tool판정.cmb, "1")
+            Choose(p.Sub대장암판정1.Tool포셉.cmb, "1")
+            p.ToolAdvisory내시경.Value = "추적검사 권고"
+            Assert.Contains("결과 확정", Confirm(f))
+            Assert.Equal("20", Status(r, "es_daegang_naesigyeong"))
+            Assert.Equal("1개", Db(Of String)("SELECT dj_polyp FROM exam_daejang WHERE dj_eiauto = @ei AND dj_gubun = '17'", r))
+            Assert.NotEqual("", p.ToolClaim내시경.Tool총액.Value)
+        End Using
+    End Sub
 End Class
