@@ -152,4 +152,37 @@ Public Class CancerTests
             Assert.NotEqual("", p.ToolClaim내시경.Tool총액.Value)
         End Using
     End Sub
+    ''' <summary>Job 35 (with 33, 41, 44): 간암 상반기 on D4 "08".</summary>
+    <Fact>
+    Public Sub LiverFirstHalfSavesReloadsRefusesAndConfirms()
+        Dim r = Reception.Enter("간암", "6803031234567", "20261105", {"D4:08"})
+        Questionnaire(r)
+        Using f = Open(r, "D4")
+            Assert.Same(f.TabPage간암, f.Tab암.SelectedTabPage)
+            Dim p = Panel(Of Sub간암)(f.TabPage간암)
+            p.Tool검진일자상반기.YmdValue = "20261105"
+            Choose(p.Tool초음파상반기.cmb1, "1")
+            f.cmdSave.PerformClick()
+            Assert.Equal("10", Status(r, "es_gan_up"))
+        End Using
+        Using f = Open(r, "D4")
+            Dim p = Panel(Of Sub간암)(f.TabPage간암)
+            Assert.Equal("20261105", p.Tool검진일자상반기.YmdValue)
+            Assert.Equal("1", p.Tool초음파상반기.CmbValue1)
+            Assert.Contains("판정일자", Confirm(f))
+            Assert.True(p.Tool판정일자상반기.Ymd.Focused)
+            p.Tool판정일자상반기.YmdValue = "20261106"
+            Choose(p.ToolFee.cmbvalue1, "1")
+            Choose(p.Tool검진장소상반기.cmb, "2")
+            PickDoctor(p.Tool검사의사상반기)
+            PickDoctor(p.Tool판정의사상반기)
+            Choose(p.Tool소견상반기1.cmb1, "1")
+            Choose(p.Tool소견상반기1.Tool일반.cmbvalue1, "1")
+            Choose(p.ToolPanJeungGubun상반기.cmb1, "1")
+            p.ToolAdvisory상반기.Value = "정기검진 권고"
+            Assert.Contains("결과 확정", Confirm(f))
+            Assert.Equal("20", Status(r, "es_gan_up"))
+            Assert.NotEqual("", p.ToolClaim간암상반기.Tool총액.Value)
+        End Using
+    End Sub
 End Class
