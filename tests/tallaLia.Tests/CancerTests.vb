@@ -58,6 +58,15 @@ Public Class CancerTests
         DevExpressLib.ComboBoxEditL.SetValue(cmb, value)
     End Sub
 
+    ''' <summary>The control the window's focus is on.</summary>
+    Private Shared Function FocusOf(f As frmMain) As Control
+        Dim c As Control = f
+        Do While TypeOf c Is ContainerControl AndAlso CType(c, ContainerControl).ActiveControl IsNot Nothing
+            c = CType(c, ContainerControl).ActiveControl
+        Loop
+        Return c
+    End Function
+
     Private Shared Function Db(Of T)(sql As String, r As Reception.Entered) As T
         Return Scalar(Of T)("exam", sql, New With {.ei = r.EiAuto})
     End Function
@@ -88,7 +97,7 @@ Public Class CancerTests
             Assert.Equal("20261105", p.Tool검진일자내시경.YmdValue)
             Assert.Equal("2", p.Tool검진장소내시경.CmbValue)
             Assert.Contains("상담료", Confirm(f))
-            Assert.True(p.ToolFee.cmbvalue1.Focused)
+            Assert.Same(p.ToolFee.cmbvalue1, FocusOf(f))
             Choose(p.ToolFee.cmbvalue1, "1")
             Choose(p.ToolPanJeungGubun내시경.cmb1, "1")
             PickDoctor(p.ToolDoctors내시경)
@@ -96,7 +105,7 @@ Public Class CancerTests
             PickDoctor(p.ToolPDoctors내시경)
             Choose(p.Tool관찰소견내시경1.cmb, "1")
             Assert.Contains("권고사항", Confirm(f))
-            Assert.True(p.ToolAdvisory내시경.txtValue.Focused)
+            Assert.Same(p.ToolAdvisory내시경.txtValue, FocusOf(f))
             p.ToolAdvisory내시경.Value = "정기검진 권고"
             Choose(p.Tool조직검사내시경.cmb, "2")
             Assert.Contains("결과 확정", Confirm(f))
@@ -127,7 +136,7 @@ Public Class CancerTests
             Assert.Equal("1", p.Tool장정결도내시경.CmbValue)
             Assert.Equal("1", p.Tool관찰소견1.CheckValue1)
             Assert.Contains("상담료", Confirm(f))
-            Assert.True(p.ToolFee.cmbvalue1.Focused)
+            Assert.Same(p.ToolFee.cmbvalue1, FocusOf(f))
             Choose(p.ToolFee.cmbvalue1, "1")
             Choose(p.Tool검진장소내시경.cmb, "2")
             p.Tool판정일자내시경.YmdValue = "20261106"
@@ -135,7 +144,7 @@ Public Class CancerTests
             PickDoctor(p.Tool판정의사내시경)
             Choose(p.Tool판정구분내시경.cmb1, "1")
             Assert.Contains("진단의사", Confirm(f))
-            Assert.True(p.Tool병리진단내시경.btnsearch.Focused)
+            Assert.Same(p.Tool병리진단내시경.btnsearch, FocusOf(f))
             PickDoctor(p.Tool병리진단내시경)
             Choose(p.Tool조직검사내시경.cmb, "2")
             Choose(p.Tool맹장삽입여부내시경.cmb, "1")
@@ -170,7 +179,7 @@ Public Class CancerTests
             Assert.Equal("20261105", p.Tool검진일자상반기.YmdValue)
             Assert.Equal("1", p.Tool초음파상반기.CmbValue1)
             Assert.Contains("판정일자", Confirm(f))
-            Assert.True(p.Tool판정일자상반기.Ymd.Focused)
+            Assert.Same(p.Tool판정일자상반기.Ymd, FocusOf(f))
             p.Tool판정일자상반기.YmdValue = "20261106"
             Choose(p.ToolFee.cmbvalue1, "1")
             Choose(p.Tool검진장소상반기.cmb, "2")
@@ -183,6 +192,44 @@ Public Class CancerTests
             Assert.Contains("결과 확정", Confirm(f))
             Assert.Equal("20", Status(r, "es_gan_up"))
             Assert.NotEqual("", p.ToolClaim간암상반기.Tool총액.Value)
+        End Using
+    End Sub
+    ''' <summary>Job 37 (with 33, 41, 44): 유방암 on D3, the lesion boxes of CancerROrL.</summary>
+    <Fact>
+    Public Sub BreastSavesReloadsRefusesAndConfirms()
+        Dim r = Reception.Enter("유방암", "7004042234567", "20261105", {"D3:06"})
+        Questionnaire(r)
+        Using f = Open(r, "D3")
+            Assert.Same(f.TabPage유방암, f.Tab암.SelectedTabPage)
+            Dim p = Panel(Of Sub유방암)(f.TabPage유방암)
+            p.Tool검진일자.YmdValue = "20261105"
+            Choose(p.Tool촬영부위.cmb, "2")
+            f.cmdSave.PerformClick()
+            Assert.Equal("10", Status(r, "es_yubang"))
+        End Using
+        Using f = Open(r, "D3")
+            Dim p = Panel(Of Sub유방암)(f.TabPage유방암)
+            Assert.Equal("20261105", p.Tool검진일자.YmdValue)
+            Assert.Equal("2", p.Tool촬영부위.CmbValue)
+            Assert.Contains("상담료", Confirm(f))
+            Assert.Same(p.ToolFee.cmbvalue1, FocusOf(f))
+            Choose(p.ToolFee.cmbvalue1, "1")
+            Choose(p.Tool검진장소.cmb, "2")
+            p.Tool판정일자.YmdValue = "20261106"
+            PickDoctor(p.Tool판독의사)
+            PickDoctor(p.Tool판정의사)
+            Choose(p.Tool판독소견1.cmb, "02")
+            Assert.Contains("병변위치1 오른쪽", Confirm(f))
+            Assert.Same(p.Tool판독소견1.cmb, FocusOf(f))
+            p.Tool병변위치R1.CheckValue1 = "1"
+            Choose(p.Tool검사방법.cmb, "1")
+            Choose(p.Tool유방실질분포량.cmb, "1")
+            Choose(p.Tool판정구분.cmb1, "1")
+            p.ToolAdvisory.Value = "정기검진 권고"
+            Assert.Contains("결과확정", Confirm(f))
+            Assert.Equal("20", Status(r, "es_yubang"))
+            Assert.Equal("1", Db(Of String)("SELECT yb_right1_1 FROM exam_yubang WHERE yb_eiauto = @ei", r))
+            Assert.NotEqual("", p.ToolClaim유방암.Tool총액.Value)
         End Using
     End Sub
 End Class
