@@ -232,4 +232,41 @@ Public Class CancerTests
             Assert.NotEqual("", p.ToolClaim유방암.Tool총액.Value)
         End Using
     End Sub
+    ''' <summary>Job 38 (with 33, 41, 44): 자궁경부암 on D5, CancerWombTool.</summary>
+    <Fact>
+    Public Sub CervixSavesReloadsRefusesAndConfirms()
+        Dim r = Reception.Enter("자궁경부암", "7505052234567", "20261105", {"D5:07"})
+        Questionnaire(r)
+        Using f = Open(r, "D5")
+            Assert.Same(f.TabPage자궁경부암, f.Tab암.SelectedTabPage)
+            Dim p = Panel(Of Sub자궁경부암)(f.TabPage자궁경부암)
+            p.Tool검진일자.YmdValue = "20261105"
+            Choose(p.Tool자궁.Tool검체상태.cmb, "1")
+            f.cmdSave.PerformClick()
+            Assert.Equal("10", Status(r, "es_womb"))
+        End Using
+        Using f = Open(r, "D5")
+            Dim p = Panel(Of Sub자궁경부암)(f.TabPage자궁경부암)
+            Assert.Equal("20261105", p.Tool검진일자.YmdValue)
+            Assert.Equal("1", p.Tool자궁.Tool검체상태.CmbValue)
+            Assert.Contains("상담료", Confirm(f))
+            Assert.Same(p.ToolFee.cmbvalue1, FocusOf(f))
+            Choose(p.ToolFee.cmbvalue1, "1")
+            Choose(p.Tool검진장소.cmb, "2")
+            p.Tool판정일자.YmdValue = "20261106"
+            PickDoctor(p.Tool검체채취)
+            PickDoctor(p.Tool판정의사)
+            Assert.Contains("병리진단의사", Confirm(f))
+            Assert.Same(p.Tool병리진단.btnsearch, FocusOf(f))
+            PickDoctor(p.Tool병리진단)
+            Choose(p.Tool자궁.Tool자궁경부선상피세포.cmb, "1")
+            Choose(p.Tool자궁.Tool유형별진단.cmb1, "1")
+            Choose(p.Tool자궁.Tool추가소견.cmb1, "1")
+            Choose(p.Tool판정구분.cmb1, "1")
+            p.ToolAdvisory.Value = "정기검진 권고"
+            Assert.Contains("결과확정", Confirm(f))
+            Assert.Equal("20", Status(r, "es_womb"))
+            Assert.NotEqual("", p.ToolClaim자궁경부암.Tool총액.Value)
+        End Using
+    End Sub
 End Class
