@@ -269,4 +269,42 @@ Public Class CancerTests
             Assert.NotEqual("", p.ToolClaim자궁경부암.Tool총액.Value)
         End Using
     End Sub
+    ''' <summary>Job 39 (with 33, 41, 44): 폐암 low-dose CT on D7 "09", the new Sub폐암.</summary>
+    <Fact>
+    Public Sub LungSavesReloadsRefusesAndConfirms()
+        Dim r = Reception.Enter("폐암", "6006061234567", "20261105", {"D7:09"})
+        Questionnaire(r)
+        Using f = Open(r, "D7")
+            Assert.Same(f.TabPage폐암, f.Tab암.SelectedTabPage)
+            Dim p = Panel(Of Sub폐암)(f.TabPage폐암)
+            p.Tool검진일자.YmdValue = "20261105"
+            Choose(p.ToolPye1.Tool유무.cmb, "1")
+            f.cmdSave.PerformClick()
+            Assert.Equal("10", Status(r, "es_pye_ct"))
+        End Using
+        Using f = Open(r, "D7")
+            Dim p = Panel(Of Sub폐암)(f.TabPage폐암)
+            Assert.Equal("20261105", p.Tool검진일자.YmdValue)
+            Assert.Equal("1", p.ToolPye1.Tool유무.CmbValue)
+            Choose(p.ToolFee.cmbvalue1, "1")
+            Choose(p.Tool검진장소.cmb, "2")
+            p.Tool판정일자.YmdValue = "20261106"
+            PickDoctor(p.Tool판정의사)
+            PickDoctor(p.Tool판독의사)
+            Choose(p.Tool검사방법.cmb, "2")
+            Assert.Contains("선량", Confirm(f))
+            Assert.Same(p.txtCt, FocusOf(f))
+            p.txtCt.Text = "1.5"
+            Choose(p.Tool이전CT.cmb, "2")
+            Choose(p.ToolGido.Tool유무.cmb, "1")
+            Choose(p.ToolGido.Tool폐암시사소견.cmb1, "1")
+            Choose(p.ToolGido.Tool비활동성폐결핵.cmb, "1")
+            Choose(p.Tool판정구분.cmb, "1")
+            p.ToolAdvisory판정.Value = "정기검진 권고"
+            p.ToolAdvisory폐결절.Value = "이상 없음"
+            Assert.Contains("결과확정", Confirm(f))
+            Assert.Equal("20", Status(r, "es_pye_ct"))
+            Assert.NotEqual("", p.ToolClaim.Tool총액.Value)
+        End Using
+    End Sub
 End Class
