@@ -184,18 +184,12 @@ Partial Public Class Sub간암
     End Sub
 
     ''' <summary>
-    ''' Guards the tab change before it happens. Once the control is loaded, the user cannot leave
-    ''' the only enabled half.
+    ''' Guards the tab change before it happens. Once the control is loaded, a disabled half
+    ''' cannot be selected.
     ''' </summary>
     Private Sub Tab간암_SelectedPageChanging(sender As Object, e As SelectedPageChangingEventArgs) Handles Tab간암.SelectedPageChanging
         If _isLoaded = False Then Exit Sub
-        ' Tab switching is blocked only when exactly one half is enabled. With both enabled, or
-        ' both disabled, the change is allowed.
-        If Not Tab간암상반기.Enabled OrElse Not Tab간암하반기.Enabled Then
-            If Tab간암상반기.Enabled OrElse Tab간암하반기.Enabled Then
-                e.Cancel = True
-            End If
-        End If
+        If Not e.Page.Enabled Then e.Cancel = True
     End Sub
 #End Region
 

@@ -387,7 +387,7 @@ Partial Public Class Sub위암
         '-위장조영검사
         Me.Tab위장조영검사.Enabled = isPageEnabled
 
-        ' Tab위암_SelectedPageChanging cancels this change once loaded if either tab is disabled.
+        ' Tab위암_SelectedPageChanging cancels this change once loaded if the endoscopy tab is disabled.
         Me.Tab위암.SelectedPage = Me.Tab내시경검사
     End Sub
 
@@ -409,8 +409,8 @@ Partial Public Class Sub위암
             DevExpressModule.ChangeNavTabImage(Me.Tab위장조영검사, isED)
         End If
 
-        ' Selecting the page below is cancelled by SelectedPageChanging if this or the other tab
-        ' is disabled after loading.
+        ' Selecting the page below is cancelled by SelectedPageChanging if this tab is disabled
+        ' after loading.
         Me.Tab위장조영검사.Enabled = isPageEnabled
         Me.pnl위장조영검사.Enabled = Not isEnable
         ' ToolFee is shared with the endoscopy tab, so whichever status method runs last decides
@@ -450,8 +450,8 @@ Partial Public Class Sub위암
         DevExpressModule.ClearNavTabImage(Me.Tab내시경검사)
         DevExpressModule.ClearNavTabImage(Me.Tab위장조영검사)
 
-        ' Both tabs must be enabled before the page is selected. Otherwise SelectedPageChanging
-        ' cancels the switch to the endoscopy tab.
+        ' The endoscopy tab must be enabled before it is selected. Otherwise SelectedPageChanging
+        ' cancels the switch to it.
         IsTabPageEnabled(True)
 
         ' Unlocks the panels that a status of 40 may have locked.
@@ -594,13 +594,13 @@ Partial Public Class Sub위암
 
 
     ''' <summary>
-    ''' After loading, the user cannot switch tabs at all while either tab is disabled, even toward
-    ''' the enabled one. Before _isLoaded, changes are never cancelled.
+    ''' After loading, a disabled tab cannot be selected. Before _isLoaded, changes are never
+    ''' cancelled.
     ''' </summary>
     Private Sub Tab위암_SelectedPageChanging(sender As Object, e As SelectedPageChangingEventArgs) Handles Tab위암.SelectedPageChanging
 
         If Me._isLoaded Then
-            If Not Me.Tab위장조영검사.Enabled OrElse Not Me.Tab내시경검사.Enabled Then
+            If Not e.Page.Enabled Then
                 e.Cancel = True
                 Return
             End If

@@ -307,4 +307,23 @@ Public Class CancerTests
             Assert.NotEqual("", p.ToolClaim.Tool총액.Value)
         End Using
     End Sub
+    ''' <summary>Job 33: the tabs follow the orders and their sub-types (조영 "04", 잠혈 "05", 하반기 "11").</summary>
+    <Fact>
+    Public Sub OrdersEnableTheirTabsAndSubTypePages()
+        Dim r = Reception.Enter("탭", "5507071234567", "20261105", {"D1:04", "D2:05", "D6:11"})
+        Using f = Open(r, "D1")
+            Assert.Same(f.TabPage위암, f.Tab암.SelectedTabPage)
+            Assert.True(f.TabPage대장암.PageEnabled AndAlso f.TabPage간암.PageEnabled)
+            Assert.False(f.TabPage유방암.PageEnabled OrElse f.TabPage자궁경부암.PageEnabled OrElse f.TabPage폐암.PageEnabled)
+            Dim wi = Panel(Of Sub위암)(f.TabPage위암)
+            Assert.Equal(Sub위암SelPage.조영, wi.SelPage)
+            Assert.False(wi.Tab내시경검사.Enabled)
+            Dim dj = Panel(Of Sub대장암)(f.TabPage대장암)
+            Assert.Equal(Sub대장암SelPage.분변잠혈, dj.SelPage)
+            Assert.False(dj.Tab대장내시경검사.Enabled)
+            Dim gan = Panel(Of Sub간암)(f.TabPage간암)
+            Assert.Equal(Sub간암SelPage.하반기, gan.SelPage)
+            Assert.False(gan.Tab간암상반기.Enabled)
+        End Using
+    End Sub
 End Class
