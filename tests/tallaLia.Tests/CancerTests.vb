@@ -326,4 +326,75 @@ Public Class CancerTests
             Assert.False(gan.Tab간암상반기.Enabled)
         End Using
     End Sub
+    ''' <summary>Job 44: fee table amounts, the 진찰료 (D 1-2 only on a day not in gh) and the split by payment ratio, as CancerClaim shows them.</summary>
+    <Fact>
+    Public Sub CostSplitsByPaymentRatioAndDay()
+        Exec("exam", "INSERT INTO exam_healthclaim (hc_ymd, hc_gubun, hc_code, hc_kumak) VALUES ('20991231', 'D', '1-1', 10000), ('20991231', 'D', '1-2', 2000), ('20991231', 'D1', '2', 50000)")
+        Try
+            Dim a = Reception.Enter("비용가", "6101011234567", "20261105", {"D1:15"})
+            Exec("exam", "UPDATE exam_gumjin SET eg_sba_rat_cd = '10%' WHERE eg_eiauto = @ei", New With {.ei = a.EiAuto})
+            Dim b = Reception.Enter("비용나", "6202021234567", "20261107", {"D1:15"})
+            Exec("exam", "UPDATE exam_gumjin SET eg_sba_rat_cd = '무료' WHERE eg_eiauto = @ei", New With {.ei = b.EiAuto})
+            Exec("exam", "UPDATE exam_injuk SET ei_health_center_kiho = '31000' WHERE ei_auto = @ei", New With {.ei = b.EiAuto})
+            Exec(cspModCommon.WSREC.DBDir, "INSERT INTO gh (gh_ymd) VALUES ('20261107')")
+            For Each x In {(a, "62000", "45000", "0", "5000"), (b, "60000", "45000", "5000", "0")}
+                Using f = Open(x.Item1, "D1")
+                    Dim p = Panel(Of Sub위암)(f.TabPage위암)
+                    p.Tool검진일자내시경.YmdValue = x.Item1.Ymd
+                    Choose(p.ToolFee.cmbvalue1, "1")
+                    f.cmdSave.PerformClick()
+                    With p.ToolClaim내시경
+                        Assert.Equal({x.Item2, x.Item3, x.Item4, x.Item5}, { .Tool총액.Value, .Tool청구액.Value, .Tool보건소.Value, .Tool본인.Value})
+                    End With
+                End Using
+            Next
+        Finally
+            Exec("exam", "DELETE FROM exam_healthclaim WHERE hc_ymd = '20991231'")
+        End Try
+    End Sub
+
+    ''' <summary>Job 41: 결과확정 needs the cancer questionnaire; the status gate refuses a downloaded exam (40) and asks before a confirmed one (20) goes back to 10.</summary>
+    <Fact>
+    Public Sub ConfirmNeedsQuestionnaireAndSaveRespectsTheStatusGate()
+        Dim r = Reception.Enter("상태", "6304041234567", "20261105", {"D4:08"})
+        Using f = Open(r, "D4")
+            Assert.Contains("작성된 문진표가 없습니다", Confirm(f))
+            Assert.Same(f.TabPage암문진표, f.Tab암.SelectedTabPage)
+            f.Tab암.SelectedTabPage = f.TabPage간암
+            f.cmdSave.PerformClick()
+            Exec("exam", "UPDATE exam_status SET es_gan_up = '40' WHERE es_eiauto = @ei", New With {.ei = r.EiAuto})
+            TakeMessages()
+            f.cmdSave.PerformClick()
+            Assert.Contains("파일 다운로드", String.Join("|", TakeMessages()))
+            Assert.Equal("40", Status(r, "es_gan_up"))
+            Exec("exam", "UPDATE exam_status SET es_gan_up = '20' WHERE es_eiauto = @ei", New With {.ei = r.EiAuto})
+            f.cmdSave.PerformClick()
+            Assert.Contains("이미 결과확인", String.Join("|", TakeMessages()))
+            Assert.Equal("10", Status(r, "es_gan_up"))
+        End Using
+    End Sub
+
+    ''' <summary>Job 41: among the cancer exams of one day exactly one charges the 상담료 (fee "1").</summary>
+    <Fact>
+    Public Sub SameDayConsultationFeeIsChargedOnce()
+        Dim r = Reception.Enter("상담료", "6405051234567", "20261105", {"D1:15", "D4:08"})
+        Questionnaire(r)
+        Using f = Open(r, "D4")
+            Dim gan = Panel(Of Sub간암)(f.TabPage간암)
+            gan.Tool검진일자상반기.YmdValue = "20261105"
+            Choose(gan.ToolFee.cmbvalue1, "1")
+            f.cmdSave.PerformClick()
+            f.Tab암.SelectedTabPage = f.TabPage위암
+            Dim wi = Panel(Of Sub위암)(f.TabPage위암)
+            wi.Tool검진일자내시경.YmdValue = "20261105"
+            Choose(wi.ToolFee.cmbvalue1, "1")
+            f.cmdSave.PerformClick()
+            Assert.Contains("중복", Confirm(f))
+            Assert.Same(wi.ToolFee.cmbvalue1, FocusOf(f))
+            Choose(wi.ToolFee.cmbvalue1, "0")
+            Assert.DoesNotContain("중복", Confirm(f))
+            Choose(gan.ToolFee.cmbvalue1, "0")
+            Assert.Contains("중복", Confirm(f))
+        End Using
+    End Sub
 End Class
