@@ -170,63 +170,63 @@ Partial Public Class Sub대장암
     End Sub
 
     Private Sub chkCheonggu_CheckedChanged(sender As Object, e As EventArgs) Handles chkCheonggu.CheckedChanged
-        If _isLoaded Then _cont.SetDaejang(PageOf(sender), cheonggu:=chkCheonggu.GetChk())
+        If _isLoaded Then _cont.SetDaejang(SelPage, cheonggu:=chkCheonggu.GetChk())
     End Sub
 
     Private Sub chkPrior_CheckedChanged(sender As Object, e As EventArgs) Handles chkPrior.CheckedChanged
-        If _isLoaded Then _cont.SetDaejang(PageOf(sender), prior:=chkPrior.GetChk())
+        If _isLoaded Then _cont.SetDaejang(SelPage, prior:=chkPrior.GetChk())
     End Sub
 
     Private Sub ToolFee_ComboBoxEditValueChanged(sender As Object, e As EventArgs) Handles ToolFee.ComboBoxEditValueChanged
-        If _isLoaded Then _cont.SetDaejang(PageOf(sender), fee:=ToolFee.CmbValue)
+        If _isLoaded Then _cont.SetDaejang(SelPage, fee:=ToolFee.CmbValue)
     End Sub
 
     Private Sub ToolPwd_ChangedCmbValue(sender As Object, e As EventArgs) Handles ToolPwd잠혈.ChangedCmbValue, ToolPwd내시경.ChangedCmbValue
-        If _isLoaded Then _cont.SetDaejang(PageOf(sender), pwd:=ToolOf(Of ToolItems)(sender).CmbValue)
+        If _isLoaded Then _cont.SetDaejang(SelPage, pwd:=ToolOf(Of ToolItems)(sender).CmbValue)
     End Sub
 
     Private Sub Tool검진장소_ChangedCmbValue(sender As Object, e As EventArgs) Handles Tool검진장소잠혈.ChangedCmbValue, Tool검진장소내시경.ChangedCmbValue
-        If _isLoaded Then _cont.SetDaejang(PageOf(sender), place:=ToolOf(Of ToolComboBox)(sender).CmbValue)
+        If _isLoaded Then _cont.SetDaejang(SelPage, place:=ToolOf(Of ToolComboBox)(sender).CmbValue)
     End Sub
 
     Private Sub Tool검진일자_YmdEditValueChanged(sender As Object, e As EventArgs) Handles Tool검진일자잠혈.YmdEditValueChanged, Tool검진일자내시경.YmdEditValueChanged
-        If _isLoaded Then _cont.SetDaejang(PageOf(sender), ymd:=ToolOf(Of ToolDate)(sender).YmdValue)
+        If _isLoaded Then _cont.SetDaejang(SelPage, ymd:=ToolOf(Of ToolDate)(sender).YmdValue)
     End Sub
 
     Private Sub Tool판정일자_YmdEditValueChanged(sender As Object, e As EventArgs) Handles Tool판정일자잠혈.YmdEditValueChanged, Tool판정일자내시경.YmdEditValueChanged
-        If _isLoaded Then _cont.SetDaejang(PageOf(sender), panYmd:=ToolOf(Of ToolDate)(sender).YmdValue)
+        If _isLoaded Then _cont.SetDaejang(SelPage, panYmd:=ToolOf(Of ToolDate)(sender).YmdValue)
     End Sub
 
     Private Sub Tool검사의사_ChangedTextValueChanged(sender As Object, e As EventArgs) Handles ToolDoctors잠혈.ChangedTextValueChanged, Tool검사의사내시경.ChangedTextValueChanged
         If Not _isLoaded Then Exit Sub
         Dim doctor = ToolOf(Of ToolDoctors)(sender)
-        _cont.SetDaejang(PageOf(sender), doctor:=doctor.DoctorName, meonheo:=doctor.DoctorNumber)
+        _cont.SetDaejang(SelPage, doctor:=doctor.DoctorName, meonheo:=doctor.DoctorNumber)
     End Sub
 
     Private Sub Tool판정의사_ChangedTextValueChanged(sender As Object, e As EventArgs) Handles ToolPDoctors잠혈.ChangedTextValueChanged, Tool판정의사내시경.ChangedTextValueChanged
         If Not _isLoaded Then Exit Sub
         Dim doctor = ToolOf(Of ToolDoctors)(sender)
-        _cont.SetDaejang(PageOf(sender), pandoctor:=doctor.DoctorName, panmeonheo:=doctor.DoctorNumber, panjumin:=doctor.DoctorJumin)
+        _cont.SetDaejang(SelPage, pandoctor:=doctor.DoctorName, panmeonheo:=doctor.DoctorNumber, panjumin:=doctor.DoctorJumin)
     End Sub
 
     Private Sub Tool병리진단내시경_ChangedTextValueChanged(sender As Object, e As EventArgs) Handles Tool병리진단내시경.ChangedTextValueChanged
-        If _isLoaded Then _cont.SetDaejang(PageOf(sender), jindandoctor:=Tool병리진단내시경.DoctorName, jindanmeonheo:=Tool병리진단내시경.DoctorNumber)
+        If _isLoaded Then _cont.SetDaejang(SelPage, jindandoctor:=Tool병리진단내시경.DoctorName, jindanmeonheo:=Tool병리진단내시경.DoctorNumber)
     End Sub
 
     Private Sub Tool검사방법잠혈_ComboBoxEditValueChanged(sender As Object, e As EventArgs) Handles Tool검사방법잠혈.ComboBoxEditValueChanged
-        If _isLoaded Then _cont.SetDaejang(PageOf(sender), method:=Tool검사방법잠혈.CmbValue)
+        If _isLoaded Then _cont.SetDaejang(SelPage, method:=Tool검사방법잠혈.CmbValue)
     End Sub
 
     Private Sub Tool검사결과잠혈_ComboBoxEditValueChanged(sender As Object, e As EventArgs) Handles Tool검사결과잠혈.ComboBoxEditValueChanged
-        If _isLoaded Then _cont.SetDaejang(PageOf(sender), result:=Tool검사결과잠혈.CmbValue)
+        If _isLoaded Then _cont.SetDaejang(SelPage, result:=Tool검사결과잠혈.CmbValue)
     End Sub
 
     Private Sub Tool검사결과잠혈_TextValue2EditValueChanged(sender As Object, e As EventArgs) Handles Tool검사결과잠혈.TextValue2EditValueChanged
-        If _isLoaded Then _cont.SetDaejang(PageOf(sender), value:=Tool검사결과잠혈.Value2)
+        If _isLoaded Then _cont.SetDaejang(SelPage, value:=Tool검사결과잠혈.Value2)
     End Sub
 
     Private Sub Tool참고치잠혈_TextValue2EditValueChanged(sender As Object, e As EventArgs) Handles Tool참고치잠혈.TextValue2EditValueChanged
-        If _isLoaded Then _cont.SetDaejang(PageOf(sender), chamgo:=Tool참고치잠혈.Value2)
+        If _isLoaded Then _cont.SetDaejang(SelPage, chamgo:=Tool참고치잠혈.Value2)
     End Sub
 
     Private Sub ToolPanJeungGubun_ChangedCmbValue1(sender As Object, e As EventArgs) Handles ToolPanJeungGubun잠혈.ChangedCmbValue1, Tool판정구분내시경.ChangedCmbValue1
@@ -234,47 +234,47 @@ Partial Public Class Sub대장암
         Dim tool = ToolOf(Of CancerTools)(sender)
         ' Only category "5" takes the free-text judgement.
         tool.TextEnabled = tool.CmbValue1 = "5"
-        _cont.SetDaejang(PageOf(sender), pangubun:=tool.CmbValue1)
+        _cont.SetDaejang(SelPage, pangubun:=tool.CmbValue1)
     End Sub
 
     Private Sub Tool판정구분내시경_ChangedTextValueChanged(sender As Object, e As EventArgs) Handles Tool판정구분내시경.ChangedTextValueChanged
-        If _isLoaded Then _cont.SetDaejang(PageOf(sender), pantext:=Tool판정구분내시경.TextValue)
+        If _isLoaded Then _cont.SetDaejang(SelPage, pantext:=Tool판정구분내시경.TextValue)
     End Sub
 
     Private Sub ToolAdvisory_MemoEditValueChanged(sender As Object, e As EventArgs) Handles ToolAdvisory잠혈.MemoEditValueChanged, ToolAdvisory내시경.MemoEditValueChanged
-        If _isLoaded Then _cont.SetDaejang(PageOf(sender), memo:=ToolOf(Of ToolAdvisory)(sender).Value)
+        If _isLoaded Then _cont.SetDaejang(SelPage, memo:=ToolOf(Of ToolAdvisory)(sender).Value)
     End Sub
 
     Private Sub Tool조직검사내시경_ChangedCmbValue(sender As Object, e As EventArgs) Handles Tool조직검사내시경.ChangedCmbValue
-        If _isLoaded Then _cont.SetDaejang(PageOf(sender), jojic:=Tool조직검사내시경.CmbValue)
+        If _isLoaded Then _cont.SetDaejang(SelPage, jojic:=Tool조직검사내시경.CmbValue)
     End Sub
 
     Private Sub Tool장정결도내시경_ChangedCmbValue(sender As Object, e As EventArgs) Handles Tool장정결도내시경.ChangedCmbValue
-        If _isLoaded Then _cont.SetDaejang(PageOf(sender), bowel:=Tool장정결도내시경.CmbValue)
+        If _isLoaded Then _cont.SetDaejang(SelPage, bowel:=Tool장정결도내시경.CmbValue)
     End Sub
 
     Private Sub Tool맹장삽입여부내시경_ChangedCmbValue(sender As Object, e As EventArgs) Handles Tool맹장삽입여부내시경.ChangedCmbValue
-        If _isLoaded Then _cont.SetDaejang(PageOf(sender), caecum:=Tool맹장삽입여부내시경.CmbValue)
+        If _isLoaded Then _cont.SetDaejang(SelPage, caecum:=Tool맹장삽입여부내시경.CmbValue)
     End Sub
 
     Private Sub txt대장용종_EditValueChanged(sender As Object, e As EventArgs) Handles txt대장용종.EditValueChanged
-        If _isLoaded Then _cont.SetDaejang(PageOf(sender), polyp:=txt대장용종.Text)
+        If _isLoaded Then _cont.SetDaejang(SelPage, polyp:=txt대장용종.Text)
     End Sub
 
     Private Sub Tool절제처치내시경_ChangedCmbValue(sender As Object, e As EventArgs) Handles Tool절제처치내시경.ChangedCmbValue
-        If _isLoaded Then _cont.SetDaejang(PageOf(sender), jeolje:=Tool절제처치내시경.CmbValue)
+        If _isLoaded Then _cont.SetDaejang(SelPage, jeolje:=Tool절제처치내시경.CmbValue)
     End Sub
 
     Private Sub Tool전처치재료내시경_ChangedCmbValue(sender As Object, e As EventArgs) Handles Tool전처치재료내시경.ChangedCmbValue
-        If _isLoaded Then _cont.SetDaejang(PageOf(sender), materials:=Tool전처치재료내시경.CmbValue)
+        If _isLoaded Then _cont.SetDaejang(SelPage, materials:=Tool전처치재료내시경.CmbValue)
     End Sub
 
     Private Sub Tool관찰소견_ChangedCmbValue(sender As Object, e As EventArgs) Handles Tool관찰소견1.ChangedCmbValue, Tool관찰소견2.ChangedCmbValue, Tool관찰소견3.ChangedCmbValue
         If Not _isLoaded Then Exit Sub
         Select Case True
-            Case sender Is Tool관찰소견1.cmb : _cont.SetDaejang(PageOf(sender), sogyeon1:=Tool관찰소견1.CmbValue)
-            Case sender Is Tool관찰소견2.cmb : _cont.SetDaejang(PageOf(sender), sogyeon2:=Tool관찰소견2.CmbValue)
-            Case Else : _cont.SetDaejang(PageOf(sender), sogyeon3:=Tool관찰소견3.CmbValue)
+            Case sender Is Tool관찰소견1.cmb : _cont.SetDaejang(SelPage, sogyeon1:=Tool관찰소견1.CmbValue)
+            Case sender Is Tool관찰소견2.cmb : _cont.SetDaejang(SelPage, sogyeon2:=Tool관찰소견2.CmbValue)
+            Case Else : _cont.SetDaejang(SelPage, sogyeon3:=Tool관찰소견3.CmbValue)
         End Select
     End Sub
 
@@ -284,28 +284,28 @@ Partial Public Class Sub대장암
     Private Sub Tool관찰소견1_ChkChangedEditValue(sender As Object, e As EventArgs) Handles Tool관찰소견1.Chk1ChangedEditValue, Tool관찰소견1.Chk2ChangedEditValue, Tool관찰소견1.Chk3ChangedEditValue, Tool관찰소견1.Chk4ChangedEditValue, Tool관찰소견1.Chk5ChangedEditValue, Tool관찰소견1.Chk6ChangedEditValue, Tool관찰소견1.Chk7ChangedEditValue, Tool관찰소견1.Chk8ChangedEditValue, Tool관찰소견1.Chk9ChangedEditValue
         If Not _isLoaded Then Exit Sub
         With Tool관찰소견1
-            _cont.SetDaejang(PageOf(sender), sogyeon1_1:= .CheckValue1, sogyeon1_2:= .CheckValue2, sogyeon1_3:= .CheckValue3, sogyeon1_4:= .CheckValue4, sogyeon1_5:= .CheckValue5, sogyeon1_6:= .CheckValue6, sogyeon1_7:= .CheckValue7, sogyeon1_8:= .CheckValue8, sogyeon1_9:= .CheckValue9)
+            _cont.SetDaejang(SelPage, sogyeon1_1:= .CheckValue1, sogyeon1_2:= .CheckValue2, sogyeon1_3:= .CheckValue3, sogyeon1_4:= .CheckValue4, sogyeon1_5:= .CheckValue5, sogyeon1_6:= .CheckValue6, sogyeon1_7:= .CheckValue7, sogyeon1_8:= .CheckValue8, sogyeon1_9:= .CheckValue9)
         End With
     End Sub
 
     Private Sub Tool관찰소견2_ChkChangedEditValue(sender As Object, e As EventArgs) Handles Tool관찰소견2.Chk1ChangedEditValue, Tool관찰소견2.Chk2ChangedEditValue, Tool관찰소견2.Chk3ChangedEditValue, Tool관찰소견2.Chk4ChangedEditValue, Tool관찰소견2.Chk5ChangedEditValue, Tool관찰소견2.Chk6ChangedEditValue, Tool관찰소견2.Chk7ChangedEditValue, Tool관찰소견2.Chk8ChangedEditValue, Tool관찰소견2.Chk9ChangedEditValue
         If Not _isLoaded Then Exit Sub
         With Tool관찰소견2
-            _cont.SetDaejang(PageOf(sender), sogyeon2_1:= .CheckValue1, sogyeon2_2:= .CheckValue2, sogyeon2_3:= .CheckValue3, sogyeon2_4:= .CheckValue4, sogyeon2_5:= .CheckValue5, sogyeon2_6:= .CheckValue6, sogyeon2_7:= .CheckValue7, sogyeon2_8:= .CheckValue8, sogyeon2_9:= .CheckValue9)
+            _cont.SetDaejang(SelPage, sogyeon2_1:= .CheckValue1, sogyeon2_2:= .CheckValue2, sogyeon2_3:= .CheckValue3, sogyeon2_4:= .CheckValue4, sogyeon2_5:= .CheckValue5, sogyeon2_6:= .CheckValue6, sogyeon2_7:= .CheckValue7, sogyeon2_8:= .CheckValue8, sogyeon2_9:= .CheckValue9)
         End With
     End Sub
 
     Private Sub Tool관찰소견3_ChkChangedEditValue(sender As Object, e As EventArgs) Handles Tool관찰소견3.Chk1ChangedEditValue, Tool관찰소견3.Chk2ChangedEditValue, Tool관찰소견3.Chk3ChangedEditValue, Tool관찰소견3.Chk4ChangedEditValue, Tool관찰소견3.Chk5ChangedEditValue, Tool관찰소견3.Chk6ChangedEditValue, Tool관찰소견3.Chk7ChangedEditValue, Tool관찰소견3.Chk8ChangedEditValue, Tool관찰소견3.Chk9ChangedEditValue
         If Not _isLoaded Then Exit Sub
         With Tool관찰소견3
-            _cont.SetDaejang(PageOf(sender), sogyeon3_1:= .CheckValue1, sogyeon3_2:= .CheckValue2, sogyeon3_3:= .CheckValue3, sogyeon3_4:= .CheckValue4, sogyeon3_5:= .CheckValue5, sogyeon3_6:= .CheckValue6, sogyeon3_7:= .CheckValue7, sogyeon3_8:= .CheckValue8, sogyeon3_9:= .CheckValue9)
+            _cont.SetDaejang(SelPage, sogyeon3_1:= .CheckValue1, sogyeon3_2:= .CheckValue2, sogyeon3_3:= .CheckValue3, sogyeon3_4:= .CheckValue4, sogyeon3_5:= .CheckValue5, sogyeon3_6:= .CheckValue6, sogyeon3_7:= .CheckValue7, sogyeon3_8:= .CheckValue8, sogyeon3_9:= .CheckValue9)
         End With
     End Sub
 
     Private Sub Tool관찰소견기타_ChkChangedEditValue(sender As Object, e As EventArgs) Handles Tool관찰소견기타.Chk1ChangedEditValue, Tool관찰소견기타.Chk2ChangedEditValue, Tool관찰소견기타.Chk3ChangedEditValue, Tool관찰소견기타.Chk4ChangedEditValue, Tool관찰소견기타.Chk5ChangedEditValue, Tool관찰소견기타.Chk6ChangedEditValue, Tool관찰소견기타.Chk7ChangedEditValue, Tool관찰소견기타.Chk8ChangedEditValue, Tool관찰소견기타.Chk9ChangedEditValue, Tool관찰소견기타.ChkKitaChangedEditValue, Tool관찰소견기타.TextKitaChangedEditValue
         If Not _isLoaded Then Exit Sub
         With Tool관찰소견기타
-            _cont.SetDaejang(PageOf(sender), etc5_1:= .CheckValue1, etc5_2:= .CheckValue2, etc5_3:= .CheckValue3, etc5_4:= .CheckValue4, etc5_5:= .CheckValue5, etc5_6:= .CheckValue6, etc5_7:= .CheckValue7, etc5_8:= .CheckValue8, etc5_9:= .CheckValue9, etc5_10:= .CheckValueKita, etc5_10Text:= .TextBoxKita)
+            _cont.SetDaejang(SelPage, etc5_1:= .CheckValue1, etc5_2:= .CheckValue2, etc5_3:= .CheckValue3, etc5_4:= .CheckValue4, etc5_5:= .CheckValue5, etc5_6:= .CheckValue6, etc5_7:= .CheckValue7, etc5_8:= .CheckValue8, etc5_9:= .CheckValue9, etc5_10:= .CheckValueKita, etc5_10Text:= .TextBoxKita)
         End With
     End Sub
 
@@ -318,14 +318,5 @@ Partial Public Class Sub대장암
             c = c.Parent
         Loop
         Return CType(c, T)
-    End Function
-
-    ''' <summary>
-    ''' The page whose record a control edits: its own tab, or the selected one for the shared controls.
-    ''' </summary>
-    Private Function PageOf(sender As Object) As Sub대장암SelPage
-        If Tab분변잠혈검사.Contains(CType(sender, Control)) Then Return Sub대장암SelPage.분변잠혈
-        If Tab대장내시경검사.Contains(CType(sender, Control)) Then Return Sub대장암SelPage.내시경
-        Return SelPage
     End Function
 End Class

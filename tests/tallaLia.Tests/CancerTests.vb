@@ -397,4 +397,25 @@ Public Class CancerTests
             Assert.Contains("중복", Confirm(f))
         End Using
     End Sub
+    ''' <summary>Job 36: with both colorectal orders each tab saves and reloads its own record (잠혈 "05" beside 내시경 "17").</summary>
+    <Fact>
+    Public Sub ColorectalTabsKeepTheirOwnRecords()
+        Dim r = Reception.Enter("대장둘", "6606061234567", "20261105", {"D2:05", "D2:17"})
+        Using f = Open(r, "D2")
+            Dim p = Panel(Of Sub대장암)(f.TabPage대장암)
+            p.Tool검진일자내시경.YmdValue = "20261106"
+            f.cmdSave.PerformClick()
+            p.Tab대장암.SelectedPage = p.Tab분변잠혈검사
+            p.Tool검진일자잠혈.YmdValue = "20261105"
+            Choose(p.Tool검사방법잠혈.cmbvalue1, "1")
+            f.cmdSave.PerformClick()
+            Assert.Equal("10", Status(r, "es_daegang_Bunbyeon"))
+        End Using
+        Using f = Open(r, "D2")
+            Dim p = Panel(Of Sub대장암)(f.TabPage대장암)
+            Assert.Equal("20261105", p.Tool검진일자잠혈.YmdValue)
+            Assert.Equal("1", p.Tool검사방법잠혈.CmbValue)
+            Assert.Equal("20261106", p.Tool검진일자내시경.YmdValue)
+        End Using
+    End Sub
 End Class
