@@ -291,7 +291,7 @@ Public Class CancerTests
             p.Tool판정일자.YmdValue = "20261106"
             PickDoctor(p.Tool판정의사)
             PickDoctor(p.Tool판독의사)
-            Choose(p.Tool검사방법.cmb, "2")
+            Choose(p.Tool검사방법.cmb, "1")
             Assert.Contains("선량", Confirm(f))
             Assert.Same(p.txtCt, FocusOf(f))
             p.txtCt.Text = "1.5"
@@ -302,6 +302,17 @@ Public Class CancerTests
             Choose(p.Tool판정구분.cmb, "1")
             p.ToolAdvisory판정.Value = "정기검진 권고"
             p.ToolAdvisory폐결절.Value = "이상 없음"
+            Assert.Contains("상담장소", Confirm(f))
+            Assert.Same(p.Tool상담장소.cmb, FocusOf(f))
+            p.Tab폐암.SelectedPage = p.Tab상담
+            Choose(p.Tool상담장소.cmb, "1")
+            p.Tool상담일자.YmdValue = "20261106"
+            PickDoctor(p.Tool상담의사)
+            p.ToolAdvisory상담.Value = "폐암 상담"
+            p.ToolAdvisory금연상담.Value = "금연 상담"
+            Choose(p.CancerSmokingCheckList1.Tool흡연여부.cmb, "1")
+            Assert.Contains("상담여부", Confirm(f))
+            Choose(p.CancerSmokingCheckList1.Tool상담여부.cmb, "2")
             Assert.Contains("결과확정", Confirm(f))
             Assert.Equal("20", Status(r, "es_pye_ct"))
             Assert.NotEqual("", p.ToolClaim.Tool총액.Value)
