@@ -29,13 +29,13 @@ Public Class CancerTests
     End Function
 
     ''' <summary>Picks a doctor in the doctor search the tool opens, as the user would.</summary>
-    Private Shared Sub PickDoctor(tool As ToolDoctors, Optional name As String = "김의사", Optional meonheo As String = "12345")
+    Private Shared Sub PickDoctor(tool As ToolDoctors)
         Dim t As New Timer With {.Interval = 50}
         AddHandler t.Tick, Sub()
                                Dim seek = Application.OpenForms.OfType(Of frmDoctorSeek)().FirstOrDefault()
                                If seek Is Nothing Then Return
                                t.Stop()
-                               seek._doctor = New Models.DoctorModel With {.Name = name, .Meonheo = meonheo, .Etc2 = "7001011234567"}
+                               seek._doctor = New Models.DoctorModel With {.Name = "김의사", .Meonheo = "12345", .Etc2 = "7001011234567"}
                                seek.Close()
                            End Sub
         t.Start()
@@ -48,7 +48,7 @@ Public Class CancerTests
     End Sub
 
     Private Shared Function Status(r As Reception.Entered, col As String) As String
-        Return Scalar(Of String)("exam", $"SELECT {col} FROM exam_status WHERE es_eiauto = @ei", New With {.ei = r.EiAuto})
+        Return Db(Of String)($"SELECT {col} FROM exam_status WHERE es_eiauto = @ei", r)
     End Function
 
     ''' <summary>Selects the entry of the given value, as the user picks it from the list.</summary>
