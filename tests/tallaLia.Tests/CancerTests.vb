@@ -429,4 +429,31 @@ Public Class CancerTests
             Assert.Equal("20261106", p.Tool검진일자내시경.YmdValue)
         End Using
     End Sub
+    ''' <summary>Job 34: 위장조영 on D1 "04" is its own page, record ("04") and status.</summary>
+    <Fact>
+    Public Sub StomachContrastRefusesAndConfirms()
+        Dim r = Reception.Enter("위조영", "5808081234567", "20261105", {"D1:04"})
+        Questionnaire(r)
+        Using f = Open(r, "D1")
+            Dim p = Panel(Of Sub위암)(f.TabPage위암)
+            Choose(p.ToolFee.cmbvalue1, "1")
+            p.Tool검진일자조영.YmdValue = "20261105"
+            Choose(p.Tool검진장소조영.cmb, "2")
+            Choose(p.ToolPanjeungGubun조영.cmb1, "1")
+            PickDoctor(p.ToolDoctors조영)
+            p.Tool판정일자조영.YmdValue = "20261106"
+            PickDoctor(p.ToolPDoctors조영)
+            Choose(p.Tool조영제.cmb, "1")
+            Choose(p.Tool검사방법조영.cmb, "1")
+            Assert.Contains("판독의뢰", Confirm(f))
+            Assert.Same(p.Tool판독의뢰여부조영.cmb, FocusOf(f))
+            Choose(p.Tool판독의뢰여부조영.cmb, "1")
+            Choose(p.Tool관찰소견조영1.cmb, "1")
+            p.ToolAdvisory조영.Value = "정기검진 권고"
+            Assert.Contains("결과 확정", Confirm(f))
+            Assert.Equal("20", Status(r, "es_wi_joyeong"))
+            Assert.Equal("0", Status(r, "es_wi_naesigyeong"))
+            Assert.Equal("20261105", Db(Of String)("SELECT wi_ymd FROM exam_wi WHERE wi_eiauto = @ei AND wi_gubun = '04'", r))
+        End Using
+    End Sub
 End Class
