@@ -1,0 +1,271 @@
+Imports System.Reflection
+Imports cspModCommon
+Imports cspModComSpread.modComSpread
+
+''' <summary>Jobs 53–60: the Reservation control of the 메인화면 page.</summary>
+<Collection("db")>
+Public Class ReservationTests
+    Private Shared _chart As Integer = 7000
+
+    Public Sub New()
+        NhisStandIn.Start()
+        NhisStandIn.SignIn()
+        ' The user the host signs in with (InitializeMainForm's usrR).
+        tallaLia.Main.MUsrR = New cspVarSetup.clsVarSetup.userRecord With {.ID = "tester"}
+        ' The screening room's hours (labbase 'U' rows) and two screening doctors.
+        Exec(WSREC.DBDir, "REPLACE INTO labbase (lb_index, lb_code, lb_subcode, lb_myung) VALUES ('U', '01', '0900', '검진실'), ('U', '01', '1800', '검진실')")
+        Exec(WSREC.DBDir, "REPLACE INTO doctor (doctor_code, doctor_ymd, doctor_myung, doctor_name, doctor_meonheo, doctor_etc2, doctor_etc4, doctor_gumjin)
+VALUES ('D1', '20000101', '1진료실', '김의사', '11111', '1', '1', 1), ('D2', '20000101', '2진료실', '이의사', '22222', '1', '1', 1)")
+    End Sub
+
+    ''' <summary>A patient in the host's wj table, with the targets the insurer holds for them.</summary>
+    Private Shared Function Patient(name As String, jumin As String, doctor As String, ParamArray targets As String()) As String
+        _chart += 1
+        Exec(WSREC.DBDir, $"INSERT INTO wj (wj_chart, wj_csuname, wj_birthday, wj_jumin, wj_hptel, wj_juso, wj_jinchal)
+VALUES (@chart, @name, @birth, {Encryptsql(jumin)}, '01012345678', '서울', @doctor)", New With {.chart = CStr(_chart), name, .birth = "19" & jumin.Substring(0, 6), doctor})
+        NhisStandIn.Targets(jumin, targets)
+        Return CStr(_chart)
+    End Function
+
+    Private Shared Function Open() As tallaLia.Reservation
+        Dim f As New Form With {.Width = 1400, .Height = 900, .ShowInTaskbar = False}
+        Dim r As New tallaLia.Reservation With {.Dock = DockStyle.Fill}
+        f.Controls.Add(r)
+        f.Show()
+        Application.DoEvents()
+        Threading.SynchronizationContext.SetSynchronizationContext(Pump)
+        Return r
+    End Function
+
+    ''' <summary>
+    ''' The control's awaits come back on the test's thread, as in the program's message loop (Mono's
+    ''' WinForms context posts to the thread that made its first control, which may be another test's).
+    ''' </summary>
+    Private Class PumpContext : Inherits Threading.SynchronizationContext
+        Public ReadOnly Queue As New Concurrent.ConcurrentQueue(Of Action)
+        Public Overrides Sub Post(d As Threading.SendOrPostCallback, state As Object)
+            Queue.Enqueue(Sub() d(state))
+        End Sub
+    End Class
+    Private Shared ReadOnly Pump As New PumpContext
+
+    Private Shared Sub WaitFor(cond As Func(Of Boolean))
+        Dim sw = Stopwatch.StartNew()
+        Dim a As Action = Nothing
+        While Not cond() AndAlso sw.ElapsedMilliseconds < 15000
+            Application.DoEvents()
+            While Pump.Queue.TryDequeue(a)
+                a()
+            End While
+            Threading.Thread.Sleep(20)
+        End While
+    End Sub
+
+    ''' <summary>Searches the patient with 조회 (the host's search dialog, answered with the chart) and waits for the insurer's answer.</summary>
+    Private Shared Sub Search(r As tallaLia.Reservation, chart As String)
+        Dim t As New Timer With {.Interval = 50}
+        AddHandler t.Tick, Sub()
+                               Dim dlg = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(f) f.Text = "환자 검색")
+                               If dlg Is Nothing Then Return
+                               t.Stop()
+                               dlg.Controls.OfType(Of TextBox).Single().Text = chart
+                               dlg.DialogResult = DialogResult.OK
+                               Threading.SynchronizationContext.SetSynchronizationContext(Pump)
+                           End Sub
+        t.Start()
+        r.BtnSearch.PerformClick()
+        t.Dispose()
+        WaitFor(Function() r.chk일반검진.Enabled OrElse r.chk위암조영.Enabled OrElse r.chk대장암잠혈.Enabled OrElse r.chk유방암.Enabled)
+    End Sub
+
+    ''' <summary>Searches, ticks the boxes, sets day and time and presses 예약.</summary>
+    Private Shared Sub Book(r As tallaLia.Reservation, chart As String, day As Date, hhmm As String, ParamArray boxes As String())
+        Search(r, chart)
+        For Each b In boxes
+            r.Controls.Find(b, True).OfType(Of CheckBox).Single().Checked = True
+        Next
+        r.dateYmd.EditValue = day
+        r.Time1.EditValue = Date.ParseExact(hhmm, "HHmm", Nothing)
+        r.btnYeyag.PerformClick()
+    End Sub
+
+    Private Shared Function Ymd(d As Date) As String
+        Return d.ToString("yyyyMMdd")
+    End Function
+
+    Private Shared Function Exams(chart As String, day As Date) As String()
+        Return DatabaseModule.Query(Of String)(WSREC.DBDir, "SELECT CONCAT(ey_yuhyung, '/', ey_sebu) FROM exam.exam_yk JOIN yk ON ey_ykauto = yk_auto
+WHERE yk_chart = @chart AND yk_ykymd = @ymd AND yk_dc <> '1' ORDER BY ey_sebu", New With {chart, .ymd = Ymd(day)}).ToArray()
+    End Function
+
+    Private Shared Function Row(sv As FarPoint.Win.Spread.SheetView, chart As String) As Integer
+        Return Enumerable.Range(0, sv.RowCount).First(Function(i) CStr(CellX(sv, i, "차트번호").Value) = chart)
+    End Function
+
+    ''' <summary>A double click on a cell of the grid, as the mouse gives it.</summary>
+    Private Shared Sub DoubleClick(spread As FarPoint.Win.Spread.FpSpread, row As Integer, col As Integer)
+        Application.DoEvents()
+        Dim grid = CType(GetType(FarPoint.Win.Spread.FpSpread).GetField("_Grid", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(spread), DataGridView)
+        GetType(DataGridView).GetMethod("OnCellMouseDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grid,
+            {New DataGridViewCellMouseEventArgs(col, row, 0, 0, New MouseEventArgs(MouseButtons.Left, 2, 0, 0, 0))})
+    End Sub
+
+    Private Shared Function DayCharts(r As tallaLia.Reservation) As List(Of String)
+        Dim sv = r.sprDay.ActiveSheet
+        Return Enumerable.Range(0, sv.RowCount).Select(Function(i) CStr(CellX(sv, i, "차트번호").Value)).Where(Function(c) c <> "").ToList()
+    End Function
+
+    <Fact>
+    Public Sub SearchFillsTheForm()
+        Dim chart = Patient("박예약", "8001011234567", "D2", "일반")
+        Dim r = Open()
+        Search(r, chart)
+        Assert.Equal({chart, "박예약", "1980·01·01", "010-1234-5678", "서울"}, {r.txtChart.Text, r.txtName.Text, r.txtBirth.Text, r.txtNumber.Text, r.txtJuso.Text})
+        Assert.StartsWith("M / ", r.txtAgeSex.Text)
+        Assert.Equal("D2", CType(r.ToolDoctor.CmbGetItem().Data, tallaLia.Models.DoctorModel).Code)
+        r.ParentForm.Close()
+    End Sub
+
+    <Fact>
+    Public Sub SearchEnablesTheExamsTheInsurerLists()
+        Dim chart = Patient("최자격", "7502022345678", "D1", "생애검진", "위암", "간암하반기")
+        Dim r = Open()
+        Search(r, chart)
+        Assert.Equal({True, True, True, True}, {r.chk일반검진.Enabled, r.chk위암조영.Enabled, r.chk위암내시경.Enabled, r.chk간암.Enabled})
+        Assert.Equal({"생애검진", "간암하반기"}, {r.chk일반검진.Text, r.chk간암.Text})
+        Assert.Equal({False, False, False, False}, {r.chk대장암잠혈.Enabled, r.chk유방암.Enabled, r.chk자궁경부암.Enabled, r.chk폐암.Enabled})
+        r.ParentForm.Close()
+    End Sub
+
+    <Fact>
+    Public Sub BookingWritesTheReservationAndItsExams()
+        Dim chart = Patient("정예약", "7003031234567", "D1", "생애검진", "위암", "간암하반기")
+        Dim day = Date.Today.AddDays(3)
+        Dim r = Open()
+        TakeMessages()
+        Book(r, chart, day, "1000", "chk일반검진", "chk위암내시경", "chk간암")
+        Assert.Equal({"예약이 완료되었습니다..!!"}, TakeMessages())
+        Assert.Equal("100000/D1/01/정예약", Scalar(Of String)(WSREC.DBDir, "SELECT CONCAT(yk_yktime, '/', yk_jinchal, '/', yk_gubun, '/', yk_suname) FROM yk WHERE yk_chart = @chart AND yk_dc <> '1'", New With {chart}))
+        Assert.Equal({"A5/01", "D6/11", "D1/15"}, Exams(chart, day))
+        Assert.Equal("", r.txtChart.Text)
+        r.ParentForm.Close()
+    End Sub
+
+    <Fact>
+    Public Sub BookingRefusesPastDayNoExamNoDoctorAndReplacesTheSameDay()
+        Dim chart = Patient("한규칙", "6804041234567", "D1", "일반", "유방암")
+        Dim day = Date.Today.AddDays(4)
+        Dim r = Open()
+        TakeMessages()
+        Book(r, chart, Date.Today.AddDays(-1), "1000", "chk유방암")
+        Book(r, chart, day, "1000")
+        r.chk유방암.Checked = True
+        r.ToolDoctor.CmbValue = ""
+        r.btnYeyag.PerformClick()
+        Assert.Equal({"과거날짜로 예약은 불가능합니다.", "검사항목을 한개이상 체크해주세요.", "검진의를 확인해주세요..!!"}, TakeMessages())
+        Assert.Equal(0L, Scalar(Of Long)(WSREC.DBDir, "SELECT COUNT(*) FROM yk WHERE yk_chart = @chart", New With {chart}))
+
+        Book(r, chart, day, "1000", "chk유방암")
+        Book(r, chart, day, "1130", "chk일반검진")
+        Assert.Contains("오늘 일자에 예약되어 있습니다. 다시 예약 하시겠습니까?", TakeMessages())
+        Assert.Equal("113000", Scalar(Of String)(WSREC.DBDir, "SELECT GROUP_CONCAT(yk_yktime) FROM yk WHERE yk_chart = @chart AND yk_dc <> '1'", New With {chart}))
+        Assert.Equal(1L, Scalar(Of Long)(WSREC.DBDir, "SELECT COUNT(*) FROM yk WHERE yk_chart = @chart AND yk_dc = '1'", New With {chart}))
+        Assert.Equal({"A0/01"}, Exams(chart, day))
+        r.ParentForm.Close()
+    End Sub
+
+    <Fact>
+    Public Sub CancelFromTheDayList()
+        Dim chart = Patient("윤취소", "7105051234567", "D1", "유방암")
+        Dim day = Date.Today.AddDays(5)
+        Dim r = Open()
+        Book(r, chart, day, "0930", "chk유방암")
+        r.dateYmd.EditValue = day
+        Dim sv = r.sprDay.ActiveSheet
+        sv.SetActiveCell(Row(sv, chart), 0)
+        r.예약취소.PerformClick()
+        Assert.Equal("1", Scalar(Of String)(WSREC.DBDir, "SELECT yk_dc FROM yk WHERE yk_chart = @chart", New With {chart}))
+        Assert.Equal(0L, Scalar(Of Long)(WSREC.DBDir, "SELECT COUNT(*) FROM exam.exam_yk JOIN yk ON ey_ykauto = yk_auto WHERE yk_chart = @chart", New With {chart}))
+        Assert.DoesNotContain(chart, DayCharts(r))
+        r.ParentForm.Close()
+    End Sub
+
+    <Fact>
+    Public Sub DayScheduleByTheRoomsHoursWithDoctorFilterAndTimer()
+        Dim a = Patient("오일정", "6906061234567", "D1", "유방암")
+        Dim b = Patient("구일정", "6907072234567", "D2", "유방암")
+        Dim day = Date.Today.AddDays(6)
+        Dim r = Open()
+        Book(r, a, day, "0910", "chk유방암")
+        Book(r, b, day, "1400", "chk유방암")
+        r.dateYmd.EditValue = day
+        Dim sv = r.sprDay.ActiveSheet
+        ' Half-hour rows from the room's first hour (09:00) to 30 minutes past its last (18:00).
+        Assert.Equal(20, sv.RowCount)
+        Assert.Equal({"09:00", "18:30", "09:00", "14:00"}, {sv.RowHeader.Cells(0, 0).Value, sv.RowHeader.Cells(19, 0).Value,
+                     sv.RowHeader.Cells(Row(sv, a), 0).Value, sv.RowHeader.Cells(Row(sv, b), 0).Value}.Select(Function(v) CStr(v)).ToArray())
+        Assert.Equal({"09:10", "오일정", "1진료실"}, {CStr(CellX(sv, Row(sv, a), "시간").Value), CStr(CellX(sv, Row(sv, a), "이름").Value), CStr(CellX(sv, Row(sv, a), "진료실").Value)})
+        r.ToolCalJinchal.CmbValue = "22222"
+        Assert.Equal({b}, DayCharts(r))
+        r.ToolCalJinchal.CmbValue = ""
+        Assert.Equal({a, b}, DayCharts(r))
+        ' The timer reloads: a booking cancelled elsewhere leaves the list.
+        Exec(WSREC.DBDir, "UPDATE yk SET yk_dc = '1' WHERE yk_chart = @a", New With {a})
+        GetType(Timer).GetMethod("OnTick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(r.Timer1, {EventArgs.Empty})
+        Assert.Equal({b}, DayCharts(r))
+        r.ParentForm.Close()
+    End Sub
+
+    <Fact>
+    Public Sub MonthCalendarShowsHolidaysAndBookings()
+        Dim c = Patient("월간예", "7208081234567", "D1", "유방암")
+        Dim month = New Date(Date.Today.Year, Date.Today.Month, 1).AddMonths(2)
+        Dim day = month.AddDays((10 - month.DayOfWeek) Mod 7)
+        Exec(WSREC.DBDir, "REPLACE INTO gh (gh_saup, gh_ymd) VALUES ('01', @ymd)", New With {.ymd = Ymd(day.AddDays(1))})
+        Dim r = Open()
+        Book(r, c, day, "1000", "chk유방암")
+        r.TabTop.SelectedPageIndex = 1
+        r.btnNext.PerformClick()
+        r.btnNext.PerformClick()
+        Assert.Equal($"{month.Year}년{month.Month}월", r.lbYmd.Text)
+        Dim sv = r.sprSchedule.ActiveSheet
+        Dim at = Function(d As Date) Enumerable.Range(0, sv.RowCount).SelectMany(Function(i) Enumerable.Range(0, 7).Select(Function(k) (i, k * 4))).
+                     First(Function(p) TypeOf sv.Cells(p.Item1, p.Item2).Tag Is String AndAlso CStr(sv.Cells(p.Item1, p.Item2).Tag) = Ymd(d))
+        Dim cell = at(day)
+        Assert.Equal({"검진실", "1명", "10:00", "월간예", "대기"}, {sv.Cells(cell.Item1, cell.Item2 + 1).Value, sv.Cells(cell.Item1, cell.Item2 + 2).Value,
+                     sv.Cells(cell.Item1 + 1, cell.Item2).Value, sv.Cells(cell.Item1 + 1, cell.Item2 + 1).Value, sv.Cells(cell.Item1 + 1, cell.Item2 + 2).Value}.Select(Function(v) CStr(v)).ToArray())
+        Assert.Equal(Color.Blue, sv.Cells(cell.Item1, cell.Item2 + 2).ForeColor)
+        ' Wednesday in black, the holiday after it in red.
+        Assert.Equal({Color.Black, Color.Red}, {sv.Cells(cell.Item1, cell.Item2).ForeColor, sv.Cells(at(day.AddDays(1)).Item1, at(day.AddDays(1)).Item2).ForeColor})
+        r.btnPost.PerformClick()
+        Assert.Equal($"{month.AddMonths(-1).Year}년{month.AddMonths(-1).Month}월", r.lbYmd.Text)
+        r.btnToday.PerformClick()
+        Assert.Equal($"{Date.Today.Year}년{Date.Today.Month}월", r.lbYmd.Text)
+        r.ParentForm.Close()
+    End Sub
+
+    <Fact>
+    Public Sub DoubleClickOpensTheBookingWithItsExamsAndHistory()
+        Dim d = Patient("재열람", "7309091234567", "D2", "위암", "유방암")
+        Dim day = Date.Today.AddDays(7)
+        Dim r = Open()
+        Book(r, d, day.AddDays(1), "0900", "chk유방암")
+        Book(r, d, day, "1030", "chk위암조영", "chk유방암")
+        Assert.Equal("위암(조영), 유방암", Scalar(Of String)(WSREC.DBDir, "SELECT yk_sayu FROM yk WHERE yk_chart = @d AND yk_ykymd = @ymd", New With {d, .ymd = Ymd(day)}))
+        r.dateYmd.EditValue = day
+        DoubleClick(r.sprDay, Row(r.sprDay.ActiveSheet, d), 0)
+        WaitFor(Function() r.chk위암내시경.Enabled)
+        Assert.Equal({d, "재열람", "10:30", "D2"}, {r.txtChart.Text, r.txtName.Text, CDate(r.Time1.EditValue).ToString("HH:mm"), CType(r.ToolDoctor.CmbGetItem().Data, tallaLia.Models.DoctorModel).Code})
+        Assert.Equal({True, True, False, False}, {r.chk위암조영.Checked, r.chk유방암.Checked, r.chk위암내시경.Checked, r.chk일반검진.Checked})
+        Dim hsv = r.sprHistory.ActiveSheet
+        Assert.Equal({Ymd(day), Ymd(day.AddDays(1))}, Enumerable.Range(0, hsv.RowCount).Select(Function(i) CStr(CellX(hsv, i, "예약일자").Value).Replace("-", "")).ToArray())
+        r.ParentForm.Close()
+    End Sub
+
+    <Fact>
+    Public Sub PrintPrintsTheDaySchedule()
+        Dim r = Open()
+        r.Print(True)
+        r.ParentForm.Close()
+    End Sub
+End Class
