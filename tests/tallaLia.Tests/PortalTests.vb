@@ -3,7 +3,7 @@ Imports System.Net.Http
 Imports cspModCommon
 
 ''' <summary>
-''' The insurer's stand-in (stubs/NhisApi) run for the tests on 127.0.0.1 (NHISAPI_PORT, 8096), with a temp
+''' The insurer's stand-in (stubs/NhisApi) run for the tests on 127.0.0.1 (NHISAPI_PORT, a free port TestDb picks), with a temp
 ''' data folder the tests fill, and the program's settings (baselist) that match it.
 ''' </summary>
 Public Module NhisStandIn
@@ -24,13 +24,13 @@ Public Module NhisStandIn
         If _proc IsNot Nothing Then Return
         _data = Path.Combine(Path.GetTempPath(), "nhisapi-test-" & Process.GetCurrentProcess().Id)
         Directory.CreateDirectory(_data)
-        ' The port of a run just ended may still be held: the next ones are tried.
+        ' The port of a run just ended may still be held: tried again for a while (TestDb set the program's address to it).
         Dim port = CInt(If(Environment.GetEnvironmentVariable("NHISAPI_PORT"), "8096"))
         For attempt = 0 To 9
-            Url = $"http://127.0.0.1:{port + attempt}"
+            Url = $"http://127.0.0.1:{port}"
             Dim exe = Path.GetFullPath(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "../../../../../stubs/NhisApi/bin/Debug/net48/NhisApi.exe"))
             Dim psi As New ProcessStartInfo("mono", $"""{exe}""") With {.UseShellExecute = False, .RedirectStandardOutput = True, .RedirectStandardError = True}
-            For Each kv In {("PORT", CStr(port + attempt)), ("DATA", _data), ("SVC_KEY", SvcKey), ("HCC_NO", HccNo), ("PORTAL_ID", PortalId),
+            For Each kv In {("PORT", CStr(port)), ("DATA", _data), ("SVC_KEY", SvcKey), ("HCC_NO", HccNo), ("PORTAL_ID", PortalId),
                             ("PORTAL_PW", PortalPw), ("CERT_SUBJECT", CertSubject), ("CERT_PW", CertPw)}
                 psi.EnvironmentVariables("NHISAPI_" & kv.Item1) = kv.Item2
             Next
@@ -43,13 +43,12 @@ Public Module NhisStandIn
                     Dim p = _proc
                     AddHandler AppDomain.CurrentDomain.DomainUnload, Sub() If Not p.HasExited Then p.Kill()
                     AddHandler AppDomain.CurrentDomain.ProcessExit, Sub() If Not p.HasExited Then p.Kill()
-                    ' Read once by the program (ApiPaths), so set before its first request.
-                    Environment.SetEnvironmentVariable("TALLALIA_NHIS_URL", Url)
                     Return
                 Catch ex As Exception
                     Threading.Thread.Sleep(100)
                 End Try
             End While
+            Threading.Thread.Sleep(1000)
         Next
     End Sub
 

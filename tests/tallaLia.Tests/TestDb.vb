@@ -11,6 +11,13 @@ Public Module TestDb
     Public Sub Start()
         If _started Then Return
         Environment.SetEnvironmentVariable("TALLALIA_MSG_ANSWER", "Yes")
+        ' The program reads the insurer's address once (ApiPaths): the tests' stand-in listens there, on a free port.
+        Dim free As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
+        free.Start()
+        Dim port = CType(free.LocalEndpoint, Net.IPEndPoint).Port
+        free.Stop()
+        Environment.SetEnvironmentVariable("NHISAPI_PORT", CStr(port))
+        Environment.SetEnvironmentVariable("TALLALIA_NHIS_URL", "http://127.0.0.1:" & port)
         Using con As New MySqlConnection(ConnectionString())
             con.Open()
             For Each db In {"exam", "examlog", WSREC.DBDir}
