@@ -297,9 +297,24 @@ Namespace FarPoint.Win.Spread
         Private Sub Grid_CellPainting(sender As Object, e As DataGridViewCellPaintingEventArgs) Handles Grid.CellPainting
             If e.RowIndex < 0 OrElse e.ColumnIndex < 0 OrElse ActiveSheet Is Nothing OrElse e.RowIndex >= ActiveSheet.RowCount Then Return
             Dim img = TryCast(CellOf(e.RowIndex, e.ColumnIndex)?.Value, Image)
-            If img Is Nothing Then Return
-            e.Paint(e.CellBounds, DataGridViewPaintParts.All)
-            e.Graphics.DrawImage(img, e.CellBounds)
+            If img IsNot Nothing Then
+                e.Paint(e.CellBounds, DataGridViewPaintParts.All)
+                e.Graphics.DrawImage(img, e.CellBounds)
+                e.Handled = True
+                Return
+            End If
+            ' Text is drawn clipped to the cell: Mono's grid leaves out a text wider than its cell.
+            Dim text = Convert.ToString(e.FormattedValue)
+            If text = "" Then Return
+            e.Paint(e.CellBounds, DataGridViewPaintParts.All And Not DataGridViewPaintParts.ContentForeground)
+            Dim a = CInt(e.CellStyle.Alignment)
+            Dim flags = TextFormatFlags.NoPrefix Or TextFormatFlags.EndEllipsis Or
+                If((a And &H222) <> 0, TextFormatFlags.HorizontalCenter, If((a And &H444) <> 0, TextFormatFlags.Right, TextFormatFlags.Left)) Or
+                If((a And &H70) <> 0, TextFormatFlags.VerticalCenter, If((a And &H700) <> 0, TextFormatFlags.Bottom, TextFormatFlags.Top)) Or
+                If(text.Contains(" ") OrElse text.Contains(vbLf), TextFormatFlags.WordBreak, TextFormatFlags.SingleLine)
+            Dim selected = (e.State And DataGridViewElementStates.Selected) <> 0
+            TextRenderer.DrawText(e.Graphics, text, e.CellStyle.Font, Rectangle.Inflate(e.CellBounds, -2, -1),
+                                  If(selected, e.CellStyle.SelectionForeColor, e.CellStyle.ForeColor), flags)
             e.Handled = True
         End Sub
 
