@@ -155,10 +155,10 @@ Partial Public Class Sub대장암
     End Sub
 
     ''' <summary>
-    ''' After loading, tabs cannot be switched while either tab is disabled.
+    ''' After loading, a disabled tab cannot be selected.
     ''' </summary>
     Private Sub Tab대장암_SelectedPageChanging(sender As Object, e As SelectedPageChangingEventArgs) Handles Tab대장암.SelectedPageChanging
-        If _isLoaded AndAlso (Not Tab분변잠혈검사.Enabled OrElse Not Tab대장내시경검사.Enabled) Then e.Cancel = True
+        If _isLoaded AndAlso Not e.Page.Enabled Then e.Cancel = True
     End Sub
 
     Private Sub Tab대장암_SelectedPageChanged(sender As Object, e As SelectedPageChangedEventArgs) Handles Tab대장암.SelectedPageChanged
@@ -182,30 +182,30 @@ Partial Public Class Sub대장암
     End Sub
 
     Private Sub ToolPwd_ChangedCmbValue(sender As Object, e As EventArgs) Handles ToolPwd잠혈.ChangedCmbValue, ToolPwd내시경.ChangedCmbValue
-        If _isLoaded Then _cont.SetDaejang(SelPage, pwd:=DirectCast(sender, ToolItems).CmbValue)
+        If _isLoaded Then _cont.SetDaejang(SelPage, pwd:=ToolOf(Of ToolItems)(sender).CmbValue)
     End Sub
 
     Private Sub Tool검진장소_ChangedCmbValue(sender As Object, e As EventArgs) Handles Tool검진장소잠혈.ChangedCmbValue, Tool검진장소내시경.ChangedCmbValue
-        If _isLoaded Then _cont.SetDaejang(SelPage, place:=DirectCast(sender, ToolComboBox).CmbValue)
+        If _isLoaded Then _cont.SetDaejang(SelPage, place:=ToolOf(Of ToolComboBox)(sender).CmbValue)
     End Sub
 
     Private Sub Tool검진일자_YmdEditValueChanged(sender As Object, e As EventArgs) Handles Tool검진일자잠혈.YmdEditValueChanged, Tool검진일자내시경.YmdEditValueChanged
-        If _isLoaded Then _cont.SetDaejang(SelPage, ymd:=DirectCast(sender, ToolDate).YmdValue)
+        If _isLoaded Then _cont.SetDaejang(SelPage, ymd:=ToolOf(Of ToolDate)(sender).YmdValue)
     End Sub
 
     Private Sub Tool판정일자_YmdEditValueChanged(sender As Object, e As EventArgs) Handles Tool판정일자잠혈.YmdEditValueChanged, Tool판정일자내시경.YmdEditValueChanged
-        If _isLoaded Then _cont.SetDaejang(SelPage, panYmd:=DirectCast(sender, ToolDate).YmdValue)
+        If _isLoaded Then _cont.SetDaejang(SelPage, panYmd:=ToolOf(Of ToolDate)(sender).YmdValue)
     End Sub
 
     Private Sub Tool검사의사_ChangedTextValueChanged(sender As Object, e As EventArgs) Handles ToolDoctors잠혈.ChangedTextValueChanged, Tool검사의사내시경.ChangedTextValueChanged
         If Not _isLoaded Then Exit Sub
-        Dim doctor = DirectCast(sender, ToolDoctors)
+        Dim doctor = ToolOf(Of ToolDoctors)(sender)
         _cont.SetDaejang(SelPage, doctor:=doctor.DoctorName, meonheo:=doctor.DoctorNumber)
     End Sub
 
     Private Sub Tool판정의사_ChangedTextValueChanged(sender As Object, e As EventArgs) Handles ToolPDoctors잠혈.ChangedTextValueChanged, Tool판정의사내시경.ChangedTextValueChanged
         If Not _isLoaded Then Exit Sub
-        Dim doctor = DirectCast(sender, ToolDoctors)
+        Dim doctor = ToolOf(Of ToolDoctors)(sender)
         _cont.SetDaejang(SelPage, pandoctor:=doctor.DoctorName, panmeonheo:=doctor.DoctorNumber, panjumin:=doctor.DoctorJumin)
     End Sub
 
@@ -231,7 +231,7 @@ Partial Public Class Sub대장암
 
     Private Sub ToolPanJeungGubun_ChangedCmbValue1(sender As Object, e As EventArgs) Handles ToolPanJeungGubun잠혈.ChangedCmbValue1, Tool판정구분내시경.ChangedCmbValue1
         If Not _isLoaded Then Exit Sub
-        Dim tool = DirectCast(sender, CancerTools)
+        Dim tool = ToolOf(Of CancerTools)(sender)
         ' Only category "5" takes the free-text judgement.
         tool.TextEnabled = tool.CmbValue1 = "5"
         _cont.SetDaejang(SelPage, pangubun:=tool.CmbValue1)
@@ -242,7 +242,7 @@ Partial Public Class Sub대장암
     End Sub
 
     Private Sub ToolAdvisory_MemoEditValueChanged(sender As Object, e As EventArgs) Handles ToolAdvisory잠혈.MemoEditValueChanged, ToolAdvisory내시경.MemoEditValueChanged
-        If _isLoaded Then _cont.SetDaejang(SelPage, memo:=DirectCast(sender, ToolAdvisory).Value)
+        If _isLoaded Then _cont.SetDaejang(SelPage, memo:=ToolOf(Of ToolAdvisory)(sender).Value)
     End Sub
 
     Private Sub Tool조직검사내시경_ChangedCmbValue(sender As Object, e As EventArgs) Handles Tool조직검사내시경.ChangedCmbValue
@@ -257,6 +257,10 @@ Partial Public Class Sub대장암
         If _isLoaded Then _cont.SetDaejang(SelPage, caecum:=Tool맹장삽입여부내시경.CmbValue)
     End Sub
 
+    Private Sub txt대장용종_EditValueChanged(sender As Object, e As EventArgs) Handles txt대장용종.EditValueChanged
+        If _isLoaded Then _cont.SetDaejang(SelPage, polyp:=txt대장용종.Text)
+    End Sub
+
     Private Sub Tool절제처치내시경_ChangedCmbValue(sender As Object, e As EventArgs) Handles Tool절제처치내시경.ChangedCmbValue
         If _isLoaded Then _cont.SetDaejang(SelPage, jeolje:=Tool절제처치내시경.CmbValue)
     End Sub
@@ -268,8 +272,8 @@ Partial Public Class Sub대장암
     Private Sub Tool관찰소견_ChangedCmbValue(sender As Object, e As EventArgs) Handles Tool관찰소견1.ChangedCmbValue, Tool관찰소견2.ChangedCmbValue, Tool관찰소견3.ChangedCmbValue
         If Not _isLoaded Then Exit Sub
         Select Case True
-            Case sender Is Tool관찰소견1 : _cont.SetDaejang(SelPage, sogyeon1:=Tool관찰소견1.CmbValue)
-            Case sender Is Tool관찰소견2 : _cont.SetDaejang(SelPage, sogyeon2:=Tool관찰소견2.CmbValue)
+            Case sender Is Tool관찰소견1.cmb : _cont.SetDaejang(SelPage, sogyeon1:=Tool관찰소견1.CmbValue)
+            Case sender Is Tool관찰소견2.cmb : _cont.SetDaejang(SelPage, sogyeon2:=Tool관찰소견2.CmbValue)
             Case Else : _cont.SetDaejang(SelPage, sogyeon3:=Tool관찰소견3.CmbValue)
         End Select
     End Sub
@@ -304,4 +308,15 @@ Partial Public Class Sub대장암
             _cont.SetDaejang(SelPage, etc5_1:= .CheckValue1, etc5_2:= .CheckValue2, etc5_3:= .CheckValue3, etc5_4:= .CheckValue4, etc5_5:= .CheckValue5, etc5_6:= .CheckValue6, etc5_7:= .CheckValue7, etc5_8:= .CheckValue8, etc5_9:= .CheckValue9, etc5_10:= .CheckValueKita, etc5_10Text:= .TextBoxKita)
         End With
     End Sub
+
+    ''' <summary>
+    ''' The tool holding the editor that raised an event (the tools pass their inner editor on).
+    ''' </summary>
+    Private Shared Function ToolOf(Of T As Control)(sender As Object) As T
+        Dim c = CType(sender, Control)
+        Do Until TypeOf c Is T
+            c = c.Parent
+        Loop
+        Return CType(c, T)
+    End Function
 End Class

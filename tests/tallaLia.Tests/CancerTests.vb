@@ -1,0 +1,459 @@
+Imports System.Reflection
+Imports DevExpress.XtraTab
+Imports tallaLia
+
+''' <summary>Jobs 33–39, 41, 44: the 암 검진 page, its panels, confirm and cost.</summary>
+<Collection("db")>
+Public Class CancerTests
+    ''' <summary>frmMain as the program builds it, with the examinee's row of the given order double-clicked.</summary>
+    Private Shared Function Open(r As Reception.Entered, yuhyung As String) As frmMain
+        ' The hospital's reservation hours (labbase 'U'), which the main window's reservation page reads.
+        Exec(cspModCommon.WSREC.DBDir, "INSERT IGNORE INTO labbase (lb_index, lb_code, lb_subcode, lb_myung) VALUES ('U', '01', '0900', '일반'), ('U', '01', '1800', '일반')")
+        Dim f = New clsStartMain().InitializeMainForm(Nothing)
+        f.Show()
+        Dim search = f.ExaMineeSearch1
+        Dim d = Date.ParseExact(r.Ymd, "yyyyMMdd", Nothing)
+        search.dateSymd.EditValue = d
+        search.dateEymd.EditValue = d
+        search.ListLoadExaminee()
+        Dim sv = search.SvActive
+        Dim row = Enumerable.Range(0, sv.RowCount).First(Function(i) CType(cspModComSpread.modComSpread.CellX(sv, i, "AUTO").Tag, Models.CombinedSearchKind).Injuk.Auto = r.EiAuto AndAlso
+                                                              CType(cspModComSpread.modComSpread.CellX(sv, i, "검진구분").Tag, Models.ExamGumJinModel)?.Yuhyung = yuhyung)
+        GetType(ExaMineeSearch).GetMethod("SprChkUp_CellDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).
+            Invoke(search, {search.sprChkUp, New FarPoint.Win.Spread.CellClickEventArgs(row, 0, 1, 1, MouseButtons.Left, False, False)})
+        Return f
+    End Function
+
+    Private Shared Function Panel(Of T As Control)(page As XtraTabPage) As T
+        Return page.Controls.OfType(Of T)().First()
+    End Function
+
+    ''' <summary>Picks a doctor in the doctor search the tool opens, as the user would.</summary>
+    Private Shared Sub PickDoctor(tool As ToolDoctors)
+        Dim t As New Timer With {.Interval = 50}
+        AddHandler t.Tick, Sub()
+                               Dim seek = Application.OpenForms.OfType(Of frmDoctorSeek)().FirstOrDefault()
+                               If seek Is Nothing Then Return
+                               t.Stop()
+                               seek._doctor = New Models.DoctorModel With {.Name = "김의사", .Meonheo = "12345", .Etc2 = "7001011234567"}
+                               seek.Close()
+                           End Sub
+        t.Start()
+        tool.btnsearch.PerformClick()
+        t.Dispose()
+    End Sub
+
+    Private Shared Sub Questionnaire(r As Reception.Entered)
+        Exec("exam", "INSERT INTO exam_cancerquestionnaire (cq_eiauto) VALUES (@ei)", New With {.ei = r.EiAuto})
+    End Sub
+
+    Private Shared Function Status(r As Reception.Entered, col As String) As String
+        Return Db(Of String)($"SELECT {col} FROM exam_status WHERE es_eiauto = @ei", r)
+    End Function
+
+    ''' <summary>Selects the entry of the given value, as the user picks it from the list.</summary>
+    Private Shared Sub Choose(cmb As DevExpress.XtraEditors.ComboBoxEdit, value As String)
+        Dim values = cmb.Items.OfType(Of DevExpressLib.ComboBoxEditL.ComboItem)().Select(Function(x) x.Value).ToList()
+        Assert.True(values.Contains(value), $"{cmb.Parent?.Name}: {String.Join(",", values)}")
+        DevExpressLib.ComboBoxEditL.SetValue(cmb, value)
+    End Sub
+
+    ''' <summary>The control the window's focus is on.</summary>
+    Private Shared Function FocusOf(f As frmMain) As Control
+        Dim c As Control = f
+        Do While TypeOf c Is ContainerControl AndAlso CType(c, ContainerControl).ActiveControl IsNot Nothing
+            c = CType(c, ContainerControl).ActiveControl
+        Loop
+        Return c
+    End Function
+
+    Private Shared Function Db(Of T)(sql As String, r As Reception.Entered) As T
+        Return Scalar(Of T)("exam", sql, New With {.ei = r.EiAuto})
+    End Function
+
+    ''' <summary>Confirms through 결과확정 and gives the messages shown.</summary>
+    Private Shared Function Confirm(f As frmMain) As String
+        TakeMessages()
+        f.btnPanjeung.PerformClick()
+        Return String.Join("|", TakeMessages())
+    End Function
+
+    ''' <summary>Job 34 (with 33, 41, 44): 위 내시경 on D1 "15".</summary>
+    <Fact>
+    Public Sub StomachEndoscopySavesReloadsRefusesAndConfirms()
+        Dim r = Reception.Enter("위내시경", "7001011234567", "20261105", {"D1:15", "D2:05", "D4:08"})
+        Questionnaire(r)
+        Using f = Open(r, "D1")
+            Assert.Same(f.TabPage위암, f.Tab암.SelectedTabPage)
+            Assert.True(f.TabPage대장암.PageEnabled AndAlso f.TabPage간암.PageEnabled AndAlso Not f.TabPage유방암.PageEnabled)
+            Dim p = Panel(Of Sub위암)(f.TabPage위암)
+            p.Tool검진일자내시경.YmdValue = "20261105"
+            Choose(p.Tool검진장소내시경.cmb, "2")
+            f.cmdSave.PerformClick()
+            Assert.Equal("10", Status(r, "es_wi_naesigyeong"))
+        End Using
+        Using f = Open(r, "D1")
+            Dim p = Panel(Of Sub위암)(f.TabPage위암)
+            Assert.Equal("20261105", p.Tool검진일자내시경.YmdValue)
+            Assert.Equal("2", p.Tool검진장소내시경.CmbValue)
+            Assert.Contains("상담료", Confirm(f))
+            Assert.Same(p.ToolFee.cmbvalue1, FocusOf(f))
+            Choose(p.ToolFee.cmbvalue1, "1")
+            Choose(p.ToolPanJeungGubun내시경.cmb1, "1")
+            PickDoctor(p.ToolDoctors내시경)
+            p.Tool판정일자내시경.YmdValue = "20261106"
+            PickDoctor(p.ToolPDoctors내시경)
+            Choose(p.Tool관찰소견내시경1.cmb, "1")
+            Assert.Contains("권고사항", Confirm(f))
+            Assert.Same(p.ToolAdvisory내시경.txtValue, FocusOf(f))
+            p.ToolAdvisory내시경.Value = "정기검진 권고"
+            Choose(p.Tool조직검사내시경.cmb, "2")
+            Assert.Contains("결과 확정", Confirm(f))
+            Assert.Equal("20", Status(r, "es_wi_naesigyeong"))
+            Assert.Equal("1", Db(Of String)("SELECT ci_wi_fee FROM exam_cancerinfo WHERE ci_eiauto = @ei", r))
+            Assert.NotEqual("", p.ToolClaim내시경.Tool총액.Value)
+        End Using
+    End Sub
+    ''' <summary>Job 36 (with 33, 41, 44): 대장 내시경 on D2 "17", the panel's own load and change handlers.</summary>
+    <Fact>
+    Public Sub ColonoscopySavesReloadsRefusesAndConfirms()
+        Dim r = Reception.Enter("대장내시경", "6502022345678", "20261105", {"D2:17"})
+        Questionnaire(r)
+        Using f = Open(r, "D2")
+            Assert.Same(f.TabPage대장암, f.Tab암.SelectedTabPage)
+            Dim p = Panel(Of Sub대장암)(f.TabPage대장암)
+            Assert.Equal(Sub대장암SelPage.내시경, p.SelPage)
+            Assert.False(p.Tab분변잠혈검사.Enabled)
+            p.Tool검진일자내시경.YmdValue = "20261105"
+            Choose(p.Tool장정결도내시경.cmb, "1")
+            p.Tool관찰소견1.CheckValue1 = "1"
+            f.cmdSave.PerformClick()
+            Assert.Equal("10", Status(r, "es_daegang_naesigyeong"))
+        End Using
+        Using f = Open(r, "D2")
+            Dim p = Panel(Of Sub대장암)(f.TabPage대장암)
+            Assert.Equal("20261105", p.Tool검진일자내시경.YmdValue)
+            Assert.Equal("1", p.Tool장정결도내시경.CmbValue)
+            Assert.Equal("1", p.Tool관찰소견1.CheckValue1)
+            Assert.Contains("상담료", Confirm(f))
+            Assert.Same(p.ToolFee.cmbvalue1, FocusOf(f))
+            Choose(p.ToolFee.cmbvalue1, "1")
+            Choose(p.Tool검진장소내시경.cmb, "2")
+            p.Tool판정일자내시경.YmdValue = "20261106"
+            PickDoctor(p.Tool검사의사내시경)
+            PickDoctor(p.Tool판정의사내시경)
+            Choose(p.Tool판정구분내시경.cmb1, "1")
+            Assert.Contains("진단의사", Confirm(f))
+            Assert.Same(p.Tool병리진단내시경.btnsearch, FocusOf(f))
+            PickDoctor(p.Tool병리진단내시경)
+            Choose(p.Tool조직검사내시경.cmb, "2")
+            Choose(p.Tool맹장삽입여부내시경.cmb, "1")
+            Choose(p.Tool관찰소견1.cmb, "2")
+            p.txt대장용종.Text = "1개"
+            Choose(p.Tool절제처치내시경.cmb, "1")
+            Choose(p.Tool전처치재료내시경.cmb, "1")
+            Choose(p.Sub대장암판정1.Tool판정.cmb, "1")
+            Choose(p.Sub대장암판정1.Tool포셉.cmb, "1")
+            p.ToolAdvisory내시경.Value = "추적검사 권고"
+            Assert.Contains("결과 확정", Confirm(f))
+            Assert.Equal("20", Status(r, "es_daegang_naesigyeong"))
+            Assert.Equal("1개", Db(Of String)("SELECT dj_polyp FROM exam_daejang WHERE dj_eiauto = @ei AND dj_gubun = '17'", r))
+            Assert.NotEqual("", p.ToolClaim내시경.Tool총액.Value)
+        End Using
+    End Sub
+    ''' <summary>Job 35 (with 33, 41, 44): 간암 상반기 on D4 "08".</summary>
+    <Fact>
+    Public Sub LiverFirstHalfSavesReloadsRefusesAndConfirms()
+        Dim r = Reception.Enter("간암", "6803031234567", "20261105", {"D4:08"})
+        Questionnaire(r)
+        Using f = Open(r, "D4")
+            Assert.Same(f.TabPage간암, f.Tab암.SelectedTabPage)
+            Dim p = Panel(Of Sub간암)(f.TabPage간암)
+            p.Tool검진일자상반기.YmdValue = "20261105"
+            Choose(p.Tool초음파상반기.cmb1, "1")
+            f.cmdSave.PerformClick()
+            Assert.Equal("10", Status(r, "es_gan_up"))
+        End Using
+        Using f = Open(r, "D4")
+            Dim p = Panel(Of Sub간암)(f.TabPage간암)
+            Assert.Equal("20261105", p.Tool검진일자상반기.YmdValue)
+            Assert.Equal("1", p.Tool초음파상반기.CmbValue1)
+            Assert.Contains("판정일자", Confirm(f))
+            Assert.Same(p.Tool판정일자상반기.Ymd, FocusOf(f))
+            p.Tool판정일자상반기.YmdValue = "20261106"
+            Choose(p.ToolFee.cmbvalue1, "1")
+            Choose(p.Tool검진장소상반기.cmb, "2")
+            PickDoctor(p.Tool검사의사상반기)
+            PickDoctor(p.Tool판정의사상반기)
+            Choose(p.Tool소견상반기1.cmb1, "1")
+            Choose(p.Tool소견상반기1.Tool일반.cmbvalue1, "1")
+            Choose(p.ToolPanJeungGubun상반기.cmb1, "1")
+            p.ToolAdvisory상반기.Value = "정기검진 권고"
+            Assert.Contains("결과 확정", Confirm(f))
+            Assert.Equal("20", Status(r, "es_gan_up"))
+            Assert.NotEqual("", p.ToolClaim간암상반기.Tool총액.Value)
+        End Using
+    End Sub
+    ''' <summary>Job 37 (with 33, 41, 44): 유방암 on D3, the lesion boxes of CancerROrL.</summary>
+    <Fact>
+    Public Sub BreastSavesReloadsRefusesAndConfirms()
+        Dim r = Reception.Enter("유방암", "7004042234567", "20261105", {"D3:06"})
+        Questionnaire(r)
+        Using f = Open(r, "D3")
+            Assert.Same(f.TabPage유방암, f.Tab암.SelectedTabPage)
+            Dim p = Panel(Of Sub유방암)(f.TabPage유방암)
+            p.Tool검진일자.YmdValue = "20261105"
+            Choose(p.Tool촬영부위.cmb, "2")
+            f.cmdSave.PerformClick()
+            Assert.Equal("10", Status(r, "es_yubang"))
+        End Using
+        Using f = Open(r, "D3")
+            Dim p = Panel(Of Sub유방암)(f.TabPage유방암)
+            Assert.Equal("20261105", p.Tool검진일자.YmdValue)
+            Assert.Equal("2", p.Tool촬영부위.CmbValue)
+            Assert.Contains("상담료", Confirm(f))
+            Assert.Same(p.ToolFee.cmbvalue1, FocusOf(f))
+            Choose(p.ToolFee.cmbvalue1, "1")
+            Choose(p.Tool검진장소.cmb, "2")
+            p.Tool판정일자.YmdValue = "20261106"
+            PickDoctor(p.Tool판독의사)
+            PickDoctor(p.Tool판정의사)
+            Choose(p.Tool판독소견1.cmb, "02")
+            Assert.Contains("병변위치1 오른쪽", Confirm(f))
+            Assert.Same(p.Tool판독소견1.cmb, FocusOf(f))
+            p.Tool병변위치R1.CheckValue1 = "1"
+            Choose(p.Tool검사방법.cmb, "1")
+            Choose(p.Tool유방실질분포량.cmb, "1")
+            Choose(p.Tool판정구분.cmb1, "1")
+            p.ToolAdvisory.Value = "정기검진 권고"
+            Assert.Contains("결과확정", Confirm(f))
+            Assert.Equal("20", Status(r, "es_yubang"))
+            Assert.Equal("1", Db(Of String)("SELECT yb_right1_1 FROM exam_yubang WHERE yb_eiauto = @ei", r))
+            Assert.NotEqual("", p.ToolClaim유방암.Tool총액.Value)
+        End Using
+    End Sub
+    ''' <summary>Job 38 (with 33, 41, 44): 자궁경부암 on D5, CancerWombTool.</summary>
+    <Fact>
+    Public Sub CervixSavesReloadsRefusesAndConfirms()
+        Dim r = Reception.Enter("자궁경부암", "7505052234567", "20261105", {"D5:07"})
+        Questionnaire(r)
+        Using f = Open(r, "D5")
+            Assert.Same(f.TabPage자궁경부암, f.Tab암.SelectedTabPage)
+            Dim p = Panel(Of Sub자궁경부암)(f.TabPage자궁경부암)
+            p.Tool검진일자.YmdValue = "20261105"
+            Choose(p.Tool자궁.Tool검체상태.cmb, "1")
+            f.cmdSave.PerformClick()
+            Assert.Equal("10", Status(r, "es_womb"))
+        End Using
+        Using f = Open(r, "D5")
+            Dim p = Panel(Of Sub자궁경부암)(f.TabPage자궁경부암)
+            Assert.Equal("20261105", p.Tool검진일자.YmdValue)
+            Assert.Equal("1", p.Tool자궁.Tool검체상태.CmbValue)
+            Assert.Contains("상담료", Confirm(f))
+            Assert.Same(p.ToolFee.cmbvalue1, FocusOf(f))
+            Choose(p.ToolFee.cmbvalue1, "1")
+            Choose(p.Tool검진장소.cmb, "2")
+            p.Tool판정일자.YmdValue = "20261106"
+            PickDoctor(p.Tool검체채취)
+            PickDoctor(p.Tool판정의사)
+            Assert.Contains("병리진단의사", Confirm(f))
+            Assert.Same(p.Tool병리진단.btnsearch, FocusOf(f))
+            PickDoctor(p.Tool병리진단)
+            Choose(p.Tool자궁.Tool자궁경부선상피세포.cmb, "1")
+            Choose(p.Tool자궁.Tool유형별진단.cmb1, "1")
+            Choose(p.Tool자궁.Tool추가소견.cmb1, "1")
+            Choose(p.Tool판정구분.cmb1, "1")
+            p.ToolAdvisory.Value = "정기검진 권고"
+            Assert.Contains("결과확정", Confirm(f))
+            Assert.Equal("20", Status(r, "es_womb"))
+            Assert.NotEqual("", p.ToolClaim자궁경부암.Tool총액.Value)
+        End Using
+    End Sub
+    ''' <summary>Job 39 (with 33, 41, 44): 폐암 low-dose CT on D7 "09", the new Sub폐암.</summary>
+    <Fact>
+    Public Sub LungSavesReloadsRefusesAndConfirms()
+        Dim r = Reception.Enter("폐암", "6006061234567", "20261105", {"D7:09"})
+        Questionnaire(r)
+        Using f = Open(r, "D7")
+            Assert.Same(f.TabPage폐암, f.Tab암.SelectedTabPage)
+            Dim p = Panel(Of Sub폐암)(f.TabPage폐암)
+            p.Tool검진일자.YmdValue = "20261105"
+            Choose(p.ToolPye1.Tool유무.cmb, "1")
+            f.cmdSave.PerformClick()
+            Assert.Equal("10", Status(r, "es_pye_ct"))
+        End Using
+        Using f = Open(r, "D7")
+            Dim p = Panel(Of Sub폐암)(f.TabPage폐암)
+            Assert.Equal("20261105", p.Tool검진일자.YmdValue)
+            Assert.Equal("1", p.ToolPye1.Tool유무.CmbValue)
+            Choose(p.ToolFee.cmbvalue1, "1")
+            Choose(p.Tool검진장소.cmb, "2")
+            p.Tool판정일자.YmdValue = "20261106"
+            PickDoctor(p.Tool판정의사)
+            PickDoctor(p.Tool판독의사)
+            Choose(p.Tool검사방법.cmb, "1")
+            Assert.Contains("선량", Confirm(f))
+            Assert.Same(p.txtCt, FocusOf(f))
+            p.txtCt.Text = "1.5"
+            Choose(p.Tool이전CT.cmb, "2")
+            Choose(p.ToolGido.Tool유무.cmb, "1")
+            Choose(p.ToolGido.Tool폐암시사소견.cmb1, "1")
+            Choose(p.ToolGido.Tool비활동성폐결핵.cmb, "1")
+            Choose(p.Tool판정구분.cmb, "1")
+            p.ToolAdvisory판정.Value = "정기검진 권고"
+            p.ToolAdvisory폐결절.Value = "이상 없음"
+            Assert.Contains("상담장소", Confirm(f))
+            Assert.Same(p.Tool상담장소.cmb, FocusOf(f))
+            p.Tab폐암.SelectedPage = p.Tab상담
+            Choose(p.Tool상담장소.cmb, "1")
+            p.Tool상담일자.YmdValue = "20261106"
+            PickDoctor(p.Tool상담의사)
+            p.ToolAdvisory상담.Value = "폐암 상담"
+            p.ToolAdvisory금연상담.Value = "금연 상담"
+            Choose(p.CancerSmokingCheckList1.Tool흡연여부.cmb, "1")
+            Assert.Contains("상담여부", Confirm(f))
+            Choose(p.CancerSmokingCheckList1.Tool상담여부.cmb, "2")
+            Assert.Contains("결과확정", Confirm(f))
+            Assert.Equal("20", Status(r, "es_pye_ct"))
+            Assert.NotEqual("", p.ToolClaim.Tool총액.Value)
+        End Using
+    End Sub
+    ''' <summary>Job 33: the tabs follow the orders and their sub-types (조영 "04", 잠혈 "05", 하반기 "11").</summary>
+    <Fact>
+    Public Sub OrdersEnableTheirTabsAndSubTypePages()
+        Dim r = Reception.Enter("탭", "5507071234567", "20261105", {"D1:04", "D2:05", "D6:11"})
+        Using f = Open(r, "D1")
+            Assert.Same(f.TabPage위암, f.Tab암.SelectedTabPage)
+            Assert.True(f.TabPage대장암.PageEnabled AndAlso f.TabPage간암.PageEnabled)
+            Assert.False(f.TabPage유방암.PageEnabled OrElse f.TabPage자궁경부암.PageEnabled OrElse f.TabPage폐암.PageEnabled)
+            Dim wi = Panel(Of Sub위암)(f.TabPage위암)
+            Assert.Equal(Sub위암SelPage.조영, wi.SelPage)
+            Assert.False(wi.Tab내시경검사.Enabled)
+            Dim dj = Panel(Of Sub대장암)(f.TabPage대장암)
+            Assert.Equal(Sub대장암SelPage.분변잠혈, dj.SelPage)
+            Assert.False(dj.Tab대장내시경검사.Enabled)
+            Dim gan = Panel(Of Sub간암)(f.TabPage간암)
+            Assert.Equal(Sub간암SelPage.하반기, gan.SelPage)
+            Assert.False(gan.Tab간암상반기.Enabled)
+        End Using
+    End Sub
+    ''' <summary>Job 44: fee table amounts, the 진찰료 (D 1-2 only on a day not in gh) and the split by payment ratio, as CancerClaim shows them.</summary>
+    <Fact>
+    Public Sub CostSplitsByPaymentRatioAndDay()
+        Exec("exam", "INSERT INTO exam_healthclaim (hc_ymd, hc_gubun, hc_code, hc_kumak) VALUES ('20991231', 'D', '1-1', 10000), ('20991231', 'D', '1-2', 2000), ('20991231', 'D1', '2', 50000)")
+        Try
+            Dim a = Reception.Enter("비용가", "6101011234567", "20261105", {"D1:15"})
+            Exec("exam", "UPDATE exam_gumjin SET eg_sba_rat_cd = '10%' WHERE eg_eiauto = @ei", New With {.ei = a.EiAuto})
+            Dim b = Reception.Enter("비용나", "6202021234567", "20261107", {"D1:15"})
+            Exec("exam", "UPDATE exam_gumjin SET eg_sba_rat_cd = '무료' WHERE eg_eiauto = @ei", New With {.ei = b.EiAuto})
+            Exec("exam", "UPDATE exam_injuk SET ei_health_center_kiho = '31000' WHERE ei_auto = @ei", New With {.ei = b.EiAuto})
+            Exec(cspModCommon.WSREC.DBDir, "INSERT INTO gh (gh_ymd) VALUES ('20261107')")
+            For Each x In {(a, "62000", "45000", "0", "5000"), (b, "60000", "45000", "5000", "0")}
+                Using f = Open(x.Item1, "D1")
+                    Dim p = Panel(Of Sub위암)(f.TabPage위암)
+                    p.Tool검진일자내시경.YmdValue = x.Item1.Ymd
+                    Choose(p.ToolFee.cmbvalue1, "1")
+                    f.cmdSave.PerformClick()
+                    With p.ToolClaim내시경
+                        Assert.Equal({x.Item2, x.Item3, x.Item4, x.Item5}, { .Tool총액.Value, .Tool청구액.Value, .Tool보건소.Value, .Tool본인.Value})
+                    End With
+                End Using
+            Next
+        Finally
+            Exec("exam", "DELETE FROM exam_healthclaim WHERE hc_ymd = '20991231'")
+        End Try
+    End Sub
+
+    ''' <summary>Job 41: 결과확정 needs the cancer questionnaire; the status gate refuses a downloaded exam (40) and asks before a confirmed one (20) goes back to 10.</summary>
+    <Fact>
+    Public Sub ConfirmNeedsQuestionnaireAndSaveRespectsTheStatusGate()
+        Dim r = Reception.Enter("상태", "6304041234567", "20261105", {"D4:08"})
+        Using f = Open(r, "D4")
+            Assert.Contains("작성된 문진표가 없습니다", Confirm(f))
+            Assert.Same(f.TabPage암문진표, f.Tab암.SelectedTabPage)
+            f.Tab암.SelectedTabPage = f.TabPage간암
+            f.cmdSave.PerformClick()
+            Exec("exam", "UPDATE exam_status SET es_gan_up = '40' WHERE es_eiauto = @ei", New With {.ei = r.EiAuto})
+            TakeMessages()
+            f.cmdSave.PerformClick()
+            Assert.Contains("파일 다운로드", String.Join("|", TakeMessages()))
+            Assert.Equal("40", Status(r, "es_gan_up"))
+            Exec("exam", "UPDATE exam_status SET es_gan_up = '20' WHERE es_eiauto = @ei", New With {.ei = r.EiAuto})
+            f.cmdSave.PerformClick()
+            Assert.Contains("이미 결과확인", String.Join("|", TakeMessages()))
+            Assert.Equal("10", Status(r, "es_gan_up"))
+        End Using
+    End Sub
+
+    ''' <summary>Job 41: among the cancer exams of one day exactly one charges the 상담료 (fee "1").</summary>
+    <Fact>
+    Public Sub SameDayConsultationFeeIsChargedOnce()
+        Dim r = Reception.Enter("상담료", "6405051234567", "20261105", {"D1:15", "D4:08"})
+        Questionnaire(r)
+        Using f = Open(r, "D4")
+            Dim gan = Panel(Of Sub간암)(f.TabPage간암)
+            gan.Tool검진일자상반기.YmdValue = "20261105"
+            Choose(gan.ToolFee.cmbvalue1, "1")
+            f.cmdSave.PerformClick()
+            f.Tab암.SelectedTabPage = f.TabPage위암
+            Dim wi = Panel(Of Sub위암)(f.TabPage위암)
+            wi.Tool검진일자내시경.YmdValue = "20261105"
+            Choose(wi.ToolFee.cmbvalue1, "1")
+            f.cmdSave.PerformClick()
+            Assert.Contains("중복", Confirm(f))
+            Assert.Same(wi.ToolFee.cmbvalue1, FocusOf(f))
+            Choose(wi.ToolFee.cmbvalue1, "0")
+            Assert.DoesNotContain("중복", Confirm(f))
+            Choose(gan.ToolFee.cmbvalue1, "0")
+            Assert.Contains("중복", Confirm(f))
+        End Using
+    End Sub
+    ''' <summary>Job 36: with both colorectal orders each tab saves and reloads its own record (잠혈 "05" beside 내시경 "17").</summary>
+    <Fact>
+    Public Sub ColorectalTabsKeepTheirOwnRecords()
+        Dim r = Reception.Enter("대장둘", "6606061234567", "20261105", {"D2:05", "D2:17"})
+        Using f = Open(r, "D2")
+            Dim p = Panel(Of Sub대장암)(f.TabPage대장암)
+            p.Tool검진일자내시경.YmdValue = "20261106"
+            f.cmdSave.PerformClick()
+            p.Tab대장암.SelectedPage = p.Tab분변잠혈검사
+            p.Tool검진일자잠혈.YmdValue = "20261105"
+            Choose(p.Tool검사방법잠혈.cmbvalue1, "1")
+            f.cmdSave.PerformClick()
+            Assert.Equal("10", Status(r, "es_daegang_Bunbyeon"))
+        End Using
+        Using f = Open(r, "D2")
+            Dim p = Panel(Of Sub대장암)(f.TabPage대장암)
+            Assert.Equal("20261105", p.Tool검진일자잠혈.YmdValue)
+            Assert.Equal("1", p.Tool검사방법잠혈.CmbValue)
+            Assert.Equal("20261106", p.Tool검진일자내시경.YmdValue)
+        End Using
+    End Sub
+    ''' <summary>Job 34: 위장조영 on D1 "04" is its own page, record ("04") and status.</summary>
+    <Fact>
+    Public Sub StomachContrastRefusesAndConfirms()
+        Dim r = Reception.Enter("위조영", "5808081234567", "20261105", {"D1:04"})
+        Questionnaire(r)
+        Using f = Open(r, "D1")
+            Dim p = Panel(Of Sub위암)(f.TabPage위암)
+            Choose(p.ToolFee.cmbvalue1, "1")
+            p.Tool검진일자조영.YmdValue = "20261105"
+            Choose(p.Tool검진장소조영.cmb, "2")
+            Choose(p.ToolPanjeungGubun조영.cmb1, "1")
+            PickDoctor(p.ToolDoctors조영)
+            p.Tool판정일자조영.YmdValue = "20261106"
+            PickDoctor(p.ToolPDoctors조영)
+            Choose(p.Tool조영제.cmb, "1")
+            Choose(p.Tool검사방법조영.cmb, "1")
+            Assert.Contains("판독의뢰", Confirm(f))
+            Assert.Same(p.Tool판독의뢰여부조영.cmb, FocusOf(f))
+            Choose(p.Tool판독의뢰여부조영.cmb, "1")
+            Choose(p.Tool관찰소견조영1.cmb, "1")
+            p.ToolAdvisory조영.Value = "정기검진 권고"
+            Assert.Contains("결과 확정", Confirm(f))
+            Assert.Equal("20", Status(r, "es_wi_joyeong"))
+            Assert.Equal("0", Status(r, "es_wi_naesigyeong"))
+            Assert.Equal("20261105", Db(Of String)("SELECT wi_ymd FROM exam_wi WHERE wi_eiauto = @ei AND wi_gubun = '04'", r))
+        End Using
+    End Sub
+End Class
