@@ -174,7 +174,16 @@ Namespace DevExpress.XtraBars.Navigation
         Implements INavigationPageBase
         Public ReadOnly Property Appearance As AppearanceObject
         Public ReadOnly Property LookAndFeel As New DevExpress.LookAndFeel.UserLookAndFeel
+        Private _caption As String
+        ''' <summary>A page the designer gives no caption is captioned with its name.</summary>
         Public Property Caption As String Implements INavigationPageBase.Caption
+            Get
+                Return If(_caption, Name)
+            End Get
+            Set(value As String)
+                _caption = value
+            End Set
+        End Property
         Public Sub New()
             Appearance = New AppearanceObject(Me)
         End Sub

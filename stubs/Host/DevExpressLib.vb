@@ -127,12 +127,12 @@ Namespace DevExpressLib.ComboBoxEditL
                     Return
                 End If
             Next
-            cmb.SelectedIndex = -1
+            cmb.EditValue = Nothing
         End Sub
-        ''' <summary>The value of the selected entry, or "" when none is selected.</summary>
+        ''' <summary>The value of the entry held as the editor's value, or "" when none.</summary>
         <Extension>
         Public Function GetValue(cmb As ComboBoxEdit) As String
-            Dim item = TryCast(cmb.SelectedItem, ComboItem)
+            Dim item = TryCast(cmb.EditValue, ComboItem)
             Return If(item Is Nothing, "", item.Value)
         End Function
     End Module
@@ -146,8 +146,9 @@ Namespace DevExpressLib.ComboBoxEditL
         Public Sub AddItem(value As String, text As String, Optional data As Object = Nothing)
             Extensions.AddItem(Me, value, text, data)
         End Sub
+        ''' <summary>The entry held as the editor's value (kept when the list is rebuilt); an empty entry when none.</summary>
         Public Function GetItem() As ComboItem
-            Return TryCast(SelectedItem, ComboItem)
+            Return If(TryCast(EditValue, ComboItem), New ComboItem)
         End Function
         Public Function GetValue() As String
             Return Extensions.GetValue(Me)

@@ -1,0 +1,104 @@
+Imports System.Reflection
+Imports cspModComSpread.modComSpread
+
+''' <summary>The program's main form as a user reaches it: built and shown, the examinee opened from the list.</summary>
+Friend Module MainScreen
+    Public Function Open(r As Reception.Entered, Optional yuhyung As String = "A0") As tallaLia.frmMain
+        ' The hospital's reservation hours (labbase 'U'), which the main window's reservation page reads.
+        Exec(cspModCommon.WSREC.DBDir, "REPLACE INTO labbase (lb_index, lb_code, lb_subcode, lb_myung) VALUES ('U', '01', '0900', '일반'), ('U', '01', '1800', '일반')")
+        Dim f = New tallaLia.clsStartMain().InitializeMainForm(Nothing)
+        f.Show()
+        Application.DoEvents()
+        Dim s = f.ExaMineeSearch1
+        s.dateSymd.EditValue = Date.ParseExact(r.Ymd, "yyyyMMdd", Nothing)
+        s.dateEymd.EditValue = s.dateSymd.EditValue
+        s.ListLoadExaminee()
+        Dim row = Enumerable.Range(0, s.SvActive.RowCount).First(Function(i) CType(CellX(s.SvActive, i, "AUTO").Tag, tallaLia.Models.CombinedSearchKind).Injuk.Auto = r.EiAuto AndAlso
+                                                                      CType(CellX(s.SvActive, i, "검진구분").Tag, tallaLia.Models.ExamGumJinModel)?.Yuhyung = yuhyung)
+        GetType(tallaLia.ExaMineeSearch).GetMethod("SprChkUp_CellDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).
+            Invoke(s, {s.sprChkUp, New FarPoint.Win.Spread.CellClickEventArgs(row, 0, 1, 1, MouseButtons.Left, False, False)})
+        Application.DoEvents()
+        TakeMessages()
+        Return f
+    End Function
+
+    ''' <summary>The examinee's general questionnaire page, answered as a non-drinker who exercises; smoker: a current smoker.</summary>
+    Public Function FillGeneral(f As tallaLia.frmMain, Optional smoker As Boolean = False) As tallaLia.User문진표
+        Dim q = f.TabPage일반문진표.Controls.OfType(Of tallaLia.User문진표)().First()
+        q.Sub질환력1.ToolItems3.CmbValue = "1"
+        With q.Sub흡연및전자담배관련문항1
+            .ToolItems4.CmbValue = If(smoker, "2", "1")
+            If smoker Then
+                .ToolItems4_1.CmbValue = "1"
+                .ToolTextYmd4_1.txtTime.Text = "10"
+                .ToolTextYmd4_1.txtMinute.Text = "20"
+            End If
+            .ToolItems5.CmbValue = "1"
+            .ToolItems6.CmbValue = "1"
+        End With
+        q.Sub음주관련문항1.cmb7.SetValue("4")
+        With q.Sub신체활동관련문항1
+            .ToolTextYmd8_1.txtDay.Text = "3"
+            .ToolTextYmd8_2.txtTime.Text = "1"
+            .ToolTextYmd9_1.txtDay.Text = "2"
+            .ToolTextYmd9_2.txtMinute.Text = "30"
+            .ToolTextYmd10.txtDay.Text = "1"
+        End With
+        Return q
+    End Function
+End Module
+
+''' <summary>Jobs 21–24: the general and cancer questionnaires and the web questionnaire import.</summary>
+<Collection("db")>
+Public Class QuestionnaireTests
+    Private Shared Function Db(Of T)(sql As String, r As Reception.Entered) As T
+        Return Scalar(Of T)("exam", sql, New With {.ei = r.EiAuto})
+    End Function
+
+    ''' <summary>Job 21: 저장 on 문진표(일반) writes exam_genquestionnaire and es_gen_qn, and 불러오기 reloads it.</summary>
+    <Fact>
+    Public Sub GeneralQuestionnaireSavesAndReloads()
+        Dim r = Reception.Enter("일반문진", "8001011234567", "20261110", {"A0"})
+        Using f = MainScreen.Open(r)
+            Assert.Same(f.TabPage일반문진표, f.Tab일반.SelectedTabPage)
+            Dim q = MainScreen.FillGeneral(f, smoker:=True)
+            f.cmdSave.PerformClick()
+            Assert.Contains("문진표[일반]가 저장되었습니다..!!", TakeMessages())
+            Assert.Equal("2|1|10|4|3", Db(Of String)("SELECT CONCAT_WS('|', gq_smoking4, gq_smoking4_1, gq_smoking_total4_1, gq_alcohol_jugi, gq_exday8_1) FROM exam_genquestionnaire WHERE gq_eiauto = @ei", r))
+            Assert.True(Db(Of Boolean)("SELECT es_gen_qn FROM exam_status WHERE es_eiauto = @ei", r))
+            q.Clear()
+            f.btnLoad.PerformClick()
+            Assert.Equal("2", q.Sub흡연및전자담배관련문항1.ToolItems4.CmbValue)
+            Assert.Equal("3", q.Sub신체활동관련문항1.ToolTextYmd8_1.txtDay.Text)
+        End Using
+    End Sub
+
+    ''' <summary>Job 21's validation: each section refuses a missing answer with its message and nothing is written;
+    ''' the elderly section is asked only of a 노인신체기능대상.</summary>
+    <Fact>
+    Public Sub GeneralQuestionnaireRefusesMissingAnswers()
+        Dim r = Reception.Enter("문진누락", "8102021234567", "20261110", {"A0"})
+        Using f = MainScreen.Open(r)
+            Dim q = MainScreen.FillGeneral(f)
+            q.Sub흡연및전자담배관련문항1.ToolItems4.CmbValue = "2"
+            f.cmdSave.PerformClick()
+            Assert.Equal({"문진표(일반) 흡연 관련 문항 4-1 번을 확인해주세요..! "}, TakeMessages())
+            q.Sub흡연및전자담배관련문항1.ToolItems4.CmbValue = "1"
+            q.Sub음주관련문항1.cmb7.SetValue("1")
+            f.cmdSave.PerformClick()
+            Assert.Equal({"문진표(일반) 음주 관련 문항 7 번 [횟수]를 확인해주세요..! "}, TakeMessages())
+            q.Sub음주관련문항1.cmb7.SetValue("4")
+            q.Sub신체활동관련문항1.ToolTextYmd10.txtDay.Text = ""
+            f.cmdSave.PerformClick()
+            Assert.Equal({"문진표(일반) 신체활동(운동) 10 [일]수를 확인해주세요..! "}, TakeMessages())
+            Assert.Equal(0L, Db(Of Long)("SELECT COUNT(*) FROM exam_genquestionnaire WHERE gq_eiauto = @ei", r))
+            Assert.False(q.Sub노인기능평가관련문항1.ToolItems1.CmbEnabled)
+        End Using
+        Dim old = Reception.Enter("노인문진", "5001011234567", "20261110", {"A0", "ZZ"}, flags:="0000001")
+        Using f = MainScreen.Open(old)
+            MainScreen.FillGeneral(f)
+            f.cmdSave.PerformClick()
+            Assert.Equal({"문진표(일반) 노인기능평가 관련 문항 1 항목을 확인해주세요..! "}, TakeMessages())
+        End Using
+    End Sub
+End Class
