@@ -101,4 +101,60 @@ Public Class QuestionnaireTests
             Assert.Equal({"문진표(일반) 노인기능평가 관련 문항 1 항목을 확인해주세요..! "}, TakeMessages())
         End Using
     End Sub
+    ''' <summary>The 문진표(암) page of the examinee, every question a man is asked answered "1".</summary>
+    Private Shared Function FillCancer(f As tallaLia.frmMain) As tallaLia.User암검진문진표
+        f.Tab암.SelectedTabPage = f.TabPage암문진표
+        Dim q = f.TabPage암문진표.Controls.OfType(Of tallaLia.User암검진문진표)().First()
+        q.CancerTools1.CmbValue1 = "2"
+        q.CancerTools2.CmbValue1 = "1"
+        For Each t In {q.CancerQuestion3.CancerTools1, q.CancerQuestion3.CancerTools2, q.CancerQuestion3.CancerTools3, q.CancerQuestion3.CancerTools4,
+                       q.CancerQuestion3.CancerTools5, q.CancerQuestion3.CancerTools6, q.CancerQuestion3.CancerTools7}
+            t.CmbValue1 = "1"
+        Next
+        For Each t In {q.ToolItems4_1, q.ToolItems4_2, q.ToolItems4_4, q.ToolItems4_5, q.ToolItems4_7, q.ToolItems4_8}
+            t.CmbValue = "1"
+        Next
+        For Each t In {q.CancerCheckTools5, q.CancerCheckTools6, q.CancerCheckTools7, q.CancerCheckTools8}
+            t.CmbValue = "1"
+        Next
+        Return q
+    End Function
+
+    ''' <summary>Jobs 22 and 23: 저장 on 문진표(암) writes exam_cancerquestionnaire and es_cancer_qn; 불러오기 reloads it.</summary>
+    <Fact>
+    Public Sub CancerQuestionnaireSavesAndReloads()
+        Dim r = Reception.Enter("암문진", "7001011234567", "20261110", {"D1:15"})
+        Using f = MainScreen.Open(r, "D1")
+            Dim q = FillCancer(f)
+            q.CancerQuestion3.CancerTools1.CmbValue1 = "2"
+            f.cmdSave.PerformClick()
+            Assert.Equal({"[암]문진표 [과거병력 위암본인]을 확인해주세요."}, TakeMessages())
+            q.CancerQuestion3.CancerTools1.CmbValue1 = "1"
+            f.cmdSave.PerformClick()
+            Assert.Equal({"문진표[암]이 저장되었습니다..!!"}, TakeMessages())
+            Assert.Equal("2|1", Db(Of String)("SELECT CONCAT_WS('|', cq_1_sel, cq_2_sel) FROM exam_cancerquestionnaire WHERE cq_eiauto = @ei", r))
+            Assert.True(Db(Of Boolean)("SELECT es_cancer_qn FROM exam_status WHERE es_eiauto = @ei", r))
+            q.Clear()
+            f.btnLoad.PerformClick()
+            Assert.Equal("2", q.CancerTools1.CmbValue1)
+            Assert.Equal("1", q.CancerCheckTools8.CmbValue)
+        End Using
+    End Sub
+
+    ''' <summary>Job 22's rule: the women's items are disabled and not asked for a man, and asked for a woman.</summary>
+    <Fact>
+    Public Sub CancerQuestionnaireAsksWomenOnlyOfWomen()
+        Dim r = Reception.Enter("암문진여", "7202022234567", "20261110", {"D1:15"})
+        Using f = MainScreen.Open(r, "D1")
+            Dim q = FillCancer(f)
+            Assert.True(q.ToolItems4_3.AllEnabled AndAlso q.CancerTools9.AllEnabled)
+            f.cmdSave.PerformClick()
+            Assert.Equal({"[암]문진표 [유방암 유방촬영]을 확인해주세요."}, TakeMessages())
+        End Using
+        Dim m = Reception.Enter("암문진남", "7303031234567", "20261110", {"D1:15"})
+        Using f = MainScreen.Open(m, "D1")
+            Dim q = FillCancer(f)
+            Assert.False(q.ToolItems4_3.AllEnabled OrElse q.CancerTools9.AllEnabled)
+        End Using
+    End Sub
 End Class
