@@ -157,4 +157,107 @@ Public Class QuestionnaireTests
             Assert.False(q.ToolItems4_3.AllEnabled OrElse q.CancerTools9.AllEnabled)
         End Using
     End Sub
+    ''' <summary>The insurer's stand-in (stubs/NhisApi) for this class, its data folder and the host's settings that match it.</summary>
+    Private Class WebStandIn
+        Public Const Key As String = "svc-key-q", HccNo As String = "11100077", Id As String = "portal-q", Pw As String = "pw-q", Subject As String = "cn=q,ou=hospital", CertPw As String = "cert-q"
+        Public Shared Url, Data As String
+        Private Shared _proc As Process
+        Private Shared psi As ProcessStartInfo
+        Private Shared _before As String
+
+        Public Shared Sub [Stop]()
+            _proc.Kill()
+            _proc.WaitForExit()
+            Environment.SetEnvironmentVariable("TALLALIA_NHIS_URL", _before)
+        End Sub
+
+        Public Shared Sub Start()
+            For Each s In {("검진실", "검진API인증키1", Key), ("소속", "1", HccNo), ("검진실", "포털아이디", Id), ("검진실", "포털비밀번호", Pw), ("접수실", "certCode", Subject), ("접수실", "certPwd", CertPw)}
+                Exec(cspModCommon.WSREC.DBDir, "REPLACE INTO baselist (bl_gubun, bl_code, bl_myung) VALUES (@a, @b, @c)", New With {.a = s.Item1, .b = s.Item2, .c = s.Item3})
+            Next
+            If psi Is Nothing Then
+                Data = IO.Path.Combine(IO.Path.GetTempPath(), "nhisapi-q-" & Process.GetCurrentProcess().Id)
+                IO.Directory.CreateDirectory(Data)
+                Dim port = New Random().Next(20000, 30000)
+                Url = $"http://127.0.0.1:{port}"
+                Dim exe = IO.Path.GetFullPath(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "../../../../../stubs/NhisApi/bin/Debug/net48/NhisApi.exe"))
+                psi = New ProcessStartInfo("mono", $"""{exe}""") With {.UseShellExecute = False, .RedirectStandardOutput = True}
+                For Each kv In {("PORT", CStr(port)), ("DATA", Data), ("SVC_KEY", Key), ("HCC_NO", HccNo), ("PORTAL_ID", Id), ("PORTAL_PW", Pw), ("CERT_SUBJECT", Subject), ("CERT_PW", CertPw)}
+                    psi.EnvironmentVariables("NHISAPI_" & kv.Item1) = kv.Item2
+                Next
+            End If
+            _before = Environment.GetEnvironmentVariable("TALLALIA_NHIS_URL")
+            Environment.SetEnvironmentVariable("TALLALIA_NHIS_URL", Url)
+            _proc = Process.Start(psi)
+            _proc.BeginOutputReadLine()
+            ' The portal session, opened by the sign-in page's two steps.
+            Dim token = Post("/nxui/login.do", $"id={Id}&password={Pw}")
+            Post("/nxui/cert.do", $"token={token}&subject={Uri.EscapeDataString(Subject)}&password={CertPw}")
+        End Sub
+
+        Public Shared Function Post(path As String, body As String) As String
+            For i = 1 To 50
+                Try
+                    Using c As New Net.Http.HttpClient
+                        Return c.PostAsync(Url & path, New Net.Http.StringContent(body, Text.Encoding.UTF8, "application/x-www-form-urlencoded")).Result.Content.ReadAsStringAsync().Result
+                    End Using
+                Catch ex As AggregateException
+                    Threading.Thread.Sleep(100)
+                End Try
+            Next
+            Throw New TimeoutException(Url)
+        End Function
+    End Class
+
+    ''' <summary>Web문진표 불러오기 on the page's questionnaire tab, the password typed in the dialog and 불러오기 pressed.</summary>
+    Private Shared Function WebLoad(f As tallaLia.frmMain, pwd As String) As List(Of String)
+        Dim t As New Timer With {.Interval = 100}
+        Dim typed = False
+        AddHandler t.Tick, Sub()
+                               Dim dlg = Application.OpenForms.OfType(Of tallaLia.frmQuestionnaireLoad)().FirstOrDefault()
+                               If dlg Is Nothing OrElse Not dlg.btnLoad.Enabled Then Return
+                               If typed Then dlg.Close() : Return
+                               dlg.txtPwd.Text = pwd
+                               typed = True
+                               dlg.btnLoad.PerformClick()
+                           End Sub
+        t.Start()
+        GetType(DevExpress.XtraBars.BarItem).GetMethod("PerformClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f.btnWebLoad, Nothing)
+        t.Dispose()
+        Return TakeMessages()
+    End Function
+
+    ''' <summary>Job 24: the web answers the insurer holds come into the page (codes converted, a blank code taken from
+    ''' the value) and are saved only with 저장; a wrong password shows the API's error.</summary>
+    <Fact>
+    Public Sub WebQuestionnaireImportsTheInsurersAnswers()
+        WebStandIn.Start()
+        Try
+            WebImport()
+        Finally
+            WebStandIn.Stop()
+        End Try
+    End Sub
+
+    Private Shared Sub WebImport()
+        Dim r = Reception.Enter("웹문진", "7505051234567", "20261110", {"A0"})
+        Dim folder = IO.Path.Combine(WebStandIn.Data, r.Jumin)
+        IO.Directory.CreateDirectory(folder)
+        IO.File.WriteAllText(IO.Path.Combine(folder, "password.txt"), "4321")
+        IO.File.WriteAllLines(IO.Path.Combine(folder, "munjin.tsv"), {
+            "MELQ_CD" & vbTab & "MELQI_ANS_CODE" & vbTab & "MELT_STND_ANS_VAL",
+            "A9002002" & vbTab & "2" & vbTab & "",
+            "A9002003" & vbTab & "1" & vbTab & "",
+            "A9002004" & vbTab & "" & vbTab & "12",
+            "A9003004" & vbTab & "4" & vbTab & ""})
+        Using f = MainScreen.Open(r)
+            Dim q = MainScreen.FillGeneral(f)
+            Assert.Contains("Web 문진표를 불러왔습니다. 확인 후 저장해주세요..!", WebLoad(f, "4321"))
+            With q.Sub흡연및전자담배관련문항1
+                Assert.Equal("2|1|12", .ToolItems4.CmbValue & "|" & .ToolItems4_1.CmbValue & "|" & .ToolTextYmd4_1.txtTime.Text)
+            End With
+            Assert.Equal(0L, Db(Of Long)("SELECT COUNT(*) FROM exam_genquestionnaire WHERE gq_eiauto = @ei", r))
+            Assert.Equal({"문진 비밀번호가 일치하지 않습니다.", "Web 문진표를 불러오지 못했습니다. 비밀번호와 제출 여부를 확인해주세요..!"}, WebLoad(f, "0000"))
+        End Using
+    End Sub
 End Class
