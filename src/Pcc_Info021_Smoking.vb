@@ -112,7 +112,7 @@ Public Class Sub생활습관흡연
         Dim Rx = ExamRxLifeStyleRepository.FindByEiAuto(smoking.Eiauto)
         ' With no prescription record yet, a new one is created here but written only if the user
         ' accepts the update below.
-        If Rx Is Nothing Then Rx = New ExamRxLifeStyleModel
+        If Rx Is Nothing Then Rx = New ExamRxLifeStyleModel With {.Eiauto = smoking.Eiauto}
         If smoking.Nicdep <> Rx.SkNicotineDependence AndAlso
             Msg("생활습관(흠연) 니코틴 의존도가 변경 되었습니다. 흡연 처방전 [니코틴 의존도]를 수정 하시겠습니까..?", MessageBoxButtons.YesNo, 1, "") = DialogResult.Yes Then
             Rx.SkNicotineDependence = smoking.Nicdep
