@@ -53,4 +53,41 @@ Public Class LifestyleTests
             Assert.Equal(0L, Db(Of Long)("SELECT (SELECT COUNT(*) FROM exam_smoking WHERE sk_eiauto = @ei) + (SELECT COUNT(*) FROM exam_alcohol WHERE ac_eiauto = @ei)", r))
         End Using
     End Sub
+    ''' <summary>Every answer list of a panel set to its entry "2" (the "no" or second choice) and every box given 1, as the user enters them.</summary>
+    Private Shared Sub AnswerAll(c As Control)
+        For Each x As Control In c.Controls
+            If TypeOf x Is tallaLia.ToolItems Then
+                DirectCast(x, tallaLia.ToolItems).CmbValue = "2"
+            ElseIf x.GetType() Is GetType(DevExpress.XtraEditors.TextEdit) OrElse TypeOf x Is DevExpressLib.TextEditL.TextEditCst Then
+                x.Text = "1"
+            Else
+                AnswerAll(x)
+            End If
+        Next
+    End Sub
+
+    ''' <summary>Jobs 28–30: 저장 on 운동, 영양 and 비만 writes each table and its lifestyle status; and job 31: leaving a
+    ''' changed sub-tab asks to save it first.</summary>
+    <Fact>
+    Public Sub ExerciseNutritionAndObesitySave()
+        Dim r = Reception.Enter("생활운동", "7808081234567", "20261111", {"A0", "ZZ"}, flags:="000001")
+        Using f = OpenLifestyle(r, smoker:=False)
+            For Each c In {(f.TabPage운동, "운동", "exam_exercise", "ex", "es_ls_exercise"), (f.TabPage영양, "영양", "exam_nutrition", "nu", "es_ls_nutrition"),
+                           (f.TabPage비만, "비만", "exam_overweight", "ow", "es_ls_overweight")}
+                f.TabSub생활습관.SelectedTabPage = c.Item1
+                TakeMessages()
+                AnswerAll(c.Item1.Controls(0))
+                f.cmdSave.PerformClick()
+                Assert.Contains($"생활습관[{c.Item2}]이 저장되었습니다..!!", TakeMessages())
+                Assert.Equal(1L, Db(Of Long)($"SELECT COUNT(*) FROM {c.Item3} WHERE {c.Item4}_eiauto = @ei", r))
+                Assert.Equal(c.Item2 & "1", c.Item2 & Db(Of String)($"SELECT {c.Item5} FROM exam_status WHERE es_eiauto = @ei", r))
+            Next
+            ' Job 31: a change on 비만 left unsaved is saved on leaving the tab (the host answers Yes).
+            Dim p = f.TabPage비만.Controls.OfType(Of tallaLia.Sub생활습관비만)().First()
+            p.ToolItems1.CmbValue = "1"
+            f.TabSub생활습관.SelectedTabPage = f.TabPage운동
+            Assert.NotEmpty(TakeMessages())
+            Assert.Equal("1", Db(Of String)("SELECT ow_1 FROM exam_overweight WHERE ow_eiauto = @ei", r))
+        End Using
+    End Sub
 End Class
