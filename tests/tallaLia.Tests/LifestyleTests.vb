@@ -90,4 +90,24 @@ Public Class LifestyleTests
             Assert.Equal("1", Db(Of String)("SELECT ow_1 FROM exam_overweight WHERE ow_eiauto = @ei", r))
         End Using
     End Sub
+    ''' <summary>Job 32: 저장 on 생활습관 처방전 refuses a prescription with no part written, and saves the parts written
+    ''' into exam_rxlifestyle with the ZZ progress.</summary>
+    <Fact>
+    Public Sub PrescriptionNeedsOnePartAndSavesIt()
+        Dim r = Reception.Enter("생활처방", "7909091234567", "20261111", {"A0", "ZZ"}, flags:="000001")
+        Using f = OpenLifestyle(r, smoker:=False)
+            f.Tab일반.SelectedTabPage = f.TabPage생활습관처방전
+            Dim rx = f.TabPage생활습관처방전.Controls.OfType(Of tallaLia.Sub생활습관처방전)().First()
+            TakeMessages()
+            f.cmdSave.PerformClick()
+            Assert.Equal({"작성된 처방전이 최소 1개 이상이여야 합니다..!"}, TakeMessages())
+            Assert.Equal(0L, Db(Of Long)("SELECT COUNT(*) FROM exam_rxlifestyle WHERE rx_eiauto = @ei", r))
+            rx.Sub운동처방전1.chkStatus.Checked = True
+            rx.Sub운동처방전1.ToolLevel.CmbValue = "2"
+            f.cmdSave.PerformClick()
+            Assert.Contains("생활습관[처방전]이  저장되었습니다..!!", TakeMessages())
+            Assert.Equal("1|2|0", Db(Of String)("SELECT CONCAT_WS('|', rx_ex_status, rx_ex_1, rx_sk_status) FROM exam_rxlifestyle WHERE rx_eiauto = @ei", r))
+            Assert.Equal(10, Db(Of Integer)("SELECT es_ls_pr FROM exam_status WHERE es_eiauto = @ei", r))
+        End Using
+    End Sub
 End Class
