@@ -6,9 +6,9 @@ Public Class LifestyleTests
     End Function
 
     ''' <summary>A 생활습관평가대상 opened with its general questionnaire saved, on the 생활습관 tab.</summary>
-    Private Shared Function OpenLifestyle(r As Reception.Entered, smoker As Boolean) As tallaLia.frmMain
+    Private Shared Function OpenLifestyle(r As Reception.Entered, smoker As Boolean, Optional drinker As Boolean = False) As tallaLia.frmMain
         Dim f = MainScreen.Open(r)
-        MainScreen.FillGeneral(f, smoker)
+        MainScreen.FillGeneral(f, smoker, drinker)
         f.cmdSave.PerformClick()
         Assert.Contains("문진표[일반]가 저장되었습니다..!!", TakeMessages())
         f.Tab일반.SelectedTabPage = f.TabPage생활습관
@@ -66,13 +66,13 @@ Public Class LifestyleTests
         Next
     End Sub
 
-    ''' <summary>Jobs 28–30: 저장 on 운동, 영양 and 비만 writes each table and its lifestyle status; and job 31: leaving a
+    ''' <summary>Jobs 27–30: 저장 on 음주 (a drinker's), 운동, 영양 and 비만 writes each table and its lifestyle status; and job 31: leaving a
     ''' changed sub-tab asks to save it first.</summary>
     <Fact>
     Public Sub ExerciseNutritionAndObesitySave()
         Dim r = Reception.Enter("생활운동", "7808081234567", "20261111", {"A0", "ZZ"}, flags:="000001")
-        Using f = OpenLifestyle(r, smoker:=False)
-            For Each c In {(f.TabPage운동, "운동", "exam_exercise", "ex", "es_ls_exercise"), (f.TabPage영양, "영양", "exam_nutrition", "nu", "es_ls_nutrition"),
+        Using f = OpenLifestyle(r, smoker:=False, drinker:=True)
+            For Each c In {(f.TabPage음주, "음주", "exam_alcohol", "ac", "es_ls_alcohol"), (f.TabPage운동, "운동", "exam_exercise", "ex", "es_ls_exercise"), (f.TabPage영양, "영양", "exam_nutrition", "nu", "es_ls_nutrition"),
                            (f.TabPage비만, "비만", "exam_overweight", "ow", "es_ls_overweight")}
                 f.TabSub생활습관.SelectedTabPage = c.Item1
                 TakeMessages()

@@ -22,8 +22,9 @@ Friend Module MainScreen
         Return f
     End Function
 
-    ''' <summary>The examinee's general questionnaire page, answered as a non-drinker who exercises; smoker: a current smoker.</summary>
-    Public Function FillGeneral(f As tallaLia.frmMain, Optional smoker As Boolean = False) As tallaLia.User문진표
+    ''' <summary>The examinee's general questionnaire page, answered as a non-drinker who exercises; smoker: a current smoker,
+    ''' drinker: ten glasses of soju three times a week.</summary>
+    Public Function FillGeneral(f As tallaLia.frmMain, Optional smoker As Boolean = False, Optional drinker As Boolean = False) As tallaLia.User문진표
         Dim q = f.TabPage일반문진표.Controls.OfType(Of tallaLia.User문진표)().First()
         q.Sub질환력1.ToolItems3.CmbValue = "1"
         With q.Sub흡연및전자담배관련문항1
@@ -36,7 +37,14 @@ Friend Module MainScreen
             .ToolItems5.CmbValue = "1"
             .ToolItems6.CmbValue = "1"
         End With
-        q.Sub음주관련문항1.cmb7.SetValue("4")
+        With q.Sub음주관련문항1
+            .cmb7.SetValue(If(drinker, "1", "4"))
+            If drinker Then
+                .txt횟수7.Text = "3"
+                .Tool음주량7_1.txt소주잔.Text = "10"
+                .Tool음주량7_2.txt소주잔.Text = "10"
+            End If
+        End With
         With q.Sub신체활동관련문항1
             .ToolTextYmd8_1.txtDay.Text = "3"
             .ToolTextYmd8_2.txtTime.Text = "1"
