@@ -16,7 +16,7 @@ Public Class LifestyleTests
     End Function
 
     ''' <summary>Jobs 25, 26 and 45: 저장 on 흡연 writes exam_smoking with its score, the 흡연 status, after asking the
-    ''' prescription's nicotine dependence, and the lifestyle info with the ZZ cost.</summary>
+    ''' prescription's nicotine dependence, and the lifestyle info with the doctor picked and the ZZ cost.</summary>
     <Fact>
     Public Sub SmokingSavesWithInfoCostAndPrescription()
         Dim r = Reception.Enter("생활흡연", "7606061234567", "20261111", {"A0", "ZZ"}, flags:="000001")
@@ -24,6 +24,18 @@ Public Class LifestyleTests
             Assert.Same(f.TabPage흡연, f.TabSub생활습관.SelectedTabPage)
             f.sub생활습관정보.검진정보검진일자.YmdValue = "20261111"
             f.sub생활습관정보.검진정보검진장소.CmbValue = "1"
+            ' The doctor picked in the doctor search that 의사 opens.
+            Dim tm As New Timer With {.Interval = 50}
+            AddHandler tm.Tick, Sub()
+                                   Dim seek = Application.OpenForms.OfType(Of tallaLia.frmDoctorSeek)().FirstOrDefault()
+                                   If seek Is Nothing Then Return
+                                   tm.Stop()
+                                   seek._doctor = New tallaLia.Models.DoctorModel With {.Name = "김의사", .Meonheo = "12345", .Etc2 = "7001011234567"}
+                                   seek.Close()
+                               End Sub
+            tm.Start()
+            f.sub생활습관정보.btnDoctorSearch.PerformClick()
+            tm.Dispose()
             Dim p = f.TabPage흡연.Controls.OfType(Of tallaLia.Sub생활습관흡연)().First()
             For Each t In {p.ToolItems1, p.ToolItems2, p.ToolItems3, p.ToolItems4, p.ToolItems5, p.ToolItems6, p.ToolItems7, p.ToolItems8}
                 t.CmbValue = "1"
@@ -34,7 +46,7 @@ Public Class LifestyleTests
             Assert.Equal("1|1|7|3", Db(Of String)("SELECT CONCAT_WS('|', sk_1, sk_8, sk_score, sk_nicdep) FROM exam_smoking WHERE sk_eiauto = @ei", r))
             Assert.Equal("1", Db(Of String)("SELECT es_ls_smoking FROM exam_status WHERE es_eiauto = @ei", r))
             Assert.Equal("3", Db(Of String)("SELECT rx_sk_2 FROM exam_rxlifestyle WHERE rx_eiauto = @ei", r))
-            Assert.Equal("20261111|1", Db(Of String)("SELECT CONCAT_WS('|', li_gumjinymd, li_placegubun) FROM exam_lifestyleinfo WHERE li_eiauto = @ei", r))
+            Assert.Equal("20261111|1|김의사|12345", Db(Of String)("SELECT CONCAT_WS('|', li_gumjinymd, li_placegubun, li_doctorname, li_doctormeonheo) FROM exam_lifestyleinfo WHERE li_eiauto = @ei", r))
             Assert.Equal(1L, Db(Of Long)("SELECT COUNT(*) FROM exam_cost WHERE ct_eiauto = @ei AND ct_yuhyung = 'ZZ'", r))
         End Using
     End Sub
@@ -82,6 +94,9 @@ Public Class LifestyleTests
                 Assert.Equal(1L, Db(Of Long)($"SELECT COUNT(*) FROM {c.Item3} WHERE {c.Item4}_eiauto = @ei", r))
                 Assert.Equal(c.Item2 & "1", c.Item2 & Db(Of String)($"SELECT {c.Item5} FROM exam_status WHERE es_eiauto = @ei", r))
             Next
+            ' Job 45: four assessments cost the first fee (B 6-1) and three further ones (B 6-2).
+            Assert.Equal(Scalar(Of Integer)("exam", "SELECT (SELECT hc_kumak FROM exam_healthclaim WHERE hc_gubun = 'B' AND hc_code = '6-1' ORDER BY hc_ymd DESC LIMIT 1) + 3 * (SELECT hc_kumak FROM exam_healthclaim WHERE hc_gubun = 'B' AND hc_code = '6-2' ORDER BY hc_ymd DESC LIMIT 1)"),
+                         Db(Of Integer)("SELECT ct_total FROM exam_cost WHERE ct_eiauto = @ei AND ct_yuhyung = 'ZZ'", r))
             ' Job 31: a change on 비만 left unsaved is saved on leaving the tab (the host answers Yes).
             Dim p = f.TabPage비만.Controls.OfType(Of tallaLia.Sub생활습관비만)().First()
             p.ToolItems1.CmbValue = "1"
