@@ -1,0 +1,271 @@
+Imports System.Reflection
+Imports cspModComSpread.modComSpread
+
+''' <summary>The program's main form as a user reaches it: built and shown, the examinee opened from the list.</summary>
+Friend Module MainScreen
+    Public Function Open(r As Reception.Entered, Optional yuhyung As String = "A0") As tallaLia.frmMain
+        ' The hospital's reservation hours (labbase 'U'), which the main window's reservation page reads.
+        Exec(cspModCommon.WSREC.DBDir, "REPLACE INTO labbase (lb_index, lb_code, lb_subcode, lb_myung) VALUES ('U', '01', '0900', '일반'), ('U', '01', '1800', '일반')")
+        Dim f = New tallaLia.clsStartMain().InitializeMainForm(Nothing)
+        f.Show()
+        Application.DoEvents()
+        Dim s = f.ExaMineeSearch1
+        s.dateSymd.EditValue = Date.ParseExact(r.Ymd, "yyyyMMdd", Nothing)
+        s.dateEymd.EditValue = s.dateSymd.EditValue
+        s.ListLoadExaminee()
+        Dim row = Enumerable.Range(0, s.SvActive.RowCount).First(Function(i) CType(CellX(s.SvActive, i, "AUTO").Tag, tallaLia.Models.CombinedSearchKind).Injuk.Auto = r.EiAuto AndAlso
+                                                                      CType(CellX(s.SvActive, i, "검진구분").Tag, tallaLia.Models.ExamGumJinModel)?.Yuhyung = yuhyung)
+        GetType(tallaLia.ExaMineeSearch).GetMethod("SprChkUp_CellDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).
+            Invoke(s, {s.sprChkUp, New FarPoint.Win.Spread.CellClickEventArgs(row, 0, 1, 1, MouseButtons.Left, False, False)})
+        Application.DoEvents()
+        TakeMessages()
+        Return f
+    End Function
+
+    ''' <summary>The examinee's general questionnaire page, answered as a non-drinker who exercises; smoker: a current smoker,
+    ''' drinker: ten glasses of soju three times a week.</summary>
+    Public Function FillGeneral(f As tallaLia.frmMain, Optional smoker As Boolean = False, Optional drinker As Boolean = False) As tallaLia.User문진표
+        Dim q = f.TabPage일반문진표.Controls.OfType(Of tallaLia.User문진표)().First()
+        q.Sub질환력1.ToolItems3.CmbValue = "1"
+        With q.Sub흡연및전자담배관련문항1
+            .ToolItems4.CmbValue = If(smoker, "2", "1")
+            If smoker Then
+                .ToolItems4_1.CmbValue = "1"
+                .ToolTextYmd4_1.txtTime.Text = "10"
+                .ToolTextYmd4_1.txtMinute.Text = "20"
+            End If
+            .ToolItems5.CmbValue = "1"
+            .ToolItems6.CmbValue = "1"
+        End With
+        With q.Sub음주관련문항1
+            .cmb7.SetValue(If(drinker, "1", "4"))
+            If drinker Then
+                .txt횟수7.Text = "3"
+                .Tool음주량7_1.txt소주잔.Text = "10"
+                .Tool음주량7_2.txt소주잔.Text = "10"
+            End If
+        End With
+        With q.Sub신체활동관련문항1
+            .ToolTextYmd8_1.txtDay.Text = "3"
+            .ToolTextYmd8_2.txtTime.Text = "1"
+            .ToolTextYmd9_1.txtDay.Text = "2"
+            .ToolTextYmd9_2.txtMinute.Text = "30"
+            .ToolTextYmd10.txtDay.Text = "1"
+        End With
+        Return q
+    End Function
+End Module
+
+''' <summary>Jobs 21–24: the general and cancer questionnaires and the web questionnaire import.</summary>
+<Collection("db")>
+Public Class QuestionnaireTests
+    Private Shared Function Db(Of T)(sql As String, r As Reception.Entered) As T
+        Return Scalar(Of T)("exam", sql, New With {.ei = r.EiAuto})
+    End Function
+
+    ''' <summary>Job 21: 저장 on 문진표(일반) writes exam_genquestionnaire and es_gen_qn, and 불러오기 reloads it.</summary>
+    <Fact>
+    Public Sub GeneralQuestionnaireSavesAndReloads()
+        Dim r = Reception.Enter("일반문진", "8001011234567", "20261110", {"A0"})
+        Using f = MainScreen.Open(r)
+            Assert.Same(f.TabPage일반문진표, f.Tab일반.SelectedTabPage)
+            Dim q = MainScreen.FillGeneral(f, smoker:=True)
+            f.cmdSave.PerformClick()
+            Assert.Contains("문진표[일반]가 저장되었습니다..!!", TakeMessages())
+            Assert.Equal("2|1|10|4|3", Db(Of String)("SELECT CONCAT_WS('|', gq_smoking4, gq_smoking4_1, gq_smoking_total4_1, gq_alcohol_jugi, gq_exday8_1) FROM exam_genquestionnaire WHERE gq_eiauto = @ei", r))
+            Assert.True(Db(Of Boolean)("SELECT es_gen_qn FROM exam_status WHERE es_eiauto = @ei", r))
+            q.Clear()
+            f.btnLoad.PerformClick()
+            Assert.Equal("2", q.Sub흡연및전자담배관련문항1.ToolItems4.CmbValue)
+            Assert.Equal("3", q.Sub신체활동관련문항1.ToolTextYmd8_1.txtDay.Text)
+        End Using
+    End Sub
+
+    ''' <summary>Job 21's validation: each section refuses a missing answer with its message and nothing is written;
+    ''' the elderly section is asked only of a 노인신체기능대상.</summary>
+    <Fact>
+    Public Sub GeneralQuestionnaireRefusesMissingAnswers()
+        Dim r = Reception.Enter("문진누락", "8102021234567", "20261110", {"A0"})
+        Using f = MainScreen.Open(r)
+            Dim q = MainScreen.FillGeneral(f)
+            q.Sub흡연및전자담배관련문항1.ToolItems4.CmbValue = "2"
+            f.cmdSave.PerformClick()
+            Assert.Equal({"문진표(일반) 흡연 관련 문항 4-1 번을 확인해주세요..! "}, TakeMessages())
+            q.Sub흡연및전자담배관련문항1.ToolItems4.CmbValue = "1"
+            q.Sub음주관련문항1.cmb7.SetValue("1")
+            f.cmdSave.PerformClick()
+            Assert.Equal({"문진표(일반) 음주 관련 문항 7 번 [횟수]를 확인해주세요..! "}, TakeMessages())
+            q.Sub음주관련문항1.cmb7.SetValue("4")
+            q.Sub신체활동관련문항1.ToolTextYmd10.txtDay.Text = ""
+            f.cmdSave.PerformClick()
+            Assert.Equal({"문진표(일반) 신체활동(운동) 10 [일]수를 확인해주세요..! "}, TakeMessages())
+            Assert.Equal(0L, Db(Of Long)("SELECT COUNT(*) FROM exam_genquestionnaire WHERE gq_eiauto = @ei", r))
+            Assert.False(q.Sub노인기능평가관련문항1.ToolItems1.CmbEnabled)
+        End Using
+        Dim old = Reception.Enter("노인문진", "5001011234567", "20261110", {"A0", "ZZ"}, flags:="0000001")
+        Using f = MainScreen.Open(old)
+            MainScreen.FillGeneral(f)
+            f.cmdSave.PerformClick()
+            Assert.Equal({"문진표(일반) 노인기능평가 관련 문항 1 항목을 확인해주세요..! "}, TakeMessages())
+        End Using
+    End Sub
+    ''' <summary>The 문진표(암) page of the examinee, every question a man is asked answered "1".</summary>
+    Private Shared Function FillCancer(f As tallaLia.frmMain) As tallaLia.User암검진문진표
+        f.Tab암.SelectedTabPage = f.TabPage암문진표
+        Dim q = f.TabPage암문진표.Controls.OfType(Of tallaLia.User암검진문진표)().First()
+        q.CancerTools1.CmbValue1 = "2"
+        q.CancerTools2.CmbValue1 = "1"
+        For Each t In {q.CancerQuestion3.CancerTools1, q.CancerQuestion3.CancerTools2, q.CancerQuestion3.CancerTools3, q.CancerQuestion3.CancerTools4,
+                       q.CancerQuestion3.CancerTools5, q.CancerQuestion3.CancerTools6, q.CancerQuestion3.CancerTools7}
+            t.CmbValue1 = "1"
+        Next
+        For Each t In {q.ToolItems4_1, q.ToolItems4_2, q.ToolItems4_4, q.ToolItems4_5, q.ToolItems4_7, q.ToolItems4_8}
+            t.CmbValue = "1"
+        Next
+        For Each t In {q.CancerCheckTools5, q.CancerCheckTools6, q.CancerCheckTools7, q.CancerCheckTools8}
+            t.CmbValue = "1"
+        Next
+        Return q
+    End Function
+
+    ''' <summary>Jobs 22 and 23: 저장 on 문진표(암) writes exam_cancerquestionnaire and es_cancer_qn; 불러오기 reloads it.</summary>
+    <Fact>
+    Public Sub CancerQuestionnaireSavesAndReloads()
+        Dim r = Reception.Enter("암문진", "7001011234567", "20261110", {"D1:15"})
+        Using f = MainScreen.Open(r, "D1")
+            Dim q = FillCancer(f)
+            q.CancerQuestion3.CancerTools1.CmbValue1 = "2"
+            f.cmdSave.PerformClick()
+            Assert.Equal({"[암]문진표 [과거병력 위암본인]을 확인해주세요."}, TakeMessages())
+            q.CancerQuestion3.CancerTools1.CmbValue1 = "1"
+            f.cmdSave.PerformClick()
+            Assert.Equal({"문진표[암]이 저장되었습니다..!!"}, TakeMessages())
+            Assert.Equal("2|1", Db(Of String)("SELECT CONCAT_WS('|', cq_1_sel, cq_2_sel) FROM exam_cancerquestionnaire WHERE cq_eiauto = @ei", r))
+            Assert.True(Db(Of Boolean)("SELECT es_cancer_qn FROM exam_status WHERE es_eiauto = @ei", r))
+            q.Clear()
+            f.btnLoad.PerformClick()
+            Assert.Equal("2", q.CancerTools1.CmbValue1)
+            Assert.Equal("1", q.CancerCheckTools8.CmbValue)
+        End Using
+    End Sub
+
+    ''' <summary>Job 22's rule: the women's items are disabled and not asked for a man, and asked for a woman.</summary>
+    <Fact>
+    Public Sub CancerQuestionnaireAsksWomenOnlyOfWomen()
+        Dim r = Reception.Enter("암문진여", "7202022234567", "20261110", {"D1:15"})
+        Using f = MainScreen.Open(r, "D1")
+            Dim q = FillCancer(f)
+            Assert.True(q.ToolItems4_3.AllEnabled AndAlso q.CancerTools9.AllEnabled)
+            f.cmdSave.PerformClick()
+            Assert.Equal({"[암]문진표 [유방암 유방촬영]을 확인해주세요."}, TakeMessages())
+        End Using
+        Dim m = Reception.Enter("암문진남", "7303031234567", "20261110", {"D1:15"})
+        Using f = MainScreen.Open(m, "D1")
+            Dim q = FillCancer(f)
+            Assert.False(q.ToolItems4_3.AllEnabled OrElse q.CancerTools9.AllEnabled)
+        End Using
+    End Sub
+    ''' <summary>The insurer's stand-in (stubs/NhisApi) for this class, its data folder and the host's settings that match it.</summary>
+    Private Class WebStandIn
+        Public Const Key As String = "svc-key-q", HccNo As String = "11100077", Id As String = "portal-q", Pw As String = "pw-q", Subject As String = "cn=q,ou=hospital", CertPw As String = "cert-q"
+        Public Shared Url, Data As String
+        Private Shared _proc As Process
+        Private Shared psi As ProcessStartInfo
+        Private Shared _before As String
+
+        Public Shared Sub [Stop]()
+            _proc.Kill()
+            _proc.WaitForExit()
+            Environment.SetEnvironmentVariable("TALLALIA_NHIS_URL", _before)
+        End Sub
+
+        Public Shared Sub Start()
+            For Each s In {("검진실", "검진API인증키1", Key), ("소속", "1", HccNo), ("검진실", "포털아이디", Id), ("검진실", "포털비밀번호", Pw), ("접수실", "certCode", Subject), ("접수실", "certPwd", CertPw)}
+                Exec(cspModCommon.WSREC.DBDir, "REPLACE INTO baselist (bl_gubun, bl_code, bl_myung) VALUES (@a, @b, @c)", New With {.a = s.Item1, .b = s.Item2, .c = s.Item3})
+            Next
+            If psi Is Nothing Then
+                Data = IO.Path.Combine(IO.Path.GetTempPath(), "nhisapi-q-" & Process.GetCurrentProcess().Id)
+                IO.Directory.CreateDirectory(Data)
+                Dim port = New Random().Next(20000, 30000)
+                Url = $"http://127.0.0.1:{port}"
+                Dim exe = IO.Path.GetFullPath(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "../../../../../stubs/NhisApi/bin/Debug/net48/NhisApi.exe"))
+                psi = New ProcessStartInfo("mono", $"""{exe}""") With {.UseShellExecute = False, .RedirectStandardOutput = True}
+                For Each kv In {("PORT", CStr(port)), ("DATA", Data), ("SVC_KEY", Key), ("HCC_NO", HccNo), ("PORTAL_ID", Id), ("PORTAL_PW", Pw), ("CERT_SUBJECT", Subject), ("CERT_PW", CertPw)}
+                    psi.EnvironmentVariables("NHISAPI_" & kv.Item1) = kv.Item2
+                Next
+            End If
+            _before = Environment.GetEnvironmentVariable("TALLALIA_NHIS_URL")
+            Environment.SetEnvironmentVariable("TALLALIA_NHIS_URL", Url)
+            _proc = Process.Start(psi)
+            _proc.BeginOutputReadLine()
+            ' The portal session, opened by the sign-in page's two steps.
+            Dim token = Post("/nxui/login.do", $"id={Id}&password={Pw}")
+            Post("/nxui/cert.do", $"token={token}&subject={Uri.EscapeDataString(Subject)}&password={CertPw}")
+        End Sub
+
+        Public Shared Function Post(path As String, body As String) As String
+            For i = 1 To 50
+                Try
+                    Using c As New Net.Http.HttpClient
+                        Return c.PostAsync(Url & path, New Net.Http.StringContent(body, Text.Encoding.UTF8, "application/x-www-form-urlencoded")).Result.Content.ReadAsStringAsync().Result
+                    End Using
+                Catch ex As AggregateException
+                    Threading.Thread.Sleep(100)
+                End Try
+            Next
+            Throw New TimeoutException(Url)
+        End Function
+    End Class
+
+    ''' <summary>Web문진표 불러오기 on the page's questionnaire tab, the password typed in the dialog and 불러오기 pressed.</summary>
+    Private Shared Function WebLoad(f As tallaLia.frmMain, pwd As String) As List(Of String)
+        Dim t As New Timer With {.Interval = 100}
+        Dim typed = False
+        AddHandler t.Tick, Sub()
+                               Dim dlg = Application.OpenForms.OfType(Of tallaLia.frmQuestionnaireLoad)().FirstOrDefault()
+                               If dlg Is Nothing OrElse Not dlg.btnLoad.Enabled Then Return
+                               If typed Then dlg.Close() : Return
+                               dlg.txtPwd.Text = pwd
+                               typed = True
+                               dlg.btnLoad.PerformClick()
+                           End Sub
+        t.Start()
+        GetType(DevExpress.XtraBars.BarItem).GetMethod("PerformClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f.btnWebLoad, Nothing)
+        t.Dispose()
+        Return TakeMessages()
+    End Function
+
+    ''' <summary>Job 24: the web answers the insurer holds come into the page (codes converted, a blank code taken from
+    ''' the value) and are saved only with 저장; a wrong password shows the API's error.</summary>
+    <Fact>
+    Public Sub WebQuestionnaireImportsTheInsurersAnswers()
+        WebStandIn.Start()
+        Try
+            WebImport()
+        Finally
+            WebStandIn.Stop()
+        End Try
+    End Sub
+
+    Private Shared Sub WebImport()
+        Dim r = Reception.Enter("웹문진", "7505051234567", "20261110", {"A0"})
+        Dim folder = IO.Path.Combine(WebStandIn.Data, r.Jumin)
+        IO.Directory.CreateDirectory(folder)
+        IO.File.WriteAllText(IO.Path.Combine(folder, "password.txt"), "4321")
+        IO.File.WriteAllLines(IO.Path.Combine(folder, "munjin.tsv"), {
+            "MELQ_CD" & vbTab & "MELQI_ANS_CODE" & vbTab & "MELT_STND_ANS_VAL",
+            "A9002002" & vbTab & "2" & vbTab & "",
+            "A9002003" & vbTab & "1" & vbTab & "",
+            "A9002004" & vbTab & "" & vbTab & "12",
+            "A9003004" & vbTab & "4" & vbTab & ""})
+        Using f = MainScreen.Open(r)
+            Dim q = MainScreen.FillGeneral(f)
+            Assert.Contains("Web 문진표를 불러왔습니다. 확인 후 저장해주세요..!", WebLoad(f, "4321"))
+            With q.Sub흡연및전자담배관련문항1
+                Assert.Equal("2|1|12", .ToolItems4.CmbValue & "|" & .ToolItems4_1.CmbValue & "|" & .ToolTextYmd4_1.txtTime.Text)
+            End With
+            Assert.Equal(0L, Db(Of Long)("SELECT COUNT(*) FROM exam_genquestionnaire WHERE gq_eiauto = @ei", r))
+            Assert.Equal({"문진 비밀번호가 일치하지 않습니다.", "Web 문진표를 불러오지 못했습니다. 비밀번호와 제출 여부를 확인해주세요..!"}, WebLoad(f, "0000"))
+        End Using
+    End Sub
+End Class
