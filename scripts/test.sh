@@ -7,7 +7,7 @@ dotnet build tallaLia.slnx -v q -clp:NoSummary -nologo
 export MONO_IOMAP=all TALLALIA_DB_NAME="${TALLALIA_DB_NAME:-hospital_test}"
 runner=$(ls ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe)
 set +e
-xvfb-run -a mono "$runner" tests/tallaLia.Tests/bin/Debug/net48/tallaLia.Tests.dll -parallel none -noshadow | tee /tmp/tallalia-test.log
+xvfb-run -a mono "$runner" tests/tallaLia.Tests/bin/Debug/net48/tallaLia.Tests.dll -parallel none -maxthreads 1 -noshadow | tee /tmp/tallalia-test.log
 rc=${PIPESTATUS[0]}
 set -e
 # xunit's summary as the plain closing line: "N passed, N failed, N skipped"

@@ -5,24 +5,6 @@ Imports tallaLia
 ''' <summary>Jobs 33–39, 41, 44: the 암 검진 page, its panels, confirm and cost.</summary>
 <Collection("db")>
 Public Class CancerTests
-    ''' <summary>frmMain as the program builds it, with the examinee's row of the given order double-clicked.</summary>
-    Private Shared Function Open(r As Reception.Entered, yuhyung As String) As frmMain
-        ' The hospital's reservation hours (labbase 'U'), which the main window's reservation page reads.
-        Exec(cspModCommon.WSREC.DBDir, "INSERT IGNORE INTO labbase (lb_index, lb_code, lb_subcode, lb_myung) VALUES ('U', '01', '0900', '일반'), ('U', '01', '1800', '일반')")
-        Dim f = New clsStartMain().InitializeMainForm(Nothing)
-        f.Show()
-        Dim search = f.ExaMineeSearch1
-        Dim d = Date.ParseExact(r.Ymd, "yyyyMMdd", Nothing)
-        search.dateSymd.EditValue = d
-        search.dateEymd.EditValue = d
-        search.ListLoadExaminee()
-        Dim sv = search.SvActive
-        Dim row = Enumerable.Range(0, sv.RowCount).First(Function(i) CType(cspModComSpread.modComSpread.CellX(sv, i, "AUTO").Tag, Models.CombinedSearchKind).Injuk.Auto = r.EiAuto AndAlso
-                                                              CType(cspModComSpread.modComSpread.CellX(sv, i, "검진구분").Tag, Models.ExamGumJinModel)?.Yuhyung = yuhyung)
-        GetType(ExaMineeSearch).GetMethod("SprChkUp_CellDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).
-            Invoke(search, {search.sprChkUp, New FarPoint.Win.Spread.CellClickEventArgs(row, 0, 1, 1, MouseButtons.Left, False, False)})
-        Return f
-    End Function
 
     Private Shared Function Panel(Of T As Control)(page As XtraTabPage) As T
         Return page.Controls.OfType(Of T)().First()
@@ -83,7 +65,7 @@ Public Class CancerTests
     Public Sub StomachEndoscopySavesReloadsRefusesAndConfirms()
         Dim r = Reception.Enter("위내시경", "7001011234567", "20261105", {"D1:15", "D2:05", "D4:08"})
         Questionnaire(r)
-        Using f = Open(r, "D1")
+        Using f = MainScreen.Open(r, "D1")
             Assert.Same(f.TabPage위암, f.Tab암.SelectedTabPage)
             Assert.True(f.TabPage대장암.PageEnabled AndAlso f.TabPage간암.PageEnabled AndAlso Not f.TabPage유방암.PageEnabled)
             Dim p = Panel(Of Sub위암)(f.TabPage위암)
@@ -92,7 +74,7 @@ Public Class CancerTests
             f.cmdSave.PerformClick()
             Assert.Equal("10", Status(r, "es_wi_naesigyeong"))
         End Using
-        Using f = Open(r, "D1")
+        Using f = MainScreen.Open(r, "D1")
             Dim p = Panel(Of Sub위암)(f.TabPage위암)
             Assert.Equal("20261105", p.Tool검진일자내시경.YmdValue)
             Assert.Equal("2", p.Tool검진장소내시경.CmbValue)
@@ -119,7 +101,7 @@ Public Class CancerTests
     Public Sub ColonoscopySavesReloadsRefusesAndConfirms()
         Dim r = Reception.Enter("대장내시경", "6502022345678", "20261105", {"D2:17"})
         Questionnaire(r)
-        Using f = Open(r, "D2")
+        Using f = MainScreen.Open(r, "D2")
             Assert.Same(f.TabPage대장암, f.Tab암.SelectedTabPage)
             Dim p = Panel(Of Sub대장암)(f.TabPage대장암)
             Assert.Equal(Sub대장암SelPage.내시경, p.SelPage)
@@ -130,7 +112,7 @@ Public Class CancerTests
             f.cmdSave.PerformClick()
             Assert.Equal("10", Status(r, "es_daegang_naesigyeong"))
         End Using
-        Using f = Open(r, "D2")
+        Using f = MainScreen.Open(r, "D2")
             Dim p = Panel(Of Sub대장암)(f.TabPage대장암)
             Assert.Equal("20261105", p.Tool검진일자내시경.YmdValue)
             Assert.Equal("1", p.Tool장정결도내시경.CmbValue)
@@ -166,7 +148,7 @@ Public Class CancerTests
     Public Sub LiverFirstHalfSavesReloadsRefusesAndConfirms()
         Dim r = Reception.Enter("간암", "6803031234567", "20261105", {"D4:08"})
         Questionnaire(r)
-        Using f = Open(r, "D4")
+        Using f = MainScreen.Open(r, "D4")
             Assert.Same(f.TabPage간암, f.Tab암.SelectedTabPage)
             Dim p = Panel(Of Sub간암)(f.TabPage간암)
             p.Tool검진일자상반기.YmdValue = "20261105"
@@ -174,7 +156,7 @@ Public Class CancerTests
             f.cmdSave.PerformClick()
             Assert.Equal("10", Status(r, "es_gan_up"))
         End Using
-        Using f = Open(r, "D4")
+        Using f = MainScreen.Open(r, "D4")
             Dim p = Panel(Of Sub간암)(f.TabPage간암)
             Assert.Equal("20261105", p.Tool검진일자상반기.YmdValue)
             Assert.Equal("1", p.Tool초음파상반기.CmbValue1)
@@ -199,7 +181,7 @@ Public Class CancerTests
     Public Sub BreastSavesReloadsRefusesAndConfirms()
         Dim r = Reception.Enter("유방암", "7004042234567", "20261105", {"D3:06"})
         Questionnaire(r)
-        Using f = Open(r, "D3")
+        Using f = MainScreen.Open(r, "D3")
             Assert.Same(f.TabPage유방암, f.Tab암.SelectedTabPage)
             Dim p = Panel(Of Sub유방암)(f.TabPage유방암)
             p.Tool검진일자.YmdValue = "20261105"
@@ -207,7 +189,7 @@ Public Class CancerTests
             f.cmdSave.PerformClick()
             Assert.Equal("10", Status(r, "es_yubang"))
         End Using
-        Using f = Open(r, "D3")
+        Using f = MainScreen.Open(r, "D3")
             Dim p = Panel(Of Sub유방암)(f.TabPage유방암)
             Assert.Equal("20261105", p.Tool검진일자.YmdValue)
             Assert.Equal("2", p.Tool촬영부위.CmbValue)
@@ -237,7 +219,7 @@ Public Class CancerTests
     Public Sub CervixSavesReloadsRefusesAndConfirms()
         Dim r = Reception.Enter("자궁경부암", "7505052234567", "20261105", {"D5:07"})
         Questionnaire(r)
-        Using f = Open(r, "D5")
+        Using f = MainScreen.Open(r, "D5")
             Assert.Same(f.TabPage자궁경부암, f.Tab암.SelectedTabPage)
             Dim p = Panel(Of Sub자궁경부암)(f.TabPage자궁경부암)
             p.Tool검진일자.YmdValue = "20261105"
@@ -245,7 +227,7 @@ Public Class CancerTests
             f.cmdSave.PerformClick()
             Assert.Equal("10", Status(r, "es_womb"))
         End Using
-        Using f = Open(r, "D5")
+        Using f = MainScreen.Open(r, "D5")
             Dim p = Panel(Of Sub자궁경부암)(f.TabPage자궁경부암)
             Assert.Equal("20261105", p.Tool검진일자.YmdValue)
             Assert.Equal("1", p.Tool자궁.Tool검체상태.CmbValue)
@@ -274,7 +256,7 @@ Public Class CancerTests
     Public Sub LungSavesReloadsRefusesAndConfirms()
         Dim r = Reception.Enter("폐암", "6006061234567", "20261105", {"D7:09"})
         Questionnaire(r)
-        Using f = Open(r, "D7")
+        Using f = MainScreen.Open(r, "D7")
             Assert.Same(f.TabPage폐암, f.Tab암.SelectedTabPage)
             Dim p = Panel(Of Sub폐암)(f.TabPage폐암)
             p.Tool검진일자.YmdValue = "20261105"
@@ -282,7 +264,7 @@ Public Class CancerTests
             f.cmdSave.PerformClick()
             Assert.Equal("10", Status(r, "es_pye_ct"))
         End Using
-        Using f = Open(r, "D7")
+        Using f = MainScreen.Open(r, "D7")
             Dim p = Panel(Of Sub폐암)(f.TabPage폐암)
             Assert.Equal("20261105", p.Tool검진일자.YmdValue)
             Assert.Equal("1", p.ToolPye1.Tool유무.CmbValue)
@@ -322,7 +304,7 @@ Public Class CancerTests
     <Fact>
     Public Sub OrdersEnableTheirTabsAndSubTypePages()
         Dim r = Reception.Enter("탭", "5507071234567", "20261105", {"D1:04", "D2:05", "D6:11"})
-        Using f = Open(r, "D1")
+        Using f = MainScreen.Open(r, "D1")
             Assert.Same(f.TabPage위암, f.Tab암.SelectedTabPage)
             Assert.True(f.TabPage대장암.PageEnabled AndAlso f.TabPage간암.PageEnabled)
             Assert.False(f.TabPage유방암.PageEnabled OrElse f.TabPage자궁경부암.PageEnabled OrElse f.TabPage폐암.PageEnabled)
@@ -349,7 +331,7 @@ Public Class CancerTests
             Exec("exam", "UPDATE exam_injuk SET ei_health_center_kiho = '31000' WHERE ei_auto = @ei", New With {.ei = b.EiAuto})
             Exec(cspModCommon.WSREC.DBDir, "INSERT INTO gh (gh_ymd) VALUES ('20261107')")
             For Each x In {(a, "62000", "45000", "0", "5000"), (b, "60000", "45000", "5000", "0")}
-                Using f = Open(x.Item1, "D1")
+                Using f = MainScreen.Open(x.Item1, "D1")
                     Dim p = Panel(Of Sub위암)(f.TabPage위암)
                     p.Tool검진일자내시경.YmdValue = x.Item1.Ymd
                     Choose(p.ToolFee.cmbvalue1, "1")
@@ -368,7 +350,7 @@ Public Class CancerTests
     <Fact>
     Public Sub ConfirmNeedsQuestionnaireAndSaveRespectsTheStatusGate()
         Dim r = Reception.Enter("상태", "6304041234567", "20261105", {"D4:08"})
-        Using f = Open(r, "D4")
+        Using f = MainScreen.Open(r, "D4")
             Assert.Contains("작성된 문진표가 없습니다", Confirm(f))
             Assert.Same(f.TabPage암문진표, f.Tab암.SelectedTabPage)
             f.Tab암.SelectedTabPage = f.TabPage간암
@@ -390,7 +372,7 @@ Public Class CancerTests
     Public Sub SameDayConsultationFeeIsChargedOnce()
         Dim r = Reception.Enter("상담료", "6405051234567", "20261105", {"D1:15", "D4:08"})
         Questionnaire(r)
-        Using f = Open(r, "D4")
+        Using f = MainScreen.Open(r, "D4")
             Dim gan = Panel(Of Sub간암)(f.TabPage간암)
             gan.Tool검진일자상반기.YmdValue = "20261105"
             Choose(gan.ToolFee.cmbvalue1, "1")
@@ -412,7 +394,7 @@ Public Class CancerTests
     <Fact>
     Public Sub ColorectalTabsKeepTheirOwnRecords()
         Dim r = Reception.Enter("대장둘", "6606061234567", "20261105", {"D2:05", "D2:17"})
-        Using f = Open(r, "D2")
+        Using f = MainScreen.Open(r, "D2")
             Dim p = Panel(Of Sub대장암)(f.TabPage대장암)
             p.Tool검진일자내시경.YmdValue = "20261106"
             f.cmdSave.PerformClick()
@@ -422,7 +404,7 @@ Public Class CancerTests
             f.cmdSave.PerformClick()
             Assert.Equal("10", Status(r, "es_daegang_Bunbyeon"))
         End Using
-        Using f = Open(r, "D2")
+        Using f = MainScreen.Open(r, "D2")
             Dim p = Panel(Of Sub대장암)(f.TabPage대장암)
             Assert.Equal("20261105", p.Tool검진일자잠혈.YmdValue)
             Assert.Equal("1", p.Tool검사방법잠혈.CmbValue)
@@ -434,7 +416,7 @@ Public Class CancerTests
     Public Sub StomachContrastRefusesAndConfirms()
         Dim r = Reception.Enter("위조영", "5808081234567", "20261105", {"D1:04"})
         Questionnaire(r)
-        Using f = Open(r, "D1")
+        Using f = MainScreen.Open(r, "D1")
             Dim p = Panel(Of Sub위암)(f.TabPage위암)
             Choose(p.ToolFee.cmbvalue1, "1")
             p.Tool검진일자조영.YmdValue = "20261105"

@@ -25,15 +25,15 @@ Public Class DeleteTests
     Public Sub GeneralDeleteRemovesTickedParts()
         Dim r = Reception.Enter("삭제일", "6801011234567", "20261208", {"A0"})
         GeneralTests.Questionnaire(r)
-        Using frm = GeneralTests.OpenMain(r)
+        Using frm = MainScreen.Open(r)
             frm.Tab일반.SelectedTabPage = frm.TabPage일반검진
             Find(frm).Sub계측검사1.계측검사신장.Value1 = "160"
             frm.cmdSave.PerformClick()
             Exec("exam", "UPDATE exam_status SET es_gen_qn = 1 WHERE es_eiauto = @ei", New With {.ei = r.EiAuto})
             TakeMessages()
         End Using
-        Using frm = GeneralTests.OpenMain(r)
-            PressDelete(frm, Sub(dlg) GeneralTests.Find(Of tallaLia.GeneralDelete)(dlg).chk일반추가.Checked = True)
+        Using frm = MainScreen.Open(r)
+            PressDelete(frm, Sub(dlg) MainScreen.Find(Of tallaLia.GeneralDelete)(dlg).chk일반추가.Checked = True)
             Assert.Equal(0L, Count("exam_general", "eg_eiauto", r))
             Assert.Equal(1L, Count("exam_genquestionnaire", "gq_eiauto", r))
             Assert.Equal("0", GeneralTests.Status(r))
@@ -42,7 +42,7 @@ Public Class DeleteTests
     End Sub
 
     Private Shared Function Find(frm As tallaLia.frmMain) As tallaLia.User일반검진
-        Return GeneralTests.Find(Of tallaLia.User일반검진)(frm)
+        Return MainScreen.Find(Of tallaLia.User일반검진)(frm)
     End Function
 
     ''' <summary>Job 51's gates: status 40 refuses the deletion, 20 asks first (No keeps the record).</summary>
@@ -51,23 +51,23 @@ Public Class DeleteTests
         Dim r = Reception.Enter("확정삭", "6902021234567", "20261209", {"A0"})
         Exec("exam", "INSERT INTO exam_general (eg_eiauto) VALUES (@ei)", New With {.ei = r.EiAuto})
         Exec("exam", "INSERT INTO exam_status (es_eiauto, es_gen_pr) VALUES (@ei, '40')", New With {.ei = r.EiAuto})
-        Using frm = GeneralTests.OpenMain(r)
+        Using frm = MainScreen.Open(r)
             TakeMessages()
-            PressDelete(frm, Sub(dlg) GeneralTests.Find(Of tallaLia.GeneralDelete)(dlg).chk일반추가.Checked = True)
+            PressDelete(frm, Sub(dlg) MainScreen.Find(Of tallaLia.GeneralDelete)(dlg).chk일반추가.Checked = True)
             Assert.Contains("이미 파일을 다운로드한 수검자입니다. 자료연계파일을 취소하고 수정해주세요..!!", TakeMessages())
             Assert.Equal(1L, Count("exam_general", "eg_eiauto", r))
         End Using
         Exec("exam", "UPDATE exam_status SET es_gen_pr = '20' WHERE es_eiauto = @ei", New With {.ei = r.EiAuto})
-        Using frm = GeneralTests.OpenMain(r)
+        Using frm = MainScreen.Open(r)
             Environment.SetEnvironmentVariable("TALLALIA_MSG_ANSWER", "No")
             Try
-                PressDelete(frm, Sub(dlg) GeneralTests.Find(Of tallaLia.GeneralDelete)(dlg).chk일반추가.Checked = True)
+                PressDelete(frm, Sub(dlg) MainScreen.Find(Of tallaLia.GeneralDelete)(dlg).chk일반추가.Checked = True)
             Finally
                 Environment.SetEnvironmentVariable("TALLALIA_MSG_ANSWER", "Yes")
             End Try
             Assert.Equal(1L, Count("exam_general", "eg_eiauto", r))
             TakeMessages()
-            PressDelete(frm, Sub(dlg) GeneralTests.Find(Of tallaLia.GeneralDelete)(dlg).chk일반추가.Checked = True)
+            PressDelete(frm, Sub(dlg) MainScreen.Find(Of tallaLia.GeneralDelete)(dlg).chk일반추가.Checked = True)
             Assert.Contains("이미 확정이 완료된 수검자 입니다. 계속해서 삭제를 진행 하시겠습니까?", TakeMessages())
             Assert.Equal(0L, Count("exam_general", "eg_eiauto", r))
         End Using
@@ -81,8 +81,8 @@ Public Class DeleteTests
         Exec("exam", "INSERT INTO exam_daejang (dj_eiauto) VALUES (@ei)", New With {.ei = r.EiAuto})
         Exec("exam", "INSERT INTO exam_status (es_eiauto, es_yubang, es_daegang_bunbyeon) VALUES (@ei, '10', '10')", New With {.ei = r.EiAuto})
         Exec("exam", "INSERT INTO exam_cancerinfo (ci_eiauto, ci_yubang_fee, ci_daejang_fee, ci_daejang_cheonggu) VALUES (@ei, '1', '1', '1')", New With {.ei = r.EiAuto})
-        Using frm = GeneralTests.OpenMain(r, "D3")
-            PressDelete(frm, Sub(dlg) GeneralTests.Find(Of tallaLia.CancerDelete)(dlg).chk유방암.Checked = True)
+        Using frm = MainScreen.Open(r, "D3")
+            PressDelete(frm, Sub(dlg) MainScreen.Find(Of tallaLia.CancerDelete)(dlg).chk유방암.Checked = True)
             TakeMessages()
         End Using
         Assert.Equal(0L, Count("exam_yubang", "yb_eiauto", r))
@@ -98,9 +98,9 @@ Public Class DeleteTests
         Dim r = Reception.Enter("암사십", "6604042234567", "20261210", {"D3"})
         Exec("exam", "INSERT INTO exam_yubang (yb_eiauto) VALUES (@ei)", New With {.ei = r.EiAuto})
         Exec("exam", "INSERT INTO exam_status (es_eiauto, es_yubang) VALUES (@ei, '40')", New With {.ei = r.EiAuto})
-        Using frm = GeneralTests.OpenMain(r, "D3")
+        Using frm = MainScreen.Open(r, "D3")
             TakeMessages()
-            PressDelete(frm, Sub(dlg) GeneralTests.Find(Of tallaLia.CancerDelete)(dlg).chk유방암.Checked = True)
+            PressDelete(frm, Sub(dlg) MainScreen.Find(Of tallaLia.CancerDelete)(dlg).chk유방암.Checked = True)
             Assert.Contains("이미 파일을 다운로드한 수검자입니다. 자료연계파일을 취소하고 수정해주세요..!!", TakeMessages())
         End Using
         Assert.Equal(1L, Count("exam_yubang", "yb_eiauto", r))

@@ -3,37 +3,7 @@ Imports System.Reflection
 ''' <summary>Jobs 14–20, 40, 42, 43: the 일반검진 page of frmMain.</summary>
 <Collection("db")>
 Public Class GeneralTests
-    ''' <summary>frmMain as the host shows it, with the examinee opened by a double-click on its row in ExaMineeSearch1.</summary>
-    Friend Shared Function OpenMain(r As Reception.Entered, Optional yuhyung As String = "A0") As tallaLia.frmMain
-        ' The hospital's reservation hours (labbase 'U'), which the main page's Reservation reads.
-        Exec(cspModCommon.WSREC.DBDir, "INSERT IGNORE INTO labbase (lb_index, lb_code, lb_subcode) VALUES ('U', '1', '0900'), ('U', '2', '1800')")
-        Dim frm = New tallaLia.clsStartMain().InitializeMainForm(Nothing)
-        frm.Show()
-        Application.DoEvents()
-        Dim search = frm.ExaMineeSearch1
-        Dim d = Date.ParseExact(r.Ymd, "yyyyMMdd", Nothing)
-        search.dateSymd.EditValue = d
-        search.dateEymd.EditValue = d
-        search.ListLoadExaminee()
-        Dim sheet = search.sprChkUp.ActiveSheet
-        Dim row = Enumerable.Range(0, sheet.RowCount).First(Function(i) CStr(cspModComSpread.modComSpread.CellX(sheet, i, "수진자명").Value) = r.Name AndAlso
-                                                                CType(cspModComSpread.modComSpread.CellX(sheet, i, "검진구분").Tag, tallaLia.Models.ExamGumJinModel).Yuhyung = yuhyung)
-        Dim grid = search.sprChkUp.Controls.OfType(Of DataGridView)().First()
-        GetType(DataGridView).GetMethod("OnCellMouseDoubleClick", BindingFlags.Instance Or BindingFlags.NonPublic).
-            Invoke(grid, {New DataGridViewCellMouseEventArgs(0, row, 1, 1, New MouseEventArgs(MouseButtons.Left, 2, 1, 1, 0))})
-        Application.DoEvents()
-        Return frm
-    End Function
 
-    ''' <summary>The one control of type T under root (frmMain builds its pages' controls on first use).</summary>
-    Friend Shared Function Find(Of T As Control)(root As Control) As T
-        For Each c As Control In root.Controls
-            If TypeOf c Is T Then Return CType(c, T)
-            Dim f = Find(Of T)(c)
-            If f IsNot Nothing Then Return f
-        Next
-        Return Nothing
-    End Function
 
     ''' <summary>A questionnaire row, as 문진표 saving leaves it (the general tabs need one).</summary>
     Friend Shared Sub Questionnaire(r As Reception.Entered)
@@ -50,9 +20,9 @@ Public Class GeneralTests
         Exec("exam", "UPDATE exam_healthclaim SET hc_kumak = CASE hc_code WHEN '1-1' THEN 1000 WHEN '1-2' THEN 200 ELSE 0 END WHERE hc_gubun = 'A'")
         Dim r = Reception.Enter("저장일", "7001011234567", "20261204", {"A0"})
         Questionnaire(r)
-        Using frm = OpenMain(r)
+        Using frm = MainScreen.Open(r)
             frm.Tab일반.SelectedTabPage = frm.TabPage일반검진
-            Dim user = Find(Of tallaLia.User일반검진)(frm)
+            Dim user = MainScreen.Find(Of tallaLia.User일반검진)(frm)
             Dim m = user.Sub계측검사1
             m.계측검사신장.Value1 = "170"
             m.계측검사체중.Value1 = "65"
@@ -85,7 +55,7 @@ Public Class GeneralTests
     <Fact>
     Public Sub StatusGatesOfSaveAndConfirm()
         Dim r = Reception.Enter("관문", "7203031234567", "20261206", {"A0"})
-        Using frm = OpenMain(r)
+        Using frm = MainScreen.Open(r)
             frm.Tab일반.SelectedTabPage = frm.TabPage일반검진
             frm.cmdSave.PerformClick()
             Assert.Contains("작성된 문진표가 없습니다.", String.Join("|", TakeMessages()))
@@ -119,9 +89,9 @@ Public Class GeneralTests
             Exec(host, $"INSERT INTO ch{ym} (ch_chart, ch_ymd, ch_gubun, ch_yscode) VALUES (@chart, @ymd, '03', @code)", New With {r.Chart, ymd, .code = lab(0)})
             Exec(host, $"INSERT INTO la{ym} (la_chauto, la_values, la_chk) VALUES ((SELECT MAX(ch_auto) FROM ch{ym}), @v, '1')", New With {.v = lab(1)})
         Next
-        Using frm = OpenMain(r)
+        Using frm = MainScreen.Open(r)
             frm.Tab일반.SelectedTabPage = frm.TabPage일반검진
-            Dim m = Find(Of tallaLia.User일반검진)(frm).Sub계측검사1
+            Dim m = MainScreen.Find(Of tallaLia.User일반검진)(frm).Sub계측검사1
             m.계측검사혈압Max.Value1 = "120"
             frm.btnLoad.PerformClick()
             Assert.Equal("81", m.계측검사허리둘레.Value1)
@@ -142,10 +112,10 @@ Public Class GeneralTests
     Public Sub DepressionSavesScoreAndReloads()
         Dim r = Reception.Enter("우울검", "6704041234567", "20261211", {"A0", "ZZ"}, "00011")
         Questionnaire(r)
-        Using frm = OpenMain(r)
+        Using frm = MainScreen.Open(r)
             frm.Tab일반.SelectedTabPage = frm.TabPage일반추가검진
             frm.tabSub추가검진.SelectedTabPage = frm.TabPage정신건강검사
-            Dim dep = Find(Of tallaLia.Sub정신건강검사)(frm)
+            Dim dep = MainScreen.Find(Of tallaLia.Sub정신건강검사)(frm)
             dep.ToolItems1.CmbValue = "4"
             dep.ToolItems2.CmbValue = "3"
             dep.ToolItems9.CmbValue = "2"
@@ -164,10 +134,10 @@ Public Class GeneralTests
     Public Sub CognitionSavesScore()
         Dim r = Reception.Enter("인지검", "4505051234567", "20261211", {"A0", "ZZ"}, "00011")
         Questionnaire(r)
-        Using frm = OpenMain(r)
+        Using frm = MainScreen.Open(r)
             frm.Tab일반.SelectedTabPage = frm.TabPage일반추가검진
             frm.tabSub추가검진.SelectedTabPage = frm.TabPage인지기능장애
-            Dim cog = Find(Of tallaLia.Sub인지기능장애)(frm)
+            Dim cog = MainScreen.Find(Of tallaLia.Sub인지기능장애)(frm)
             cog.ToolItems1.CmbValue = "3"
             cog.ToolItems15.CmbValue = "2"
             frm.cmdSave.PerformClick()
@@ -181,8 +151,8 @@ Public Class GeneralTests
     <Fact>
     Public Sub LdlFollowsTheTypedLipids()
         Dim r = Reception.Enter("지질값", "6606061234567", "20261211", {"A0", "ZZ"}, "1")
-        Using frm = OpenMain(r)
-            Dim b = Find(Of tallaLia.User일반검진)(frm).Sub혈액검사1
+        Using frm = MainScreen.Open(r)
+            Dim b = MainScreen.Find(Of tallaLia.User일반검진)(frm).Sub혈액검사1
             b.혈액검사총콜레스테롤.Value1 = "200"
             b.혈액검사HDL.Value1 = "50"
             b.혈액검사중성지방.Value1 = "150"
@@ -210,9 +180,9 @@ Public Class GeneralTests
     <Fact>
     Public Sub ChestXrayReadingPickedFromPopup()
         Dim r = Reception.Enter("흉부검", "6407071234567", "20261211", {"A0"})
-        Using frm = OpenMain(r)
+        Using frm = MainScreen.Open(r)
             frm.Tab일반.SelectedTabPage = frm.TabPage일반검진
-            Dim x = Find(Of tallaLia.User일반검진)(frm).Sub흉부방사선검사1
+            Dim x = MainScreen.Find(Of tallaLia.User일반검진)(frm).Sub흉부방사선검사1
             Dim reading = x.흉부방사선검사판독결과
             GetType(Control).GetMethod("OnClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(reading.txtPopUp, {EventArgs.Empty})
             Assert.True(reading.PopupControl.Visible)
@@ -230,15 +200,15 @@ Public Class GeneralTests
     Public Sub OverallJudgmentFromScreenValues()
         Dim r = Reception.Enter("판정검", "6308081234567", "20261211", {"A0"})
         Questionnaire(r)
-        Using frm = OpenMain(r)
-            Dim user = Find(Of tallaLia.User일반검진)(frm)
+        Using frm = MainScreen.Open(r)
+            Dim user = MainScreen.Find(Of tallaLia.User일반검진)(frm)
             Dim tool = user.Tool종합판정1
             frm.Tab일반.SelectedTabPage = frm.TabPage일반검진
             Application.DoEvents()
             Dim press = Sub(max As String, min As String)
                             user.Sub계측검사1.계측검사혈압Max.Value1 = max
                             user.Sub계측검사1.계측검사혈압Min.Value1 = min
-                            Find(Of Button)(tool.grp종합판정).PerformClick()
+                            MainScreen.Find(Of Button)(tool.grp종합판정).PerformClick()
                         End Sub
             press("150", "95")
             Assert.True(tool.chk고혈압4_1.Checked)
@@ -253,8 +223,8 @@ Public Class GeneralTests
     <Fact>
     Public Sub ConfirmSetsTwentyAndClearsThePage()
         Dim r = Reception.Enter("확정일", "6209091234567", "20261212", {"A0"})
-        Using frm = OpenMain(r)
-            Dim q = Find(Of tallaLia.User문진표)(frm)
+        Using frm = MainScreen.Open(r)
+            Dim q = MainScreen.Find(Of tallaLia.User문진표)(frm)
             q.Sub질환력1.ToolItems3.CmbValue = "1"
             q.Sub흡연및전자담배관련문항1.ToolItems4.CmbValue = "1"
             q.Sub흡연및전자담배관련문항1.ToolItems5.CmbValue = "1"
@@ -270,7 +240,7 @@ Public Class GeneralTests
             frm.Tab일반.SelectedTabPage = frm.TabPage일반문진표
             frm.cmdSave.PerformClick()
             frm.Tab일반.SelectedTabPage = frm.TabPage일반검진
-            Dim user = Find(Of tallaLia.User일반검진)(frm)
+            Dim user = MainScreen.Find(Of tallaLia.User일반검진)(frm)
             With user.Sub계측검사1
                 .계측검사신장.Value1 = "170" : .계측검사체중.Value1 = "65" : .계측검사허리둘레.Value1 = "80"
                 .계측검사시력좌.Value1 = "1.0" : .계측검사시력우.Value1 = "1.0"
@@ -290,9 +260,9 @@ Public Class GeneralTests
         ' The doctors' lists of 진찰및상담 are filled when a saved record is loaded.
         Exec(cspModCommon.WSREC.DBDir, "REPLACE INTO doctor (doctor_code, doctor_ymd, doctor_name, doctor_meonheo, doctor_etc2, doctor_etc4, doctor_gumjin)
 VALUES ('D78', '20200101', '박의사', '23456', '6801011234567', 'Q1', 1)")
-        Using frm = OpenMain(r)
+        Using frm = MainScreen.Open(r)
             frm.Tab일반.SelectedTabPage = frm.TabPage일반검진
-            Dim user = Find(Of tallaLia.User일반검진)(frm)
+            Dim user = MainScreen.Find(Of tallaLia.User일반검진)(frm)
             With user.Sub진찰및상담1
                 For Each c In { .과거병력진단여부, .과거병력약물치료여부, .생활습관금연필요, .생활습관절주필요, .생활습관신체활동필요, .생활습관근력운동필요, .검진정보검진장소, .검진정보결과통보방법}
                     c.CmbValue = "1"

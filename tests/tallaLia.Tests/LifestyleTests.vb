@@ -8,7 +8,7 @@ Public Class LifestyleTests
     ''' <summary>A 생활습관평가대상 opened with its general questionnaire saved, on the 생활습관 tab.</summary>
     Private Shared Function OpenLifestyle(r As Reception.Entered, smoker As Boolean, Optional drinker As Boolean = False) As tallaLia.frmMain
         Dim f = MainScreen.Open(r)
-        MainScreen.FillGeneral(f, smoker, drinker)
+        Answers.FillGeneral(f, smoker, drinker)
         f.cmdSave.PerformClick()
         Assert.Contains("문진표[일반]가 저장되었습니다..!!", TakeMessages())
         f.Tab일반.SelectedTabPage = f.TabPage생활습관

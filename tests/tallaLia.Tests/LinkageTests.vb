@@ -8,23 +8,12 @@ Public Class LinkageTests
 
     ''' <summary>frmMain as the host shows it, with 검진결과 자료연계 clicked in its menu.</summary>
     Private Shared Function OpenLinkage(ByRef frm As tallaLia.frmMain) As tallaLia.ExamDataLinkage
-        Exec(cspModCommon.WSREC.DBDir, "INSERT IGNORE INTO labbase (lb_index, lb_code, lb_subcode) VALUES ('U', '1', '0900'), ('U', '2', '1800')")
-        frm = New tallaLia.clsStartMain().InitializeMainForm(Nothing)
-        frm.Show()
+        frm = MainScreen.Open()
+        MainScreen.Find(Of Button)(frm, Function(b) b.Text = "검진결과 자료연계").PerformClick()
         Application.DoEvents()
-        Find(Of Button)(frm, Function(b) b.Text = "검진결과 자료연계").PerformClick()
-        Application.DoEvents()
-        Return Find(Of tallaLia.ExamDataLinkage)(frm, Function(c) True)
+        Return MainScreen.Find(Of tallaLia.ExamDataLinkage)(frm, Function(c) True)
     End Function
 
-    Private Shared Function Find(Of T As Control)(root As Control, match As Func(Of T, Boolean)) As T
-        For Each c As Control In root.Controls
-            If TypeOf c Is T AndAlso match(CType(c, T)) Then Return CType(c, T)
-            Dim f = Find(c, match)
-            If f IsNot Nothing Then Return f
-        Next
-        Return Nothing
-    End Function
 
     ''' <summary>A general checkup with its results, confirmed (GeneralPr 20), as the 일반검진 판정 leaves it.</summary>
     Private Shared Function Confirmed(name As String, jumin As String, height As String, Optional ymd As String = Nothing, Optional pr As String = "20") As Reception.Entered

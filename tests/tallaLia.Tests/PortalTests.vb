@@ -10,7 +10,7 @@ Public Module NhisStandIn
     Public Const SvcKey As String = "svc-key-t", HccNo As String = "11100011", PortalId As String = "portal-t", PortalPw As String = "pw-t"
     Public Const CertSubject As String = "cn=tester,ou=hospital", CertPw As String = "cert-t"
     Public Url As String
-    Private _data As String
+    Public Data As String
     Private _proc As Process
 
     Public Sub Start()
@@ -22,15 +22,15 @@ Public Module NhisStandIn
         Setting("접수실", "certCode", CertSubject)
         Setting("접수실", "certPwd", CertPw)
         If _proc IsNot Nothing Then Return
-        _data = Path.Combine(Path.GetTempPath(), "nhisapi-test-" & Process.GetCurrentProcess().Id)
-        Directory.CreateDirectory(_data)
+        Data = Path.Combine(Path.GetTempPath(), "nhisapi-test-" & Process.GetCurrentProcess().Id)
+        Directory.CreateDirectory(Data)
         ' The port of a run just ended may still be held: tried again for a while (TestDb set the program's address to it).
         Dim port = CInt(If(Environment.GetEnvironmentVariable("NHISAPI_PORT"), "8096"))
         For attempt = 0 To 9
             Url = $"http://127.0.0.1:{port}"
             Dim exe = Path.GetFullPath(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "../../../../../stubs/NhisApi/bin/Debug/net48/NhisApi.exe"))
             Dim psi As New ProcessStartInfo("mono", $"""{exe}""") With {.UseShellExecute = False, .RedirectStandardOutput = True, .RedirectStandardError = True}
-            For Each kv In {("PORT", CStr(port)), ("DATA", _data), ("SVC_KEY", SvcKey), ("HCC_NO", HccNo), ("PORTAL_ID", PortalId),
+            For Each kv In {("PORT", CStr(port)), ("DATA", Data), ("SVC_KEY", SvcKey), ("HCC_NO", HccNo), ("PORTAL_ID", PortalId),
                             ("PORTAL_PW", PortalPw), ("CERT_SUBJECT", CertSubject), ("CERT_PW", CertPw)}
                 psi.EnvironmentVariables("NHISAPI_" & kv.Item1) = kv.Item2
             Next
@@ -58,7 +58,7 @@ Public Module NhisStandIn
 
     ''' <summary>The screening targets the insurer holds for the examinee this year (HC_TGT_PTTN_NM).</summary>
     Public Sub Targets(jumin As String, ParamArray names As String())
-        Dim folder = Path.Combine(_data, jumin)
+        Dim folder = Path.Combine(Data, jumin)
         Directory.CreateDirectory(folder)
         File.WriteAllLines(Path.Combine(folder, "targets.tsv"),
                            {"BZ_YYYY" & vbTab & "HC_TGT_PTTN_NM"}.Concat(names.Select(Function(n) Date.Today.Year & vbTab & n)))
@@ -85,35 +85,41 @@ Public Class PortalTests
         NhisStandIn.Start()
     End Sub
 
+    ' The requests run off the test thread, as the program's own awaits do, so no continuation waits for
+    ' a window that nothing pumps.
+    Private Shared Function Fetch(jumin As String) As tallaLia.GumjinDataList
+        Return Task.Run(Function() New tallaLia.Api().FetchGumjinAPI(Patient(jumin), "2", "1")).Result
+    End Function
+
     Private Shared Function Patient(jumin As String) As WjModel
         Return New WjModel With {.jumin = jumin, .csuname = "이자격"}
     End Function
 
     <Fact>
-    Public Async Function EligibilityRequestAnswersTheTargetsOfTheDataFolder() As Task
+    Public Sub EligibilityRequestAnswersTheTargetsOfTheDataFolder()
         NhisStandIn.SignIn()
         NhisStandIn.Targets("7707071234567", "일반", "위암")
-        Dim result = Await New tallaLia.Api().FetchGumjinAPI(Patient("7707071234567"), "2", "1")
+        Dim result = Fetch("7707071234567")
         Assert.Equal({"일반", "위암"}, result.RowData.Rows.Select(Function(r) r.YuhyungMyung).ToArray())
-        Assert.Empty((Await New tallaLia.Api().FetchGumjinAPI(Patient("7707072234567"), "2", "1")).RowData.Rows)
-    End Function
+        Assert.Empty(Fetch("7707072234567").RowData.Rows)
+    End Sub
 
     <Fact>
-    Public Async Function WrongServiceKeyGetsTheErrorEnvelope() As Task
+    Public Sub WrongServiceKeyGetsTheErrorEnvelope()
         NhisStandIn.SignIn()
         NhisStandIn.Setting("검진실", "검진API인증키1", "wrong")
         TakeMessages()
         Try
-            Dim ex = Await Assert.ThrowsAsync(Of tallaLia.Models.MyException)(
-                Function() tallaLia.ApiBase.PostAsync(Of Object, tallaLia.GumjinDataList)(tallaLia.ApiPaths.GUMJIN_URL, New tallaLia.GumjinApiDto(Patient("7707071234567"), "2", "1").ToDict()))
+            Dim ex = Assert.Throws(Of tallaLia.Models.MyException)(
+                Sub() Task.Run(Function() tallaLia.ApiBase.PostAsync(Of Object, tallaLia.GumjinDataList)(tallaLia.ApiPaths.GUMJIN_URL, New tallaLia.GumjinApiDto(Patient("7707071234567"), "2", "1").ToDict())).GetAwaiter().GetResult())
             Assert.Equal("nhisapi.e.0001", ex.ErrorResponse.ErrorCode)
             ' The program's request shows the insurer's message and gives no data.
-            Assert.Null(Await New tallaLia.Api().FetchGumjinAPI(Patient("7707071234567"), "2", "1"))
+            Assert.Null(Fetch("7707071234567"))
             Assert.Contains("인증키가 올바르지 않습니다.", TakeMessages())
         Finally
             NhisStandIn.Start()
         End Try
-    End Function
+    End Sub
 
     <Fact>
     Public Sub PortalLoginSignsInAndRefusesWrongOrMissingSettings()
@@ -122,7 +128,7 @@ Public Class PortalTests
         Assert.True(New tallaLia.SeleniumManager().Start(True))
         ' The session is open: the request is answered without a new sign-in.
         Dim data = New tallaLia.GumjinApiDto(Patient("7707071234567"), "2", "1").ToDict()
-        Assert.NotNull(tallaLia.ApiBase.PostAsync(Of Object, tallaLia.GumjinDataList)(tallaLia.ApiPaths.GUMJIN_URL, data).Result)
+        Assert.NotNull(Task.Run(Function() tallaLia.ApiBase.PostAsync(Of Object, tallaLia.GumjinDataList)(tallaLia.ApiPaths.GUMJIN_URL, data)).Result)
 
         NhisStandIn.Setting("검진실", "포털비밀번호", "wrong")
         Assert.False(New tallaLia.SeleniumManager().Start(True))
@@ -134,10 +140,10 @@ Public Class PortalTests
     End Sub
 
     <Fact>
-    Public Async Function ExpiredSessionSignsInAgainAndAnswers() As Task
+    Public Sub ExpiredSessionSignsInAgainAndAnswers()
         NhisStandIn.Targets("6606061234567", "대장암")
         NhisStandIn.Post("/nhisapi/expire", "x=1")
-        Dim result = Await New tallaLia.Api().FetchGumjinAPI(Patient("6606061234567"), "2", "1")
+        Dim result = Fetch("6606061234567")
         Assert.Equal("대장암", result.RowData.Rows.Single().YuhyungMyung)
-    End Function
+    End Sub
 End Class

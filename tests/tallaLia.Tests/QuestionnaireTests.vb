@@ -2,25 +2,7 @@ Imports System.Reflection
 Imports cspModComSpread.modComSpread
 
 ''' <summary>The program's main form as a user reaches it: built and shown, the examinee opened from the list.</summary>
-Friend Module MainScreen
-    Public Function Open(r As Reception.Entered, Optional yuhyung As String = "A0") As tallaLia.frmMain
-        ' The hospital's reservation hours (labbase 'U'), which the main window's reservation page reads.
-        Exec(cspModCommon.WSREC.DBDir, "REPLACE INTO labbase (lb_index, lb_code, lb_subcode, lb_myung) VALUES ('U', '01', '0900', '일반'), ('U', '01', '1800', '일반')")
-        Dim f = New tallaLia.clsStartMain().InitializeMainForm(Nothing)
-        f.Show()
-        Application.DoEvents()
-        Dim s = f.ExaMineeSearch1
-        s.dateSymd.EditValue = Date.ParseExact(r.Ymd, "yyyyMMdd", Nothing)
-        s.dateEymd.EditValue = s.dateSymd.EditValue
-        s.ListLoadExaminee()
-        Dim row = Enumerable.Range(0, s.SvActive.RowCount).First(Function(i) CType(CellX(s.SvActive, i, "AUTO").Tag, tallaLia.Models.CombinedSearchKind).Injuk.Auto = r.EiAuto AndAlso
-                                                                      CType(CellX(s.SvActive, i, "검진구분").Tag, tallaLia.Models.ExamGumJinModel)?.Yuhyung = yuhyung)
-        GetType(tallaLia.ExaMineeSearch).GetMethod("SprChkUp_CellDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).
-            Invoke(s, {s.sprChkUp, New FarPoint.Win.Spread.CellClickEventArgs(row, 0, 1, 1, MouseButtons.Left, False, False)})
-        Application.DoEvents()
-        TakeMessages()
-        Return f
-    End Function
+Friend Module Answers
 
     ''' <summary>The examinee's general questionnaire page, answered as a non-drinker who exercises; smoker: a current smoker,
     ''' drinker: ten glasses of soju three times a week.</summary>
@@ -69,7 +51,7 @@ Public Class QuestionnaireTests
         Dim r = Reception.Enter("일반문진", "8001011234567", "20261110", {"A0"})
         Using f = MainScreen.Open(r)
             Assert.Same(f.TabPage일반문진표, f.Tab일반.SelectedTabPage)
-            Dim q = MainScreen.FillGeneral(f, smoker:=True)
+            Dim q = Answers.FillGeneral(f, smoker:=True)
             f.cmdSave.PerformClick()
             Assert.Contains("문진표[일반]가 저장되었습니다..!!", TakeMessages())
             Assert.Equal("2|1|10|4|3", Db(Of String)("SELECT CONCAT_WS('|', gq_smoking4, gq_smoking4_1, gq_smoking_total4_1, gq_alcohol_jugi, gq_exday8_1) FROM exam_genquestionnaire WHERE gq_eiauto = @ei", r))
@@ -87,7 +69,7 @@ Public Class QuestionnaireTests
     Public Sub GeneralQuestionnaireRefusesMissingAnswers()
         Dim r = Reception.Enter("문진누락", "8102021234567", "20261110", {"A0"})
         Using f = MainScreen.Open(r)
-            Dim q = MainScreen.FillGeneral(f)
+            Dim q = Answers.FillGeneral(f)
             q.Sub흡연및전자담배관련문항1.ToolItems4.CmbValue = "2"
             f.cmdSave.PerformClick()
             Assert.Equal({"문진표(일반) 흡연 관련 문항 4-1 번을 확인해주세요..! "}, TakeMessages())
@@ -104,7 +86,7 @@ Public Class QuestionnaireTests
         End Using
         Dim old = Reception.Enter("노인문진", "5001011234567", "20261110", {"A0", "ZZ"}, flags:="0000001")
         Using f = MainScreen.Open(old)
-            MainScreen.FillGeneral(f)
+            Answers.FillGeneral(f)
             f.cmdSave.PerformClick()
             Assert.Equal({"문진표(일반) 노인기능평가 관련 문항 1 항목을 확인해주세요..! "}, TakeMessages())
         End Using
@@ -165,58 +147,6 @@ Public Class QuestionnaireTests
             Assert.False(q.ToolItems4_3.AllEnabled OrElse q.CancerTools9.AllEnabled)
         End Using
     End Sub
-    ''' <summary>The insurer's stand-in (stubs/NhisApi) for this class, its data folder and the host's settings that match it.</summary>
-    Private Class WebStandIn
-        Public Const Key As String = "svc-key-q", HccNo As String = "11100077", Id As String = "portal-q", Pw As String = "pw-q", Subject As String = "cn=q,ou=hospital", CertPw As String = "cert-q"
-        Public Shared Url, Data As String
-        Private Shared _proc As Process
-        Private Shared psi As ProcessStartInfo
-        Private Shared _before As String
-
-        Public Shared Sub [Stop]()
-            _proc.Kill()
-            _proc.WaitForExit()
-            Environment.SetEnvironmentVariable("TALLALIA_NHIS_URL", _before)
-        End Sub
-
-        Public Shared Sub Start()
-            For Each s In {("검진실", "검진API인증키1", Key), ("소속", "1", HccNo), ("검진실", "포털아이디", Id), ("검진실", "포털비밀번호", Pw), ("접수실", "certCode", Subject), ("접수실", "certPwd", CertPw)}
-                Exec(cspModCommon.WSREC.DBDir, "REPLACE INTO baselist (bl_gubun, bl_code, bl_myung) VALUES (@a, @b, @c)", New With {.a = s.Item1, .b = s.Item2, .c = s.Item3})
-            Next
-            If psi Is Nothing Then
-                Data = IO.Path.Combine(IO.Path.GetTempPath(), "nhisapi-q-" & Process.GetCurrentProcess().Id)
-                IO.Directory.CreateDirectory(Data)
-                Dim port = New Random().Next(20000, 30000)
-                Url = $"http://127.0.0.1:{port}"
-                Dim exe = IO.Path.GetFullPath(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "../../../../../stubs/NhisApi/bin/Debug/net48/NhisApi.exe"))
-                psi = New ProcessStartInfo("mono", $"""{exe}""") With {.UseShellExecute = False, .RedirectStandardOutput = True}
-                For Each kv In {("PORT", CStr(port)), ("DATA", Data), ("SVC_KEY", Key), ("HCC_NO", HccNo), ("PORTAL_ID", Id), ("PORTAL_PW", Pw), ("CERT_SUBJECT", Subject), ("CERT_PW", CertPw)}
-                    psi.EnvironmentVariables("NHISAPI_" & kv.Item1) = kv.Item2
-                Next
-            End If
-            _before = Environment.GetEnvironmentVariable("TALLALIA_NHIS_URL")
-            Environment.SetEnvironmentVariable("TALLALIA_NHIS_URL", Url)
-            _proc = Process.Start(psi)
-            _proc.BeginOutputReadLine()
-            ' The portal session, opened by the sign-in page's two steps.
-            Dim token = Post("/nxui/login.do", $"id={Id}&password={Pw}")
-            Post("/nxui/cert.do", $"token={token}&subject={Uri.EscapeDataString(Subject)}&password={CertPw}")
-        End Sub
-
-        Public Shared Function Post(path As String, body As String) As String
-            For i = 1 To 50
-                Try
-                    Using c As New Net.Http.HttpClient
-                        Return c.PostAsync(Url & path, New Net.Http.StringContent(body, Text.Encoding.UTF8, "application/x-www-form-urlencoded")).Result.Content.ReadAsStringAsync().Result
-                    End Using
-                Catch ex As AggregateException
-                    Threading.Thread.Sleep(100)
-                End Try
-            Next
-            Throw New TimeoutException(Url)
-        End Function
-    End Class
-
     ''' <summary>Web문진표 불러오기 on the page's questionnaire tab, the password typed in the dialog and 불러오기 pressed.</summary>
     Private Shared Function WebLoad(f As tallaLia.frmMain, pwd As String) As List(Of String)
         Dim t As New Timer With {.Interval = 100}
@@ -239,17 +169,14 @@ Public Class QuestionnaireTests
     ''' the value) and are saved only with 저장; a wrong password shows the API's error.</summary>
     <Fact>
     Public Sub WebQuestionnaireImportsTheInsurersAnswers()
-        WebStandIn.Start()
-        Try
-            WebImport()
-        Finally
-            WebStandIn.Stop()
-        End Try
+        NhisStandIn.Start()
+        NhisStandIn.SignIn()
+        WebImport()
     End Sub
 
     Private Shared Sub WebImport()
         Dim r = Reception.Enter("웹문진", "7505051234567", "20261110", {"A0"})
-        Dim folder = IO.Path.Combine(WebStandIn.Data, r.Jumin)
+        Dim folder = IO.Path.Combine(NhisStandIn.Data, r.Jumin)
         IO.Directory.CreateDirectory(folder)
         IO.File.WriteAllText(IO.Path.Combine(folder, "password.txt"), "4321")
         IO.File.WriteAllLines(IO.Path.Combine(folder, "munjin.tsv"), {
@@ -259,7 +186,7 @@ Public Class QuestionnaireTests
             "A9002004" & vbTab & "" & vbTab & "12",
             "A9003004" & vbTab & "4" & vbTab & ""})
         Using f = MainScreen.Open(r)
-            Dim q = MainScreen.FillGeneral(f)
+            Dim q = Answers.FillGeneral(f)
             Assert.Contains("Web 문진표를 불러왔습니다. 확인 후 저장해주세요..!", WebLoad(f, "4321"))
             With q.Sub흡연및전자담배관련문항1
                 Assert.Equal("2|1|12", .ToolItems4.CmbValue & "|" & .ToolItems4_1.CmbValue & "|" & .ToolTextYmd4_1.txtTime.Text)

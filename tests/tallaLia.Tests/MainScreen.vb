@@ -1,0 +1,86 @@
+Imports System.Reflection
+Imports cspModCommon
+Imports cspModComSpread.modComSpread
+
+''' <summary>frmMain as the program builds it, and the ways the tests reach into it.</summary>
+Public Module MainScreen
+    ''' <summary>The reservation page on the main screen needs its time rows ('U') in the host's labbase, as an operator enters them.</summary>
+    Public Sub Prepare()
+        TestDb.Start()
+        Exec(WSREC.DBDir, "INSERT IGNORE INTO labbase (lb_index, lb_code, lb_subcode, lb_myung) VALUES ('U', '01', '0900', '검진실'), ('U', '01', '1800', '검진실')")
+    End Sub
+
+    Public Function Open() As tallaLia.frmMain
+        Prepare()
+        Dim main = New tallaLia.clsStartMain().InitializeMainForm(Nothing)
+        main.Show()
+        Application.DoEvents()
+        Return main
+    End Function
+
+    Public Function OpenWindows() As List(Of Form)
+        Return Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Text = "건강검진").ToList()
+    End Function
+
+    ''' <summary>Lists today's examinees on the given sheet and double-clicks the first row of the name.</summary>
+    Public Sub OpenExaminee(main As tallaLia.frmMain, name As String, Optional sheet As Integer = 0)
+        Dim search = main.ExaMineeSearch1
+        search.sprChkUp.ActiveSheetIndex = sheet
+        search.dateSymd.EditValue = Today
+        search.dateEymd.EditValue = Today
+        search.ListLoadExaminee()
+        Dim row = RowOf(search, name)
+        Assert.True(row >= 0, $"{name} is not listed")
+        Raise(search.sprChkUp, "CellDoubleClick", search.sprChkUp, New FarPoint.Win.Spread.CellClickEventArgs(row, 0, 0, 0, MouseButtons.Left, False, False))
+    End Sub
+
+    Public Function RowOf(search As tallaLia.ExaMineeSearch, name As String, Optional yuhyungName As String = Nothing) As Integer
+        Dim sv = search.SvActive
+        Return Enumerable.Range(0, sv.RowCount).Where(Function(i) CStr(cspModComSpread.modComSpread.CellX(sv, i, "수진자명").Value) = name AndAlso
+            (yuhyungName Is Nothing OrElse CStr(cspModComSpread.modComSpread.CellX(sv, i, "검진구분").Value).StartsWith(yuhyungName))).DefaultIfEmpty(-1).First()
+    End Function
+
+    Public Function Names(search As tallaLia.ExaMineeSearch) As List(Of String)
+        Dim sv = search.SvActive
+        Return Enumerable.Range(0, sv.RowCount).Select(Function(i) CStr(cspModComSpread.modComSpread.CellX(sv, i, "수진자명").Value)).ToList()
+    End Function
+
+    ''' <summary>Raises a control's event: its own event field, or else its On… method.</summary>
+    Public Sub Raise(target As Object, eventName As String, ParamArray args() As Object)
+        Dim t = target.GetType()
+        While t IsNot Nothing
+            Dim f = t.GetField(eventName & "Event", BindingFlags.NonPublic Or BindingFlags.Instance Or BindingFlags.DeclaredOnly)
+            If f IsNot Nothing Then
+                CType(f.GetValue(target), [Delegate])?.DynamicInvoke(args)
+                Return
+            End If
+            t = t.BaseType
+        End While
+        target.GetType().GetMethod("On" & eventName, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(target, {args.Last()})
+    End Sub
+    ''' <summary>frmMain with the examinee's row of the given order double-clicked in its list.</summary>
+    Public Function Open(r As Reception.Entered, Optional yuhyung As String = "A0") As tallaLia.frmMain
+        Dim f = Open()
+        Dim s = f.ExaMineeSearch1
+        s.dateSymd.EditValue = Date.ParseExact(r.Ymd, "yyyyMMdd", Nothing)
+        s.dateEymd.EditValue = s.dateSymd.EditValue
+        s.ListLoadExaminee()
+        Dim row = Enumerable.Range(0, s.SvActive.RowCount).First(Function(i) CType(CellX(s.SvActive, i, "AUTO").Tag, tallaLia.Models.CombinedSearchKind).Injuk.Auto = r.EiAuto AndAlso
+                                                                      CType(CellX(s.SvActive, i, "검진구분").Tag, tallaLia.Models.ExamGumJinModel)?.Yuhyung = yuhyung)
+        GetType(tallaLia.ExaMineeSearch).GetMethod("SprChkUp_CellDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).
+            Invoke(s, {s.sprChkUp, New FarPoint.Win.Spread.CellClickEventArgs(row, 0, 1, 1, MouseButtons.Left, False, False)})
+        Application.DoEvents()
+        TakeMessages()
+        Return f
+    End Function
+
+    ''' <summary>The first control of type T under root that matches.</summary>
+    Public Function Find(Of T As Control)(root As Control, Optional match As Func(Of T, Boolean) = Nothing) As T
+        For Each c As Control In root.Controls
+            If TypeOf c Is T AndAlso (match Is Nothing OrElse match(CType(c, T))) Then Return CType(c, T)
+            Dim f = Find(c, match)
+            If f IsNot Nothing Then Return f
+        Next
+        Return Nothing
+    End Function
+End Module
