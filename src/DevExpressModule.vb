@@ -294,4 +294,15 @@ Public Module DevExpressModule
 
         Return False
     End Function
+
+    ''' <summary>
+    ''' The tool holding the editor that raised an event (the tools pass their inner editor on).
+    ''' </summary>
+    Public Function ToolOf(Of T As Control)(sender As Object) As T
+        Dim c = CType(sender, Control)
+        Do Until TypeOf c Is T
+            c = c.Parent
+        Loop
+        Return CType(c, T)
+    End Function
 End Module

@@ -308,15 +308,4 @@ Partial Public Class Sub대장암
             _cont.SetDaejang(SelPage, etc5_1:= .CheckValue1, etc5_2:= .CheckValue2, etc5_3:= .CheckValue3, etc5_4:= .CheckValue4, etc5_5:= .CheckValue5, etc5_6:= .CheckValue6, etc5_7:= .CheckValue7, etc5_8:= .CheckValue8, etc5_9:= .CheckValue9, etc5_10:= .CheckValueKita, etc5_10Text:= .TextBoxKita)
         End With
     End Sub
-
-    ''' <summary>
-    ''' The tool holding the editor that raised an event (the tools pass their inner editor on).
-    ''' </summary>
-    Private Shared Function ToolOf(Of T As Control)(sender As Object) As T
-        Dim c = CType(sender, Control)
-        Do Until TypeOf c Is T
-            c = c.Parent
-        Loop
-        Return CType(c, T)
-    End Function
 End Class

@@ -306,12 +306,8 @@ Public Class Sub폐암
         ToolPye6.Cmb유무ChangedEditValue, ToolPye6.Cmb위치ChangedEditValue, ToolPye6.Cmb특징ChangedEditValue, ToolPye6.Cmb성상ChangedEditValue,
         ToolPye6.Cmb추적검사소견1ChangedEditValue, ToolPye6.Cmb추적검사소견2ChangedEditValue, ToolPye6.크기TextChangedEditValue, ToolPye6.크기mmTextChangedEditValue
         If Not _isLoaded Then Return
-        ' The row passes its inner editor on as sender; the row is the editor's CancerPyeTool.
-        Dim c As Control = sender
-        Do Until TypeOf c Is CancerPyeTool
-            c = c.Parent
-        Loop
-        Dim t = DirectCast(c, CancerPyeTool)
+        ' The row passes its inner editor on as sender.
+        Dim t = ToolOf(Of CancerPyeTool)(sender)
         Select Case True
             Case t Is ToolPye1 : _cont.SetPye(yumu1:=t.유무, position1:=t.위치, point1:=t.특징, seongsang1:=t.성상, size1:=t.크기, sizemm1:=t.크기mm, gumsa1:=t.추적검사소견1, gumsastatus1:=t.추적검사소견2)
             Case t Is ToolPye2 : _cont.SetPye(yumu2:=t.유무, position2:=t.위치, point2:=t.특징, seongsang2:=t.성상, size2:=t.크기, sizemm2:=t.크기mm, gumsa2:=t.추적검사소견1, gumsastatus2:=t.추적검사소견2)
