@@ -10,21 +10,6 @@ Public Class CancerTests
         Return page.Controls.OfType(Of T)().First()
     End Function
 
-    ''' <summary>Picks a doctor in the doctor search the tool opens, as the user would.</summary>
-    Private Shared Sub PickDoctor(tool As ToolDoctors)
-        Dim t As New Timer With {.Interval = 50}
-        AddHandler t.Tick, Sub()
-                               Dim seek = Application.OpenForms.OfType(Of frmDoctorSeek)().FirstOrDefault()
-                               If seek Is Nothing Then Return
-                               t.Stop()
-                               seek._doctor = New Models.DoctorModel With {.Name = "김의사", .Meonheo = "12345", .Etc2 = "7001011234567"}
-                               seek.Close()
-                           End Sub
-        t.Start()
-        tool.btnsearch.PerformClick()
-        t.Dispose()
-    End Sub
-
     Private Shared Sub Questionnaire(r As Reception.Entered)
         Exec("exam", "INSERT INTO exam_cancerquestionnaire (cq_eiauto) VALUES (@ei)", New With {.ei = r.EiAuto})
     End Sub
@@ -47,10 +32,6 @@ Public Class CancerTests
             c = CType(c, ContainerControl).ActiveControl
         Loop
         Return c
-    End Function
-
-    Private Shared Function Db(Of T)(sql As String, r As Reception.Entered) As T
-        Return Scalar(Of T)("exam", sql, New With {.ei = r.EiAuto})
     End Function
 
     ''' <summary>Confirms through 결과확정 and gives the messages shown.</summary>
@@ -82,9 +63,9 @@ Public Class CancerTests
             Assert.Same(p.ToolFee.cmbvalue1, FocusOf(f))
             Choose(p.ToolFee.cmbvalue1, "1")
             Choose(p.ToolPanJeungGubun내시경.cmb1, "1")
-            PickDoctor(p.ToolDoctors내시경)
+            PickDoctor(AddressOf p.ToolDoctors내시경.btnsearch.PerformClick)
             p.Tool판정일자내시경.YmdValue = "20261106"
-            PickDoctor(p.ToolPDoctors내시경)
+            PickDoctor(AddressOf p.ToolPDoctors내시경.btnsearch.PerformClick)
             Choose(p.Tool관찰소견내시경1.cmb, "1")
             Assert.Contains("권고사항", Confirm(f))
             Assert.Same(p.ToolAdvisory내시경.txtValue, FocusOf(f))
@@ -122,12 +103,12 @@ Public Class CancerTests
             Choose(p.ToolFee.cmbvalue1, "1")
             Choose(p.Tool검진장소내시경.cmb, "2")
             p.Tool판정일자내시경.YmdValue = "20261106"
-            PickDoctor(p.Tool검사의사내시경)
-            PickDoctor(p.Tool판정의사내시경)
+            PickDoctor(AddressOf p.Tool검사의사내시경.btnsearch.PerformClick)
+            PickDoctor(AddressOf p.Tool판정의사내시경.btnsearch.PerformClick)
             Choose(p.Tool판정구분내시경.cmb1, "1")
             Assert.Contains("진단의사", Confirm(f))
             Assert.Same(p.Tool병리진단내시경.btnsearch, FocusOf(f))
-            PickDoctor(p.Tool병리진단내시경)
+            PickDoctor(AddressOf p.Tool병리진단내시경.btnsearch.PerformClick)
             Choose(p.Tool조직검사내시경.cmb, "2")
             Choose(p.Tool맹장삽입여부내시경.cmb, "1")
             Choose(p.Tool관찰소견1.cmb, "2")
@@ -165,8 +146,8 @@ Public Class CancerTests
             p.Tool판정일자상반기.YmdValue = "20261106"
             Choose(p.ToolFee.cmbvalue1, "1")
             Choose(p.Tool검진장소상반기.cmb, "2")
-            PickDoctor(p.Tool검사의사상반기)
-            PickDoctor(p.Tool판정의사상반기)
+            PickDoctor(AddressOf p.Tool검사의사상반기.btnsearch.PerformClick)
+            PickDoctor(AddressOf p.Tool판정의사상반기.btnsearch.PerformClick)
             Choose(p.Tool소견상반기1.cmb1, "1")
             Choose(p.Tool소견상반기1.Tool일반.cmbvalue1, "1")
             Choose(p.ToolPanJeungGubun상반기.cmb1, "1")
@@ -198,8 +179,8 @@ Public Class CancerTests
             Choose(p.ToolFee.cmbvalue1, "1")
             Choose(p.Tool검진장소.cmb, "2")
             p.Tool판정일자.YmdValue = "20261106"
-            PickDoctor(p.Tool판독의사)
-            PickDoctor(p.Tool판정의사)
+            PickDoctor(AddressOf p.Tool판독의사.btnsearch.PerformClick)
+            PickDoctor(AddressOf p.Tool판정의사.btnsearch.PerformClick)
             Choose(p.Tool판독소견1.cmb, "02")
             Assert.Contains("병변위치1 오른쪽", Confirm(f))
             Assert.Same(p.Tool판독소견1.cmb, FocusOf(f))
@@ -236,11 +217,11 @@ Public Class CancerTests
             Choose(p.ToolFee.cmbvalue1, "1")
             Choose(p.Tool검진장소.cmb, "2")
             p.Tool판정일자.YmdValue = "20261106"
-            PickDoctor(p.Tool검체채취)
-            PickDoctor(p.Tool판정의사)
+            PickDoctor(AddressOf p.Tool검체채취.btnsearch.PerformClick)
+            PickDoctor(AddressOf p.Tool판정의사.btnsearch.PerformClick)
             Assert.Contains("병리진단의사", Confirm(f))
             Assert.Same(p.Tool병리진단.btnsearch, FocusOf(f))
-            PickDoctor(p.Tool병리진단)
+            PickDoctor(AddressOf p.Tool병리진단.btnsearch.PerformClick)
             Choose(p.Tool자궁.Tool자궁경부선상피세포.cmb, "1")
             Choose(p.Tool자궁.Tool유형별진단.cmb1, "1")
             Choose(p.Tool자궁.Tool추가소견.cmb1, "1")
@@ -271,8 +252,8 @@ Public Class CancerTests
             Choose(p.ToolFee.cmbvalue1, "1")
             Choose(p.Tool검진장소.cmb, "2")
             p.Tool판정일자.YmdValue = "20261106"
-            PickDoctor(p.Tool판정의사)
-            PickDoctor(p.Tool판독의사)
+            PickDoctor(AddressOf p.Tool판정의사.btnsearch.PerformClick)
+            PickDoctor(AddressOf p.Tool판독의사.btnsearch.PerformClick)
             Choose(p.Tool검사방법.cmb, "1")
             Assert.Contains("선량", Confirm(f))
             Assert.Same(p.txtCt, FocusOf(f))
@@ -289,7 +270,7 @@ Public Class CancerTests
             p.Tab폐암.SelectedPage = p.Tab상담
             Choose(p.Tool상담장소.cmb, "1")
             p.Tool상담일자.YmdValue = "20261106"
-            PickDoctor(p.Tool상담의사)
+            PickDoctor(AddressOf p.Tool상담의사.btnsearch.PerformClick)
             p.ToolAdvisory상담.Value = "폐암 상담"
             p.ToolAdvisory금연상담.Value = "금연 상담"
             Choose(p.CancerSmokingCheckList1.Tool흡연여부.cmb, "1")
@@ -422,9 +403,9 @@ Public Class CancerTests
             p.Tool검진일자조영.YmdValue = "20261105"
             Choose(p.Tool검진장소조영.cmb, "2")
             Choose(p.ToolPanjeungGubun조영.cmb1, "1")
-            PickDoctor(p.ToolDoctors조영)
+            PickDoctor(AddressOf p.ToolDoctors조영.btnsearch.PerformClick)
             p.Tool판정일자조영.YmdValue = "20261106"
-            PickDoctor(p.ToolPDoctors조영)
+            PickDoctor(AddressOf p.ToolPDoctors조영.btnsearch.PerformClick)
             Choose(p.Tool조영제.cmb, "1")
             Choose(p.Tool검사방법조영.cmb, "1")
             Assert.Contains("판독의뢰", Confirm(f))

@@ -5,21 +5,6 @@ Imports FarPoint.Win.Spread
 ''' <summary>Jobs 64–67: phrase codes (코드등록, 약속코드), the doctor search and the lab-item mapping (맵핑).</summary>
 <Collection("db")>
 Public Class CodeTests
-    ''' <summary>Runs act on the dialog of type T once its modal loop is idle, then closes it if act left it open.</summary>
-    Private Shared Sub OnDialog(Of T As Form)(act As Action(Of T))
-        Dim h As EventHandler = Nothing
-        h = Sub()
-                Dim f = Application.OpenForms.OfType(Of T)().FirstOrDefault()
-                If f Is Nothing OrElse Not f.Visible Then Return
-                RemoveHandler Application.Idle, h
-                Try
-                    act(f)
-                Finally
-                    If f.Visible Then f.Close()
-                End Try
-            End Sub
-        AddHandler Application.Idle, h
-    End Sub
 
     ''' <summary>A mouse click on a grid cell, as the Spread stand-in's grid receives it.</summary>
     Private Shared Sub ClickCell(spread As FpSpread, row As Integer, col As Integer, Optional twice As Boolean = False)

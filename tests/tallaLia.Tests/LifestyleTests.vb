@@ -1,10 +1,6 @@
 ''' <summary>Jobs 25–32 and 45: the 생활습관 and 생활습관 처방전 tabs of a 생활습관평가대상.</summary>
 <Collection("db")>
 Public Class LifestyleTests
-    Private Shared Function Db(Of T)(sql As String, r As Reception.Entered) As T
-        Return Scalar(Of T)("exam", sql, New With {.ei = r.EiAuto})
-    End Function
-
     ''' <summary>A 생활습관평가대상 opened with its general questionnaire saved, on the 생활습관 tab.</summary>
     Private Shared Function OpenLifestyle(r As Reception.Entered, smoker As Boolean, Optional drinker As Boolean = False) As tallaLia.frmMain
         Dim f = MainScreen.Open(r)
@@ -25,17 +21,7 @@ Public Class LifestyleTests
             f.sub생활습관정보.검진정보검진일자.YmdValue = "20261111"
             f.sub생활습관정보.검진정보검진장소.CmbValue = "1"
             ' The doctor picked in the doctor search that 의사 opens.
-            Dim tm As New Timer With {.Interval = 50}
-            AddHandler tm.Tick, Sub()
-                                   Dim seek = Application.OpenForms.OfType(Of tallaLia.frmDoctorSeek)().FirstOrDefault()
-                                   If seek Is Nothing Then Return
-                                   tm.Stop()
-                                   seek._doctor = New tallaLia.Models.DoctorModel With {.Name = "김의사", .Meonheo = "12345", .Etc2 = "7001011234567"}
-                                   seek.Close()
-                               End Sub
-            tm.Start()
-            f.sub생활습관정보.btnDoctorSearch.PerformClick()
-            tm.Dispose()
+            PickDoctor(AddressOf f.sub생활습관정보.btnDoctorSearch.PerformClick)
             Dim p = f.TabPage흡연.Controls.OfType(Of tallaLia.Sub생활습관흡연)().First()
             For Each t In {p.ToolItems1, p.ToolItems2, p.ToolItems3, p.ToolItems4, p.ToolItems5, p.ToolItems6, p.ToolItems7, p.ToolItems8}
                 t.CmbValue = "1"

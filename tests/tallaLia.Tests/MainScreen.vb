@@ -83,4 +83,25 @@ Public Module MainScreen
         Next
         Return Nothing
     End Function
+    ''' <summary>Acts on the dialog of type T once it shows (after the click that opens it), then closes it if still open.</summary>
+    Public Sub OnDialog(Of T As Form)(act As Action(Of T))
+        Dim h As EventHandler = Nothing
+        h = Sub()
+                Dim f = Application.OpenForms.OfType(Of T)().FirstOrDefault()
+                If f Is Nothing OrElse Not f.Visible Then Return
+                RemoveHandler Application.Idle, h
+                Try
+                    act(f)
+                Finally
+                    If f.Visible Then f.Close()
+                End Try
+            End Sub
+        AddHandler Application.Idle, h
+    End Sub
+
+    ''' <summary>Picks a doctor in the doctor search that open shows, as the user would.</summary>
+    Public Sub PickDoctor(open As Action)
+        OnDialog(Of tallaLia.frmDoctorSeek)(Sub(seek) seek._doctor = New tallaLia.Models.DoctorModel With {.Name = "김의사", .Meonheo = "12345", .Etc2 = "7001011234567"})
+        open()
+    End Sub
 End Module

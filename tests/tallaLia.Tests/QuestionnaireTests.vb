@@ -41,10 +41,6 @@ End Module
 ''' <summary>Jobs 21–24: the general and cancer questionnaires and the web questionnaire import.</summary>
 <Collection("db")>
 Public Class QuestionnaireTests
-    Private Shared Function Db(Of T)(sql As String, r As Reception.Entered) As T
-        Return Scalar(Of T)("exam", sql, New With {.ei = r.EiAuto})
-    End Function
-
     ''' <summary>Job 21: 저장 on 문진표(일반) writes exam_genquestionnaire and es_gen_qn, and 불러오기 reloads it.</summary>
     <Fact>
     Public Sub GeneralQuestionnaireSavesAndReloads()

@@ -49,4 +49,8 @@ VALUES (@ei, @yyyy, @yuhyung, @symd, @eymd, @a1, @a2, @a3, @a4, @a5, @a6, @a7, @
         Next
         Return r
     End Function
+    ''' <summary>A value from the module's database, @ei being the examinee's number.</summary>
+    Public Function Db(Of T)(sql As String, r As Entered) As T
+        Return Scalar(Of T)("exam", sql, New With {.ei = r.EiAuto})
+    End Function
 End Module

@@ -20,8 +20,8 @@ Public Module TestDb
         Environment.SetEnvironmentVariable("TALLALIA_NHIS_URL", "http://127.0.0.1:" & port)
         Using con As New MySqlConnection(ConnectionString())
             con.Open()
-            For Each db In {"exam", "examlog", WSREC.DBDir}
-                Using cmd As New MySqlCommand($"DROP DATABASE IF EXISTS `{db}`", con)
+            For Each schema As String In {"exam", "examlog", WSREC.DBDir}
+                Using cmd As New MySqlCommand($"DROP DATABASE IF EXISTS `{schema}`", con)
                     cmd.ExecuteNonQuery()
                 End Using
             Next
