@@ -18,8 +18,9 @@ if [ ${#need[@]} -gt 0 ]; then
 fi
 # A printer (PDF files in ~/PDF) for the program's print jobs.
 if [ "$(id -u)" = 0 ]; then
-  lpstat -r >/dev/null 2>&1 || service cups start >/dev/null 2>&1 || true
-  for i in $(seq 1 10); do lpstat -r >/dev/null 2>&1 && break; sleep 1; done
+  # lpstat -r answers 0 whether or not the scheduler runs: read what it says.
+  lpstat -r 2>/dev/null | grep -q "is running" || service cups start >/dev/null 2>&1 || (cupsd >/dev/null 2>&1 || true)
+  for i in $(seq 1 10); do lpstat -r 2>/dev/null | grep -q "is running" && break; sleep 1; done
   lpstat -p PDF >/dev/null 2>&1 || lpadmin -p PDF -E -v cups-pdf:/ -P /usr/share/ppd/cups-pdf/CUPS-PDF_opt.ppd 2>/dev/null || true
   lpadmin -d PDF 2>/dev/null || true
 fi
