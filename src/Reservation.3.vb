@@ -270,14 +270,14 @@ Partial Public Class Reservation
 
         If StringModule.IsEmpty(ToolGumjin.CmbValue) = False Then
 
-            ' The exam item's Data holds "yuhyung,sebu" and both parts must match; an item without
-            ' Data applies no exam filter.
+            ' The exam item's Data holds "yuhyung,sebu" and both parts must match one of the booking's
+            ' exams (exam_yk); an item without Data applies no exam filter.
             Dim data = CType(ToolGumjin.CmbGetItem().Data?.Split(","c), String())
             Dim yuhyung = data?.ElementAtOrDefault(0)
             Dim sebu = data?.ElementAtOrDefault(1)
 
             If data IsNot Nothing Then
-                yks = yks.Where(Function(yk) yk.Yuhyung = yuhyung AndAlso yk.Sebu = sebu)
+                yks = yks.Where(Function(yk) ExamYkRepository.Find(yk.Auto, yk.Ymd).Any(Function(ey) ey.Yuhyung = yuhyung AndAlso ey.Sebu = sebu))
             End If
         End If
         Return yks.ToList()

@@ -111,10 +111,6 @@ Public Class YkModel
     Public Property Etc14() As String = ""
     <Column("yk_etc15")>
     Public Property Etc15() As String = ""
-    ''' <summary>
-    ''' Screening sub-type; yk has no such column, so it holds only what code sets.
-    ''' </summary>
-    Public Property Sebu() As String = ""
 
 End Class
 End Namespace

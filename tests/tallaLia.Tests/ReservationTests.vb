@@ -191,13 +191,13 @@ WHERE yk_chart = @chart AND yk_ykymd = @ymd AND yk_dc <> '1' ORDER BY ey_sebu", 
     End Sub
 
     <Fact>
-    Public Sub DayScheduleByTheRoomsHoursWithDoctorFilterAndTimer()
+    Public Sub DayScheduleByTheRoomsHoursWithDoctorExamFilterAndTimer()
         Dim a = Patient("오일정", "6906061234567", "D1", "유방암")
-        Dim b = Patient("구일정", "6907072234567", "D2", "유방암")
+        Dim b = Patient("구일정", "6907072234567", "D2", "유방암", "위암")
         Dim day = Date.Today.AddDays(6)
         Dim r = Open()
         Book(r, a, day, "0910", "chk유방암")
-        Book(r, b, day, "1400", "chk유방암")
+        Book(r, b, day, "1400", "chk유방암", "chk위암내시경")
         r.dateYmd.EditValue = day
         Dim sv = r.sprDay.ActiveSheet
         ' Half-hour rows from the room's first hour (09:00) to 30 minutes past its last (18:00).
@@ -209,6 +209,12 @@ WHERE yk_chart = @chart AND yk_ykymd = @ymd AND yk_dc <> '1' ORDER BY ey_sebu", 
         Assert.Equal({b}, DayCharts(r))
         r.ToolCalJinchal.CmbValue = ""
         Assert.Equal({a, b}, DayCharts(r))
+        ' The exam filter keeps the bookings that hold that exam: 위암(내시경), then 위암(조영).
+        r.ToolGumjin.CmbValue = "4"
+        Assert.Equal({b}, DayCharts(r))
+        r.ToolGumjin.CmbValue = "3"
+        Assert.Empty(DayCharts(r))
+        r.ToolGumjin.CmbValue = ""
         ' The timer reloads: a booking cancelled elsewhere leaves the list.
         Exec(WSREC.DBDir, "UPDATE yk SET yk_dc = '1' WHERE yk_chart = @a", New With {a})
         GetType(Timer).GetMethod("OnTick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(r.Timer1, {EventArgs.Empty})
