@@ -3,11 +3,13 @@ Imports MySql.Data.MySqlClient
 Imports tallaLia.Models
 
 ''' <summary>
-''' Consent forms (TABLE동의서), one per resident number; ef_jumin is stored encrypted.
+''' Consent forms (TABLE동의서), one per resident number; ef_jumin is stored encrypted. The number
+''' comes plain (injuk) or as wj stores it, encrypted (frmAgreement's wj_etc1): both name one form.
 ''' </summary>
 Public Class ExamFormRepository
     Public Shared Function FindByJumin(jumin As String) As ExamFormModel
         If StringModule.IsEmpty(jumin) Then Return Nothing
+        jumin = modCommon.DecryptValue(jumin, "")
         Dim result = DatabaseModule.QueryFirstOrDefault(Of ExamFormModel)($"SELECT *, {modCommon.Decryptsql("ef_jumin", "ef_jumin")}
 FROM {DatabaseModule.TABLE동의서}
 WHERE ef_jumin = {modCommon.Encryptsql(MySqlHelper.EscapeString(jumin))}
@@ -17,6 +19,7 @@ ORDER BY ef_auto DESC")
     End Function
 
     Public Shared Sub Save(form As ExamFormModel)
+        form.Jumin = modCommon.DecryptValue(form.Jumin, "")
         Dim old = FindByJumin(form.Jumin)
         If old Is Nothing Then
             form.InUser = MUsrR.ID

@@ -54,6 +54,8 @@ Public Class AgreementTests
         Assert.Equal("대리인", r("ef_infantname"))
         Assert.NotNull(r("ef_nameSign"))
         Assert.NotNull(r("ef_proxySign"))
+        ' The general result and the linkage files look the consent up by the plain number.
+        Assert.Equal(r("ef_symd"), tallaLia.ExamFormRepository.FindByJumin("8101011234567")?.Symd)
     End Sub
 
     ''' <summary>Job 61: without the examinee's signature nothing is saved and the form stays open.</summary>
