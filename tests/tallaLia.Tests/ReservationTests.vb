@@ -127,6 +127,20 @@ WHERE yk_chart = @chart AND yk_ykymd = @ymd AND yk_dc <> '1' ORDER BY ey_sebu", 
     End Sub
 
     <Fact>
+    Public Sub DoctorListsKeepADoctorUntilTheStopDate()
+        Exec(WSREC.DBDir, "REPLACE INTO doctor (doctor_code, doctor_ymd, doctor_jungji, doctor_name, doctor_meonheo, doctor_etc2, doctor_etc4, doctor_gumjin)
+VALUES ('D8', '20000101', @tomorrow, '정의사', '88888', '1', '1', 1), ('D9', '20000101', @yesterday, '종의사', '99999', '1', '1', 1)",
+             New With {.tomorrow = Ymd(Date.Today.AddDays(1)), .yesterday = Ymd(Date.Today.AddDays(-1))})
+        Try
+            Dim codes = tallaLia.DoctorRepository.FindDoctors().Select(Function(d) d.Code).ToList()
+            Assert.Contains("D8", codes)
+            Assert.DoesNotContain("D9", codes)
+        Finally
+            Exec(WSREC.DBDir, "DELETE FROM doctor WHERE doctor_code IN ('D8', 'D9')")
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub SearchEnablesTheExamsTheInsurerLists()
         Dim chart = Patient("최자격", "7502022345678", "D1", "생애검진", "위암", "간암하반기")
         Dim r = Open()
