@@ -139,7 +139,7 @@ Partial Public Class Reservation
         ' Reset to "0" first so a code with no matching doctor leaves no earlier selection behind.
         ToolDoctor.GetCmb.SetValue("0")
         If ToolDoctor.cmb.Properties.Items.Count = 1 Then
-            ToolDoctor.cmb.SelectedIndex = 1
+            ToolDoctor.cmb.SelectedIndex = 0
             Return
         End If
         For Each item As ComboItem In ToolDoctor.GetCmb.Properties.Items

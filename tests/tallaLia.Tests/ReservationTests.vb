@@ -141,6 +141,20 @@ VALUES ('D8', '20000101', @tomorrow, '정의사', '88888', '1', '1', 1), ('D9', 
     End Sub
 
     <Fact>
+    Public Sub SearchWithOneDoctorSelectsThatDoctor()
+        Dim chart = Patient("단독의", "7701011234567", "D2", "유방암")
+        Exec(WSREC.DBDir, "DROP TABLE IF EXISTS doctor_kept; CREATE TABLE doctor_kept AS SELECT * FROM doctor WHERE doctor_code <> 'D1'; DELETE FROM doctor WHERE doctor_code <> 'D1'")
+        Try
+            Dim r = Open()
+            Search(r, chart)
+            Assert.Equal("D1", CType(r.ToolDoctor.CmbGetItem()?.Data, tallaLia.Models.DoctorModel)?.Code)
+            r.ParentForm.Close()
+        Finally
+            Exec(WSREC.DBDir, "INSERT INTO doctor SELECT * FROM doctor_kept; DROP TABLE doctor_kept")
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub SearchEnablesTheExamsTheInsurerLists()
         Dim chart = Patient("최자격", "7502022345678", "D1", "생애검진", "위암", "간암하반기")
         Dim r = Open()
