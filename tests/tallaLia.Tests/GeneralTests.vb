@@ -219,6 +219,46 @@ Public Class GeneralTests
         End Using
     End Sub
 
+    ''' <summary>The measurements and lab values of a confirmable general result, saved with 저장, and the doctor
+    ''' that Consult picks (the doctors' lists of 진찰및상담 are filled when the saved record is loaded again).</summary>
+    Friend Shared Sub Measure(frm As tallaLia.frmMain)
+        Exec(cspModCommon.WSREC.DBDir, "REPLACE INTO doctor (doctor_code, doctor_ymd, doctor_name, doctor_meonheo, doctor_etc2, doctor_etc4, doctor_gumjin)
+VALUES ('D78', '20200101', '박의사', '23456', '6801011234567', 'Q1', 1)")
+        frm.Tab일반.SelectedTabPage = frm.TabPage일반검진
+        Dim user = MainScreen.Find(Of tallaLia.User일반검진)(frm)
+        With user.Sub계측검사1
+            .계측검사신장.Value1 = "170" : .계측검사체중.Value1 = "65" : .계측검사허리둘레.Value1 = "80"
+            .계측검사시력좌.Value1 = "1.0" : .계측검사시력우.Value1 = "1.0"
+            .계측검사청력좌.CmbValue = "1" : .계측검사청력우.CmbValue = "1"
+            .계측검사혈압Max.Value1 = "120" : .계측검사혈압Min.Value1 = "80"
+        End With
+        With user.Sub혈액검사1
+            .혈액검사혈색소.Value1 = "14" : .혈액검사공복혈당.Value1 = "90" : .혈액검사혈청크레아티닌.Value1 = "1.0"
+            .혈액검사AST.Value1 = "20" : .혈액검사ALT.Value1 = "20" : .혈액검사GTP.Value1 = "30" : .혈액검사신사구체여과율.CmbValue = "3"
+        End With
+        user.Sub흉부방사선검사1.흉부방사선검사촬영구분.CmbValue = "1"
+        user.Sub요검사1.요검사요단백.CmbValue = "1"
+        user.Sub흉부방사선검사1.흉부방사선검사판독결과.Value1 = "01"
+        frm.cmdSave.PerformClick()
+    End Sub
+
+    ''' <summary>The 진찰및상담 answers and doctors of a confirmable general result, on the record Measure saved.</summary>
+    Friend Shared Function Consult(frm As tallaLia.frmMain, r As Reception.Entered) As tallaLia.User일반검진
+        frm.Tab일반.SelectedTabPage = frm.TabPage일반검진
+        Dim user = MainScreen.Find(Of tallaLia.User일반검진)(frm)
+        With user.Sub진찰및상담1
+            For Each c In { .과거병력진단여부, .과거병력약물치료여부, .생활습관금연필요, .생활습관절주필요, .생활습관신체활동필요, .생활습관근력운동필요, .검진정보검진장소, .검진정보결과통보방법}
+                c.CmbValue = "1"
+            Next
+            .검진정보검진일자.YmdValue = r.Ymd
+            .검진정보판정일자.YmdValue = r.Ymd
+            .검진정보결과통보방법.CmbValue = "2"
+            .검진정보문진의사.CmbValue = "23456"
+            .검진정보판정의사.CmbValue = "23456"
+        End With
+        Return user
+    End Function
+
     ''' <summary>Job 40: 결과확정 saves with validation, sets status 20 and clears the page; </summary>
     <Fact>
     Public Sub ConfirmSetsTwentyAndClearsThePage()
@@ -239,40 +279,11 @@ Public Class GeneralTests
             End With
             frm.Tab일반.SelectedTabPage = frm.TabPage일반문진표
             frm.cmdSave.PerformClick()
-            frm.Tab일반.SelectedTabPage = frm.TabPage일반검진
-            Dim user = MainScreen.Find(Of tallaLia.User일반검진)(frm)
-            With user.Sub계측검사1
-                .계측검사신장.Value1 = "170" : .계측검사체중.Value1 = "65" : .계측검사허리둘레.Value1 = "80"
-                .계측검사시력좌.Value1 = "1.0" : .계측검사시력우.Value1 = "1.0"
-                .계측검사청력좌.CmbValue = "1" : .계측검사청력우.CmbValue = "1"
-                .계측검사혈압Max.Value1 = "120" : .계측검사혈압Min.Value1 = "80"
-            End With
-            With user.Sub혈액검사1
-                .혈액검사혈색소.Value1 = "14" : .혈액검사공복혈당.Value1 = "90" : .혈액검사혈청크레아티닌.Value1 = "1.0"
-                .혈액검사AST.Value1 = "20" : .혈액검사ALT.Value1 = "20" : .혈액검사GTP.Value1 = "30" : .혈액검사신사구체여과율.CmbValue = "3"
-            End With
-            user.Sub흉부방사선검사1.흉부방사선검사촬영구분.CmbValue = "1"
-            user.Sub요검사1.요검사요단백.CmbValue = "1"
-            user.Sub흉부방사선검사1.흉부방사선검사판독결과.Value1 = "01"
-            frm.cmdSave.PerformClick()
+            Measure(frm)
             TakeMessages()
         End Using
-        ' The doctors' lists of 진찰및상담 are filled when a saved record is loaded.
-        Exec(cspModCommon.WSREC.DBDir, "REPLACE INTO doctor (doctor_code, doctor_ymd, doctor_name, doctor_meonheo, doctor_etc2, doctor_etc4, doctor_gumjin)
-VALUES ('D78', '20200101', '박의사', '23456', '6801011234567', 'Q1', 1)")
         Using frm = MainScreen.Open(r)
-            frm.Tab일반.SelectedTabPage = frm.TabPage일반검진
-            Dim user = MainScreen.Find(Of tallaLia.User일반검진)(frm)
-            With user.Sub진찰및상담1
-                For Each c In { .과거병력진단여부, .과거병력약물치료여부, .생활습관금연필요, .생활습관절주필요, .생활습관신체활동필요, .생활습관근력운동필요, .검진정보검진장소, .검진정보결과통보방법}
-                    c.CmbValue = "1"
-                Next
-                .검진정보검진일자.YmdValue = r.Ymd
-                .검진정보판정일자.YmdValue = r.Ymd
-                .검진정보결과통보방법.CmbValue = "2"
-                .검진정보문진의사.CmbValue = "23456"
-                .검진정보판정의사.CmbValue = "23456"
-            End With
+            Dim user = Consult(frm, r)
             frm.btnPanjeung.PerformClick()
             Dim msgs = TakeMessages()
             Assert.Contains("[결과]가 확정되었습니다..!!", msgs)

@@ -111,4 +111,31 @@ Public Class LifestyleTests
             Assert.Equal(10, Db(Of Integer)("SELECT es_ls_pr FROM exam_status WHERE es_eiauto = @ei", r))
         End Using
     End Sub
+    ''' <summary>Job 32's rule: 결과확정 checks each written part of the prescription (저장 alone keeps it); an exercise
+    ''' part without its time is refused there and the 처방전 tab comes up.</summary>
+    <Fact>
+    Public Sub ConfirmRefusesAnIncompletePrescription()
+        Dim r = Reception.Enter("생활확정", "7410101234567", "20261111", {"A0", "ZZ"}, flags:="000001")
+        Using f = OpenLifestyle(r, smoker:=False)
+            f.sub생활습관정보.검진정보검진일자.YmdValue = "20261111"
+            f.sub생활습관정보.검진정보검진장소.CmbValue = "1"
+            PickDoctor(AddressOf f.sub생활습관정보.btnDoctorSearch.PerformClick)
+            f.TabSub생활습관.SelectedTabPage = f.TabPage운동
+            f.cmdSave.PerformClick()
+            f.Tab일반.SelectedTabPage = f.TabPage생활습관처방전
+            Dim rx = f.TabPage생활습관처방전.Controls.OfType(Of tallaLia.Sub생활습관처방전)().First()
+            rx.Sub운동처방전1.chkStatus.Checked = True
+            rx.Sub운동처방전1.ToolLevel.CmbValue = "2"
+            f.cmdSave.PerformClick()
+            GeneralTests.Measure(f)
+        End Using
+        Using f = MainScreen.Open(r)
+            GeneralTests.Consult(f, r)
+            TakeMessages()
+            f.btnPanjeung.PerformClick()
+            Assert.Contains("생활습관처방전(운동) 2-2 번 [운동 시간]항목을 확인해주세요..! ", TakeMessages())
+            Assert.Same(f.TabPage생활습관처방전, f.Tab일반.SelectedTabPage)
+            Assert.NotEqual("20", GeneralTests.Status(r))
+        End Using
+    End Sub
 End Class
