@@ -1,6 +1,6 @@
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()>
 Partial Class CancerCheckTools
-    Inherits DevExpress.XtraEditors.XtraUserControl
+    Inherits CheckBoxTools
 
     'UserControl은 Dispose를 재정의하여 구성 요소 목록을 정리합니다.
     <System.Diagnostics.DebuggerNonUserCode()>

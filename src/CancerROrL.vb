@@ -15,15 +15,12 @@ Public Class CancerROrL
     Public Event Chk7ChangedEditValue(sender As Object, e As EventArgs)
     Public Event TextKitaChangedEditValue(sender As Object, e As EventArgs)
 
-    Private _checkEnableds As Boolean = True
 
-    Private ReadOnly Property Chks As CheckEdit()
+    Protected Overrides ReadOnly Property Chks As CheckEdit()
         Get
             Return {chk1, chk2, chk3, chk4, chk5, chk6, chk7}
         End Get
     End Property
-
-    Public Property UnderlineColor As Color = Color.Silver
 
     <DefaultValue("")>
     Public Property HeaderVaule As String
@@ -44,81 +41,6 @@ Public Class CancerROrL
         End Set
     End Property
 
-    ''' <summary>
-    ''' Every check box together; checked values are kept.
-    ''' </summary>
-    Public Property CheckEnableds As Boolean
-        Get
-            Return _checkEnableds
-        End Get
-        Set(value As Boolean)
-            _checkEnableds = value
-            For Each chk In Chks
-                chk.Enabled = value
-            Next
-        End Set
-    End Property
-
-    <DefaultValue("")>
-    Public Property CheckBoxText1 As String
-        Get
-            Return chk1.Text
-        End Get
-        Set(value As String)
-            chk1.Text = value
-        End Set
-    End Property
-
-    <DefaultValue("")>
-    Public Property CheckBoxText2 As String
-        Get
-            Return chk2.Text
-        End Get
-        Set(value As String)
-            chk2.Text = value
-        End Set
-    End Property
-
-    <DefaultValue("")>
-    Public Property CheckBoxText3 As String
-        Get
-            Return chk3.Text
-        End Get
-        Set(value As String)
-            chk3.Text = value
-        End Set
-    End Property
-
-    <DefaultValue("")>
-    Public Property CheckBoxText4 As String
-        Get
-            Return chk4.Text
-        End Get
-        Set(value As String)
-            chk4.Text = value
-        End Set
-    End Property
-
-    <DefaultValue("")>
-    Public Property CheckBoxText5 As String
-        Get
-            Return chk5.Text
-        End Get
-        Set(value As String)
-            chk5.Text = value
-        End Set
-    End Property
-
-    <DefaultValue("")>
-    Public Property CheckBoxText6 As String
-        Get
-            Return chk6.Text
-        End Get
-        Set(value As String)
-            chk6.Text = value
-        End Set
-    End Property
-
     <DefaultValue("")>
     Public Property CheckBoxText7 As String
         Get
@@ -126,60 +48,6 @@ Public Class CancerROrL
         End Get
         Set(value As String)
             chk7.Text = value
-        End Set
-    End Property
-
-    Public Property CheckEnabled1 As Boolean
-        Get
-            Return chk1.Enabled
-        End Get
-        Set(value As Boolean)
-            chk1.Enabled = value
-        End Set
-    End Property
-
-    Public Property CheckEnabled2 As Boolean
-        Get
-            Return chk2.Enabled
-        End Get
-        Set(value As Boolean)
-            chk2.Enabled = value
-        End Set
-    End Property
-
-    Public Property CheckEnabled3 As Boolean
-        Get
-            Return chk3.Enabled
-        End Get
-        Set(value As Boolean)
-            chk3.Enabled = value
-        End Set
-    End Property
-
-    Public Property CheckEnabled4 As Boolean
-        Get
-            Return chk4.Enabled
-        End Get
-        Set(value As Boolean)
-            chk4.Enabled = value
-        End Set
-    End Property
-
-    Public Property CheckEnabled5 As Boolean
-        Get
-            Return chk5.Enabled
-        End Get
-        Set(value As Boolean)
-            chk5.Enabled = value
-        End Set
-    End Property
-
-    Public Property CheckEnabled6 As Boolean
-        Get
-            Return chk6.Enabled
-        End Get
-        Set(value As Boolean)
-            chk6.Enabled = value
         End Set
     End Property
 
@@ -192,120 +60,12 @@ Public Class CancerROrL
         End Set
     End Property
 
-    Public Property CheckValue1 As String
-        Get
-            Return GetChk(chk1)
-        End Get
-        Set(value As String)
-            chk1.Checked = SetChk(value)
-        End Set
-    End Property
-
-    Public Property CheckValue2 As String
-        Get
-            Return GetChk(chk2)
-        End Get
-        Set(value As String)
-            chk2.Checked = SetChk(value)
-        End Set
-    End Property
-
-    Public Property CheckValue3 As String
-        Get
-            Return GetChk(chk3)
-        End Get
-        Set(value As String)
-            chk3.Checked = SetChk(value)
-        End Set
-    End Property
-
-    Public Property CheckValue4 As String
-        Get
-            Return GetChk(chk4)
-        End Get
-        Set(value As String)
-            chk4.Checked = SetChk(value)
-        End Set
-    End Property
-
-    Public Property CheckValue5 As String
-        Get
-            Return GetChk(chk5)
-        End Get
-        Set(value As String)
-            chk5.Checked = SetChk(value)
-        End Set
-    End Property
-
-    Public Property CheckValue6 As String
-        Get
-            Return GetChk(chk6)
-        End Get
-        Set(value As String)
-            chk6.Checked = SetChk(value)
-        End Set
-    End Property
-
     Public Property CheckValue7 As String
         Get
             Return GetChk(chk7)
         End Get
         Set(value As String)
             chk7.Checked = SetChk(value)
-        End Set
-    End Property
-
-    Public Property CheckVisible1 As Boolean
-        Get
-            Return chk1.Visible
-        End Get
-        Set(value As Boolean)
-            chk1.Visible = value
-        End Set
-    End Property
-
-    Public Property CheckVisible2 As Boolean
-        Get
-            Return chk2.Visible
-        End Get
-        Set(value As Boolean)
-            chk2.Visible = value
-        End Set
-    End Property
-
-    Public Property CheckVisible3 As Boolean
-        Get
-            Return chk3.Visible
-        End Get
-        Set(value As Boolean)
-            chk3.Visible = value
-        End Set
-    End Property
-
-    Public Property CheckVisible4 As Boolean
-        Get
-            Return chk4.Visible
-        End Get
-        Set(value As Boolean)
-            chk4.Visible = value
-        End Set
-    End Property
-
-    Public Property CheckVisible5 As Boolean
-        Get
-            Return chk5.Visible
-        End Get
-        Set(value As Boolean)
-            chk5.Visible = value
-        End Set
-    End Property
-
-    Public Property CheckVisible6 As Boolean
-        Get
-            Return chk6.Visible
-        End Get
-        Set(value As Boolean)
-            chk6.Visible = value
         End Set
     End Property
 
