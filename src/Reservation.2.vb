@@ -121,8 +121,9 @@ Partial Public Class Reservation
         AddItemsDoctors(ToolCalJinchal.GetCmb, True)
         AddItemsDoctors(ToolDoctor.GetCmb, False)
         ToolStatuts.AddCmbItem("", "※ 전체 ※", "")
-        ToolStatuts.AddCmbItem("1", "접수대기", "")
-        ToolStatuts.AddCmbItem("2", "접수완료", "")
+        ' "1" keeps the bookings with yk_check "1", which the lists show as 접수 (내원완료).
+        ToolStatuts.AddCmbItem("1", "접수완료", "")
+        ToolStatuts.AddCmbItem("2", "접수대기", "")
     End Sub
 
     Private Sub SpreadSetting()

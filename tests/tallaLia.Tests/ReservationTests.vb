@@ -243,6 +243,13 @@ VALUES ('D8', '20000101', @tomorrow, '정의사', '88888', '1', '1', 1), ('D9', 
         r.ToolGumjin.CmbValue = "3"
         Assert.Empty(DayCharts(r))
         r.ToolGumjin.CmbValue = ""
+        ' The status filter: a booking checked in (yk_check '1') is 접수완료, the other 접수대기.
+        Exec(WSREC.DBDir, "UPDATE yk SET yk_check = '1' WHERE yk_chart = @b", New With {b})
+        r.ToolStatuts.GetCmb.SelectedIndex = 1
+        Assert.Equal({"접수완료", b}, {r.ToolStatuts.GetCmb.Text, DayCharts(r).Single()})
+        r.ToolStatuts.GetCmb.SelectedIndex = 2
+        Assert.Equal({"접수대기", a}, {r.ToolStatuts.GetCmb.Text, DayCharts(r).Single()})
+        r.ToolStatuts.CmbValue = ""
         ' The timer reloads: a booking cancelled elsewhere leaves the list.
         Exec(WSREC.DBDir, "UPDATE yk SET yk_dc = '1' WHERE yk_chart = @a", New With {a})
         GetType(Timer).GetMethod("OnTick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(r.Timer1, {EventArgs.Empty})
