@@ -229,7 +229,8 @@ Public Class ExaMineeSearch
 			Case "A0", "A5"
 				Return status.GeneralQn AndAlso (ParseInteger(status.GeneralPr) < 0 OrElse ParseInteger(status.GeneralPr) > 19)
 			Case "D1", "D2", "D3", "D4", "D5", "D6", "D7"
-				Return ParseInteger(status.CancerPr) < 0 OrElse ParseInteger(status.CancerPr) > 19
+				' Each cancer row reads its own exam's progress (the column SaveStatusPr writes).
+				Return Not Enumerable.Range(0, 20).Any(Function(v) status.ConvertStatusValue(order.Yuhyung, v, order.SebuYuhyung))
 			Case "C1"
 				Return ParseInteger(status.OralPr) < 0 OrElse ParseInteger(status.OralPr) > 19
 			Case "ZZ"
@@ -249,7 +250,7 @@ Public Class ExaMineeSearch
 			Case "A0", "A5"
 				Return Not status.GeneralQn OrElse (ParseInteger(status.GeneralPr) < 20 OrElse ParseInteger(status.GeneralPr) > 49)
 			Case "D1", "D2", "D3", "D4", "D5", "D6", "D7"
-				Return ParseInteger(status.CancerPr) < 20 OrElse ParseInteger(status.CancerPr) > 49
+				Return Not Enumerable.Range(20, 30).Any(Function(v) status.ConvertStatusValue(order.Yuhyung, v, order.SebuYuhyung))
 			Case "C1"
 				Return ParseInteger(status.OralPr) < 20 OrElse ParseInteger(status.OralPr) > 49
 			Case "ZZ"

@@ -392,7 +392,7 @@ Public Class CancerTests
             Assert.Equal("20261106", p.Tool검진일자내시경.YmdValue)
         End Using
     End Sub
-    ''' <summary>Job 34: 위장조영 on D1 "04" is its own page, record ("04") and status.</summary>
+    ''' <summary>Job 34: 위장조영 on D1 "04" is its own page, record ("04") and status; once confirmed it is on the list's 완료 sheet (job 9).</summary>
     <Fact>
     Public Sub StomachContrastRefusesAndConfirms()
         Dim r = Reception.Enter("위조영", "5808081234567", "20261105", {"D1:04"})
@@ -416,6 +416,10 @@ Public Class CancerTests
             Assert.Contains("결과 확정", Confirm(f))
             Assert.Equal("20", Status(r, "es_wi_joyeong"))
             Assert.Equal("0", Status(r, "es_wi_naesigyeong"))
+            ' The list's 완료 sheet reads the exam's own progress.
+            f.ExaMineeSearch1.sprChkUp.ActiveSheetIndex = 1
+            f.ExaMineeSearch1.btnSearch.PerformClick()
+            Assert.True(MainScreen.RowOf(f.ExaMineeSearch1, r.Name, "위암(조영)") >= 0)
             Assert.Equal("20261105", Db(Of String)("SELECT wi_ymd FROM exam_wi WHERE wi_eiauto = @ei AND wi_gubun = '04'", r))
         End Using
     End Sub

@@ -98,7 +98,7 @@ Public Class DeleteTests
         Dim r = Reception.Enter("암사십", "6604042234567", "20261210", {"D3"})
         Exec("exam", "INSERT INTO exam_yubang (yb_eiauto) VALUES (@ei)", New With {.ei = r.EiAuto})
         Exec("exam", "INSERT INTO exam_status (es_eiauto, es_yubang) VALUES (@ei, '40')", New With {.ei = r.EiAuto})
-        Using frm = MainScreen.Open(r, "D3")
+        Using frm = MainScreen.Open(r, "D3", sheet:=1)
             TakeMessages()
             PressDelete(frm, Sub(dlg) MainScreen.Find(Of tallaLia.CancerDelete)(dlg).chk유방암.Checked = True)
             Assert.Contains("이미 파일을 다운로드한 수검자입니다. 자료연계파일을 취소하고 수정해주세요..!!", TakeMessages())

@@ -150,9 +150,9 @@ Public Class ListTests
         End Using
     End Sub
 
-    ''' <summary>The progress a save would have left: questionnaire flag, general and cancer progress.</summary>
+    ''' <summary>The progress a save would have left: questionnaire flag, general and 위내시경 (D1 "15") progress.</summary>
     Private Sub SetStatus(r As Reception.Entered, genQn As String, genPr As String, cancerPr As String)
-        Exec("exam", "INSERT INTO exam_status (es_eiauto, es_gen_qn, es_gen_pr, es_cancer_pr) VALUES (@ei, @genQn, @genPr, @cancerPr)",
+        Exec("exam", "INSERT INTO exam_status (es_eiauto, es_gen_qn, es_gen_pr, es_wi_naesigyeong) VALUES (@ei, @genQn, @genPr, @cancerPr)",
              New With {.ei = r.EiAuto, genQn, genPr, cancerPr})
     End Sub
 End Class

@@ -58,10 +58,11 @@ Public Module MainScreen
         End While
         target.GetType().GetMethod("On" & eventName, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(target, {args.Last()})
     End Sub
-    ''' <summary>frmMain with the examinee's row of the given order double-clicked in its list.</summary>
-    Public Function Open(r As Reception.Entered, Optional yuhyung As String = "A0") As tallaLia.frmMain
+    ''' <summary>frmMain with the examinee's row of the given order double-clicked in its list (sheet 0 대기, 1 완료).</summary>
+    Public Function Open(r As Reception.Entered, Optional yuhyung As String = "A0", Optional sheet As Integer = 0) As tallaLia.frmMain
         Dim f = Open()
         Dim s = f.ExaMineeSearch1
+        s.sprChkUp.ActiveSheetIndex = sheet
         s.dateSymd.EditValue = Date.ParseExact(r.Ymd, "yyyyMMdd", Nothing)
         s.dateEymd.EditValue = s.dateSymd.EditValue
         s.ListLoadExaminee()
