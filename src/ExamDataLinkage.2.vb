@@ -295,6 +295,8 @@ Partial Class ExamDataLinkage
     End Sub
 
     Private Sub chk_CheckedChanged(sender As Object, e As EventArgs) Handles chkAll.CheckedChanged, chkCreate.CheckedChanged, chkNoCreate.CheckedChanged
+        ' 생성완료 also shows sprFile's sheet 완료 (the downloaded files, its tabs being hidden); the others 파일생성.
+        sprFile.ActiveSheetIndex = If(chkCreate.Checked, 1, 0)
         ' The three share a radio group, so only the one being checked reloads.
         If _isLoaded AndAlso CType(sender, DevExpress.XtraEditors.CheckEdit).Checked Then ListLoadExaminee()
     End Sub

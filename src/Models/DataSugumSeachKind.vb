@@ -75,16 +75,16 @@ Public Class DataSugumSeachKind
                                                       ' here removes every entry.
                                                       Select Case yuhyung
                                                           Case ""
-                                                              ' Only the no-type case parses stateGunbun as an
-                                                              ' integer. The other branches compare it as a
-                                                              ' string.
-                                                              Return s.Status.IsStatusPrUn(ParseInteger(stateGunbun))
+                                                              ' The no-type and cancer cases parse stateGunbun as an
+                                                              ' integer; a cancer exam counts by its own progress
+                                                              ' column. The other branches compare it as a string.
+                                                              Return s.Status.IsStatusPrUn(ParseInteger(stateGunbun)) OrElse CancerAt(s, stateGunbun)
                                                           Case "A0", "A5"
                                                               Return s.Status.GeneralPr = stateGunbun
                                                           Case "ZZ"
                                                               Return s.Status.LifestylePr = stateGunbun
                                                           Case "D"
-                                                              Return s.Status.CancerPr = stateGunbun
+                                                              Return CancerAt(s, stateGunbun)
                                                           Case "C1"
                                                               Return s.Status.OralPr = stateGunbun
                                                           Case "F"
@@ -96,6 +96,11 @@ Public Class DataSugumSeachKind
 
         End If
         Return DataSugumList
+    End Function
+
+    ''' <summary>True when one of the examinee's cancer orders (D…) is at the progress state in its own column.</summary>
+    Private Shared Function CancerAt(s As DataSugumSeachKind, state As String) As Boolean
+        Return s.OrderList.Any(Function(o) o.Yuhyung.StartsWith("D") AndAlso s.Status.ConvertStatusValue(o.Yuhyung, ParseInteger(state), o.SebuYuhyung))
     End Function
 
     ''' <summary>

@@ -100,6 +100,47 @@ Public Class LinkageTests
         End Try
     End Sub
 
+    ''' <summary>A cancer exam counts by its own progress column: found with 결과확정 (20) under 전체 and 암검진, filed (30),
+    ''' downloaded (40) onto sheet 완료, which 생성완료 shows, downloaded again and deleted from there (back to 20).</summary>
+    <Fact>
+    Public Sub CancerExamIsFoundFiledDownloadedAndDeletedFromSheetDone()
+        Dim r = Reception.Enter("연계위암", "6707071234567", Today, {"D1:04"})
+        Exec("exam", "INSERT INTO exam_status (es_eiauto, es_cancer_qn, es_wi_joyeong) VALUES (@ei, '1', '20')", New With {.ei = r.EiAuto})
+        Dim pr = Function() Reception.Db(Of String)("SELECT es_wi_joyeong FROM exam_status WHERE es_eiauto = @ei", r)
+        Dim frm As tallaLia.frmMain = Nothing
+        Dim dl = OpenLinkage(frm)
+        Try
+            dl.cmbResultYn.SelectedIndex = 1
+            dl.btnSearch.PerformClick()
+            Assert.Contains(r.Chart, Rows(dl.sprSuGum_Sheet1, "차트번호"))
+            dl.cmbGumJin.SelectedIndex = 4
+            dl.btnSearch.PerformClick()
+            Tick(dl.sprSuGum_Sheet1, "차트번호", r.Chart)
+            dl.btnFileCreate.PerformClick()
+            Assert.Equal("30", pr())
+
+            Dim name = Reception.Db(Of String)("SELECT fi_filename FROM exam_file f JOIN exam_filelist l ON l.fl_fiauto = f.fi_auto WHERE l.fl_eiauto = @ei AND fi_dc = '0'", r)
+            Dim folder = IO.Path.Combine(IO.Path.GetTempPath(), "t-linkage-" & r.Chart)
+            IO.Directory.CreateDirectory(folder)
+            Tick(dl.sprFile_Sheet1, "파일명", name)
+            dl.DownloadFiles(folder)
+            dl.btnFileYmd.PerformClick()
+            Assert.Equal("40", pr())
+
+            dl.chkCreate.Checked = True
+            Dim sv = dl.sprFile.ActiveSheet
+            Assert.Contains(name, Rows(sv, "파일명"))
+            Tick(sv, "파일명", name)
+            Assert.Single(dl.DownloadFiles(folder))
+            MainScreen.Raise(dl.sprFile, "CellClick", dl.sprFile, New FarPoint.Win.Spread.CellClickEventArgs(Rows(sv, "파일명").IndexOf(name), 5, 0, 0, MouseButtons.Left, False, False))
+            dl.DeleteFile.PerformClick()
+            Assert.DoesNotContain(name, Rows(dl.sprFile.ActiveSheet, "파일명"))
+            Assert.Equal("20", pr())
+        Finally
+            frm.Close()
+        End Try
+    End Sub
+
     ''' <summary>The selection filters: target, type, confirm state, created or not, name or chart.</summary>
     <Fact>
     Public Sub SearchFiltersByTargetTypeStateCreatedAndName()
