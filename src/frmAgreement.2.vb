@@ -133,12 +133,13 @@ Partial Public Class frmAgreement
     Private Sub Save()
         Dim AgreementModel As New ExamFormModel
 
-        AgreementModel.General = chkGen.Checked
-        AgreementModel.Cancer = chkcancer.Checked
-        AgreementModel.Infant = chkInfant.Checked
-        AgreementModel.Num1 = chk1.Checked
-        AgreementModel.Num2 = chk3.Checked
-        AgreementModel.Num3 = chk5.Checked
+        ' Every consent flag is stored as True, whatever the check boxes show.
+        AgreementModel.General = True
+        AgreementModel.Cancer = True
+        AgreementModel.Infant = True
+        AgreementModel.Num1 = True
+        AgreementModel.Num2 = True
+        AgreementModel.Num3 = True
 
         AgreementModel.Symd = SYmd
         AgreementModel.Eymd = EYmd

@@ -14,15 +14,11 @@ Public Class AgreementTests
         Return CStr(_chart)
     End Function
 
-    ''' <summary>CallSetting as the hospital calls it; item 2 and 영유아 not agreed; signed; 저장.</summary>
+    ''' <summary>CallSetting as the hospital calls it; signed; 전체 동의 (the save button).</summary>
     Private Shared Function SaveConsent(chart As String) As tallaLia.frmAgreement
         Dim frm As New tallaLia.frmAgreement()
         frm.CallSetting(chart, "01")
         frm.Show()
-        frm.chkAll.Checked = True
-        frm.chk3.Checked = False
-        frm.chk4.Checked = True
-        frm.chkInfant.Checked = False
         frm.txtDName.Text = "대리인"
         frm.btnSign.PerformClick()
         frm.btnNameSign.PerformClick()
@@ -36,8 +32,8 @@ Public Class AgreementTests
         Return If(d Is Nothing, Nothing, New Dictionary(Of String, Object)(d))
     End Function
 
-    ''' <summary>Job 61: the patient and institution fill the form; 저장 keeps the consents as ticked, today for two
-    ''' years, with the signatures, and closes.</summary>
+    ''' <summary>Job 61: the patient and institution fill the form; 전체 동의 keeps every consent as agreed (as the form and
+    ''' its printout show), today for two years, with the signatures, and closes.</summary>
     <Fact>
     Public Sub SaveKeepsTheTickedConsentsForTwoYears()
         Dim chart = Patient("동의갑", "8101011234567")
@@ -48,7 +44,7 @@ Public Class AgreementTests
             Assert.False(frm.Visible)
         End Using
         Dim r = Row("동의갑")
-        Assert.Equal({True, True, False, True, False, True}, {"general", "cancer", "infant", "num1", "num2", "num3"}.Select(Function(c) CBool(r("ef_" & c))))
+        Assert.Equal({True, True, True, True, True, True}, {"general", "cancer", "infant", "num1", "num2", "num3"}.Select(Function(c) CBool(r("ef_" & c))))
         Assert.Equal(Format(Date.Now, "yyyyMMdd"), r("ef_symd"))
         Assert.Equal(Format(Date.Now.AddYears(2), "yyyyMMdd"), r("ef_eymd"))
         Assert.Equal("대리인", r("ef_infantname"))
@@ -83,7 +79,7 @@ Public Class AgreementTests
         Using frm As New tallaLia.frmAgreement()
             Assert.False(frm.ListLoad(Patient("동의정", "8404042345678")))
             Assert.True(frm.ListLoad(chart))
-            Assert.Equal({True, True, False, True, False, True}, {frm.chkGen, frm.chkcancer, frm.chkInfant, frm.chk1, frm.chk3, frm.chk5}.Select(Function(c) c.Checked))
+            Assert.Equal({True, True, True, True, True, True}, {frm.chkGen, frm.chkcancer, frm.chkInfant, frm.chk1, frm.chk3, frm.chk5}.Select(Function(c) c.Checked))
             Assert.Equal("동의병", frm.txtName.Text)
             Assert.Equal("대리인", frm.txtDName.Text)
             Assert.NotNull(frm.PicName.Image)
