@@ -62,6 +62,11 @@ Public Module DatabaseModule
 
     Public TABLE예약 As String = "exam_yk"
 
+    ''' <summary>The model columns are mapped before the first query, whichever entry the host opens first.</summary>
+    Sub New()
+        Main.InitializeDapper()
+    End Sub
+
     ''' <summary>
     ''' Each overload without db only forwards to its db overload with DATABASE, so all the logic
     ''' lives in the db versions.

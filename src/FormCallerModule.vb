@@ -3,7 +3,7 @@ Imports tallaLia.Models
 Imports cspModCommon.modCommon
 Imports DevExpress.XtraEditors
 
-Module FormCallerModule
+Public Module FormCallerModule
 
     ''' <summary>
     ''' 부서 출처 부르기 이건 컨트롤 형태로 보여주기 위함

@@ -97,6 +97,37 @@ Public Class AgreementTests
         End Using
     End Sub
 
+    ''' <summary>Jobs 46, 61, 62 from a hospital program that never opened the screening window (its own process, here
+    ''' an AppDomain): the fee table shows the rows' codes and the saved consent reloads through CallLoadAgreement.</summary>
+    <Fact>
+    Public Sub HostEntriesWithoutTheScreeningWindow()
+        Dim chart = Patient("동의기", "8606061234567")
+        SaveConsent(chart).Dispose()
+        Dim code = Scalar(Of String)("exam", "SELECT hc_code FROM exam_healthclaim WHERE hc_ymd = '20240101' ORDER BY hc_auto LIMIT 1")
+        Dim domain = AppDomain.CreateDomain("host", Nothing, AppDomain.CurrentDomain.SetupInformation)
+        Try
+            Dim host = CType(domain.CreateInstanceAndUnwrap(GetType(HostProgram).Assembly.FullName, GetType(HostProgram).FullName), HostProgram)
+            Assert.Equal({code, "동의기", "대리인"}, host.Open(chart))
+        Finally
+            AppDomain.Unload(domain)
+        End Try
+    End Sub
+
+    Public Class HostProgram
+        Inherits MarshalByRefObject
+        Public Function Open(chart As String) As String()
+            DbConLoad(True)
+            Dim shown As New List(Of String)
+            Using frm As New tallaLia.frmHealthClaim()
+                frm.Show()
+                shown.Add(CStr(CellX(frm.sprCost.ActiveSheet, 0, "코드").Value))
+            End Using
+            OnDialog(Of tallaLia.frmAgreement)(Sub(f) shown.AddRange({f.txtName.Text, f.txtDName.Text}))
+            tallaLia.FormCallerModule.CallLoadAgreement(chart)
+            Return shown.ToArray()
+        End Function
+    End Class
+
     ''' <summary>Job 46: frmHealthClaim lists the 2024 fee rows.</summary>
     <Fact>
     Public Sub FeeTableListsThe2024Fees()
