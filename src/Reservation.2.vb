@@ -333,7 +333,7 @@ Partial Public Class Reservation
             .SuName = wjItem.csuname,
             .Chart = chart,
             .Sayu = txtSayu.Text,
-            .RTF = sqlStr(txtSayu.Rtf, 0),
+            .RTF = txtSayu.Rtf,
             .Ymd = Ymd,
             .Time = Time & "00",
             .Dymd = YmdNow,

@@ -175,6 +175,7 @@ VALUES ('D8', '20000101', @tomorrow, '정의사', '88888', '1', '1', 1), ('D9', 
         Assert.Equal({"예약이 완료되었습니다..!!"}, TakeMessages())
         Assert.Equal("100000/D1/01/정예약", Scalar(Of String)(WSREC.DBDir, "SELECT CONCAT(yk_yktime, '/', yk_jinchal, '/', yk_gubun, '/', yk_suname) FROM yk WHERE yk_chart = @chart AND yk_dc <> '1'", New With {chart}))
         Assert.Equal({"A5/01", "D6/11", "D1/15"}, Exams(chart, day))
+        Assert.StartsWith("{\rtf1\ansi", Scalar(Of String)(WSREC.DBDir, "SELECT yk_rtf FROM yk WHERE yk_chart = @chart AND yk_dc <> '1'", New With {chart}))
         Assert.Equal("", r.txtChart.Text)
         r.ParentForm.Close()
     End Sub
