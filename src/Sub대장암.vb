@@ -214,6 +214,9 @@ Partial Public Class Sub대장암
     End Sub
 
     Private Sub Tool검사방법잠혈_ComboBoxEditValueChanged(sender As Object, e As EventArgs) Handles Tool검사방법잠혈.ComboBoxEditValueChanged
+        ' Only "2. 정량검사" takes the measured value and its reference value.
+        Tool검사결과잠혈.TxtEnabled2 = Tool검사방법잠혈.CmbValue = "2"
+        Tool참고치잠혈.TxtEnabled2 = Tool검사결과잠혈.TxtEnabled2
         If _isLoaded Then _cont.SetDaejang(SelPage, method:=Tool검사방법잠혈.CmbValue)
     End Sub
 

@@ -392,6 +392,37 @@ Public Class CancerTests
             Assert.Equal("20261106", p.Tool검진일자내시경.YmdValue)
         End Using
     End Sub
+    ''' <summary>Jobs 36, 41: 분변잠혈 by 정량검사 ("2") takes its value and reference value, confirms, and reloads them editable.</summary>
+    <Fact>
+    Public Sub StoolQuantitativeTestTakesItsValues()
+        Dim r = Reception.Enter("정량", "6707071234567", "20261105", {"D2:05"})
+        Questionnaire(r)
+        Using f = MainScreen.Open(r, "D2")
+            Dim p = Panel(Of Sub대장암)(f.TabPage대장암)
+            Choose(p.ToolFee.cmbvalue1, "1")
+            p.Tool검진일자잠혈.YmdValue = "20261105"
+            Choose(p.Tool검진장소잠혈.cmb, "2")
+            p.Tool판정일자잠혈.YmdValue = "20261106"
+            PickDoctor(AddressOf p.ToolDoctors잠혈.btnsearch.PerformClick)
+            PickDoctor(AddressOf p.ToolPDoctors잠혈.btnsearch.PerformClick)
+            Choose(p.ToolPanJeungGubun잠혈.cmb1, "6")
+            Choose(p.Tool검사결과잠혈.cmbvalue1, "1")
+            Choose(p.Tool검사방법잠혈.cmbvalue1, "2")
+            Assert.Contains("검사결과수치", Confirm(f))
+            Assert.Same(p.Tool검사결과잠혈.txtValue2, FocusOf(f))
+            Assert.True(p.Tool검사결과잠혈.txtValue2.Enabled AndAlso p.Tool참고치잠혈.txtValue2.Enabled)
+            p.Tool검사결과잠혈.Value2 = "120"
+            p.Tool참고치잠혈.Value2 = "100"
+            p.ToolAdvisory잠혈.Value = "정기검진 권고"
+            Assert.Contains("결과 확정", Confirm(f))
+            Assert.Equal("20", Status(r, "es_daegang_Bunbyeon"))
+        End Using
+        Using f = MainScreen.Open(r, "D2")
+            Dim p = Panel(Of Sub대장암)(f.TabPage대장암)
+            Assert.Equal({"120", "100"}, {p.Tool검사결과잠혈.Value2, p.Tool참고치잠혈.Value2})
+            Assert.True(p.Tool검사결과잠혈.txtValue2.Enabled AndAlso p.Tool참고치잠혈.txtValue2.Enabled)
+        End Using
+    End Sub
     ''' <summary>Job 34: 위장조영 on D1 "04" is its own page, record ("04") and status.</summary>
     <Fact>
     Public Sub StomachContrastRefusesAndConfirms()
