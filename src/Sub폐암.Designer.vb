@@ -100,8 +100,8 @@ Partial Class Sub폐암
         Me.ToolFee.YmdVisible = False
         Me.ToolFee.ChkValueVisible = True
         Me.ToolFee.ChkValueText = "PACS 요청"
-        Me.ToolFee.Items.Add(New ItemsCollection With {.Data = Nothing, .ItemName = "포함", .Score = 0, .Text = "0. 포함", .Value = "0"})
-        Me.ToolFee.Items.Add(New ItemsCollection With {.Data = Nothing, .ItemName = "미포함", .Score = 0, .Text = "1. 미포함", .Value = "1"})
+        Me.ToolFee.Items.Add(New ItemsCollection With {.Data = Nothing, .ItemName = "미포함", .Score = 0, .Text = "0. 미포함", .Value = "0"})
+        Me.ToolFee.Items.Add(New ItemsCollection With {.Data = Nothing, .ItemName = "포함", .Score = 0, .Text = "1. 포함", .Value = "1"})
         Me.ToolFee.Location = New System.Drawing.Point(4, 3)
         Me.ToolFee.Name = "ToolFee"
         Me.ToolFee.Size = New System.Drawing.Size(420, 35)
