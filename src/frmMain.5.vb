@@ -86,6 +86,8 @@ Partial Public Class frmMain
 					' deleted record stay on screen.
 					ClearCancer(True)
 					ListLoadCancer(_info, _gumJin, _status, _orderList)
+					' The tabs follow the examinee's orders again, as when the examinee was opened.
+					IsEnabledCancer(_info.Injuk, _status, _orderList)
 				End If
 			Case Navpg영유아검진.Caption
 			Case Navpg검진참고치.Caption

@@ -73,7 +73,8 @@ Public Class DeleteTests
         End Using
     End Sub
 
-    ''' <summary>Job 52: deleting 유방암 removes its record and clears its own fee; the unticked 대장암 keeps record and fee.</summary>
+    ''' <summary>Job 52: deleting 유방암 removes its record and clears its own fee; the unticked 대장암 keeps record and fee;
+    ''' the tabs still follow the orders.</summary>
     <Fact>
     Public Sub CancerDeleteKeepsUntickedTypesAndTheirFees()
         Dim r = Reception.Enter("암삭제", "6503032234567", "20261210", {"D3", "D2:05"})
@@ -84,6 +85,8 @@ Public Class DeleteTests
         Using frm = MainScreen.Open(r, "D3")
             PressDelete(frm, Sub(dlg) MainScreen.Find(Of tallaLia.CancerDelete)(dlg).chk유방암.Checked = True)
             TakeMessages()
+            ' The reloaded tabs follow the orders: a type not ordered cannot be saved over another examinee's record.
+            Assert.Equal({True, True, False, False}, {frm.TabPage유방암, frm.TabPage대장암, frm.TabPage폐암, frm.TabPage위암}.Select(Function(p) p.PageEnabled))
         End Using
         Assert.Equal(0L, Count("exam_yubang", "yb_eiauto", r))
         Assert.Equal(1L, Count("exam_daejang", "dj_eiauto", r))
