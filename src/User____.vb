@@ -255,8 +255,8 @@ Public Class User일반검진
             Sub흉부방사선검사1.TabStop = True
             Sub요검사1.TabStop = True
         End If
-        '진찰및상담은 항상 비활성화
-        Sub진찰및상담1.SetConditionEnabled(False)
+        ' 진찰및상담 can be answered while the record is editable (frmMain enables User일반검진 by its status).
+        Sub진찰및상담1.SetConditionEnabled(True)
 
         'A2,B2
         AllDisableControls(SubB형간염표면1, isBtypeHepatis)

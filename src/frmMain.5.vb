@@ -200,9 +200,7 @@ Partial Public Class frmMain
 		AllTabDisableControls(TabSub생활습관, isEnabled)
 		AllDisableControls(User일반문진표, isEnabled)
 		AllDisableControls(User일반검진, isEnabled)
-		' This always passes False, whatever isEnabled is, and runs after User일반검진 itself is
-		' toggled.
-		User일반검진.JindanEnabled(False)
+		User일반검진.JindanEnabled(isEnabled)
 		AllDisableControls(Sub정신건강검사, isEnabled)
 		AllDisableControls(Sub인지기능장애, isEnabled)
 		AllDisableControls(Sub생활습관흡연, isEnabled)

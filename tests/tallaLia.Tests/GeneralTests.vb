@@ -248,6 +248,7 @@ VALUES ('D78', '20200101', '박의사', '23456', '6801011234567', 'Q1', 1)")
         Dim user = MainScreen.Find(Of tallaLia.User일반검진)(frm)
         With user.Sub진찰및상담1
             For Each c In { .과거병력진단여부, .과거병력약물치료여부, .생활습관금연필요, .생활습관절주필요, .생활습관신체활동필요, .생활습관근력운동필요, .검진정보검진장소, .검진정보결과통보방법}
+                Assert.True(c.cmbvalue1.Enabled, c.Name)
                 c.CmbValue = "1"
             Next
             .검진정보검진일자.YmdValue = r.Ymd
@@ -259,7 +260,8 @@ VALUES ('D78', '20200101', '박의사', '23456', '6801011234567', 'Q1', 1)")
         Return user
     End Function
 
-    ''' <summary>Job 40: 결과확정 saves with validation, sets status 20 and clears the page; </summary>
+    ''' <summary>Job 40: 결과확정 saves with validation (the 생활습관 필요 answers chosen on the editable record), sets
+    ''' status 20 and eg_status 2 and clears the page; 취소 leaves it editable.</summary>
     <Fact>
     Public Sub ConfirmSetsTwentyAndClearsThePage()
         Dim r = Reception.Enter("확정일", "6209091234567", "20261212", {"A0"})
@@ -290,6 +292,9 @@ VALUES ('D78', '20200101', '박의사', '23456', '6801011234567', 'Q1', 1)")
             Assert.Equal("20", Status(r))
             Assert.Equal("2", Scalar(Of String)("exam", "SELECT eg_status FROM exam_general WHERE eg_eiauto = @ei", New With {.ei = r.EiAuto}))
             Assert.Equal("", user.Sub계측검사1.계측검사신장.Value1)
+            ' 취소 leaves the whole page editable, 진찰및상담 included.
+            frm.cmdCancel.PerformClick()
+            Assert.True(user.Sub진찰및상담1.생활습관금연필요.cmbvalue1.Enabled)
         End Using
     End Sub
 End Class
