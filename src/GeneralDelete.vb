@@ -126,7 +126,7 @@ Public Class GeneralDelete
                 ExamDepressionRepository.Delete(_info.Injuk.Auto)
 
                 ExamGeneralRepository.UpdateStatus(_info.Injuk.Auto, "0")
-                ExamStatusRepository.UpdateGenGumsa(_info.Injuk.Auto, True)
+                ExamStatusRepository.UpdateGenGumsa(_info.Injuk.Auto, False)
 
 
                 Call ConvertModule.SaveStatusPr(_info.Injuk.Auto, _gumJin.Yuhyung, "0", "")

@@ -20,7 +20,7 @@ Public Class DeleteTests
         Return Scalar(Of Long)("exam", $"SELECT COUNT(*) FROM {table} WHERE {col} = @ei", New With {.ei = r.EiAuto})
     End Function
 
-    ''' <summary>Job 51: the ticked 일반검진 part is deleted and its status reset; the unticked questionnaire stays.</summary>
+    ''' <summary>Job 51: the ticked 일반검진 part is deleted and its status reset (no result entered); the unticked questionnaire stays.</summary>
     <Fact>
     Public Sub GeneralDeleteRemovesTickedParts()
         Dim r = Reception.Enter("삭제일", "6801011234567", "20261208", {"A0"})
@@ -37,6 +37,7 @@ Public Class DeleteTests
             Assert.Equal(0L, Count("exam_general", "eg_eiauto", r))
             Assert.Equal(1L, Count("exam_genquestionnaire", "gq_eiauto", r))
             Assert.Equal("0", GeneralTests.Status(r))
+            Assert.False(Scalar(Of Boolean)("exam", "SELECT es_gen_gumsa FROM exam_status WHERE es_eiauto = @ei", New With {.ei = r.EiAuto}))
             Assert.Equal("", Find(frm).Sub계측검사1.계측검사신장.Value1)
         End Using
     End Sub
