@@ -3,7 +3,7 @@
 ' Settings (environment variables): TALLALIA_DB_HOST (127.0.0.1), TALLALIA_DB_PORT (3306), TALLALIA_DB_USER and
 ' TALLALIA_DB_PASSWORD (tallalia), TALLALIA_DB_NAME (hospital, = WSREC.DBDir), TALLALIA_AES_KEY, TALLALIA_MSG_ANSWER.
 ' AuthChk/authReadFromID stand in for the host's sign-in/permission service: a plain stand-in that allows everything unless
-' TALLALIA_AUTH_DENY (comma list of program names, modes I/D/R, or *) denies it.
+' TALLALIA_AUTH_DENY is set (any value) and denies it.
 Imports System.IO
 Imports MySql.Data.MySqlClient
 Imports cspVarSetup.clsVarSetup
@@ -463,12 +463,11 @@ Namespace cspModCommon
         End Function
     End Class
 
-    ''' <summary>Stand-in for the host's sign-in/permission service: allows everything unless setting TALLALIA_AUTH_DENY
-    ''' (comma list of program names, modes I/D/R, or *) denies it.</summary>
+    ''' <summary>Stand-in for the host's sign-in/permission service: allows everything unless TALLALIA_AUTH_DENY is set
+    ''' (any value), as the README says.</summary>
     Friend Module AuthService
         Function Allowed(prog As String, mode As String) As Boolean
-            Dim deny = Setting("TALLALIA_AUTH_DENY", "").Split(","c).Select(Function(s) s.Trim()).ToList()
-            Return Not (deny.Contains("*") OrElse deny.Contains(prog) OrElse deny.Contains(mode))
+            Return Setting("TALLALIA_AUTH_DENY", "") = ""
         End Function
     End Module
 End Namespace

@@ -28,7 +28,7 @@ Public Class StartTests
         Assert.Empty(MainScreen.OpenWindows())
 
         Exec(WSREC.DBDir, "INSERT INTO baselist (bl_gubun, bl_code, bl_myung) VALUES ('검진실', '검진사용', '1')")
-        Environment.SetEnvironmentVariable("TALLALIA_AUTH_DENY", "건강검진")
+        Environment.SetEnvironmentVariable("TALLALIA_AUTH_DENY", "1")
         Try
             start.ShowMain(user)
         Finally
