@@ -20,7 +20,7 @@ Public Class DeleteTests
         Return Scalar(Of Long)("exam", $"SELECT COUNT(*) FROM {table} WHERE {col} = @ei", New With {.ei = r.EiAuto})
     End Function
 
-    ''' <summary>Job 51: the ticked 일반검진 part is deleted and its status reset; the unticked questionnaire stays.</summary>
+    ''' <summary>Job 51: the ticked 일반검진 part is deleted and its status reset (no result entered); the unticked questionnaire stays.</summary>
     <Fact>
     Public Sub GeneralDeleteRemovesTickedParts()
         Dim r = Reception.Enter("삭제일", "6801011234567", "20261208", {"A0"})
@@ -37,6 +37,7 @@ Public Class DeleteTests
             Assert.Equal(0L, Count("exam_general", "eg_eiauto", r))
             Assert.Equal(1L, Count("exam_genquestionnaire", "gq_eiauto", r))
             Assert.Equal("0", GeneralTests.Status(r))
+            Assert.False(Scalar(Of Boolean)("exam", "SELECT es_gen_gumsa FROM exam_status WHERE es_eiauto = @ei", New With {.ei = r.EiAuto}))
             Assert.Equal("", Find(frm).Sub계측검사1.계측검사신장.Value1)
         End Using
     End Sub
@@ -73,7 +74,8 @@ Public Class DeleteTests
         End Using
     End Sub
 
-    ''' <summary>Job 52: deleting 유방암 removes its record and clears its own fee; the unticked 대장암 keeps record and fee.</summary>
+    ''' <summary>Job 52: deleting 유방암 removes its record and clears its own fee; the unticked 대장암 keeps record and fee;
+    ''' the tabs still follow the orders.</summary>
     <Fact>
     Public Sub CancerDeleteKeepsUntickedTypesAndTheirFees()
         Dim r = Reception.Enter("암삭제", "6503032234567", "20261210", {"D3", "D2:05"})
@@ -84,6 +86,8 @@ Public Class DeleteTests
         Using frm = MainScreen.Open(r, "D3")
             PressDelete(frm, Sub(dlg) MainScreen.Find(Of tallaLia.CancerDelete)(dlg).chk유방암.Checked = True)
             TakeMessages()
+            ' The reloaded tabs follow the orders: a type not ordered cannot be saved over another examinee's record.
+            Assert.Equal({True, True, False, False}, {frm.TabPage유방암, frm.TabPage대장암, frm.TabPage폐암, frm.TabPage위암}.Select(Function(p) p.PageEnabled))
         End Using
         Assert.Equal(0L, Count("exam_yubang", "yb_eiauto", r))
         Assert.Equal(1L, Count("exam_daejang", "dj_eiauto", r))
