@@ -104,10 +104,9 @@ Partial Public Class frmMain
 
         ' 스크롤 위치를 적절히 조정 (0 이하로 내려가지 않게 함)
         With targetTabPage.VerticalScroll
-            ' VerticalScroll.Value must stay within the scroll range. Only the lower end is
-            ' clamped here. For example, a control at Y=150 gives 130, and a control at Y=10 gives
-            ' -10, which becomes 0.
-            .Value = Math.Max(0, scrollPosition)
+            ' controlLocation is in the page's scrolled view, so the current value is added; the result stays
+            ' within the scroll range, from 0 to the last value that still fills the page.
+            .Value = Math.Max(0, Math.Min(.Value + scrollPosition, .Maximum - .LargeChange + 1))
         End With
     End Sub
 

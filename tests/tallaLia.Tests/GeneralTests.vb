@@ -266,21 +266,7 @@ VALUES ('D78', '20200101', '박의사', '23456', '6801011234567', 'Q1', 1)")
     Public Sub ConfirmSetsTwentyAndClearsThePage()
         Dim r = Reception.Enter("확정일", "6209091234567", "20261212", {"A0"})
         Using frm = MainScreen.Open(r)
-            Dim q = MainScreen.Find(Of tallaLia.User문진표)(frm)
-            q.Sub질환력1.ToolItems3.CmbValue = "1"
-            q.Sub흡연및전자담배관련문항1.ToolItems4.CmbValue = "1"
-            q.Sub흡연및전자담배관련문항1.ToolItems5.CmbValue = "1"
-            q.Sub흡연및전자담배관련문항1.ToolItems6.CmbValue = "1"
-            q.Sub음주관련문항1.cmb7.SetValue("4")
-            With q.Sub신체활동관련문항1
-                .ToolTextYmd8_1.txtDay.Text = "3"
-                .ToolTextYmd8_2.txtTime.Text = "1"
-                .ToolTextYmd9_1.txtDay.Text = "2"
-                .ToolTextYmd9_2.txtMinute.Text = "30"
-                .ToolTextYmd10.txtDay.Text = "1"
-            End With
-            frm.Tab일반.SelectedTabPage = frm.TabPage일반문진표
-            frm.cmdSave.PerformClick()
+            Answer(frm)
             Measure(frm)
             TakeMessages()
         End Using
@@ -296,5 +282,41 @@ VALUES ('D78', '20200101', '박의사', '23456', '6801011234567', 'Q1', 1)")
             frm.cmdCancel.PerformClick()
             Assert.True(user.Sub진찰및상담1.생활습관금연필요.cmbvalue1.Enabled)
         End Using
+    End Sub
+
+    ''' <summary>Job 40 refused for a field low on the page (no judging doctor): the page scrolls down to it, focuses it and shows the refusal alone.</summary>
+    <Fact>
+    Public Sub RefusedConfirmFocusesFieldLowOnThePage()
+        Dim r = Reception.Enter("확정불", "6110101234567", "20261212", {"A0"})
+        Using frm = MainScreen.Open(r)
+            Answer(frm)
+            Measure(frm)
+            TakeMessages()
+            frm.btnPanjeung.PerformClick()
+            Assert.Equal({"의사 등록 주민번호가 올바른지 다시 확인해 주세요..!!"}, TakeMessages())
+            Dim field = MainScreen.Find(Of tallaLia.User일반검진)(frm).Sub진찰및상담1.검진정보판정의사.cmbvalue1
+            Assert.True(field.Focused)
+            Assert.True(frm.TabPage일반검진.VerticalScroll.Value > 0)
+            Assert.Equal("10", Status(r))
+        End Using
+    End Sub
+
+    ''' <summary>A valid questionnaire, saved on its tab.</summary>
+    Friend Shared Sub Answer(frm As tallaLia.frmMain)
+        Dim q = MainScreen.Find(Of tallaLia.User문진표)(frm)
+        q.Sub질환력1.ToolItems3.CmbValue = "1"
+        q.Sub흡연및전자담배관련문항1.ToolItems4.CmbValue = "1"
+        q.Sub흡연및전자담배관련문항1.ToolItems5.CmbValue = "1"
+        q.Sub흡연및전자담배관련문항1.ToolItems6.CmbValue = "1"
+        q.Sub음주관련문항1.cmb7.SetValue("4")
+        With q.Sub신체활동관련문항1
+            .ToolTextYmd8_1.txtDay.Text = "3"
+            .ToolTextYmd8_2.txtTime.Text = "1"
+            .ToolTextYmd9_1.txtDay.Text = "2"
+            .ToolTextYmd9_2.txtMinute.Text = "30"
+            .ToolTextYmd10.txtDay.Text = "1"
+        End With
+        frm.Tab일반.SelectedTabPage = frm.TabPage일반문진표
+        frm.cmdSave.PerformClick()
     End Sub
 End Class
