@@ -211,6 +211,20 @@ Namespace DevComponents.DotNetBar.Controls
     Public Class RichTextBoxEx
         Inherits RichTextBox
         Public ReadOnly Property BackgroundStyle As New ElementStyle
+        ''' <summary>The box's RTF as Mono writes it, save that a character above 255 (which Mono writes as \' and its
+        ''' whole hex code, read back as one byte and text) is written as \uN? with N its signed 16-bit code.</summary>
+        Public Shadows Property Rtf As String
+            Get
+                Dim value = MyBase.Rtf
+                For Each c In Text.Select(Function(ch) AscW(ch)).Where(Function(n) n > 255).Distinct().OrderByDescending(Function(n) n)
+                    value = value.Replace("\'" & Hex(c), "\u" & If(c > 32767, c - 65536, c) & "?")
+                Next
+                Return value
+            End Get
+            Set(value As String)
+                MyBase.Rtf = value
+            End Set
+        End Property
     End Class
 End Namespace
 Namespace DevComponents.Editors

@@ -171,11 +171,21 @@ VALUES ('D8', '20000101', @tomorrow, '정의사', '88888', '1', '1', 1), ('D9', 
         Dim day = Date.Today.AddDays(3)
         Dim r = Open()
         TakeMessages()
-        Book(r, chart, day, "1000", "chk일반검진", "chk위암내시경", "chk간암")
+        Search(r, chart)
+        r.txtSayu.Text = "공복 내원"
+        For Each b In {r.chk일반검진, r.chk위암내시경, r.chk간암}
+            b.Checked = True
+        Next
+        r.dateYmd.EditValue = day
+        r.Time1.EditValue = Date.ParseExact("1000", "HHmm", Nothing)
+        r.btnYeyag.PerformClick()
         Assert.Equal({"예약이 완료되었습니다..!!"}, TakeMessages())
         Assert.Equal("100000/D1/01/정예약", Scalar(Of String)(WSREC.DBDir, "SELECT CONCAT(yk_yktime, '/', yk_jinchal, '/', yk_gubun, '/', yk_suname) FROM yk WHERE yk_chart = @chart AND yk_dc <> '1'", New With {chart}))
         Assert.Equal({"A5/01", "D6/11", "D1/15"}, Exams(chart, day))
-        Assert.StartsWith("{\rtf1\ansi", Scalar(Of String)(WSREC.DBDir, "SELECT yk_rtf FROM yk WHERE yk_chart = @chart AND yk_dc <> '1'", New With {chart}))
+        ' The stored RTF of the 사유 (the ticked exams before the staff's note) reads back as its text.
+        Using box As New RichTextBox With {.Rtf = Scalar(Of String)(WSREC.DBDir, "SELECT yk_rtf FROM yk WHERE yk_chart = @chart AND yk_dc <> '1'", New With {chart})}
+            Assert.Equal("생애검진, 위암(내시경), 간암하반기, 공복내원", box.Text.TrimEnd(ChrW(10)))
+        End Using
         Assert.Equal("", r.txtChart.Text)
         r.ParentForm.Close()
     End Sub
