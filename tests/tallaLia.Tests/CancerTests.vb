@@ -436,7 +436,7 @@ Public Class CancerTests
             Assert.Contains("결과 확정", Confirm(f))
             Assert.Equal("20", Status(r, "es_daegang_Bunbyeon"))
         End Using
-        Using f = MainScreen.Open(r, "D2")
+        Using f = MainScreen.Open(r, "D2", 1) ' confirmed: on the 완료 sheet
             Dim p = Panel(Of Sub대장암)(f.TabPage대장암)
             Assert.Equal({"120", "100"}, {p.Tool검사결과잠혈.Value2, p.Tool참고치잠혈.Value2})
             Assert.True(p.Tool검사결과잠혈.txtValue2.Enabled AndAlso p.Tool참고치잠혈.txtValue2.Enabled)
