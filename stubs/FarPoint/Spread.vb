@@ -389,7 +389,11 @@ Namespace FarPoint.Win.Spread
                 AddHandler doc.PrintPage,
                     Sub(s, e)
                         page += 1
-                        Dim b = e.MarginBounds, g = e.Graphics, y As Single = b.Top
+                        ' Mono's printer graphics places text in points whatever the page unit: the page is drawn in points, and a
+                        ' grid pixel is at most 3/4 point (96 to the inch) as on screen, fonts scaled with it.
+                        Dim m = e.MarginBounds, g = e.Graphics
+                        g.PageUnit = GraphicsUnit.Point
+                        Dim b As New RectangleF(m.X * 0.72F, m.Y * 0.72F, m.Width * 0.72F, m.Height * 0.72F), y As Single = b.Top
                         For Each line In HeaderLines(info.Header, page)
                             Using f As New Font(Font.FontFamily, line.Item2)
                                 For Each part In line.Item1
@@ -400,21 +404,49 @@ Namespace FarPoint.Win.Spread
                                 y += f.GetHeight(g)
                             End Using
                         Next
-                        Dim scale = Math.Min(1.0F, b.Width / Math.Max(1.0F, cols.Sum(widthOf)))
-                        Dim drawRow = Sub(text As Func(Of Column, String), h As Single)
-                                          Dim x As Single = b.Left
+                        Dim scale = Math.Min(0.75F, b.Width / Math.Max(1.0F, cols.Sum(widthOf)))
+                        ' Each cell is drawn over the columns and rows it spans, its font scaled with the grid and its text clipped to it.
+                        Dim drawRow = Sub(rows As RowList, r As Integer)
+                                          Dim row = rows.List(r), x As Single = b.Left
                                           For Each c In cols
-                                              Dim rc As New RectangleF(x, y, widthOf(c) * scale, h * scale)
-                                              g.DrawRectangle(Pens.Gray, rc.X, rc.Y, rc.Width, rc.Height)
-                                              g.DrawString(text(c), Font, Brushes.Black, rc)
-                                              x += rc.Width
+                                              Dim cell As Cell = Nothing
+                                              row.Data.TryGetValue(c.Index, cell)
+                                              If Not Covered(rows, r, c.Index) Then
+                                                  Dim cs = If(cell Is Nothing, 1, cell.ColumnSpan), rs = If(cell Is Nothing, 1, cell.RowSpan)
+                                                  Dim rc As New RectangleF(x, y, cols.Where(Function(k) k.Index >= c.Index AndAlso k.Index < c.Index + cs).Sum(widthOf) * scale,
+                                                                           rows.List.Skip(r).Take(rs).Where(Function(k) k.Visible).Sum(heightOf) * scale)
+                                                  g.DrawRectangle(Pens.Gray, rc.X, rc.Y, rc.Width, rc.Height)
+                                                  Dim styles As Styled() = {cell, row, c}
+                                                  Dim ct = styles.Select(Function(st) st?.CellType).FirstOrDefault(Function(t) t IsNot Nothing)
+                                                  Dim v = cell?.Value
+                                                  If TypeOf v Is Image Then
+                                                      g.DrawImage(CType(v, Image), rc)
+                                                  ElseIf v IsNot Nothing Then
+                                                      Dim f = If(styles.Select(Function(st) st?.Font).FirstOrDefault(Function(t) t IsNot Nothing), If(sv.DefaultStyle.Font, spread.Font))
+                                                      Dim ha = styles.Select(Function(st) If(st Is Nothing, CellHorizontalAlignment.General, st.HorizontalAlignment)).FirstOrDefault(Function(a) a <> CellHorizontalAlignment.General)
+                                                      Dim va = styles.Select(Function(st) If(st Is Nothing, CellVerticalAlignment.General, st.VerticalAlignment)).FirstOrDefault(Function(a) a <> CellVerticalAlignment.General)
+                                                      If TypeOf ct Is CheckBoxCellType AndAlso ha = CellHorizontalAlignment.General Then ha = CellHorizontalAlignment.Center
+                                                      Dim fc = styles.Select(Function(st) If(st Is Nothing, Color.Empty, st.ForeColor)).FirstOrDefault(Function(k) Not k.IsEmpty)
+                                                      Using sf As New StringFormat With {.Alignment = CType(Math.Max(0, CInt(ha) - 1), StringAlignment),
+                                                                                        .LineAlignment = If(va = CellVerticalAlignment.General, StringAlignment.Center, CType(CInt(va) - 1, StringAlignment))},
+                                                            sized As New Font(f.FontFamily, f.Size * scale / 0.75F, f.Style, f.Unit), brush As New SolidBrush(If(fc.IsEmpty, Color.Black, fc))
+                                                          g.SetClip(rc)
+                                                          g.DrawString(If(ct Is Nothing, Convert.ToString(v), ct.Format(v)), sized, brush, rc, sf)
+                                                          g.ResetClip()
+                                                      End Using
+                                                  End If
+                                              End If
+                                              x += widthOf(c) * scale
                                           Next
-                                          y += h * scale
+                                          y += heightOf(row) * scale
                                       End Sub
-                        If info.ShowColumnHeader AndAlso sv.ColumnHeader.Rows.Count > 0 Then drawRow(Function(c) c.Label, sv.ColumnHeader.Rows.Default.Height)
+                        If info.ShowColumnHeader Then
+                            For r = 0 To sv.ColumnHeader.Rows.Count - 1
+                                drawRow(sv.ColumnHeader.Rows, r)
+                            Next
+                        End If
                         While nextRow < sv.RowCount AndAlso y + heightOf(sv.Rows.List(nextRow)) * scale <= b.Bottom
-                            Dim r = nextRow
-                            If sv.Rows.List(r).Visible Then drawRow(Function(c) sv.Cells.Peek(r, c.Index)?.Text, heightOf(sv.Rows.List(r)))
+                            If sv.Rows.List(nextRow).Visible Then drawRow(sv.Rows, nextRow)
                             nextRow += 1
                         End While
                         e.HasMorePages = nextRow < sv.RowCount
@@ -428,6 +460,16 @@ Namespace FarPoint.Win.Spread
                 End If
             End Using
         End Sub
+
+        ''' <summary>Whether the cell lies under another cell that spans over it.</summary>
+        Private Shared Function Covered(rows As RowList, r As Integer, c As Integer) As Boolean
+            For i = 0 To r
+                For Each kv In rows.List(i).Data
+                    If (i <> r OrElse kv.Key <> c) AndAlso i + kv.Value.RowSpan > r AndAlso kv.Key <= c AndAlso kv.Key + kv.Value.ColumnSpan > c Then Return True
+                Next
+            Next
+            Return False
+        End Function
 
         ''' <summary>Header codes: /n new line, /l /c /r left/centre/right, /p page number, /fz"size" font size,
         ''' other /f.. codes dropped.</summary>
