@@ -337,8 +337,21 @@ Namespace FarPoint.Win.Spread.CellType
         Public Property Multiline As Boolean
         Public Property WordWrap As Boolean
     End Class
+    ''' <summary>A cell holding RTF shows the text of it.</summary>
     Public Class RichTextCellType
         Inherits TextCellType
+        Public Overrides Function Format(value As Object) As String
+            Dim rtf = Convert.ToString(value)
+            If Not rtf.StartsWith("{\rtf") Then Return rtf
+            Using box As New RichTextBox
+                Try
+                    box.Rtf = rtf
+                Catch ex As ArgumentException
+                    Return rtf
+                End Try
+                Return box.Text.TrimEnd(ControlChars.Cr, ControlChars.Lf)
+            End Using
+        End Function
     End Class
     Public Class FilterBarCellType
         Inherits BaseCellType

@@ -110,6 +110,13 @@ WHERE yk_chart = @chart AND yk_ykymd = @ymd AND yk_dc <> '1' ORDER BY ey_sebu", 
             {New DataGridViewCellMouseEventArgs(col, row, 0, 0, New MouseEventArgs(MouseButtons.Left, 2, 0, 0, 0))})
     End Sub
 
+    ''' <summary>The text the grid shows in a cell.</summary>
+    Private Shared Function Shown(spread As FarPoint.Win.Spread.FpSpread, row As Integer, col As Integer) As String
+        Application.DoEvents()
+        Dim grid = CType(GetType(FarPoint.Win.Spread.FpSpread).GetField("_Grid", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(spread), DataGridView)
+        Return CStr(grid(col, row).FormattedValue)
+    End Function
+
     Private Shared Function DayCharts(r As tallaLia.Reservation) As List(Of String)
         Dim sv = r.sprDay.ActiveSheet
         Return Enumerable.Range(0, sv.RowCount).Select(Function(i) CStr(CellX(sv, i, "차트번호").Value)).Where(Function(c) c <> "").ToList()
@@ -225,6 +232,9 @@ VALUES ('D8', '20000101', @tomorrow, '정의사', '88888', '1', '1', 1), ('D9', 
         Dim day = Date.Today.AddDays(6)
         Dim r = Open()
         Book(r, a, day, "0910", "chk유방암")
+        ' The hospital's own program wrote a's reason as RTF: the list shows its text.
+        Exec(WSREC.DBDir, "UPDATE yk SET yk_sayu = 'CT', yk_rtf = @rtf WHERE yk_chart = @a",
+             New With {a, .rtf = "{\rtf1\ansi\ansicpg949\deff0{\fonttbl{\f0\fnil\fcharset129 Gulim;}}" & vbCrLf & "\viewkind4\uc1\pard\lang1042\f0\fs18 CT\par" & vbCrLf & "}"})
         Book(r, b, day, "1400", "chk유방암", "chk위암내시경")
         r.dateYmd.EditValue = day
         Dim sv = r.sprDay.ActiveSheet
@@ -232,7 +242,7 @@ VALUES ('D8', '20000101', @tomorrow, '정의사', '88888', '1', '1', 1), ('D9', 
         Assert.Equal(20, sv.RowCount)
         Assert.Equal({"09:00", "18:30", "09:00", "14:00"}, {sv.RowHeader.Cells(0, 0).Value, sv.RowHeader.Cells(19, 0).Value,
                      sv.RowHeader.Cells(Row(sv, a), 0).Value, sv.RowHeader.Cells(Row(sv, b), 0).Value}.Select(Function(v) CStr(v)).ToArray())
-        Assert.Equal({"09:10", "오일정", "1진료실"}, {CStr(CellX(sv, Row(sv, a), "시간").Value), CStr(CellX(sv, Row(sv, a), "이름").Value), CStr(CellX(sv, Row(sv, a), "진료실").Value)})
+        Assert.Equal({"09:10", "오일정", "1진료실", "CT"}, {CStr(CellX(sv, Row(sv, a), "시간").Value), CStr(CellX(sv, Row(sv, a), "이름").Value), CStr(CellX(sv, Row(sv, a), "진료실").Value), Shown(r.sprDay, Row(sv, a), sv.Columns("사유").Index)})
         r.ToolCalJinchal.CmbValue = "22222"
         Assert.Equal({b}, DayCharts(r))
         r.ToolCalJinchal.CmbValue = ""
