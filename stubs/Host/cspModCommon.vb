@@ -122,7 +122,16 @@ Namespace cspModCommon
             End If
             Dim icon = If(kind = 1, MessageBoxIcon.Information, If(kind = 2, MessageBoxIcon.Question,
                        If(kind = 3, MessageBoxIcon.Warning, If(kind = 4, MessageBoxIcon.Error, MessageBoxIcon.None))))
-            Return MessageBox.Show(text, caption, buttons, icon)
+            ' Without a window manager nothing gives the keyboard back when the box closes: the control that had it takes it again.
+            Dim had = Application.OpenForms.Cast(Of Form)().Where(Function(f) f.ContainsFocus).Select(AddressOf FocusedIn).FirstOrDefault()
+            Dim result = MessageBox.Show(text, caption, buttons, icon)
+            had?.Focus()
+            Return result
+        End Function
+
+        Private Function FocusedIn(c As Control) As Control
+            If c.Focused Then Return c
+            Return c.Controls.Cast(Of Control)().Where(Function(k) k.ContainsFocus).Select(AddressOf FocusedIn).FirstOrDefault()
         End Function
 
         ''' <summary>SQL value expression that stores value AES-encrypted (hex). The value is spliced as given.</summary>

@@ -41,6 +41,20 @@ Public Class CancerTests
         Return String.Join("|", TakeMessages())
     End Function
 
+    ''' <summary>Confirms through 결과확정 with its message box shown, closed with its button as the user does.</summary>
+    Private Shared Sub ConfirmSeen(f As frmMain)
+        Dim t As New Timer With {.Interval = 100}
+        AddHandler t.Tick, Sub() Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(x) x.Modal)?.Controls.OfType(Of Button)().FirstOrDefault()?.PerformClick()
+        Environment.SetEnvironmentVariable("TALLALIA_MSG_ANSWER", Nothing)
+        Try
+            t.Start()
+            f.btnPanjeung.PerformClick()
+        Finally
+            t.Dispose()
+            Environment.SetEnvironmentVariable("TALLALIA_MSG_ANSWER", "Yes")
+        End Try
+    End Sub
+
     ''' <summary>Job 34 (with 33, 41, 44): 위 내시경 on D1 "15".</summary>
     <Fact>
     Public Sub StomachEndoscopySavesReloadsRefusesAndConfirms()
@@ -69,6 +83,8 @@ Public Class CancerTests
             Choose(p.Tool관찰소견내시경1.cmb, "1")
             Assert.Contains("권고사항", Confirm(f))
             Assert.Same(p.ToolAdvisory내시경.txtValue, FocusOf(f))
+            ConfirmSeen(f)
+            Assert.True(p.ToolAdvisory내시경.txtValue.Focused)
             p.ToolAdvisory내시경.Value = "정기검진 권고"
             Choose(p.Tool조직검사내시경.cmb, "2")
             Assert.Contains("결과 확정", Confirm(f))
