@@ -244,6 +244,14 @@ Namespace DevExpress.Utils.Layout
             Appearance = New AppearanceObject(Me)
             WrapContents = False
         End Sub
+        ''' <summary>Keeps the designer's bounds, as XtraForm.ScaleControl.</summary>
+        Protected Overrides Sub ScaleControl(factor As SizeF, specified As BoundsSpecified)
+        End Sub
+        Protected Overrides ReadOnly Property ScaleChildren As Boolean
+            Get
+                Return False
+            End Get
+        End Property
         Public Property LayoutDirection As StackPanelLayoutDirection
             Get
                 Return CType(Array.IndexOf({FlowDirection.LeftToRight, FlowDirection.RightToLeft, FlowDirection.TopDown, FlowDirection.BottomUp}, FlowDirection), StackPanelLayoutDirection)
