@@ -264,13 +264,23 @@ Namespace DevExpress.Utils.Layout
             If stretched Then _stretched.Add(control) Else _stretched.Remove(control)
             PerformLayout()
         End Sub
+        ''' <summary>A stretched control takes the room its shown siblings leave along the panel's direction
+        ''' (whether a sibling shows is known only while the panel shows).</summary>
         Protected Overrides Sub OnLayout(e As LayoutEventArgs)
             Dim vertical = FlowDirection = FlowDirection.TopDown OrElse FlowDirection = FlowDirection.BottomUp
-            For Each c In _stretched
+            For Each c In If(Visible, _stretched, New HashSet(Of Control))
                 If Not Controls.Contains(c) Then Continue For
-                If vertical Then c.Width = ClientSize.Width - c.Margin.Horizontal Else c.Height = ClientSize.Height - c.Margin.Vertical
+                Dim room = If(vertical, ClientSize.Height - Padding.Vertical - c.Margin.Vertical, ClientSize.Width - Padding.Horizontal - c.Margin.Horizontal)
+                For Each o As Control In Controls
+                    If o IsNot c AndAlso o.Visible Then room -= If(vertical, o.Height + o.Margin.Vertical, o.Width + o.Margin.Horizontal)
+                Next
+                If vertical Then c.Height = Math.Max(0, room) Else c.Width = Math.Max(0, room)
             Next
             MyBase.OnLayout(e)
+        End Sub
+        Protected Overrides Sub OnVisibleChanged(e As EventArgs)
+            MyBase.OnVisibleChanged(e)
+            If Visible Then PerformLayout()
         End Sub
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
         End Sub
