@@ -117,7 +117,7 @@ Partial Class Sub생활습관운동
         Me.lbTop.AutoSizeMode = DevExpress.XtraEditors.LabelAutoSizeMode.None
         Me.lbTop.Location = New System.Drawing.Point(0, 0)
         Me.lbTop.Name = "lbTop"
-        Me.lbTop.Size = New System.Drawing.Size(1300, 3)
+        Me.lbTop.Size = New System.Drawing.Size(1117, 3)
         Me.lbTop.TabIndex = 0
         Me.lbTop.Text = ""
         '
@@ -125,13 +125,13 @@ Partial Class Sub생활습관운동
         '
         Me.ToolItems1_1.CmbValue = ""
         Me.ToolItems1_1.ComboBoxSize = New System.Drawing.Size(200, 26)
-        Me.ToolItems1_1.CustomSize = New System.Drawing.Size(1086, 23)
+        Me.ToolItems1_1.CustomSize = New System.Drawing.Size(903, 23)
         Me.ToolItems1_1.Items.Add(New ItemsCollection With {.Data = Nothing, .ItemName = "예", .Score = 0, .Text = "1. 예", .Value = "1"})
         Me.ToolItems1_1.Items.Add(New ItemsCollection With {.Data = Nothing, .ItemName = "아니오", .Score = 0, .Text = "2. 아니오", .Value = "2"})
         Me.ToolItems1_1.LbText = "1. 평소 일상생활 중 앉아서 지내는 시간이 있습니까?"
         Me.ToolItems1_1.Location = New System.Drawing.Point(2, 8)
         Me.ToolItems1_1.Name = "ToolItems1_1"
-        Me.ToolItems1_1.Size = New System.Drawing.Size(1296, 36)
+        Me.ToolItems1_1.Size = New System.Drawing.Size(1113, 36)
         Me.ToolItems1_1.TabIndex = 1
         Me.ToolItems1_1.TextVisible = False
         '
@@ -199,13 +199,13 @@ Partial Class Sub생활습관운동
         '
         Me.ToolItems1_4.CmbValue = ""
         Me.ToolItems1_4.ComboBoxSize = New System.Drawing.Size(200, 26)
-        Me.ToolItems1_4.CustomSize = New System.Drawing.Size(1086, 23)
+        Me.ToolItems1_4.CustomSize = New System.Drawing.Size(903, 23)
         Me.ToolItems1_4.Items.Add(New ItemsCollection With {.Data = Nothing, .ItemName = "예", .Score = 0, .Text = "1. 예", .Value = "1"})
         Me.ToolItems1_4.Items.Add(New ItemsCollection With {.Data = Nothing, .ItemName = "아니오", .Score = 0, .Text = "2. 아니오", .Value = "2"})
         Me.ToolItems1_4.LbText = "2. 이동할 때 걷거나 자전거를 이용합니까?"
         Me.ToolItems1_4.Location = New System.Drawing.Point(2, 76)
         Me.ToolItems1_4.Name = "ToolItems1_4"
-        Me.ToolItems1_4.Size = New System.Drawing.Size(1296, 36)
+        Me.ToolItems1_4.Size = New System.Drawing.Size(1113, 36)
         Me.ToolItems1_4.TabIndex = 6
         Me.ToolItems1_4.TextVisible = False
         '
@@ -273,13 +273,13 @@ Partial Class Sub생활습관운동
         '
         Me.ToolItems2_1.CmbValue = ""
         Me.ToolItems2_1.ComboBoxSize = New System.Drawing.Size(200, 26)
-        Me.ToolItems2_1.CustomSize = New System.Drawing.Size(1086, 23)
+        Me.ToolItems2_1.CustomSize = New System.Drawing.Size(903, 23)
         Me.ToolItems2_1.Items.Add(New ItemsCollection With {.Data = Nothing, .ItemName = "예", .Score = 0, .Text = "1. 예", .Value = "1"})
         Me.ToolItems2_1.Items.Add(New ItemsCollection With {.Data = Nothing, .ItemName = "아니오", .Score = 0, .Text = "2. 아니오", .Value = "2"})
         Me.ToolItems2_1.LbText = "3. 여가 시간에 신체활동(운동, 체육활동 등)을 합니까?"
         Me.ToolItems2_1.Location = New System.Drawing.Point(2, 144)
         Me.ToolItems2_1.Name = "ToolItems2_1"
-        Me.ToolItems2_1.Size = New System.Drawing.Size(1296, 36)
+        Me.ToolItems2_1.Size = New System.Drawing.Size(1113, 36)
         Me.ToolItems2_1.TabIndex = 11
         Me.ToolItems2_1.TextVisible = False
         '
@@ -347,13 +347,13 @@ Partial Class Sub생활습관운동
         '
         Me.ToolItems3_1.CmbValue = ""
         Me.ToolItems3_1.ComboBoxSize = New System.Drawing.Size(200, 26)
-        Me.ToolItems3_1.CustomSize = New System.Drawing.Size(1086, 23)
+        Me.ToolItems3_1.CustomSize = New System.Drawing.Size(903, 23)
         Me.ToolItems3_1.Items.Add(New ItemsCollection With {.Data = Nothing, .ItemName = "예", .Score = 0, .Text = "1. 예", .Value = "1"})
         Me.ToolItems3_1.Items.Add(New ItemsCollection With {.Data = Nothing, .ItemName = "아니오", .Score = 0, .Text = "2. 아니오", .Value = "2"})
         Me.ToolItems3_1.LbText = "4. 집안일(청소, 식사 준비, 빨래 등)을 합니까?"
         Me.ToolItems3_1.Location = New System.Drawing.Point(2, 212)
         Me.ToolItems3_1.Name = "ToolItems3_1"
-        Me.ToolItems3_1.Size = New System.Drawing.Size(1296, 36)
+        Me.ToolItems3_1.Size = New System.Drawing.Size(1113, 36)
         Me.ToolItems3_1.TabIndex = 16
         Me.ToolItems3_1.TextVisible = False
         '
@@ -421,13 +421,13 @@ Partial Class Sub생활습관운동
         '
         Me.ToolItems3_4.CmbValue = ""
         Me.ToolItems3_4.ComboBoxSize = New System.Drawing.Size(200, 26)
-        Me.ToolItems3_4.CustomSize = New System.Drawing.Size(1086, 23)
+        Me.ToolItems3_4.CustomSize = New System.Drawing.Size(903, 23)
         Me.ToolItems3_4.Items.Add(New ItemsCollection With {.Data = Nothing, .ItemName = "예", .Score = 0, .Text = "1. 예", .Value = "1"})
         Me.ToolItems3_4.Items.Add(New ItemsCollection With {.Data = Nothing, .ItemName = "아니오", .Score = 0, .Text = "2. 아니오", .Value = "2"})
         Me.ToolItems3_4.LbText = "5. 일(자원봉사 포함)을 합니까?"
         Me.ToolItems3_4.Location = New System.Drawing.Point(2, 280)
         Me.ToolItems3_4.Name = "ToolItems3_4"
-        Me.ToolItems3_4.Size = New System.Drawing.Size(1296, 36)
+        Me.ToolItems3_4.Size = New System.Drawing.Size(1113, 36)
         Me.ToolItems3_4.TabIndex = 21
         Me.ToolItems3_4.TextVisible = False
         '
@@ -628,7 +628,7 @@ Partial Class Sub생활습관운동
         '
         Me.ToolItems10.CmbValue = ""
         Me.ToolItems10.ComboBoxSize = New System.Drawing.Size(200, 26)
-        Me.ToolItems10.CustomSize = New System.Drawing.Size(1086, 23)
+        Me.ToolItems10.CustomSize = New System.Drawing.Size(903, 23)
         Me.ToolItems10.Items.Add(New ItemsCollection With {.Data = Nothing, .ItemName = "전혀 그렇지 않다", .Score = 0, .Text = "1. 전혀 그렇지 않다", .Value = "1"})
         Me.ToolItems10.Items.Add(New ItemsCollection With {.Data = Nothing, .ItemName = "그럴 수 있다", .Score = 0, .Text = "2. 그럴 수 있다", .Value = "2"})
         Me.ToolItems10.Items.Add(New ItemsCollection With {.Data = Nothing, .ItemName = "그럴 것이다", .Score = 0, .Text = "3. 그럴 것이다", .Value = "3"})
@@ -636,7 +636,7 @@ Partial Class Sub생활습관운동
         Me.ToolItems10.LbText = "12. 오래 앉아 있는 행동을 줄이자는 이야기를 들으면 어떻게 반응하겠습니까?"
         Me.ToolItems10.Location = New System.Drawing.Point(2, 530)
         Me.ToolItems10.Name = "ToolItems10"
-        Me.ToolItems10.Size = New System.Drawing.Size(1296, 36)
+        Me.ToolItems10.Size = New System.Drawing.Size(1113, 36)
         Me.ToolItems10.TabIndex = 35
         Me.ToolItems10.TextVisible = False
         '
@@ -644,7 +644,7 @@ Partial Class Sub생활습관운동
         '
         Me.ToolItems11.CmbValue = ""
         Me.ToolItems11.ComboBoxSize = New System.Drawing.Size(200, 26)
-        Me.ToolItems11.CustomSize = New System.Drawing.Size(1086, 23)
+        Me.ToolItems11.CustomSize = New System.Drawing.Size(903, 23)
         Me.ToolItems11.Items.Add(New ItemsCollection With {.Data = Nothing, .ItemName = "전혀 그렇지 않다", .Score = 0, .Text = "1. 전혀 그렇지 않다", .Value = "1"})
         Me.ToolItems11.Items.Add(New ItemsCollection With {.Data = Nothing, .ItemName = "그럴 수 있다", .Score = 0, .Text = "2. 그럴 수 있다", .Value = "2"})
         Me.ToolItems11.Items.Add(New ItemsCollection With {.Data = Nothing, .ItemName = "그럴 것이다", .Score = 0, .Text = "3. 그럴 것이다", .Value = "3"})
@@ -652,7 +652,7 @@ Partial Class Sub생활습관운동
         Me.ToolItems11.LbText = "13. 오래 앉아 있는 행동이 건강 문제로 이어진다고 생각합니까?"
         Me.ToolItems11.Location = New System.Drawing.Point(2, 568)
         Me.ToolItems11.Name = "ToolItems11"
-        Me.ToolItems11.Size = New System.Drawing.Size(1296, 36)
+        Me.ToolItems11.Size = New System.Drawing.Size(1113, 36)
         Me.ToolItems11.TabIndex = 36
         Me.ToolItems11.TextVisible = False
         '
@@ -660,7 +660,7 @@ Partial Class Sub생활습관운동
         '
         Me.ToolItems12.CmbValue = ""
         Me.ToolItems12.ComboBoxSize = New System.Drawing.Size(200, 26)
-        Me.ToolItems12.CustomSize = New System.Drawing.Size(1086, 23)
+        Me.ToolItems12.CustomSize = New System.Drawing.Size(903, 23)
         Me.ToolItems12.Items.Add(New ItemsCollection With {.Data = Nothing, .ItemName = "전혀 그렇지 않다", .Score = 0, .Text = "1. 전혀 그렇지 않다", .Value = "1"})
         Me.ToolItems12.Items.Add(New ItemsCollection With {.Data = Nothing, .ItemName = "그럴 수 있다", .Score = 0, .Text = "2. 그럴 수 있다", .Value = "2"})
         Me.ToolItems12.Items.Add(New ItemsCollection With {.Data = Nothing, .ItemName = "그럴 것이다", .Score = 0, .Text = "3. 그럴 것이다", .Value = "3"})
@@ -668,7 +668,7 @@ Partial Class Sub생활습관운동
         Me.ToolItems12.LbText = "14. 생활 속 여러 상황이 오래 앉아 있는 행동을 부른다고 생각합니까?"
         Me.ToolItems12.Location = New System.Drawing.Point(2, 606)
         Me.ToolItems12.Name = "ToolItems12"
-        Me.ToolItems12.Size = New System.Drawing.Size(1296, 36)
+        Me.ToolItems12.Size = New System.Drawing.Size(1113, 36)
         Me.ToolItems12.TabIndex = 37
         Me.ToolItems12.TextVisible = False
         '
@@ -684,7 +684,7 @@ Partial Class Sub생활습관운동
         Me.ToolScore.ChkValueVisible = False
         Me.ToolScore.Location = New System.Drawing.Point(2, 650)
         Me.ToolScore.Name = "ToolScore"
-        Me.ToolScore.Size = New System.Drawing.Size(1296, 35)
+        Me.ToolScore.Size = New System.Drawing.Size(1113, 35)
         Me.ToolScore.TabIndex = 38
         '
         'ToolEvaluation
@@ -702,7 +702,7 @@ Partial Class Sub생활습관운동
         Me.ToolEvaluation.Items.Add(New ItemsCollection With {.Data = Nothing, .ItemName = "불량", .Score = 0, .Text = "3. 불량", .Value = "3"})
         Me.ToolEvaluation.Location = New System.Drawing.Point(2, 687)
         Me.ToolEvaluation.Name = "ToolEvaluation"
-        Me.ToolEvaluation.Size = New System.Drawing.Size(1296, 35)
+        Me.ToolEvaluation.Size = New System.Drawing.Size(1113, 35)
         Me.ToolEvaluation.TabIndex = 39
         '
         'ToolPrescKind
@@ -717,7 +717,7 @@ Partial Class Sub생활습관운동
         Me.ToolPrescKind.ChkValueVisible = False
         Me.ToolPrescKind.Location = New System.Drawing.Point(2, 724)
         Me.ToolPrescKind.Name = "ToolPrescKind"
-        Me.ToolPrescKind.Size = New System.Drawing.Size(1296, 35)
+        Me.ToolPrescKind.Size = New System.Drawing.Size(1113, 35)
         Me.ToolPrescKind.TabIndex = 40
         '
         'ToolPrescCount
@@ -732,7 +732,7 @@ Partial Class Sub생활습관운동
         Me.ToolPrescCount.ChkValueVisible = False
         Me.ToolPrescCount.Location = New System.Drawing.Point(2, 761)
         Me.ToolPrescCount.Name = "ToolPrescCount"
-        Me.ToolPrescCount.Size = New System.Drawing.Size(1296, 35)
+        Me.ToolPrescCount.Size = New System.Drawing.Size(1113, 35)
         Me.ToolPrescCount.TabIndex = 41
         '
         'ToolPrescTime
@@ -747,7 +747,7 @@ Partial Class Sub생활습관운동
         Me.ToolPrescTime.ChkValueVisible = False
         Me.ToolPrescTime.Location = New System.Drawing.Point(2, 798)
         Me.ToolPrescTime.Name = "ToolPrescTime"
-        Me.ToolPrescTime.Size = New System.Drawing.Size(1296, 35)
+        Me.ToolPrescTime.Size = New System.Drawing.Size(1113, 35)
         Me.ToolPrescTime.TabIndex = 42
         '
         'Sub생활습관운동
@@ -817,7 +817,7 @@ Partial Class Sub생활습관운동
         Me.Controls.Add(Me.ToolItems1_1)
         Me.Controls.Add(Me.lbTop)
         Me.Name = "Sub생활습관운동"
-        Me.Size = New System.Drawing.Size(1300, 1100)
+        Me.Size = New System.Drawing.Size(1117, 1100)
         CType(Me.txtItem9.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.txtItem8.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.txtItem7.Properties, System.ComponentModel.ISupportInitialize).EndInit()

@@ -37,6 +37,23 @@ Public Class LifestyleTests
         End Using
     End Sub
 
+    ''' <summary>Jobs 26–30, 32 and 66 on the screen: every answer list of the tabs, the 처방전's 비만 part and the doctor search
+    ''' lie where the user sees them or scrolls to them.</summary>
+    <Fact>
+    Public Sub AnswersLieOnScreen()
+        Dim r = Reception.Enter("생활화면", "7111111234567", "20261111", {"A0", "ZZ"}, flags:="000001")
+        Using f = OpenLifestyle(r, smoker:=True, drinker:=True)
+            Assert.True(OnScreen(f.sub생활습관정보.btnDoctorSearch))
+            For Each p In {f.TabPage흡연, f.TabPage음주, f.TabPage운동, f.TabPage영양, f.TabPage비만}
+                f.TabSub생활습관.SelectedTabPage = p
+                TakeMessages()
+                Assert.All(All(Of ComboBox)(p), Sub(c) Assert.True(OnScreen(c), $"{p.Text}: {c.Parent.Parent.Name}"))
+            Next
+            f.Tab일반.SelectedTabPage = f.TabPage생활습관처방전
+            Assert.True(OnScreen(f.TabPage생활습관처방전.Controls.OfType(Of tallaLia.Sub생활습관처방전)().First().Sub비만처방전1.chkStatus))
+        End Using
+    End Sub
+
     ''' <summary>Jobs 26 and 27's refusals: a non-smoker's 흡연 and a non-drinker's 음주 save nothing.</summary>
     <Fact>
     Public Sub NonSmokerAndNonDrinkerAreRefused()

@@ -83,6 +83,25 @@ Public Module MainScreen
         Next
         Return Nothing
     End Function
+    ''' <summary>The shown controls of type T under root.</summary>
+    Public Function All(Of T As Control)(root As Control) As List(Of T)
+        Dim found As New List(Of T)
+        For Each c As Control In root.Controls
+            If TypeOf c Is T AndAlso c.Visible Then found.Add(CType(c, T))
+            found.AddRange(All(Of T)(c))
+        Next
+        Return found
+    End Function
+    ''' <summary>Whether c shows where a user sees it or scrolls to it: inside each parent (a scrolling parent's scroll range)
+    ''' up to its window, and the window on the screen.</summary>
+    Public Function OnScreen(c As Control) As Boolean
+        While c.Parent IsNot Nothing
+            Dim s = TryCast(c.Parent, ScrollableControl)
+            If Not c.Visible OrElse Not If(s IsNot Nothing AndAlso s.AutoScroll, s.DisplayRectangle, c.Parent.ClientRectangle).Contains(c.Bounds) Then Return False
+            c = c.Parent
+        End While
+        Return Screen.FromControl(c).Bounds.Contains(c.Bounds)
+    End Function
     ''' <summary>Acts on the dialog of type T once it shows (after the click that opens it), then closes it if still open.</summary>
     Public Sub OnDialog(Of T As Form)(act As Action(Of T))
         Dim h As EventHandler = Nothing
