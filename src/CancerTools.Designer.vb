@@ -68,16 +68,18 @@ Partial Class CancerTools
         'lbLine
         '
         Me.lbLine.AutoSizeMode = DevExpress.XtraEditors.LabelAutoSizeMode.None
-        Me.lbLine.Dock = System.Windows.Forms.DockStyle.Top
-        Me.lbLine.Location = New System.Drawing.Point(0, 30)
+        Me.lbLine.Appearance.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Center
+        Me.lbLine.Location = New System.Drawing.Point(3, 3)
         Me.lbLine.Name = "lbLine"
         Me.lbLine.Padding = New System.Windows.Forms.Padding(10, 0, 0, 0)
-        Me.lbLine.Size = New System.Drawing.Size(911, 24)
+        Me.lbLine.Size = New System.Drawing.Size(799, 30)
+        Me.pnlBody.SetStretched(Me.lbLine, True)
         Me.lbLine.TabIndex = 101
         Me.lbLine.Text = "text"
         '
         'pnlBody
         '
+        Me.pnlBody.Controls.Add(Me.lbLine)
         Me.pnlBody.Controls.Add(Me.cmb1)
         Me.pnlBody.Controls.Add(Me.cmb2)
         Me.pnlBody.Controls.Add(Me.cmb3)
@@ -90,7 +92,7 @@ Partial Class CancerTools
         Me.pnlBody.Controls.Add(Me.txtUnit)
         Me.pnlBody.Controls.Add(Me.lbUnit)
         Me.pnlBody.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.pnlBody.Location = New System.Drawing.Point(0, 54)
+        Me.pnlBody.Location = New System.Drawing.Point(0, 30)
         Me.pnlBody.Name = "pnlBody"
         Me.pnlBody.Size = New System.Drawing.Size(911, 36)
         Me.pnlBody.TabIndex = 0
@@ -186,10 +188,9 @@ Partial Class CancerTools
         Me.AutoScaleDimensions = New System.Drawing.SizeF(7.0!, 12.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.Controls.Add(Me.pnlBody)
-        Me.Controls.Add(Me.lbLine)
         Me.Controls.Add(Me.pnlHeader)
         Me.Name = "CancerTools"
-        Me.Size = New System.Drawing.Size(911, 90)
+        Me.Size = New System.Drawing.Size(911, 66)
         Me.pnlHeader.ResumeLayout(False)
         Me.pnlBody.ResumeLayout(False)
         Me.ResumeLayout(False)

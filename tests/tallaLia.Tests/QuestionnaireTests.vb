@@ -143,6 +143,21 @@ Public Class QuestionnaireTests
             Assert.False(q.ToolItems4_3.AllEnabled OrElse q.CancerTools9.AllEnabled)
         End Using
     End Sub
+    ''' <summary>Jobs 21 and 22 on the screen: the smoking and physical activity answers of 문진표(일반) and every answer of a
+    ''' woman's 문진표(암), [9]–[15] among them, lie where the user sees them or scrolls to them.</summary>
+    <Fact>
+    Public Sub AnswersLieOnScreen()
+        Dim r = Reception.Enter("문진화면", "7212122234567", "20261110", {"A0", "D1:15"})
+        Using f = MainScreen.Open(r)
+            Dim q = f.TabPage일반문진표.Controls.OfType(Of tallaLia.User문진표)().First()
+            Dim answers = {q.Sub흡연및전자담배관련문항1, q.Sub신체활동관련문항1}.SelectMany(Function(g) All(Of Control)(g)).Where(Function(c) TypeOf c Is ComboBox OrElse TypeOf c Is TextBox)
+            Assert.All(answers, Sub(c) Assert.True(OnScreen(c), c.Parent.Parent.Name))
+        End Using
+        Using f = MainScreen.Open(r, "D1")
+            f.Tab암.SelectedTabPage = f.TabPage암문진표
+            Assert.All(All(Of ComboBox)(f.TabPage암문진표), Sub(c) Assert.True(OnScreen(c), c.Parent.Parent.Name))
+        End Using
+    End Sub
     ''' <summary>Web문진표 불러오기 on the page's questionnaire tab, the password typed in the dialog and 불러오기 pressed.</summary>
     Private Shared Function WebLoad(f As tallaLia.frmMain, pwd As String) As List(Of String)
         Dim t As New Timer With {.Interval = 100}
