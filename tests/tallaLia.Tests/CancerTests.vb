@@ -232,6 +232,16 @@ Public Class CancerTests
             Assert.NotEqual("", p.ToolClaim자궁경부암.Tool총액.Value)
         End Using
     End Sub
+    ''' <summary>Job 38 on the screen: every answer list of CancerWombTool, the 추가소견 one that 결과확정 asks for among them, lies
+    ''' where the user sees it or scrolls to it.</summary>
+    <Fact>
+    Public Sub CervixAnswersLieOnScreen()
+        Dim r = Reception.Enter("자궁화면", "7606062234567", "20261105", {"D5:07"})
+        Questionnaire(r)
+        Using f = MainScreen.Open(r, "D5")
+            Assert.All(All(Of ComboBox)(Panel(Of Sub자궁경부암)(f.TabPage자궁경부암).Tool자궁), Sub(c) Assert.True(OnScreen(c), c.Parent.Parent.Name))
+        End Using
+    End Sub
     ''' <summary>Job 39 (with 33, 41, 44): 폐암 low-dose CT on D7 "09", the new Sub폐암.</summary>
     <Fact>
     Public Sub LungSavesReloadsRefusesAndConfirms()

@@ -129,6 +129,23 @@ Public Class GeneralTests
         End Using
     End Sub
 
+    ''' <summary>Jobs 17 and 40 on the screen: the 정신건강검사 answer lists and the 진찰및상담 doctor lists lie where the user sees them
+    ''' or scrolls to them.</summary>
+    <Fact>
+    Public Sub AnswersLieOnScreen()
+        Dim r = Reception.Enter("화면검", "6805051234567", "20261211", {"A0", "ZZ"}, "00011")
+        Questionnaire(r)
+        Using frm = MainScreen.Open(r)
+            frm.Tab일반.SelectedTabPage = frm.TabPage일반검진
+            With MainScreen.Find(Of tallaLia.User일반검진)(frm).Sub진찰및상담1
+                Assert.All(All(Of ComboBox)(.검진정보문진의사).Concat(All(Of ComboBox)(.검진정보판정의사)), Sub(c) Assert.True(OnScreen(c), c.Parent.Parent.Name))
+            End With
+            frm.Tab일반.SelectedTabPage = frm.TabPage일반추가검진
+            frm.tabSub추가검진.SelectedTabPage = frm.TabPage정신건강검사
+            Assert.All(All(Of ComboBox)(MainScreen.Find(Of tallaLia.Sub정신건강검사)(frm)), Sub(c) Assert.True(OnScreen(c), c.Parent.Parent.Name))
+        End Using
+    End Sub
+
     ''' <summary>Job 18: the cognition answers saved with their score, status cog 1.</summary>
     <Fact>
     Public Sub CognitionSavesScore()

@@ -92,15 +92,18 @@ Public Module MainScreen
         Next
         Return found
     End Function
-    ''' <summary>Whether c shows where a user sees it or scrolls to it: inside each parent (a scrolling parent's scroll range)
-    ''' up to its window, and the window on the screen.</summary>
+    ''' <summary>Whether c shows where a user sees it or scrolls to it: inside each parent (a scrolling parent's scroll range,
+    ''' and then that parent's own view) up to its window, and on the screen.</summary>
     Public Function OnScreen(c As Control) As Boolean
+        Dim r = c.Bounds
         While c.Parent IsNot Nothing
-            Dim s = TryCast(c.Parent, ScrollableControl)
-            If Not c.Visible OrElse Not If(s IsNot Nothing AndAlso s.AutoScroll, s.DisplayRectangle, c.Parent.ClientRectangle).Contains(c.Bounds) Then Return False
-            c = c.Parent
+            Dim p = c.Parent, s = TryCast(p, ScrollableControl)
+            Dim scrolls = s IsNot Nothing AndAlso s.AutoScroll
+            If Not c.Visible OrElse Not If(scrolls, s.DisplayRectangle, p.ClientRectangle).Contains(r) Then Return False
+            r = If(scrolls, p.Bounds, If(p.Parent Is Nothing, p.RectangleToScreen(r), p.Parent.RectangleToClient(p.RectangleToScreen(r))))
+            c = p
         End While
-        Return Screen.FromControl(c).Bounds.Contains(c.Bounds)
+        Return Screen.FromControl(c).Bounds.Contains(r)
     End Function
     ''' <summary>Acts on the dialog of type T once it shows (after the click that opens it), then closes it if still open.</summary>
     Public Sub OnDialog(Of T As Form)(act As Action(Of T))
