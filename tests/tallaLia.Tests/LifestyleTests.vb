@@ -37,7 +37,7 @@ Public Class LifestyleTests
         End Using
     End Sub
 
-    ''' <summary>Jobs 26–30, 32 and 66 on the screen: every answer list of the tabs, the 처방전's 비만 part and the doctor search
+    ''' <summary>Jobs 26–30, 32 and 66 on the screen: every answer list and check box of the tabs, the 처방전's 비만 part and the doctor search
     ''' lie where the user sees them or scrolls to them.</summary>
     <Fact>
     Public Sub AnswersLieOnScreen()
@@ -47,7 +47,7 @@ Public Class LifestyleTests
             For Each p In {f.TabPage흡연, f.TabPage음주, f.TabPage운동, f.TabPage영양, f.TabPage비만}
                 f.TabSub생활습관.SelectedTabPage = p
                 TakeMessages()
-                Assert.All(All(Of ComboBox)(p), Sub(c) Assert.True(OnScreen(c), $"{p.Text}: {c.Parent.Parent.Name}"))
+                Assert.All(All(Of Control)(p).Where(Function(c) TypeOf c Is ComboBox OrElse TypeOf c Is CheckBox), Sub(c) Assert.True(OnScreen(c), $"{p.Text}: {c.Name} in {c.Parent.Name}"))
             Next
             f.Tab일반.SelectedTabPage = f.TabPage생활습관처방전
             Assert.True(OnScreen(f.TabPage생활습관처방전.Controls.OfType(Of tallaLia.Sub생활습관처방전)().First().Sub비만처방전1.chkStatus))
