@@ -81,8 +81,14 @@ Public Class ToolPopupContainer
         PopupControl.Visible = False
     End Sub
 
+    ''' <summary>The container opens over the form, not clipped by the panel that holds it.</summary>
     Private Sub txtPopUp_Click(sender As Object, e As EventArgs) Handles txtPopUp.Click
-        PopupControl.Location = PopupControl.Parent.PointToClient(txtPopUp.PointToScreen(New Point(0, txtPopUp.Height)))
+        Dim form = FindForm()
+        form.Controls.Add(PopupControl)
+        Dim at = form.PointToClient(txtPopUp.PointToScreen(New Point(0, txtPopUp.Height)))
+        ' Where there is no room below the text, it opens above it.
+        If at.Y + PopupControl.Height > form.ClientSize.Height Then at.Y -= PopupControl.Height + txtPopUp.Height
+        PopupControl.Location = at
         PopupControl.Visible = True
         PopupControl.BringToFront()
         PopupControl.Focus()

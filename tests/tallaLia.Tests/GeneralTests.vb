@@ -292,4 +292,21 @@ VALUES ('D78', '20200101', '박의사', '23456', '6801011234567', 'Q1', 1)")
             Assert.Equal("", user.Sub계측검사1.계측검사신장.Value1)
         End Using
     End Sub
+
+    ''' <summary>Job 20 on the screen: 판독결과's list opens whole over the form, not inside its 128-px group.</summary>
+    <Fact>
+    Public Sub ChestReadingListOpensWholeOverTheForm()
+        Dim r = Reception.Enter("흉부판독", "7104041234567", "20261207", {"A0"})
+        Questionnaire(r)
+        Using frm = MainScreen.Open(r)
+            FullHd(frm)
+            frm.Tab일반.SelectedTabPage = frm.TabPage일반검진
+            Dim chest = MainScreen.Find(Of tallaLia.sub흉부방사선검사)(frm)
+            Dim text = chest.흉부방사선검사판독결과.txtPopUp
+            Assert.True(Reaches(text))
+            Raise(text, "Click", text, EventArgs.Empty)
+            Application.DoEvents()
+            Assert.True(Reaches(chest.ToolThoraxGubun1.sprSpread))
+        End Using
+    End Sub
 End Class

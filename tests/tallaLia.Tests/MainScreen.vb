@@ -104,4 +104,30 @@ Public Module MainScreen
         OnDialog(Of tallaLia.frmDoctorSeek)(Sub(seek) seek._doctor = New tallaLia.Models.DoctorModel With {.Name = "김의사", .Meonheo = "12345", .Etc2 = "7001011234567"})
         open()
     End Sub
+
+    ''' <summary>The window at the 1920×1080 the pages are laid out for.</summary>
+    Public Sub FullHd(f As Form)
+        f.WindowState = FormWindowState.Normal
+        f.Bounds = New Rectangle(0, 0, 1920, 1080)
+        Application.DoEvents()
+    End Sub
+    ''' <summary>Whether clicks on c reach it: at its middle and halfway to each corner, going down from its window, the control
+    ''' found is c (or inside it), not a parent that clips it or a control lying over it.</summary>
+    Public Function Reaches(c As Control) As Boolean
+        Dim w = c.Width, h = c.Height
+        For Each p In {New Point(w \ 2, h \ 2), New Point(w \ 4, h \ 4), New Point(w * 3 \ 4, h \ 4), New Point(w \ 4, h * 3 \ 4), New Point(w * 3 \ 4, h * 3 \ 4)}
+            Dim at = c.PointToScreen(p)
+            Dim hit As Control = c.TopLevelControl
+            Dim n = hit
+            While n IsNot Nothing
+                hit = n
+                n = hit.GetChildAtPoint(hit.PointToClient(at), GetChildAtPointSkip.Invisible)
+            End While
+            While hit IsNot Nothing AndAlso hit IsNot c
+                hit = hit.Parent
+            End While
+            If hit Is Nothing Then Return False
+        Next
+        Return True
+    End Function
 End Module
