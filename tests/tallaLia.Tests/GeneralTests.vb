@@ -309,4 +309,23 @@ VALUES ('D78', '20200101', '박의사', '23456', '6801011234567', 'Q1', 1)")
             Assert.True(Reaches(chest.ToolThoraxGubun1.sprSpread))
         End Using
     End Sub
+
+    ''' <summary>Job 42 on the screen: 종합판정's header shows its 판정 button, whose click judges the values on screen.</summary>
+    <Fact>
+    Public Sub JudgmentButtonShowsInTheGroupHeader()
+        Dim r = Reception.Enter("판정단추", "7205051234567", "20261207", {"A0"})
+        Questionnaire(r)
+        Using frm = MainScreen.Open(r)
+            FullHd(frm)
+            frm.Tab일반.SelectedTabPage = frm.TabPage일반검진
+            Dim user = MainScreen.Find(Of tallaLia.User일반검진)(frm)
+            user.Sub계측검사1.계측검사혈압Max.Value1 = "150"
+            user.Sub계측검사1.계측검사혈압Min.Value1 = "95"
+            Dim tool = user.Tool종합판정1
+            Dim button = MainScreen.Find(Of Button)(tool.grp종합판정, Function(b) b.Text = "판정")
+            Assert.True(Reaches(button))
+            button.PerformClick()
+            Assert.True(tool.chk고혈압당뇨병질환의심4.Checked)
+        End Using
+    End Sub
 End Class
