@@ -261,6 +261,7 @@ Namespace DevExpress.XtraBars.Navigation
         Public Property RegularSize As Size
         Public Sub New()
             MyBase.New(True)
+            SetHeaderHeight(41) ' every pane's designer size is its page's plus 41 px of buttons
         End Sub
         Protected Overrides Function HeaderText(page As Control) As String
             Return If(String.IsNullOrEmpty(page.Text), DirectCast(page, NavigationPageBase).Caption, page.Text)

@@ -26,6 +26,11 @@ Namespace DevExpress.XtraTab
                 Controls.Add(_header)
             End If
         End Sub
+        ''' <summary>A header of a fixed height (scaled with the host) instead of one as high as its buttons.</summary>
+        Protected Sub SetHeaderHeight(height As Integer)
+            _header.AutoSize = False
+            _header.Height = height
+        End Sub
         Protected ReadOnly Property PageControls As List(Of Control)
             Get
                 Return _pages

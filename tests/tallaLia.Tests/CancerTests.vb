@@ -419,4 +419,22 @@ Public Class CancerTests
             Assert.Equal("20261105", Db(Of String)("SELECT wi_ymd FROM exam_wi WHERE wi_eiauto = @ei AND wi_gubun = '04'", r))
         End Using
     End Sub
+
+    ''' <summary>Jobs 34–36 on the screen: the 검진일자 and 검사의사 row of 간암, 대장암 and 위암 lies below the 상담료/장애인 strip, where clicks reach it.</summary>
+    <Fact>
+    Public Sub DateAndDoctorRowsLieBelowTheFeeStrip()
+        Dim r = Reception.Enter("탭머리", "5708081234567", "20261105", {"D4:08", "D2:05", "D1:15"})
+        Questionnaire(r)
+        Using f = MainScreen.Open(r, "D4")
+            FullHd(f)
+            Dim gan = Panel(Of Sub간암)(f.TabPage간암), dj = Panel(Of Sub대장암)(f.TabPage대장암), wi = Panel(Of Sub위암)(f.TabPage위암)
+            For Each row In {(f.TabPage간암, New Control() {gan.Tool검진일자상반기.Ymd, gan.Tool검사의사상반기.btnsearch}),
+                             (f.TabPage대장암, New Control() {dj.Tool검진일자잠혈.Ymd, dj.ToolDoctors잠혈.btnsearch}),
+                             (f.TabPage위암, New Control() {wi.Tool검진일자내시경.Ymd, wi.ToolDoctors내시경.btnsearch})}
+                f.Tab암.SelectedTabPage = row.Item1
+                Application.DoEvents()
+                Assert.All(row.Item2, Sub(c) Assert.True(Reaches(c), $"{row.Item1.Text} {c.Parent.Name}"))
+            Next
+        End Using
+    End Sub
 End Class
