@@ -110,6 +110,11 @@ Namespace DevExpress.XtraBars.FluentDesignSystem
         Inherits DevExpress.XtraEditors.XtraForm
         Public Property FluentDesignFormControl As FluentDesignFormControl
         Public Property ControlContainer As FluentDesignFormContainer
+        ''' <summary>Its FluentDesignFormControl is its title bar, so the window has no caption of its own: a Size the code
+        ''' sets (frmCodeRegister's 1012×614) holds the designer's ClientSize (1010×613), not 26 px less.</summary>
+        Public Sub New()
+            FormBorderStyle = FormBorderStyle.None
+        End Sub
     End Class
     Public Class FluentDesignFormContainer
         Inherits DevExpress.XtraEditors.XtraScrollableControl

@@ -119,4 +119,19 @@ VALUES ('D77', '20200101', '이의사', '12345', '7001011234567', 'Q1', 1)")
         Assert.Equal({"HB100", "01"}, {mp.YCode, mp.SubCode})
         Assert.Equal("14.2", tallaLia.ExamMappingRepository.FindOfMapping(info, mp))
     End Sub
+
+    ''' <summary>Job 64 on the screen: 코드등록's 검진구분 and 구분 stay where clicks reach them as the form sizes itself for the category.</summary>
+    <Fact>
+    Public Sub CodeRegisterCategoryListsStayOnTheForm()
+        TestDb.Start()
+        Using f As New tallaLia.frmCodeRegister()
+            f.FristSetting()
+            f.Show()
+            For Each gubun In {"1", "2"}
+                f.cmbGumJinGubun.SetValue(gubun)
+                Application.DoEvents()
+                Assert.True(Reaches(f.cmbGumJinGubun) AndAlso Reaches(f.cmbSubGubun), gubun)
+            Next
+        End Using
+    End Sub
 End Class
