@@ -155,4 +155,18 @@ Public Class ListTests
         Exec("exam", "INSERT INTO exam_status (es_eiauto, es_gen_qn, es_gen_pr, es_cancer_pr) VALUES (@ei, @genQn, @genPr, @cancerPr)",
              New With {.ei = r.EiAuto, genQn, genPr, cancerPr})
     End Sub
+
+    ''' <summary>Job 9 on the screen: 전체, 일반 and 암 each take clicks over their whole face and pick their kind.</summary>
+    <Fact>
+    Public Sub KindRadiosEachTakeClicks()
+        Using main = MainScreen.Open()
+            FullHd(main)
+            Dim kinds = main.ExaMineeSearch1.RadioSelect
+            For Each rb In kinds.Controls.OfType(Of RadioButton)()
+                Assert.True(Reaches(rb), rb.Text)
+                rb.PerformClick()
+                Assert.Equal(kinds.Controls.IndexOf(rb), kinds.SelectedIndex)
+            Next
+        End Using
+    End Sub
 End Class
