@@ -134,4 +134,24 @@ VALUES ('D77', '20200101', '이의사', '12345', '7001011234567', 'Q1', 1)")
             Next
         End Using
     End Sub
+
+    ''' <summary>Job 65 on the screen: the search button beside 권고사항 takes clicks over its whole face, and 약속코드 shows its byte count.</summary>
+    <Fact>
+    Public Sub AdvisorySearchButtonAndByteCountShow()
+        TestDb.Start()
+        Using host As New Form With {.ClientSize = New Size(328, 194)}, tool As New tallaLia.ToolAdvisory With {.Dock = DockStyle.Fill}
+            host.Controls.Add(tool)
+            host.Show()
+            Application.DoEvents()
+            Assert.True(Reaches(tool.btnSearch))
+        End Using
+        Using f As New tallaLia.frmAppointmentCode()
+            f.FristSetting("01")
+            f.Show()
+            f.txtEdit.Text = "권고사항"
+            Application.DoEvents()
+            Assert.Equal("8", f.lbValue.Text)
+            Assert.True(f.lbValue.Width >= TextRenderer.MeasureText("8", f.lbValue.Font, Size.Empty, TextFormatFlags.NoPadding).Width AndAlso Reaches(f.lbValue))
+        End Using
+    End Sub
 End Class
