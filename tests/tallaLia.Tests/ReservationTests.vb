@@ -310,13 +310,15 @@ VALUES ('D8', '20000101', @tomorrow, '정의사', '88888', '1', '1', 1), ('D9', 
         r.ParentForm.Close()
     End Sub
 
-    ''' <summary>Job 58 on the screen: the month view's heading is as wide as its "yyyy년M월".</summary>
+    ''' <summary>Job 58 on the screen: the month view's heading shows, as wide as its "yyyy년M월", inside its bar.</summary>
     <Fact>
     Public Sub MonthHeadingShowsTheWholeMonth()
         Dim r = Open()
         r.TabTop.SelectedPageIndex = 1
         Application.DoEvents()
-        Assert.True(r.lbYmd.Width >= TextRenderer.MeasureText(r.lbYmd.Text, r.lbYmd.Font, Size.Empty, TextFormatFlags.NoPadding).Width AndAlso Reaches(r.lbYmd), r.lbYmd.Text)
+        Dim heading = r.lbYmd
+        Assert.True(heading.Visible AndAlso heading.Width >= TextRenderer.MeasureText(heading.Text, heading.Font, Size.Empty, TextFormatFlags.NoPadding).Width AndAlso
+                    heading.Right <= heading.Parent.ClientSize.Width, heading.Text)
         r.ParentForm.Close()
     End Sub
 End Class
