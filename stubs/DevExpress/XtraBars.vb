@@ -110,6 +110,11 @@ Namespace DevExpress.XtraBars.FluentDesignSystem
         Inherits DevExpress.XtraEditors.XtraForm
         Public Property FluentDesignFormControl As FluentDesignFormControl
         Public Property ControlContainer As FluentDesignFormContainer
+        ''' <summary>Its FluentDesignFormControl is its title bar, so the window has no caption of its own: a Size the code
+        ''' sets (frmCodeRegister's 1012×614) holds the designer's ClientSize (1010×613), not 26 px less.</summary>
+        Public Sub New()
+            FormBorderStyle = FormBorderStyle.None
+        End Sub
     End Class
     Public Class FluentDesignFormContainer
         Inherits DevExpress.XtraEditors.XtraScrollableControl
@@ -261,6 +266,7 @@ Namespace DevExpress.XtraBars.Navigation
         Public Property RegularSize As Size
         Public Sub New()
             MyBase.New(True)
+            SetHeaderHeight(41) ' every pane's designer size is its page's plus 41 px of buttons
         End Sub
         Protected Overrides Function HeaderText(page As Control) As String
             Return If(String.IsNullOrEmpty(page.Text), DirectCast(page, NavigationPageBase).Caption, page.Text)

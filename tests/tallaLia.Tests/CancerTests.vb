@@ -41,6 +41,20 @@ Public Class CancerTests
         Return String.Join("|", TakeMessages())
     End Function
 
+    ''' <summary>Confirms through 결과확정 with its message box shown, closed with its button as the user does.</summary>
+    Private Shared Sub ConfirmSeen(f As frmMain)
+        Dim t As New Timer With {.Interval = 100}
+        AddHandler t.Tick, Sub() Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(x) x.Modal)?.Controls.OfType(Of Button)().FirstOrDefault()?.PerformClick()
+        Environment.SetEnvironmentVariable("TALLALIA_MSG_ANSWER", Nothing)
+        Try
+            t.Start()
+            f.btnPanjeung.PerformClick()
+        Finally
+            t.Dispose()
+            Environment.SetEnvironmentVariable("TALLALIA_MSG_ANSWER", "Yes")
+        End Try
+    End Sub
+
     ''' <summary>Job 34 (with 33, 41, 44): 위 내시경 on D1 "15".</summary>
     <Fact>
     Public Sub StomachEndoscopySavesReloadsRefusesAndConfirms()
@@ -69,6 +83,8 @@ Public Class CancerTests
             Choose(p.Tool관찰소견내시경1.cmb, "1")
             Assert.Contains("권고사항", Confirm(f))
             Assert.Same(p.ToolAdvisory내시경.txtValue, FocusOf(f))
+            ConfirmSeen(f)
+            Assert.True(p.ToolAdvisory내시경.txtValue.Focused)
             p.ToolAdvisory내시경.Value = "정기검진 권고"
             Choose(p.Tool조직검사내시경.cmb, "2")
             Assert.Contains("결과 확정", Confirm(f))
@@ -230,6 +246,16 @@ Public Class CancerTests
             Assert.Contains("결과확정", Confirm(f))
             Assert.Equal("20", Status(r, "es_womb"))
             Assert.NotEqual("", p.ToolClaim자궁경부암.Tool총액.Value)
+        End Using
+    End Sub
+    ''' <summary>Job 38 on the screen: every answer list of CancerWombTool, the 추가소견 one that 결과확정 asks for among them, lies
+    ''' where the user sees it or scrolls to it.</summary>
+    <Fact>
+    Public Sub CervixAnswersLieOnScreen()
+        Dim r = Reception.Enter("자궁화면", "7606062234567", "20261105", {"D5:07"})
+        Questionnaire(r)
+        Using f = MainScreen.Open(r, "D5")
+            Assert.All(All(Of ComboBox)(Panel(Of Sub자궁경부암)(f.TabPage자궁경부암).Tool자궁), Sub(c) Assert.True(OnScreen(c), c.Parent.Parent.Name))
         End Using
     End Sub
     ''' <summary>Job 39 (with 33, 41, 44): 폐암 low-dose CT on D7 "09", the new Sub폐암.</summary>
@@ -436,7 +462,7 @@ Public Class CancerTests
             Assert.Contains("결과 확정", Confirm(f))
             Assert.Equal("20", Status(r, "es_daegang_Bunbyeon"))
         End Using
-        Using f = MainScreen.Open(r, "D2")
+        Using f = MainScreen.Open(r, "D2", 1) ' confirmed: on the 완료 sheet
             Dim p = Panel(Of Sub대장암)(f.TabPage대장암)
             Assert.Equal({"120", "100"}, {p.Tool검사결과잠혈.Value2, p.Tool참고치잠혈.Value2})
             Assert.True(p.Tool검사결과잠혈.txtValue2.Enabled AndAlso p.Tool참고치잠혈.txtValue2.Enabled)
@@ -471,6 +497,24 @@ Public Class CancerTests
             f.ExaMineeSearch1.btnSearch.PerformClick()
             Assert.True(MainScreen.RowOf(f.ExaMineeSearch1, r.Name, "위암(조영)") >= 0)
             Assert.Equal("20261105", Db(Of String)("SELECT wi_ymd FROM exam_wi WHERE wi_eiauto = @ei AND wi_gubun = '04'", r))
+        End Using
+    End Sub
+
+    ''' <summary>Jobs 34–36 on the screen: the 검진일자 and 검사의사 row of 간암, 대장암 and 위암 lies below the 상담료/장애인 strip, where clicks reach it.</summary>
+    <Fact>
+    Public Sub DateAndDoctorRowsLieBelowTheFeeStrip()
+        Dim r = Reception.Enter("탭머리", "5708081234567", "20261105", {"D4:08", "D2:05", "D1:15"})
+        Questionnaire(r)
+        Using f = MainScreen.Open(r, "D4")
+            FullHd(f)
+            Dim gan = Panel(Of Sub간암)(f.TabPage간암), dj = Panel(Of Sub대장암)(f.TabPage대장암), wi = Panel(Of Sub위암)(f.TabPage위암)
+            For Each row In {(f.TabPage간암, New Control() {gan.Tool검진일자상반기.Ymd, gan.Tool검사의사상반기.btnsearch}),
+                             (f.TabPage대장암, New Control() {dj.Tool검진일자잠혈.Ymd, dj.ToolDoctors잠혈.btnsearch}),
+                             (f.TabPage위암, New Control() {wi.Tool검진일자내시경.Ymd, wi.ToolDoctors내시경.btnsearch})}
+                f.Tab암.SelectedTabPage = row.Item1
+                Application.DoEvents()
+                Assert.All(row.Item2, Sub(c) Assert.True(Reaches(c), $"{row.Item1.Text} {c.Parent.Name}"))
+            Next
         End Using
     End Sub
 End Class

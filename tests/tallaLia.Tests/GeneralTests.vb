@@ -129,6 +129,23 @@ Public Class GeneralTests
         End Using
     End Sub
 
+    ''' <summary>Jobs 17 and 40 on the screen: the 정신건강검사 answer lists and the 진찰및상담 doctor lists lie where the user sees them
+    ''' or scrolls to them.</summary>
+    <Fact>
+    Public Sub AnswersLieOnScreen()
+        Dim r = Reception.Enter("화면검", "6805051234567", "20261211", {"A0", "ZZ"}, "00011")
+        Questionnaire(r)
+        Using frm = MainScreen.Open(r)
+            frm.Tab일반.SelectedTabPage = frm.TabPage일반검진
+            With MainScreen.Find(Of tallaLia.User일반검진)(frm).Sub진찰및상담1
+                Assert.All(All(Of ComboBox)(.검진정보문진의사).Concat(All(Of ComboBox)(.검진정보판정의사)), Sub(c) Assert.True(OnScreen(c), c.Parent.Parent.Name))
+            End With
+            frm.Tab일반.SelectedTabPage = frm.TabPage일반추가검진
+            frm.tabSub추가검진.SelectedTabPage = frm.TabPage정신건강검사
+            Assert.All(All(Of ComboBox)(MainScreen.Find(Of tallaLia.Sub정신건강검사)(frm)), Sub(c) Assert.True(OnScreen(c), c.Parent.Parent.Name))
+        End Using
+    End Sub
+
     ''' <summary>Job 18: the cognition answers saved with their score, status cog 1.</summary>
     <Fact>
     Public Sub CognitionSavesScore()
@@ -318,5 +335,41 @@ VALUES ('D78', '20200101', '박의사', '23456', '6801011234567', 'Q1', 1)")
         End With
         frm.Tab일반.SelectedTabPage = frm.TabPage일반문진표
         frm.cmdSave.PerformClick()
+    End Sub
+
+    ''' <summary>Job 20 on the screen: 판독결과's list opens whole over the form, not inside its 128-px group.</summary>
+    <Fact>
+    Public Sub ChestReadingListOpensWholeOverTheForm()
+        Dim r = Reception.Enter("흉부판독", "7104041234567", "20261207", {"A0"})
+        Questionnaire(r)
+        Using frm = MainScreen.Open(r)
+            FullHd(frm)
+            frm.Tab일반.SelectedTabPage = frm.TabPage일반검진
+            Dim chest = MainScreen.Find(Of tallaLia.sub흉부방사선검사)(frm)
+            Dim text = chest.흉부방사선검사판독결과.txtPopUp
+            Assert.True(Reaches(text))
+            Raise(text, "Click", text, EventArgs.Empty)
+            Application.DoEvents()
+            Assert.True(Reaches(chest.ToolThoraxGubun1.sprSpread))
+        End Using
+    End Sub
+
+    ''' <summary>Job 42 on the screen: 종합판정's header shows its 판정 button, whose click judges the values on screen.</summary>
+    <Fact>
+    Public Sub JudgmentButtonShowsInTheGroupHeader()
+        Dim r = Reception.Enter("판정단추", "7205051234567", "20261207", {"A0"})
+        Questionnaire(r)
+        Using frm = MainScreen.Open(r)
+            FullHd(frm)
+            frm.Tab일반.SelectedTabPage = frm.TabPage일반검진
+            Dim user = MainScreen.Find(Of tallaLia.User일반검진)(frm)
+            user.Sub계측검사1.계측검사혈압Max.Value1 = "150"
+            user.Sub계측검사1.계측검사혈압Min.Value1 = "95"
+            Dim tool = user.Tool종합판정1
+            Dim button = MainScreen.Find(Of Button)(tool.grp종합판정, Function(b) b.Text = "판정")
+            Assert.True(Reaches(button))
+            button.PerformClick()
+            Assert.True(tool.chk고혈압당뇨병질환의심4.Checked)
+        End Using
     End Sub
 End Class

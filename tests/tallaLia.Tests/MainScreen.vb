@@ -84,6 +84,28 @@ Public Module MainScreen
         Next
         Return Nothing
     End Function
+    ''' <summary>The shown controls of type T under root.</summary>
+    Public Function All(Of T As Control)(root As Control) As List(Of T)
+        Dim found As New List(Of T)
+        For Each c As Control In root.Controls
+            If TypeOf c Is T AndAlso c.Visible Then found.Add(CType(c, T))
+            found.AddRange(All(Of T)(c))
+        Next
+        Return found
+    End Function
+    ''' <summary>Whether c shows where a user sees it or scrolls to it: inside each parent (a scrolling parent's scroll range,
+    ''' and then that parent's own view) up to its window, and on the screen.</summary>
+    Public Function OnScreen(c As Control) As Boolean
+        Dim r = c.Bounds
+        While c.Parent IsNot Nothing
+            Dim p = c.Parent, s = TryCast(p, ScrollableControl)
+            Dim scrolls = s IsNot Nothing AndAlso s.AutoScroll
+            If Not c.Visible OrElse Not If(scrolls, s.DisplayRectangle, p.ClientRectangle).Contains(r) Then Return False
+            r = If(scrolls, p.Bounds, If(p.Parent Is Nothing, p.RectangleToScreen(r), p.Parent.RectangleToClient(p.RectangleToScreen(r))))
+            c = p
+        End While
+        Return Screen.FromControl(c).Bounds.Contains(r)
+    End Function
     ''' <summary>Acts on the dialog of type T once it shows (after the click that opens it), then closes it if still open.</summary>
     Public Sub OnDialog(Of T As Form)(act As Action(Of T))
         Dim h As EventHandler = Nothing
@@ -105,4 +127,30 @@ Public Module MainScreen
         OnDialog(Of tallaLia.frmDoctorSeek)(Sub(seek) seek._doctor = New tallaLia.Models.DoctorModel With {.Name = "김의사", .Meonheo = "12345", .Etc2 = "7001011234567"})
         open()
     End Sub
+
+    ''' <summary>The window at the 1920×1080 the pages are laid out for.</summary>
+    Public Sub FullHd(f As Form)
+        f.WindowState = FormWindowState.Normal
+        f.Bounds = New Rectangle(0, 0, 1920, 1080)
+        Application.DoEvents()
+    End Sub
+    ''' <summary>Whether clicks on c reach it: at its middle and halfway to each corner, going down from its window, the control
+    ''' found is c (or inside it), not a parent that clips it or a control lying over it.</summary>
+    Public Function Reaches(c As Control) As Boolean
+        Dim w = c.Width, h = c.Height
+        For Each p In {New Point(w \ 2, h \ 2), New Point(w \ 4, h \ 4), New Point(w * 3 \ 4, h \ 4), New Point(w \ 4, h * 3 \ 4), New Point(w * 3 \ 4, h * 3 \ 4)}
+            Dim at = c.PointToScreen(p)
+            Dim hit As Control = c.TopLevelControl
+            Dim n = hit
+            While n IsNot Nothing
+                hit = n
+                n = hit.GetChildAtPoint(hit.PointToClient(at), GetChildAtPointSkip.Invisible)
+            End While
+            While hit IsNot Nothing AndAlso hit IsNot c
+                hit = hit.Parent
+            End While
+            If hit Is Nothing Then Return False
+        Next
+        Return True
+    End Function
 End Module
