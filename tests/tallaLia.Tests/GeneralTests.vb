@@ -301,11 +301,12 @@ VALUES ('D78', '20200101', '박의사', '23456', '6801011234567', 'Q1', 1)")
         End Using
     End Sub
 
-    ''' <summary>Job 40 refused for a field low on the page (no judging doctor): the page scrolls down to it, focuses it and shows the refusal alone.</summary>
+    ''' <summary>Job 40 refused for a field low on the page (no judging doctor): the page scrolls to it, within its range, so it can be clicked, focuses it and shows the refusal alone.</summary>
     <Fact>
     Public Sub RefusedConfirmFocusesFieldLowOnThePage()
         Dim r = Reception.Enter("확정불", "6110101234567", "20261212", {"A0"})
         Using frm = MainScreen.Open(r)
+            FullHd(frm)
             Answer(frm)
             Measure(frm)
             TakeMessages()
@@ -313,7 +314,11 @@ VALUES ('D78', '20200101', '박의사', '23456', '6801011234567', 'Q1', 1)")
             Assert.Equal({"의사 등록 주민번호가 올바른지 다시 확인해 주세요..!!"}, TakeMessages())
             Dim field = MainScreen.Find(Of tallaLia.User일반검진)(frm).Sub진찰및상담1.검진정보판정의사.cmbvalue1
             Assert.True(field.Focused)
-            Assert.True(frm.TabPage일반검진.VerticalScroll.Value > 0)
+            Assert.True(MainScreen.Reaches(field))
+            ' Not scrolled past the page's end (a blank band under the field).
+            With frm.TabPage일반검진.VerticalScroll
+                Assert.InRange(.Value, 0, .Maximum - .LargeChange + 1)
+            End With
             Assert.Equal("10", Status(r))
         End Using
     End Sub
