@@ -7,7 +7,8 @@ dotnet build tallaLia.slnx -v q -clp:NoSummary -nologo
 export MONO_IOMAP=all TALLALIA_DB_NAME="${TALLALIA_DB_NAME:-hospital_test}"
 runner=$(ls ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe)
 set +e
-xvfb-run -a mono "$runner" tests/tallaLia.Tests/bin/Debug/net48/tallaLia.Tests.dll -parallel none -maxthreads 1 -noshadow | tee /tmp/tallalia-test.log
+# The screens are laid out for 1920×1080, as scripts/start.sh gives them (xvfb-run's own screen is 1280×1024).
+xvfb-run -a -s "-screen 0 1920x1080x24" mono "$runner" tests/tallaLia.Tests/bin/Debug/net48/tallaLia.Tests.dll -parallel none -maxthreads 1 -noshadow | tee /tmp/tallalia-test.log
 rc=${PIPESTATUS[0]}
 set -e
 # xunit's summary as the plain closing line: "N passed, N failed, N skipped"
