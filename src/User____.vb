@@ -213,6 +213,8 @@ Public Class User일반검진
         Dim general As ExamGeneralModel = ExamGeneralRepository.FindByEiAuto(eiauto)
         If general IsNot Nothing Then
             _setModelObserver.LoadModel(general)
+        Else
+            Sub진찰및상담1.LoadModel(Nothing)
         End If
     End Sub
 

@@ -301,6 +301,19 @@ VALUES ('D78', '20200101', '박의사', '23456', '6801011234567', 'Q1', 1)")
         End Using
     End Sub
 
+    ''' <summary>Job 40 on an examinee with nothing saved yet: 진찰및상담 lists the host's doctors, so both can be picked.</summary>
+    <Fact>
+    Public Sub DoctorsListedBeforeTheFirstSave()
+        Dim r = Reception.Enter("의사목", "6011111234567", "20261212", {"A0"})
+        Exec(cspModCommon.WSREC.DBDir, "REPLACE INTO doctor (doctor_code, doctor_ymd, doctor_name, doctor_meonheo, doctor_etc2, doctor_etc4, doctor_gumjin)
+VALUES ('D78', '20200101', '박의사', '23456', '6801011234567', 'Q1', 1)")
+        Using frm = MainScreen.Open(r)
+            With Consult(frm, r).Sub진찰및상담1
+                Assert.Equal({"23456", "23456"}, { .검진정보문진의사.CmbValue, .검진정보판정의사.CmbValue})
+            End With
+        End Using
+    End Sub
+
     ''' <summary>Job 40 refused for a field low on the page (no judging doctor): the page scrolls to it, within its range, so it can be clicked, focuses it and shows the refusal alone.</summary>
     <Fact>
     Public Sub RefusedConfirmFocusesFieldLowOnThePage()
