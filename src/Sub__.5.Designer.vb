@@ -38,14 +38,14 @@ Partial Class Sub간암
         Me.ToolFee.ComboBoxSize = New System.Drawing.Size(150, 26)
         Me.ToolFee.FistLbText = "상담료"
         ItemsCollection7.Data = Nothing
-        ItemsCollection7.ItemName = "포함"
+        ItemsCollection7.ItemName = "미포함"
         ItemsCollection7.Score = 0
-        ItemsCollection7.Text = "0. 포함"
+        ItemsCollection7.Text = "0. 미포함"
         ItemsCollection7.Value = "0"
         ItemsCollection8.Data = Nothing
-        ItemsCollection8.ItemName = "미포함"
+        ItemsCollection8.ItemName = "포함"
         ItemsCollection8.Score = 0
-        ItemsCollection8.Text = "1. 미포함"
+        ItemsCollection8.Text = "1. 포함"
         ItemsCollection8.Value = "1"
         Me.ToolFee.Items.Add(ItemsCollection7)
         Me.ToolFee.Items.Add(ItemsCollection8)

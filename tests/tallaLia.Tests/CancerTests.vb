@@ -372,6 +372,25 @@ Public Class CancerTests
         End Try
     End Sub
 
+    ''' <summary>Job 44: the 간암 상담료 the user picks as "포함" is the one billed, as on the other panels.</summary>
+    <Fact>
+    Public Sub LiverFeeShownAsIncludedIsBilled()
+        Exec("exam", "INSERT INTO exam_healthclaim (hc_ymd, hc_gubun, hc_code, hc_kumak) VALUES ('20991231', 'D', '1-1', 10000), ('20991231', 'D', '1-2', 2000)")
+        Try
+            Dim r = Reception.Enter("간상담", "6212121234567", "20261105", {"D4:08"})
+            Using f = MainScreen.Open(r, "D4")
+                Dim p = Panel(Of Sub간암)(f.TabPage간암)
+                p.Tool검진일자상반기.YmdValue = "20261105"
+                Dim cmb = p.ToolFee.cmbvalue1
+                Choose(cmb, cmb.Items.OfType(Of DevExpressLib.ComboBoxEditL.ComboItem)().Single(Function(x) x.Text.EndsWith(". 포함")).Value)
+                f.cmdSave.PerformClick()
+                Assert.Equal("12000", p.ToolClaim간암상반기.Tool총액.Value)
+            End Using
+        Finally
+            Exec("exam", "DELETE FROM exam_healthclaim WHERE hc_ymd = '20991231'")
+        End Try
+    End Sub
+
     ''' <summary>Job 41: 결과확정 needs the cancer questionnaire; the status gate refuses a downloaded exam (40) and asks before a confirmed one (20) goes back to 10.</summary>
     <Fact>
     Public Sub ConfirmNeedsQuestionnaireAndSaveRespectsTheStatusGate()
