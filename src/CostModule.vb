@@ -383,9 +383,6 @@ Module CostModule
     End Function
 
     Public Function ClaimDaejangBunbyeon(daejang As ExamDaeJangModel) As Integer
-        ' Auto 0 means no record was found, so no fee is charged, not even the "D" 1-3 item.
-        If daejang.Auto = 0 Then Return 0
-
         Dim result As New List(Of Integer)
 
         If CheckCancerYmd(CancerType.대장암잠혈, daejang.Eiauto, daejang.Ymd) AndAlso daejang.Pwd = "1" Then
@@ -404,8 +401,6 @@ Module CostModule
     End Function
 
     Public Function ClaimDaejangNaesigyeong(daejang As ExamDaeJangModel) As Integer
-        If daejang.Auto = 0 Then Return 0
-
         Dim result As New List(Of Integer)
 
         If CheckCancerYmd(CancerType.대장암내시경, daejang.Eiauto, daejang.Ymd) AndAlso daejang.Pwd = "1" Then

@@ -391,6 +391,28 @@ Public Class CancerTests
         End Try
     End Sub
 
+    ''' <summary>Job 44: 대장암 bills on its first save, 내시경 and 잠혈 alike.</summary>
+    <Fact>
+    Public Sub ColorectalBillsOnItsFirstSave()
+        Exec("exam", "INSERT INTO exam_healthclaim (hc_ymd, hc_gubun, hc_code, hc_kumak) VALUES ('20991231', 'D2', '1-1', 5000), ('20991231', 'D2', '2-1', 80000), ('20991231', 'D2', '2-7', 4900)")
+        Try
+            Dim r = Reception.Enter("대장첫", "6303031234567", "20261105", {"D2:05", "D2:17"})
+            Using f = MainScreen.Open(r, "D2")
+                Dim p = Panel(Of Sub대장암)(f.TabPage대장암)
+                p.Tool검진일자내시경.YmdValue = "20261105"
+                f.cmdSave.PerformClick()
+                Assert.Equal("84900", p.ToolClaim내시경.Tool총액.Value)
+                p.Tab대장암.SelectedPage = p.Tab분변잠혈검사
+                p.Tool검진일자잠혈.YmdValue = "20261105"
+                Choose(p.Tool검사방법잠혈.cmbvalue1, "1")
+                f.cmdSave.PerformClick()
+                Assert.Equal("5000", p.ToolClaim잠혈.Tool총액.Value)
+            End Using
+        Finally
+            Exec("exam", "DELETE FROM exam_healthclaim WHERE hc_ymd = '20991231'")
+        End Try
+    End Sub
+
     ''' <summary>Job 41: 결과확정 needs the cancer questionnaire; the status gate refuses a downloaded exam (40) and asks before a confirmed one (20) goes back to 10.</summary>
     <Fact>
     Public Sub ConfirmNeedsQuestionnaireAndSaveRespectsTheStatusGate()
