@@ -89,10 +89,6 @@ Public Class CancerDelete
         Dim res = modCommon.Msg("선택 한 항목을 정말로 삭제 하시겠습니까..?", MessageBoxButtons.YesNo, 2, "") = DialogResult.Yes
         If res Then
 
-            ' Read once, before any of the resets below, so its fields still hold the values from
-            ' before this delete.
-            Dim stat = ExamStatusRepository.FindByEiAuto(_info.Injuk.Auto)
-
             '암문진표
             If chk암문진표.Checked Then
                 ExamCancerQuestionnaireRepository.DeleteByEiauto(_info.Injuk.Auto)
@@ -107,11 +103,8 @@ Public Class CancerDelete
                 ExamWiRepository.DeleteByEiauto(_info.Injuk.Auto)
                 ExamStatusRepository.SaveWiJoyeong(_info.Injuk.Auto, "0")
                 ExamStatusRepository.SaveWiNaesigyeong(_info.Injuk.Auto, "0")
-
-                If CDbl(stat.WiJoyeong) = 0 AndAlso CDbl(stat.WiNaesigyeong) = 0 Then
-                    ExamCancerInfoRepository.SaveWiFee(_info.Injuk.Auto, "")
-                    ExamCancerInfoRepository.SaveWiPrior(_info.Injuk.Auto, "0")
-                End If
+                ExamCancerInfoRepository.SaveWiFee(_info.Injuk.Auto, "")
+                ExamCancerInfoRepository.SaveWiPrior(_info.Injuk.Auto, "0")
             End If
 
             '간암상반기
@@ -136,12 +129,9 @@ Public Class CancerDelete
                 ExamDaejangRepository.DeleteByEiauto(_info.Injuk.Auto)
                 ExamStatusRepository.SaveDaegangBunbyeon(_info.Injuk.Auto, "0")
                 ExamStatusRepository.SaveDaegangNaesigyeong(_info.Injuk.Auto, "0")
-
-                If CDbl(stat.DaegangBunbyeon) = 0 AndAlso CDbl(stat.DaegangNaesigyeong) = 0 Then
-                    ExamCancerInfoRepository.SaveDaejangCheonggu(_info.Injuk.Auto, "0")
-                    ExamCancerInfoRepository.SaveDaejangFee(_info.Injuk.Auto, "")
-                    ExamCancerInfoRepository.SaveDaejangPrior(_info.Injuk.Auto, "0")
-                End If
+                ExamCancerInfoRepository.SaveDaejangCheonggu(_info.Injuk.Auto, "0")
+                ExamCancerInfoRepository.SaveDaejangFee(_info.Injuk.Auto, "")
+                ExamCancerInfoRepository.SaveDaejangPrior(_info.Injuk.Auto, "0")
             End If
 
             '유방암

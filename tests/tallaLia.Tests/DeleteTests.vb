@@ -96,6 +96,28 @@ Public Class DeleteTests
         Assert.Equal("0", Scalar(Of String)("exam", "SELECT es_yubang FROM exam_status WHERE es_eiauto = @ei", New With {.ei = r.EiAuto}))
     End Sub
 
+    ''' <summary>Job 52: deleting 위암 and 대장암 clears their fees and priors, as for the other types; the cleared 위암 panel shows no 상담료.</summary>
+    <Fact>
+    Public Sub CancerDeleteClearsStomachAndColonFees()
+        Dim r = Reception.Enter("위대삭제", "6705052234567", "20261210", {"D1:15", "D2:05"})
+        Dim ei = New With {.ei = r.EiAuto}
+        Exec("exam", "INSERT INTO exam_wi (wi_eiauto, wi_gubun) VALUES (@ei, '15')", ei)
+        Exec("exam", "INSERT INTO exam_daejang (dj_eiauto, dj_gubun) VALUES (@ei, '05')", ei)
+        Exec("exam", "INSERT INTO exam_status (es_eiauto, es_wi_naesigyeong, es_daegang_bunbyeon) VALUES (@ei, '10', '10')", ei)
+        Exec("exam", "INSERT INTO exam_cancerinfo (ci_eiauto, ci_wi_fee, ci_wi_prior, ci_daejang_fee, ci_daejang_prior, ci_daejang_cheonggu) VALUES (@ei, '1', '1', '1', '1', '1')", ei)
+        Using frm = MainScreen.Open(r, "D1")
+            PressDelete(frm, Sub(dlg)
+                                 Dim d = MainScreen.Find(Of tallaLia.CancerDelete)(dlg)
+                                 d.chk위암.Checked = True
+                                 d.chk대장암.Checked = True
+                             End Sub)
+            TakeMessages()
+            Assert.Equal("", MainScreen.Find(Of tallaLia.Sub위암)(frm.TabPage위암).ToolFee.CmbValue)
+        End Using
+        Dim ci = $"SELECT CONCAT_WS('/', ci_wi_fee, ci_wi_prior, ci_daejang_fee, ci_daejang_prior, ci_daejang_cheonggu) FROM exam_cancerinfo WHERE ci_eiauto = {r.EiAuto}"
+        Assert.Equal("/0//0/0", Scalar(Of String)("exam", ci))
+    End Sub
+
     ''' <summary>Job 52's gate: a cancer type downloaded (40) on the current tab refuses the deletion.</summary>
     <Fact>
     Public Sub CancerDeleteRefusedAtFortyOnItsTab()
