@@ -214,6 +214,7 @@ Partial Public Class Reservation
         txtJuso.Text = ""
         txtSebuJuso.Text = ""
         txtSayu.Text = ""
+        CheckedItems.Clear()
         cmbyuhung.SelectedIndex = 0
 
         chk일반검진.Checked = False
@@ -258,6 +259,7 @@ Partial Public Class Reservation
     End Sub
 
     Private Sub CheckboxClear()
+        CheckedItems.Clear()
         chk일반검진.Checked = False
         chk일반검진.Text = "일반"
         chk위암조영.Checked = False

@@ -83,9 +83,9 @@ Partial Public Class Reservation
         ' Only the first four characters are parsed as HHmm; a shorter time throws.
         Dim time = Date.ParseExact(Strings.Left(yk.Time, 4), "HHmm", Nothing)
         Time1.EditValue = time
-        txtSayu.Text = yk.Sayu
 
         LoadGumsa(wj, yk.Auto)
+        txtSayu.Text = yk.Sayu
         LoadHistory(yk.Chart)
     End Sub
     Private Sub LoadGumsa(wj As WjModel, ykAuto As Integer)

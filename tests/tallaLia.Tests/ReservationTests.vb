@@ -324,6 +324,39 @@ VALUES ('D8', '20000101', @tomorrow, '정의사', '88888', '1', '1', 1), ('D9', 
         r.ParentForm.Close()
     End Sub
 
+    ''' <summary>Jobs 59 and 55: a booking opened from the day list or the month grid keeps its own 사유, and no exam ticked
+    ''' before the form was cleared or another booking opened is added to the next 사유.</summary>
+    <Fact>
+    Public Sub ReasonNamesOnlyTheExamsOfThisBooking()
+        Dim p = Patient("앞사유", "6610101234567", "D1", "생애검진", "위암")
+        Dim q = Patient("뒤사유", "6711112234567", "D1", "유방암")
+        Dim day = Date.Today.AddDays(8)
+        Dim sayu = Function(c As String) Scalar(Of String)(WSREC.DBDir, "SELECT yk_sayu FROM yk WHERE yk_chart = @c AND yk_dc <> '1'", New With {c})
+        Dim r = Open()
+        Book(r, p, day, "0900", "chk일반검진")
+        r.dateYmd.EditValue = day
+        DoubleClick(r.sprDay, Row(r.sprDay.ActiveSheet, p), 0)
+        WaitFor(Function() r.chk일반검진.Text = "생애검진")
+        r.btnYeyag.PerformClick()
+        Book(r, q, day, "1000", "chk유방암")
+        Assert.Equal({"생애검진", "유방암"}, {sayu(p), sayu(q)})
+        Search(r, p)
+        r.chk위암내시경.Checked = True
+        r.TabTop.SelectedPageIndex = 1
+        For i = 1 To day.Month - Date.Today.Month + 12 * (day.Year - Date.Today.Year)
+            r.btnNext.PerformClick()
+        Next
+        Dim sv = r.sprSchedule.ActiveSheet
+        Dim cell = Enumerable.Range(0, sv.RowCount).SelectMany(Function(i) Enumerable.Range(0, sv.ColumnCount).Select(Function(k) (i, k))).
+            First(Function(c) TryCast(sv.Cells(c.Item1, c.Item2).Tag, tallaLia.Models.YkModel)?.Chart = p)
+        DoubleClick(r.sprSchedule, cell.Item1, cell.Item2)
+        WaitFor(Function() r.chk위암조영.Enabled)
+        r.chk위암조영.Checked = True
+        r.btnYeyag.PerformClick()
+        Assert.Equal("위암(조영), 생애검진", sayu(p))
+        r.ParentForm.Close()
+    End Sub
+
     <Fact>
     Public Sub PrintPrintsTheDaySchedule()
         Dim r = Open()
