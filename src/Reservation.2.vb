@@ -312,6 +312,12 @@ Partial Public Class Reservation
     End Sub
 
     Private Function ProcessReservation(chart As String)
+        Dim selectedDoctor As DoctorModel = ToolDoctor.CmbGetItem.Data
+        If selectedDoctor Is Nothing Then
+            ToolDoctor.cmb.Focus()
+            Msg("검진의를 확인해주세요..!!", MessageBoxButtons.OK, 1, "")
+            Return False
+        End If
         If YkRepository.IsExist(Ymd, chart) Then
             If Msg("오늘 일자에 예약되어 있습니다. 다시 예약 하시겠습니까?", MessageBoxButtons.YesNo, 1, "") = DialogResult.Yes Then
                 Dim model = YkRepository.Find(Ymd, chart)
@@ -323,12 +329,6 @@ Partial Public Class Reservation
         End If
 
         Dim wjItem = WjData.GetModel(chart, $"wj_csuname, wj_birthday, {Decryptsql("wj_jumin", "wj_jumin")}, wj_tel, wj_post, wj_bunji, wj_juso, wj_jinchal, wj_hptel", Nothing, False)
-        Dim selectedDoctor As DoctorModel = ToolDoctor.CmbGetItem.Data
-        If selectedDoctor Is Nothing Then
-            ToolDoctor.cmb.Focus()
-            Msg("검진의를 확인해주세요..!!", MessageBoxButtons.OK, 1, "")
-            Return False
-        End If
 
         ' The booking takes the doctor chosen in ToolDoctor rather than the patient's stored one.
         Dim ykItem As New YkModel() With {

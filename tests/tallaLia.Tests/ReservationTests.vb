@@ -357,6 +357,25 @@ VALUES ('D8', '20000101', @tomorrow, '정의사', '88888', '1', '1', 1), ('D9', 
         r.ParentForm.Close()
     End Sub
 
+    ''' <summary>Job 55: booking the same day again with no doctor chosen is refused before the day's booking is cancelled.</summary>
+    <Fact>
+    Public Sub RebookingWithoutADoctorKeepsTheBooking()
+        Dim chart = Patient("의사무", "6512121234567", "D1", "유방암")
+        Dim day = Date.Today.AddDays(9)
+        Dim r = Open()
+        Book(r, chart, day, "1000", "chk유방암")
+        TakeMessages()
+        Search(r, chart)
+        r.chk유방암.Checked = True
+        r.ToolDoctor.CmbValue = ""
+        r.dateYmd.EditValue = day
+        r.Time1.EditValue = Date.ParseExact("1100", "HHmm", Nothing)
+        r.btnYeyag.PerformClick()
+        Assert.Equal({"D3/06"}, Exams(chart, day))
+        Assert.Equal({"검진의를 확인해주세요..!!"}, TakeMessages())
+        r.ParentForm.Close()
+    End Sub
+
     <Fact>
     Public Sub PrintPrintsTheDaySchedule()
         Dim r = Open()
