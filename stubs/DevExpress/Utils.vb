@@ -104,7 +104,7 @@ Namespace DevExpress.Utils
             Dim h = If(TextOptions.HAlignment = HorzAlignment.Center, 1, If(TextOptions.HAlignment = HorzAlignment.Far, 2, 0))
             Dim v = If(TextOptions.VAlignment = VertAlignment.Top, 0, If(TextOptions.VAlignment = VertAlignment.Bottom, 2, 1))
             If TypeOf _owner Is TextBox Then
-                DirectCast(_owner, TextBox).TextAlign = CType(h, HorizontalAlignment)
+                DirectCast(_owner, TextBox).TextAlign = {HorizontalAlignment.Left, HorizontalAlignment.Center, HorizontalAlignment.Right}(h)
             ElseIf TypeOf _owner Is Label Then
                 DirectCast(_owner, Label).TextAlign = CType(CInt(Math.Pow(16, v)) * (1 << h), ContentAlignment)
             ElseIf TypeOf _owner Is ButtonBase Then

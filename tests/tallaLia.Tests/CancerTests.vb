@@ -517,4 +517,20 @@ Public Class CancerTests
             Next
         End Using
     End Sub
+
+    ''' <summary>Job 34 on the screen: the doctor picked on 위암 shows in the middle of its name box, as the box centres it.</summary>
+    <Fact>
+    Public Sub PickedDoctorShowsInItsNameBox()
+        Dim r = Reception.Enter("위의사", "5909091234567", "20261105", {"D1:15"})
+        Using f = MainScreen.Open(r, "D1")
+            Dim p = Panel(Of Sub위암)(f.TabPage위암)
+            PickDoctor(AddressOf p.ToolDoctors내시경.btnsearch.PerformClick)
+            Dim box = p.ToolDoctors내시경.txtName
+            Application.DoEvents()
+            Dim first = box.GetPositionFromCharIndex(0).X, last = box.GetPositionFromCharIndex(box.TextLength - 1).X
+            Dim width = (last - first) * box.TextLength \ (box.TextLength - 1) ' 김의사: glyphs of one width
+            Assert.Equal("김의사", box.Text)
+            Assert.InRange(first - (box.ClientSize.Width - first - width), -4, 4) ' as much room left of the name as right of it
+        End Using
+    End Sub
 End Class
