@@ -94,11 +94,12 @@ Namespace DevExpress.Utils
                 _font = value : Options.UseFont = True : Apply()
             End Set
         End Property
-        ''' <summary>Copies the set colors, font and text alignment onto the owner control.</summary>
+        ''' <summary>Copies the set colors, font and text alignment onto the owner control; a user control's fore color stays
+        ''' on its appearance: it draws no text of its own, and the editors it holds paint theirs in their own colors.</summary>
         Friend Sub Apply()
             If _owner Is Nothing Then Return
             If Not _back.IsEmpty Then _owner.BackColor = _back
-            If Not _fore.IsEmpty Then _owner.ForeColor = _fore
+            If Not _fore.IsEmpty AndAlso Not TypeOf _owner Is UserControl Then _owner.ForeColor = _fore
             If _font IsNot Nothing Then _owner.Font = _font
             If TextOptions.HAlignment = HorzAlignment.Default AndAlso TextOptions.VAlignment = VertAlignment.Default Then Return
             Dim h = If(TextOptions.HAlignment = HorzAlignment.Center, 1, If(TextOptions.HAlignment = HorzAlignment.Far, 2, 0))

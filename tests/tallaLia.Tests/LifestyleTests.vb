@@ -155,4 +155,16 @@ Public Class LifestyleTests
             Assert.NotEqual("20", GeneralTests.Status(r))
         End Using
     End Sub
+    ''' <summary>Job 32 on the screen: 금연 처방전's title, headings and check-box captions are drawn in a colour that shows.</summary>
+    <Fact>
+    Public Sub SmokingPrescriptionTextShows()
+        Dim r = Reception.Enter("생활금연", "7212121234567", "20261111", {"A0", "ZZ"}, flags:="000001")
+        Using f = OpenLifestyle(r, smoker:=True)
+            f.Tab일반.SelectedTabPage = f.TabPage생활습관처방전
+            Dim sk = f.TabPage생활습관처방전.Controls.OfType(Of tallaLia.Sub생활습관처방전)().First().Sub금연처방전1
+            Dim texts = All(Of Control)(sk).Where(Function(c) c.Text <> "" AndAlso (TypeOf c Is Label OrElse TypeOf c Is CheckBox)).ToList()
+            Assert.True(texts.Count >= 17, CStr(texts.Count))
+            Assert.All(texts, Sub(c) Assert.True(c.ForeColor.A = 255, $"{c.Name}: {c.ForeColor}"))
+        End Using
+    End Sub
 End Class
