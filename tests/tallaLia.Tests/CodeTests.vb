@@ -154,4 +154,29 @@ VALUES ('D77', '20200101', '이의사', '12345', '7001011234567', 'Q1', 1)")
             Assert.True(f.lbValue.Width >= TextRenderer.MeasureText("8", f.lbValue.Font, Size.Empty, TextFormatFlags.NoPadding).Width AndAlso Reaches(f.lbValue))
         End Using
     End Sub
+
+    ''' <summary>Job 64: 구분 shows its value though the form rebuilds its list on each change: on opening from 코드, after a pick, and
+    ''' after 검진구분 goes back to 01, the cancer entry kept, which 저장 then writes.</summary>
+    <Fact>
+    Public Sub CodeRegisterSubCategoryShowsItsValue()
+        Dim shown As New List(Of String), saved As Long
+        Using main = MainScreen.Open()
+            OnDialog(Of tallaLia.frmCodeRegister)(
+                Sub(f)
+                    shown.Add(f.cmbSubGubun.Text)
+                    f.cmbSubGubun.SetValue("2")
+                    shown.Add(f.cmbSubGubun.Text)
+                    f.cmbGumJinGubun.SetValue("2")
+                    f.cmbSubGubun.SetValue("1") ' 위암(조영)
+                    f.cmbGumJinGubun.SetValue("1")
+                    shown.Add(f.cmbSubGubun.Text)
+                    f.txtCode.EditValue = "941"
+                    f.cmdSave.PerformClick()
+                    saved = Scalar(Of Long)("exam", "SELECT COUNT(*) FROM exam_cr WHERE cr_gumjingubun = '01' AND cr_subgubun = '04' AND cr_code = '941'")
+                End Sub)
+            main.cmdCode.PerformClick()
+        End Using
+        Assert.Equal({"01. 의심질환", "02. 유질환", "01. 위암(조영)"}, shown)
+        Assert.Equal(1L, saved)
+    End Sub
 End Class
