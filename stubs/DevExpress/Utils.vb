@@ -94,17 +94,18 @@ Namespace DevExpress.Utils
                 _font = value : Options.UseFont = True : Apply()
             End Set
         End Property
-        ''' <summary>Copies the set colors, font and text alignment onto the owner control.</summary>
+        ''' <summary>Copies the set colors, font and text alignment onto the owner control; a user control's fore color stays
+        ''' on its appearance: it draws no text of its own, and the editors it holds paint theirs in their own colors.</summary>
         Friend Sub Apply()
             If _owner Is Nothing Then Return
             If Not _back.IsEmpty Then _owner.BackColor = _back
-            If Not _fore.IsEmpty Then _owner.ForeColor = _fore
+            If Not _fore.IsEmpty AndAlso Not TypeOf _owner Is UserControl Then _owner.ForeColor = _fore
             If _font IsNot Nothing Then _owner.Font = _font
             If TextOptions.HAlignment = HorzAlignment.Default AndAlso TextOptions.VAlignment = VertAlignment.Default Then Return
             Dim h = If(TextOptions.HAlignment = HorzAlignment.Center, 1, If(TextOptions.HAlignment = HorzAlignment.Far, 2, 0))
             Dim v = If(TextOptions.VAlignment = VertAlignment.Top, 0, If(TextOptions.VAlignment = VertAlignment.Bottom, 2, 1))
             If TypeOf _owner Is TextBox Then
-                DirectCast(_owner, TextBox).TextAlign = CType(h, HorizontalAlignment)
+                DirectCast(_owner, TextBox).TextAlign = {HorizontalAlignment.Left, HorizontalAlignment.Center, HorizontalAlignment.Right}(h)
             ElseIf TypeOf _owner Is Label Then
                 DirectCast(_owner, Label).TextAlign = CType(CInt(Math.Pow(16, v)) * (1 << h), ContentAlignment)
             ElseIf TypeOf _owner Is ButtonBase Then
