@@ -218,6 +218,16 @@ Namespace DevExpress.Utils
         Public Sub EndInit() Implements ISupportInitialize.EndInit
         End Sub
     End Class
+
+    Friend Module DesignedBounds
+        ''' <summary>A user control put in a stand-in container keeps the bounds its designer gave it, as the stand-ins themselves do
+        ''' (XtraForm.ScaleControl): one that scales by its font (AutoScaleMode.Font, laid out in 굴림 at 7×12) would be enlarged
+        ''' by the substitute font (9×17) whenever its font changes after its host has placed it.</summary>
+        Friend Sub Keep(c As Control)
+            Dim cc = TryCast(c, ContainerControl)
+            If cc IsNot Nothing AndAlso cc.AutoScaleMode = AutoScaleMode.Font Then cc.AutoScaleMode = AutoScaleMode.None
+        End Sub
+    End Module
 End Namespace
 
 Namespace DevExpress.Utils.Layout
@@ -260,6 +270,10 @@ Namespace DevExpress.Utils.Layout
                 FlowDirection = {FlowDirection.LeftToRight, FlowDirection.RightToLeft, FlowDirection.TopDown, FlowDirection.BottomUp}(value)
             End Set
         End Property
+        Protected Overrides Sub OnControlAdded(e As ControlEventArgs)
+            MyBase.OnControlAdded(e)
+            DesignedBounds.Keep(e.Control)
+        End Sub
         Public Sub SetStretched(control As Control, stretched As Boolean)
             If stretched Then _stretched.Add(control) Else _stretched.Remove(control)
             PerformLayout()
@@ -303,6 +317,10 @@ Namespace DevExpress.Utils.Layout
                 CellBorderStyle = If(value = XtraEditors.Controls.BorderStyles.Simple, TableLayoutPanelCellBorderStyle.Single, TableLayoutPanelCellBorderStyle.None)
             End Set
         End Property
+        Protected Overrides Sub OnControlAdded(e As ControlEventArgs)
+            MyBase.OnControlAdded(e)
+            DesignedBounds.Keep(e.Control)
+        End Sub
         Friend Sub ApplyStyles()
             ColumnStyles.Clear() : RowStyles.Clear()
             ColumnCount = Math.Max(1, Columns.Count) : RowCount = Math.Max(1, Rows.Count)

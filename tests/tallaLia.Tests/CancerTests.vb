@@ -517,4 +517,21 @@ Public Class CancerTests
             Next
         End Using
     End Sub
+
+    ''' <summary>Jobs 34, 38 on the screen: the date boxes (ToolDate, a plain UserControl scaled by its font) keep their designed 217×32
+    ''' on 위암, so 검사의사 follows right after; on 자궁경부암 the 병리진단 row ends inside the page.</summary>
+    <Fact>
+    Public Sub DateBoxesKeepTheirDesignedSize()
+        Dim r = Reception.Enter("날짜칸", "5708081234567", "20261105", {"D1:04", "D5:07"})
+        Questionnaire(r)
+        Using f = MainScreen.Open(r, "D1")
+            FullHd(f)
+            Dim wi = Panel(Of Sub위암)(f.TabPage위암), womb = Panel(Of Sub자궁경부암)(f.TabPage자궁경부암)
+            Assert.Equal(New Size(217, 32), wi.Tool검진일자조영.Size)
+            Assert.Equal(wi.Tool검진일자조영.Right + 6, wi.ToolDoctors조영.Left)
+            f.Tab암.SelectedTabPage = f.TabPage자궁경부암
+            Application.DoEvents()
+            Assert.True(womb.Tool병리진단.Right <= womb.Tool병리진단.Parent.ClientSize.Width, womb.Tool병리진단.Bounds.ToString())
+        End Using
+    End Sub
 End Class
