@@ -279,7 +279,8 @@ Namespace DevExpress.Utils.Layout
             PerformLayout()
         End Sub
         ''' <summary>A stretched control takes the room its shown siblings leave along the panel's direction
-        ''' (whether a sibling shows is known only while the panel shows).</summary>
+        ''' (whether a sibling shows is known only while the panel shows). A control docked Fill spans the panel across its
+        ''' direction, keeping its size along it (the flow layout would give a row of such controls no height at all).</summary>
         Protected Overrides Sub OnLayout(e As LayoutEventArgs)
             Dim vertical = FlowDirection = FlowDirection.TopDown OrElse FlowDirection = FlowDirection.BottomUp
             For Each c In If(Visible, _stretched, New HashSet(Of Control))
@@ -291,6 +292,10 @@ Namespace DevExpress.Utils.Layout
                 If vertical Then c.Height = Math.Max(0, room) Else c.Width = Math.Max(0, room)
             Next
             MyBase.OnLayout(e)
+            For Each c As Control In Controls
+                If c.Dock <> DockStyle.Fill Then Continue For
+                If vertical Then c.Width = Math.Max(0, ClientSize.Width - Padding.Horizontal - c.Margin.Horizontal) Else c.Height = Math.Max(0, ClientSize.Height - Padding.Vertical - c.Margin.Vertical)
+            Next
         End Sub
         Protected Overrides Sub OnVisibleChanged(e As EventArgs)
             MyBase.OnVisibleChanged(e)

@@ -159,6 +159,29 @@ Public Class QuestionnaireTests
         End Using
     End Sub
     ''' <summary>Web문진표 불러오기 on the page's questionnaire tab, the password typed in the dialog and 불러오기 pressed.</summary>
+    ''' <summary>Job 22 on the screen: in [3] 과거 병력 the headings 유무…자녀 show over their combos, and 위암…폐암 each beside its row.</summary>
+    <Fact>
+    Public Sub CancerHistoryHeadingsAndLabelsLineUp()
+        Dim r = Reception.Enter("병력칸", "7212122234567", "20261110", {"D1:15"})
+        Using f = MainScreen.Open(r, "D1")
+            f.Tab암.SelectedTabPage = f.TabPage암문진표
+            Application.DoEvents()
+            Dim h = f.TabPage암문진표.Controls.OfType(Of tallaLia.User암검진문진표)().First().CancerQuestion3
+            Dim onScreen = Function(c As Control) c.RectangleToScreen(c.ClientRectangle)
+            Dim rows = {h.CancerTools1, h.CancerTools2, h.CancerTools3, h.CancerTools4, h.CancerTools5, h.CancerTools6}
+            Dim heads = {h.LabelControl4, h.LabelControl3, h.LabelControl2, h.LabelControl12, h.LabelControl10, h.LabelControl11}
+            Dim combos = {rows(0).cmb1, rows(0).cmb2, rows(0).cmb3, rows(0).cmb4, rows(0).cmb5, rows(0).cmb6}
+            For i = 0 To 5
+                Dim hb = onScreen(heads(i)), cb = onScreen(combos(i))
+                Assert.True(hb.Height >= TextRenderer.MeasureText(heads(i).Text, heads(i).Font).Height AndAlso hb.Bottom <= cb.Top AndAlso
+                            hb.Left <= cb.Left AndAlso cb.Right <= hb.Right + 3, $"{heads(i).Text} {hb} over {cb}")
+            Next
+            For Each row In {h.LabelControl1, h.LabelControl6, h.LabelControl7, h.LabelControl8, h.LabelControl9, h.LabelControl13}.Zip(rows, Function(l, t) (l, t))
+                Dim lb = onScreen(row.Item1), rb = onScreen(row.Item2)
+                Assert.True(lb.Top >= rb.Top AndAlso lb.Bottom <= rb.Bottom AndAlso lb.Height >= rb.Height - 3, $"{row.Item1.Text} {lb} beside {rb}")
+            Next
+        End Using
+    End Sub
     Private Shared Function WebLoad(f As tallaLia.frmMain, pwd As String) As List(Of String)
         Dim t As New Timer With {.Interval = 100}
         Dim typed = False
