@@ -219,6 +219,16 @@ Namespace DevExpress.Utils
         Public Sub EndInit() Implements ISupportInitialize.EndInit
         End Sub
     End Class
+
+    Friend Module DesignedBounds
+        ''' <summary>A user control put in a stand-in container keeps the bounds its designer gave it, as the stand-ins themselves do
+        ''' (XtraForm.ScaleControl): one that scales by its font (AutoScaleMode.Font, laid out in 굴림 at 7×12) would be enlarged
+        ''' by the substitute font (9×17) whenever its font changes after its host has placed it.</summary>
+        Friend Sub Keep(c As Control)
+            Dim cc = TryCast(c, ContainerControl)
+            If cc IsNot Nothing AndAlso cc.AutoScaleMode = AutoScaleMode.Font Then cc.AutoScaleMode = AutoScaleMode.None
+        End Sub
+    End Module
 End Namespace
 
 Namespace DevExpress.Utils.Layout
@@ -261,12 +271,17 @@ Namespace DevExpress.Utils.Layout
                 FlowDirection = {FlowDirection.LeftToRight, FlowDirection.RightToLeft, FlowDirection.TopDown, FlowDirection.BottomUp}(value)
             End Set
         End Property
+        Protected Overrides Sub OnControlAdded(e As ControlEventArgs)
+            MyBase.OnControlAdded(e)
+            DesignedBounds.Keep(e.Control)
+        End Sub
         Public Sub SetStretched(control As Control, stretched As Boolean)
             If stretched Then _stretched.Add(control) Else _stretched.Remove(control)
             PerformLayout()
         End Sub
         ''' <summary>A stretched control takes the room its shown siblings leave along the panel's direction
-        ''' (whether a sibling shows is known only while the panel shows).</summary>
+        ''' (whether a sibling shows is known only while the panel shows). A control docked Fill spans the panel across its
+        ''' direction, keeping its size along it (the flow layout would give a row of such controls no height at all).</summary>
         Protected Overrides Sub OnLayout(e As LayoutEventArgs)
             Dim vertical = FlowDirection = FlowDirection.TopDown OrElse FlowDirection = FlowDirection.BottomUp
             For Each c In If(Visible, _stretched, New HashSet(Of Control))
@@ -278,6 +293,10 @@ Namespace DevExpress.Utils.Layout
                 If vertical Then c.Height = Math.Max(0, room) Else c.Width = Math.Max(0, room)
             Next
             MyBase.OnLayout(e)
+            For Each c As Control In Controls
+                If c.Dock <> DockStyle.Fill Then Continue For
+                If vertical Then c.Width = Math.Max(0, ClientSize.Width - Padding.Horizontal - c.Margin.Horizontal) Else c.Height = Math.Max(0, ClientSize.Height - Padding.Vertical - c.Margin.Vertical)
+            Next
         End Sub
         Protected Overrides Sub OnVisibleChanged(e As EventArgs)
             MyBase.OnVisibleChanged(e)
@@ -304,6 +323,10 @@ Namespace DevExpress.Utils.Layout
                 CellBorderStyle = If(value = XtraEditors.Controls.BorderStyles.Simple, TableLayoutPanelCellBorderStyle.Single, TableLayoutPanelCellBorderStyle.None)
             End Set
         End Property
+        Protected Overrides Sub OnControlAdded(e As ControlEventArgs)
+            MyBase.OnControlAdded(e)
+            DesignedBounds.Keep(e.Control)
+        End Sub
         Friend Sub ApplyStyles()
             ColumnStyles.Clear() : RowStyles.Clear()
             ColumnCount = Math.Max(1, Columns.Count) : RowCount = Math.Max(1, Rows.Count)
