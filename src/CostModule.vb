@@ -656,9 +656,8 @@ Module CostModule
 
             If gumjin.인지기능대상 Then
                 Dim cogImp As ExamCoglmpModel = ExamCoglmpRepository.FindByEiAuto(general.EiAuto)
-                ' The item is charged only when CheckData is False. The record returned by
-                ' FindByEiAuto must not be Nothing.
-                If Not cogImp.CheckData Then
+                ' The item is charged only for a saved test whose CheckData is False.
+                If cogImp IsNot Nothing AndAlso Not cogImp.CheckData Then
                     result.Add(ExamHealthClaimRepository.FindOne("B", "4"))
                 End If
 
@@ -667,7 +666,7 @@ Module CostModule
             If gumjin.우울증대상 Then
                 Dim depression As ExamDepressionModel = ExamDepressionRepository.FindByEiAuto(general.EiAuto)
 
-                If Not depression.CheckData Then
+                If depression IsNot Nothing AndAlso Not depression.CheckData Then
                     result.Add(ExamHealthClaimRepository.FindOne("B", "5"))
                 End If
             End If

@@ -37,6 +37,24 @@ Public Class GeneralTests
         End Using
     End Sub
 
+    ''' <summary>Jobs 14 and 43 for an examinee eligible for cognition and depression, neither test saved yet: the save
+    ''' stores and shows the cost, the two tests not charged.</summary>
+    <Fact>
+    Public Sub SaveChargesNoUnsavedCognitionOrDepressionTest()
+        Exec("exam", "UPDATE exam_healthclaim SET hc_kumak = CASE WHEN hc_gubun = 'A' AND hc_code = '1-1' THEN 1000 WHEN hc_code IN ('4', '5') THEN 300 ELSE 0 END WHERE hc_gubun IN ('A', 'B')")
+        Dim r = Reception.Enter("미검사", "7003031234567", "20261204", {"A0", "ZZ"}, "00011")
+        Questionnaire(r)
+        Using frm = MainScreen.Open(r)
+            frm.Tab일반.SelectedTabPage = frm.TabPage일반검진
+            Dim user = MainScreen.Find(Of tallaLia.User일반검진)(frm)
+            user.Sub계측검사1.계측검사신장.Value1 = "170"
+            frm.cmdSave.PerformClick()
+            Assert.Equal({"[일반검진]이 임시 저장되었습니다..!!"}, TakeMessages())
+            Assert.Equal(1000, Scalar(Of Integer)("exam", "SELECT ct_total FROM exam_cost WHERE ct_eiauto = @ei AND ct_yuhyung = 'A0'", New With {.ei = r.EiAuto}))
+            Assert.Equal("1000", user.Tool총액.Value)
+        End Using
+    End Sub
+
     ''' <summary>Job 43's day rule: a date in the hospital's gh table drops fee 1-2.</summary>
     <Fact>
     Public Sub GeneralCostLeavesOutFeeOneTwoOnGhDays()
