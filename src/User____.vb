@@ -215,6 +215,7 @@ Public Class User일반검진
             _setModelObserver.LoadModel(general)
         Else
             Sub진찰및상담1.LoadModel(Nothing)
+            Sub혈액검사1.LoadModel(New ExamGeneralModel With {.EiAuto = eiauto})
         End If
     End Sub
 

@@ -195,6 +195,24 @@ Public Class GeneralTests
         End Using
     End Sub
 
+    ''' <summary>Job 19 on a first visit: eGFR from the typed creatinine and 3.CKD-EPI (a man of about 56, Cr 1.3: about 61),
+    ''' saved as shown.</summary>
+    <Fact>
+    Public Sub GfrFollowsCreatinineOnTheFirstVisit()
+        Dim r = Reception.Enter("첫사구체", "7001011234567", "20261204", {"A0"})
+        Questionnaire(r)
+        Using frm = MainScreen.Open(r)
+            frm.Tab일반.SelectedTabPage = frm.TabPage일반검진
+            Dim b = MainScreen.Find(Of tallaLia.User일반검진)(frm).Sub혈액검사1
+            b.혈액검사신사구체여과율.CmbValue = "3"
+            b.혈액검사혈청크레아티닌.Value1 = "1.3"
+            Dim gfr = tallaLia.ConvertModule.ParseInteger(b.혈액검사신사구체여과율.Value2)
+            Assert.InRange(gfr, 55, 65)
+            frm.cmdSave.PerformClick()
+            Assert.Equal(gfr, Scalar(Of Integer)("exam", "SELECT eg_c_gfr_value FROM exam_general WHERE eg_eiauto = @ei", New With {.ei = r.EiAuto}))
+        End Using
+    End Sub
+
     ''' <summary>Job 19's formulas (CalculateModule) against worked values.</summary>
     <Fact>
     Public Sub CalculateModuleFormulas()
