@@ -65,8 +65,8 @@ Public Class sub혈액검사
             End If
         End If
 
-        ' The upper bound 999.9 fits the one-decimal mask on this editor.
-        If 혈액검사혈청크레아티닌.TxtEnabled1 AndAlso Not ValidateModule.ValidNumericAndNonNegative(general.C_SerumCreatinine, "혈청크레아티닌", 1, 999.9) Then
+        ' The bounds 0.1 and 999.9 fit the one-decimal mask on this editor.
+        If 혈액검사혈청크레아티닌.TxtEnabled1 AndAlso Not ValidateModule.ValidNumericAndNonNegative(general.C_SerumCreatinine, "혈청크레아티닌", 0.1, 999.9) Then
             errorCallback(혈액검사혈청크레아티닌.txtValue1)
             Return False
         End If

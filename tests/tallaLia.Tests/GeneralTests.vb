@@ -337,6 +337,27 @@ VALUES ('D78', '20200101', '박의사', '23456', '6801011234567', 'Q1', 1)")
         End Using
     End Sub
 
+    ''' <summary>Job 40 with a normal serum creatinine below 1: 0 is refused, 0.95 confirmed.</summary>
+    <Fact>
+    Public Sub ConfirmTakesCreatinineBelowOne()
+        Dim r = Reception.Enter("크레아티", "6302021234567", "20261212", {"A0"})
+        Using frm = MainScreen.Open(r)
+            Answer(frm)
+            Measure(frm)
+            TakeMessages()
+        End Using
+        Using frm = MainScreen.Open(r)
+            Dim cr = Consult(frm, r).Sub혈액검사1.혈액검사혈청크레아티닌
+            cr.Value1 = "0"
+            frm.btnPanjeung.PerformClick()
+            Assert.Equal({"혈청크레아티닌 입력하세요."}, TakeMessages())
+            cr.Value1 = "0.95"
+            frm.btnPanjeung.PerformClick()
+            Assert.Contains("[결과]가 확정되었습니다..!!", TakeMessages())
+            Assert.Equal("20", Status(r))
+        End Using
+    End Sub
+
     ''' <summary>Job 40 on an examinee with nothing saved yet: 진찰및상담 lists the host's doctors, so both can be picked.</summary>
     <Fact>
     Public Sub DoctorsListedBeforeTheFirstSave()
