@@ -37,6 +37,24 @@ Public Class GeneralTests
         End Using
     End Sub
 
+    ''' <summary>Jobs 14 and 43 for an examinee eligible for cognition and depression, neither test saved yet: the save
+    ''' stores and shows the cost, the two tests not charged.</summary>
+    <Fact>
+    Public Sub SaveChargesNoUnsavedCognitionOrDepressionTest()
+        Exec("exam", "UPDATE exam_healthclaim SET hc_kumak = CASE WHEN hc_gubun = 'A' AND hc_code = '1-1' THEN 1000 WHEN hc_code IN ('4', '5') THEN 300 ELSE 0 END WHERE hc_gubun IN ('A', 'B')")
+        Dim r = Reception.Enter("미검사", "7003031234567", "20261204", {"A0", "ZZ"}, "00011")
+        Questionnaire(r)
+        Using frm = MainScreen.Open(r)
+            frm.Tab일반.SelectedTabPage = frm.TabPage일반검진
+            Dim user = MainScreen.Find(Of tallaLia.User일반검진)(frm)
+            user.Sub계측검사1.계측검사신장.Value1 = "170"
+            frm.cmdSave.PerformClick()
+            Assert.Equal({"[일반검진]이 임시 저장되었습니다..!!"}, TakeMessages())
+            Assert.Equal(1000, Scalar(Of Integer)("exam", "SELECT ct_total FROM exam_cost WHERE ct_eiauto = @ei AND ct_yuhyung = 'A0'", New With {.ei = r.EiAuto}))
+            Assert.Equal("1000", user.Tool총액.Value)
+        End Using
+    End Sub
+
     ''' <summary>Job 43's day rule: a date in the hospital's gh table drops fee 1-2.</summary>
     <Fact>
     Public Sub GeneralCostLeavesOutFeeOneTwoOnGhDays()
@@ -177,6 +195,24 @@ Public Class GeneralTests
         End Using
     End Sub
 
+    ''' <summary>Job 19 on a first visit: eGFR from the typed creatinine and 3.CKD-EPI (a man of about 56, Cr 1.3: about 61),
+    ''' saved as shown.</summary>
+    <Fact>
+    Public Sub GfrFollowsCreatinineOnTheFirstVisit()
+        Dim r = Reception.Enter("첫사구체", "7001011234567", "20261204", {"A0"})
+        Questionnaire(r)
+        Using frm = MainScreen.Open(r)
+            frm.Tab일반.SelectedTabPage = frm.TabPage일반검진
+            Dim b = MainScreen.Find(Of tallaLia.User일반검진)(frm).Sub혈액검사1
+            b.혈액검사신사구체여과율.CmbValue = "3"
+            b.혈액검사혈청크레아티닌.Value1 = "1.3"
+            Dim gfr = tallaLia.ConvertModule.ParseInteger(b.혈액검사신사구체여과율.Value2)
+            Assert.InRange(gfr, 55, 65)
+            frm.cmdSave.PerformClick()
+            Assert.Equal(gfr, Scalar(Of Integer)("exam", "SELECT eg_c_gfr_value FROM exam_general WHERE eg_eiauto = @ei", New With {.ei = r.EiAuto}))
+        End Using
+    End Sub
+
     ''' <summary>Job 19's formulas (CalculateModule) against worked values.</summary>
     <Fact>
     Public Sub CalculateModuleFormulas()
@@ -298,6 +334,27 @@ VALUES ('D78', '20200101', '박의사', '23456', '6801011234567', 'Q1', 1)")
             ' 취소 leaves the whole page editable, 진찰및상담 included.
             frm.cmdCancel.PerformClick()
             Assert.True(user.Sub진찰및상담1.생활습관금연필요.cmbvalue1.Enabled)
+        End Using
+    End Sub
+
+    ''' <summary>Job 40 with a normal serum creatinine below 1: 0 is refused, 0.95 confirmed.</summary>
+    <Fact>
+    Public Sub ConfirmTakesCreatinineBelowOne()
+        Dim r = Reception.Enter("크레아티", "6302021234567", "20261212", {"A0"})
+        Using frm = MainScreen.Open(r)
+            Answer(frm)
+            Measure(frm)
+            TakeMessages()
+        End Using
+        Using frm = MainScreen.Open(r)
+            Dim cr = Consult(frm, r).Sub혈액검사1.혈액검사혈청크레아티닌
+            cr.Value1 = "0"
+            frm.btnPanjeung.PerformClick()
+            Assert.Equal({"혈청크레아티닌 입력하세요."}, TakeMessages())
+            cr.Value1 = "0.95"
+            frm.btnPanjeung.PerformClick()
+            Assert.Contains("[결과]가 확정되었습니다..!!", TakeMessages())
+            Assert.Equal("20", Status(r))
         End Using
     End Sub
 
