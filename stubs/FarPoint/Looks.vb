@@ -337,12 +337,17 @@ Namespace FarPoint.Win.Spread.CellType
         Public Property Multiline As Boolean
         Public Property WordWrap As Boolean
     End Class
-    ''' <summary>A cell holding RTF shows the text of it.</summary>
+    ''' <summary>A cell holding RTF shows the text of it. Mono's RichTextBox writes a character above 255 as \' and its whole
+    ''' hex code (\'C77C, which reads back as one byte and "7C"): in the RTF it wrote, \' with four hex digits is read as that
+    ''' character.</summary>
     Public Class RichTextCellType
         Inherits TextCellType
         Public Overrides Function Format(value As Object) As String
             Dim rtf = Convert.ToString(value)
             If Not rtf.StartsWith("{\rtf") Then Return rtf
+            If rtf.Contains("{\*\generator Mono RichTextBox;}") Then
+                rtf = Text.RegularExpressions.Regex.Replace(rtf, "\\'([0-9A-F]{4})", Function(m) $"\u{Convert.ToInt16(m.Groups(1).Value, 16)}?")
+            End If
             Using box As New RichTextBox
                 Try
                     box.Rtf = rtf

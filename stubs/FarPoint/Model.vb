@@ -28,14 +28,17 @@ Namespace FarPoint.Win.Spread
 
     Public Class Cell
         Inherits Styled
+        Friend _row As Row, _col As Integer
         Public Property Value As Object
         Public Property Note As String
         Public Property ColumnSpan As Integer = 1
         Public Property RowSpan As Integer = 1
         Public Property TabStop As Boolean = True
+        ''' <summary>The value formatted by the cell's type, else (a cell of the data area) its row's or its column's, as the grid shows it.</summary>
         Public Property Text As String
             Get
-                Return If(CellType Is Nothing, Convert.ToString(Value), CellType.Format(Value))
+                Dim ct = If(CellType, If(_row?.CellType, _row?.Owner.Sheet.Columns.List.ElementAtOrDefault(_col)?.CellType))
+                Return If(ct Is Nothing, Convert.ToString(Value), ct.Format(Value))
             End Get
             Set(value As String)
                 Me.Value = value
@@ -75,7 +78,7 @@ Namespace FarPoint.Win.Spread
         Friend Function GetCell(col As Integer, head As Boolean) As Cell
             Dim d = If(head, Heads, Data)
             Dim c As Cell = Nothing
-            If Not d.TryGetValue(col, c) Then c = New Cell : d(col) = c
+            If Not d.TryGetValue(col, c) Then c = New Cell With {._row = If(head OrElse Owner?.Sheet.Rows IsNot Owner, Nothing, Me), ._col = col} : d(col) = c
             Return c
         End Function
     End Class

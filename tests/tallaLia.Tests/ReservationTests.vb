@@ -243,9 +243,9 @@ VALUES ('D8', '20000101', @tomorrow, '정의사', '88888', '1', '1', 1), ('D9', 
         Dim day = Date.Today.AddDays(6)
         Dim r = Open()
         Book(r, a, day, "0910", "chk유방암")
-        ' The hospital's own program wrote a's reason as RTF: the list shows its text.
-        Exec(WSREC.DBDir, "UPDATE yk SET yk_sayu = 'CT', yk_rtf = @rtf WHERE yk_chart = @a",
-             New With {a, .rtf = "{\rtf1\ansi\ansicpg949\deff0{\fonttbl{\f0\fnil\fcharset129 Gulim;}}" & vbCrLf & "\viewkind4\uc1\pard\lang1042\f0\fs18 CT\par" & vbCrLf & "}"})
+        ' The hospital's own program wrote a's reason as RTF (Korean as \uN?): the list shows its text, in a one-line row.
+        Exec(WSREC.DBDir, "UPDATE yk SET yk_sayu = 'CT 촬영', yk_rtf = @rtf WHERE yk_chart = @a",
+             New With {a, .rtf = "{\rtf1\ansi\ansicpg949\deff0{\fonttbl{\f0\fnil\fcharset129 Gulim;}}" & vbCrLf & "\viewkind4\uc1\pard\lang1042\f0\fs18 CT \u-13012?\u-14847?\par" & vbCrLf & "}"})
         Book(r, b, day, "1400", "chk유방암", "chk위암내시경")
         r.dateYmd.EditValue = day
         Dim sv = r.sprDay.ActiveSheet
@@ -253,7 +253,8 @@ VALUES ('D8', '20000101', @tomorrow, '정의사', '88888', '1', '1', 1), ('D9', 
         Assert.Equal(20, sv.RowCount)
         Assert.Equal({"09:00", "18:30", "09:00", "14:00"}, {sv.RowHeader.Cells(0, 0).Value, sv.RowHeader.Cells(19, 0).Value,
                      sv.RowHeader.Cells(Row(sv, a), 0).Value, sv.RowHeader.Cells(Row(sv, b), 0).Value}.Select(Function(v) CStr(v)).ToArray())
-        Assert.Equal({"09:10", "오일정", "1진료실", "CT"}, {CStr(CellX(sv, Row(sv, a), "시간").Value), CStr(CellX(sv, Row(sv, a), "이름").Value), CStr(CellX(sv, Row(sv, a), "진료실").Value), Shown(r.sprDay, Row(sv, a), sv.Columns("사유").Index)})
+        Assert.Equal({"09:10", "오일정", "1진료실", "CT 촬영"}, {CStr(CellX(sv, Row(sv, a), "시간").Value), CStr(CellX(sv, Row(sv, a), "이름").Value), CStr(CellX(sv, Row(sv, a), "진료실").Value), Shown(r.sprDay, Row(sv, a), sv.Columns("사유").Index)})
+        Assert.Equal({"유방암, 위암(내시경)", "25", "25"}, {Shown(r.sprDay, Row(sv, b), sv.Columns("사유").Index), CStr(sv.Rows(Row(sv, a)).Height), CStr(sv.Rows(Row(sv, b)).Height)})
         r.ToolCalJinchal.CmbValue = "22222"
         Assert.Equal({b}, DayCharts(r))
         r.ToolCalJinchal.CmbValue = ""
