@@ -406,6 +406,8 @@ Namespace FarPoint.Win.Spread
                         Next
                         Dim scale = Math.Min(0.75F, b.Width / Math.Max(1.0F, cols.Sum(widthOf)))
                         ' Each cell is drawn over the columns and rows it spans, its font scaled with the grid and its text clipped to it.
+                        ' The font is sized in world units, the page's points: one sized in points Mono draws 4/3 as large (taken as
+                        ' pixels), so a line the screen holds in its cell ran past the cell's right edge and was cut.
                         Dim drawRow = Sub(rows As RowList, r As Integer)
                                           Dim row = rows.List(r), x As Single = b.Left
                                           For Each c In cols
@@ -429,7 +431,7 @@ Namespace FarPoint.Win.Spread
                                                       Dim fc = styles.Select(Function(st) If(st Is Nothing, Color.Empty, st.ForeColor)).FirstOrDefault(Function(k) Not k.IsEmpty)
                                                       Using sf As New StringFormat With {.Alignment = CType(Math.Max(0, CInt(ha) - 1), StringAlignment),
                                                                                         .LineAlignment = If(va = CellVerticalAlignment.General, StringAlignment.Center, CType(CInt(va) - 1, StringAlignment))},
-                                                            sized As New Font(f.FontFamily, f.Size * scale / 0.75F, f.Style, f.Unit), brush As New SolidBrush(If(fc.IsEmpty, Color.Black, fc))
+                                                            sized As New Font(f.FontFamily, f.SizeInPoints * scale / 0.75F, f.Style, GraphicsUnit.World), brush As New SolidBrush(If(fc.IsEmpty, Color.Black, fc))
                                                           g.SetClip(rc)
                                                           g.DrawString(If(ct Is Nothing, Convert.ToString(v), ct.Format(v)), sized, brush, rc, sf)
                                                           g.ResetClip()

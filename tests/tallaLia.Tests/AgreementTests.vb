@@ -111,6 +111,8 @@ Public Class AgreementTests
         Assert.Contains("건강검진 사후관리를 위한 결과활용 동의서", text)
         Assert.Contains("850505-1******", text)
         Assert.Contains($"{Date.Now.Year}년", text)
+        ' A long explanation line is printed whole, as the screen shows it, not cut at its cell's right edge.
+        Assert.Contains("인지기능 저하 등이 의심되거나 질환이", System.Text.RegularExpressions.Regex.Replace(text, "\s+", " "))
     End Sub
 
     ''' <summary>Jobs 46, 61, 62 from a hospital program that never opened the screening window (its own process, here
