@@ -158,6 +158,30 @@ Public Class QuestionnaireTests
             Assert.All(All(Of ComboBox)(f.TabPage암문진표), Sub(c) Assert.True(OnScreen(c), c.Parent.Parent.Name))
         End Using
     End Sub
+    ''' <summary>Jobs 21 and 40: 문진표(일반) saved while scrolled down keeps its scroll range when the next examinee opens (on
+    ''' 일반검진, the questionnaire handed in): back on the page, the wheel brings its last question into view and Q1 back.</summary>
+    <Fact>
+    Public Sub PageScrollsWholeForTheNextExaminee()
+        Dim r = Reception.Enter("스크롤", "6303031234567", Today.ToString("yyyyMMdd"), {"A0"})
+        Dim nxt = Reception.Enter("다음수검", "6404041234567", r.Ymd, {"A0"})
+        Exec("exam", "UPDATE exam_gumjin SET eg_question = 1 WHERE eg_eiauto = @ei", New With {.ei = nxt.EiAuto})
+        Using f = MainScreen.Open(r)
+            FullHd(f)
+            Dim page = f.TabPage일반문진표, q = MainScreen.Find(Of tallaLia.User문진표)(f)
+            Dim wheel = Sub(delta As Integer) Raise(page, "MouseWheel", New MouseEventArgs(MouseButtons.None, 0, 10, 10, delta))
+            Dim inView = Function(c As Control) page.ClientRectangle.Contains(page.RectangleToClient(c.RectangleToScreen(c.ClientRectangle)))
+            wheel(-120)
+            GeneralTests.Answer(f)
+            Assert.Contains("문진표[일반]가 저장되었습니다..!!", TakeMessages())
+            OpenExaminee(f, nxt.Name)
+            Assert.Same(f.TabPage일반검진, f.Tab일반.SelectedTabPage)
+            f.Tab일반.SelectedTabPage = page
+            wheel(-120) : wheel(-120)
+            Assert.True(inView(q.Sub노인기능평가관련문항1))
+            wheel(120) : wheel(120)
+            Assert.True(inView(q.Sub질환력1))
+        End Using
+    End Sub
     ''' <summary>Web문진표 불러오기 on the page's questionnaire tab, the password typed in the dialog and 불러오기 pressed.</summary>
     Private Shared Function WebLoad(f As tallaLia.frmMain, pwd As String) As List(Of String)
         Dim t As New Timer With {.Interval = 100}
