@@ -313,8 +313,8 @@ VALUES ('D78', '20200101', '박의사', '23456', '6801011234567', 'Q1', 1)")
         Return user
     End Function
 
-    ''' <summary>Job 40: 결과확정 saves with validation (the 생활습관 필요 answers chosen on the editable record), sets
-    ''' status 20 and eg_status 2 and clears the page; 취소 leaves it editable.</summary>
+    ''' <summary>Job 40: 결과확정 saves with validation (the 생활습관 필요 answers chosen on the editable record; creatinine 0 refused,
+    ''' 0.95 taken), sets status 20 and eg_status 2 and clears the page; 취소 leaves it editable.</summary>
     <Fact>
     Public Sub ConfirmSetsTwentyAndClearsThePage()
         Dim r = Reception.Enter("확정일", "6209091234567", "20261212", {"A0"})
@@ -325,6 +325,10 @@ VALUES ('D78', '20200101', '박의사', '23456', '6801011234567', 'Q1', 1)")
         End Using
         Using frm = MainScreen.Open(r)
             Dim user = Consult(frm, r)
+            user.Sub혈액검사1.혈액검사혈청크레아티닌.Value1 = "0"
+            frm.btnPanjeung.PerformClick()
+            Assert.Equal({"혈청크레아티닌 입력하세요."}, TakeMessages())
+            user.Sub혈액검사1.혈액검사혈청크레아티닌.Value1 = "0.95" ' a normal creatinine below 1
             frm.btnPanjeung.PerformClick()
             Dim msgs = TakeMessages()
             Assert.Contains("[결과]가 확정되었습니다..!!", msgs)
@@ -334,27 +338,6 @@ VALUES ('D78', '20200101', '박의사', '23456', '6801011234567', 'Q1', 1)")
             ' 취소 leaves the whole page editable, 진찰및상담 included.
             frm.cmdCancel.PerformClick()
             Assert.True(user.Sub진찰및상담1.생활습관금연필요.cmbvalue1.Enabled)
-        End Using
-    End Sub
-
-    ''' <summary>Job 40 with a normal serum creatinine below 1: 0 is refused, 0.95 confirmed.</summary>
-    <Fact>
-    Public Sub ConfirmTakesCreatinineBelowOne()
-        Dim r = Reception.Enter("크레아티", "6302021234567", "20261212", {"A0"})
-        Using frm = MainScreen.Open(r)
-            Answer(frm)
-            Measure(frm)
-            TakeMessages()
-        End Using
-        Using frm = MainScreen.Open(r)
-            Dim cr = Consult(frm, r).Sub혈액검사1.혈액검사혈청크레아티닌
-            cr.Value1 = "0"
-            frm.btnPanjeung.PerformClick()
-            Assert.Equal({"혈청크레아티닌 입력하세요."}, TakeMessages())
-            cr.Value1 = "0.95"
-            frm.btnPanjeung.PerformClick()
-            Assert.Contains("[결과]가 확정되었습니다..!!", TakeMessages())
-            Assert.Equal("20", Status(r))
         End Using
     End Sub
 
