@@ -182,7 +182,6 @@ Public Class QuestionnaireTests
             Assert.True(inView(q.Sub질환력1))
         End Using
     End Sub
-    ''' <summary>Web문진표 불러오기 on the page's questionnaire tab, the password typed in the dialog and 불러오기 pressed.</summary>
     ''' <summary>Job 22 on the screen: in [3] 과거 병력 the headings 유무…자녀 show over their combos, and 위암…폐암 each beside its row.</summary>
     <Fact>
     Public Sub CancerHistoryHeadingsAndLabelsLineUp()
@@ -206,6 +205,7 @@ Public Class QuestionnaireTests
             Next
         End Using
     End Sub
+    ''' <summary>Web문진표 불러오기 on the page's questionnaire tab, the password typed in the dialog and 불러오기 pressed.</summary>
     Private Shared Function WebLoad(f As tallaLia.frmMain, pwd As String) As List(Of String)
         Dim t As New Timer With {.Interval = 100}
         Dim typed = False
