@@ -277,9 +277,6 @@ Function() New CollectionEvents(cmb))
 
             _cmbEnabled = value
             cmb.Enabled = value
-            ' Every set, including True, calls SetValue(0) on the combo, so AllEnabled also resets
-            ' the choice.
-            cmb.SetValue(0)
             ' TabStop follows whichever of CmbEnabled or TextEnabled was set last.
             Me.TabStop = value
         End Set

@@ -143,6 +143,27 @@ Public Class QuestionnaireTests
             Assert.False(q.ToolItems4_3.AllEnabled OrElse q.CancerTools9.AllEnabled)
         End Using
     End Sub
+    ''' <summary>Jobs 22 and 23: a woman's saved 4-3 유방촬영 and 4-6 자궁경부세포검사 show when she is opened again after
+    ''' another examinee, and 저장 without a change is accepted.</summary>
+    <Fact>
+    Public Sub CancerQuestionnaireKeepsAWomansAnswersOnReopening()
+        Dim r = Reception.Enter("암문진재", "7404042234567", Today.ToString("yyyyMMdd"), {"D1:15"})
+        Dim other = Reception.Enter("암문진타", "7505051234567", r.Ymd, {"D1:15"})
+        Using f = MainScreen.Open(r, "D1")
+            Dim q = FillCancer(f)
+            q.ToolItems4_3.CmbValue = "4"
+            q.ToolItems4_6.CmbValue = "1"
+            q.CancerTools9.CmbValue1 = "2"
+            f.cmdSave.PerformClick()
+            Assert.Equal({"문진표[암]이 저장되었습니다..!!"}, TakeMessages())
+            OpenExaminee(f, other.Name)
+            OpenExaminee(f, r.Name)
+            f.Tab암.SelectedTabPage = f.TabPage암문진표
+            Assert.Equal("4|1", q.ToolItems4_3.CmbValue & "|" & q.ToolItems4_6.CmbValue)
+            f.cmdSave.PerformClick()
+            Assert.Equal({"문진표[암]이 저장되었습니다..!!"}, TakeMessages())
+        End Using
+    End Sub
     ''' <summary>Jobs 21 and 22 on the screen: the smoking and physical activity answers of 문진표(일반) and every answer of a
     ''' woman's 문진표(암), [9]–[15] among them, lie where the user sees them or scrolls to them.</summary>
     <Fact>
