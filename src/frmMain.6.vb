@@ -204,7 +204,7 @@ Partial Public Class frmMain
                 End If
             Case Navpg암검진.Caption
                 If CanTab = TabPage암문진표.Name Then
-                    Dim f = New frmQuestionnaireLoad(_info.Injuk, User일반문진표)
+                    Dim f = New frmQuestionnaireLoad(_info.Injuk, Sub암검진문진표)
                     f.ShowDialog()
                 End If
         End Select

@@ -253,4 +253,29 @@ Public Class QuestionnaireTests
             Assert.Equal({"문진 비밀번호가 일치하지 않습니다.", "Web 문진표를 불러오지 못했습니다. 비밀번호와 제출 여부를 확인해주세요..!"}, WebLoad(f, "0000"))
         End Using
     End Sub
+
+    ''' <summary>Job 24 on 암 검진 → 문진표(암): the insurer's cancer answers come into the page, and 저장 keeps them.</summary>
+    <Fact>
+    Public Sub WebQuestionnaireFillsTheCancerPage()
+        NhisStandIn.Start()
+        NhisStandIn.SignIn()
+        Dim r = Reception.Enter("웹암문진", "7606061234567", "20261110", {"D1:15"})
+        Dim folder = IO.Path.Combine(NhisStandIn.Data, r.Jumin)
+        IO.Directory.CreateDirectory(folder)
+        IO.File.WriteAllText(IO.Path.Combine(folder, "password.txt"), "4321")
+        ' A man's every asked answer: [1] 2, the rest 1 (codes of [1]–[3], [4] and [5]–[8]).
+        Dim codes = {"D9001001", "D9001003", "D9001006", "D9001012", "D9001018", "D9001024", "D9001030", "D9001037", "D9001052", "D9001044",
+                     "D9001045", "D9001047", "D9001049", "D9001058", "D9001051", "D9002001", "D9003001", "D9004001", "D9006001"}
+        IO.File.WriteAllLines(IO.Path.Combine(folder, "munjin.tsv"),
+                              {"MELQ_CD" & vbTab & "MELQI_ANS_CODE"}.Concat(codes.Select(Function(c) c & vbTab & If(c = "D9001001", "2", "1"))))
+        Using f = MainScreen.Open(r, "D1")
+            f.Tab암.SelectedTabPage = f.TabPage암문진표
+            Dim q = f.TabPage암문진표.Controls.OfType(Of tallaLia.User암검진문진표)().First()
+            Assert.Contains("Web 문진표를 불러왔습니다. 확인 후 저장해주세요..!", WebLoad(f, "4321"))
+            Assert.Equal("2|1", q.CancerTools1.CmbValue1 & "|" & q.CancerCheckTools8.CmbValue)
+            f.cmdSave.PerformClick()
+            Assert.Equal({"문진표[암]이 저장되었습니다..!!"}, TakeMessages())
+            Assert.Equal("2|1", Db(Of String)("SELECT CONCAT_WS('|', cq_1_sel, cq_2_sel) FROM exam_cancerquestionnaire WHERE cq_eiauto = @ei", r))
+        End Using
+    End Sub
 End Class
