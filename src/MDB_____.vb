@@ -69,7 +69,7 @@ ej_dcdate = '{ now }'
 WHERE ej_auto = @Auto
 "
 
-        Execute(sql, New With {.Auto = auto})
+        Execute(sql, New With {.Auto = auto, .DcUser = MUsrR.ID})
     End Sub
 
     Public Shared Function UpdateState(auto As Integer, state As String) As ExamJupsuModel

@@ -822,14 +822,14 @@ Partial Class Sub대장암
         Me.ToolPwd잠혈.ComboBoxSize = New System.Drawing.Size(125, 26)
         Me.ToolPwd잠혈.CustomSize = New System.Drawing.Size(107, 36)
         lvi9.Data = Nothing
-        lvi9.ItemName = "해당"
+        lvi9.ItemName = "미해당"
         lvi9.Score = 0
-        lvi9.Text = "0. 해당"
+        lvi9.Text = "0. 미해당"
         lvi9.Value = "0"
         lvi10.Data = Nothing
-        lvi10.ItemName = "비해당"
+        lvi10.ItemName = "해당"
         lvi10.Score = 0
-        lvi10.Text = "1. 비해당"
+        lvi10.Text = "1. 해당"
         lvi10.Value = "1"
         Me.ToolPwd잠혈.Items.Add(lvi9)
         Me.ToolPwd잠혈.Items.Add(lvi10)

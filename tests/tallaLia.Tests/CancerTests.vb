@@ -391,10 +391,10 @@ Public Class CancerTests
         End Try
     End Sub
 
-    ''' <summary>Job 44: 대장암 bills on its first save, 내시경 and 잠혈 alike.</summary>
+    ''' <summary>Job 44: 대장암 bills on its first save, 내시경 and 잠혈 alike; 잠혈's 장애인 안전편의관리 picked as "해당" bills the add-on (job 36).</summary>
     <Fact>
     Public Sub ColorectalBillsOnItsFirstSave()
-        Exec("exam", "INSERT INTO exam_healthclaim (hc_ymd, hc_gubun, hc_code, hc_kumak) VALUES ('20991231', 'D2', '1-1', 5000), ('20991231', 'D2', '2-1', 80000), ('20991231', 'D2', '2-7', 4900)")
+        Exec("exam", "INSERT INTO exam_healthclaim (hc_ymd, hc_gubun, hc_code, hc_kumak) VALUES ('20991231', 'D2', '1-1', 5000), ('20991231', 'D2', '2-1', 80000), ('20991231', 'D2', '2-7', 4900), ('20991231', 'D', '1-3', 2300)")
         Try
             Dim r = Reception.Enter("대장첫", "6303031234567", "20261105", {"D2:05", "D2:17"})
             Using f = MainScreen.Open(r, "D2")
@@ -405,8 +405,10 @@ Public Class CancerTests
                 p.Tab대장암.SelectedPage = p.Tab분변잠혈검사
                 p.Tool검진일자잠혈.YmdValue = "20261105"
                 Choose(p.Tool검사방법잠혈.cmbvalue1, "1")
+                Dim pwd = p.ToolPwd잠혈.cmb
+                Choose(pwd, pwd.Items.OfType(Of DevExpressLib.ComboBoxEditL.ComboItem)().Single(Function(x) x.Text.EndsWith(". 해당")).Value)
                 f.cmdSave.PerformClick()
-                Assert.Equal("5000", p.ToolClaim잠혈.Tool총액.Value)
+                Assert.Equal("7300", p.ToolClaim잠혈.Tool총액.Value)
             End Using
         Finally
             Exec("exam", "DELETE FROM exam_healthclaim WHERE hc_ymd = '20991231'")

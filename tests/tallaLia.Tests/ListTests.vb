@@ -137,11 +137,13 @@ Public Class ListTests
     <Fact>
     Public Sub CancelWholeReception()
         Dim r = Reception.Enter("전체취소", "6504041234567", Today.ToString("yyyyMMdd"), {"A0", "D1:15"})
+        ' The user the host signs in with (InitializeMainForm's usrR).
+        tallaLia.Main.MUsrR = New cspVarSetup.clsVarSetup.userRecord With {.ID = "tester"}
         Using search As New tallaLia.ExaMineeSearch()
             search.ListLoadExaminee()
             search.Sv.ActiveRowIndex = MainScreen.RowOf(search, r.Name)
             search.btnJupsuAllCanel.PerformClick()
-            Assert.Equal("1", Scalar(Of String)("exam", "SELECT ej_dc FROM exam_jupsu WHERE ej_auto = @ej", New With {.ej = r.JupsuAuto}))
+            Assert.Equal("1,tester", Scalar(Of String)("exam", "SELECT CONCAT_WS(',', ej_dc, ej_dcuser) FROM exam_jupsu WHERE ej_auto = @ej", New With {.ej = r.JupsuAuto}))
             Assert.Equal("1,1", Scalar(Of String)("exam", "SELECT GROUP_CONCAT(go_dc) FROM exam_gumjinorder WHERE go_ejauto = @ej", New With {.ej = r.JupsuAuto}))
             Assert.DoesNotContain(r.Name, MainScreen.Names(search))
             search.sprChkUp.ActiveSheetIndex = 2
