@@ -73,12 +73,12 @@ Public Class Sub인지기능장애
         coglmp.Item7 = ToolItems7.CmbValue
         coglmp.Item8 = ToolItems8.CmbValue
         coglmp.Item9 = ToolItems9.CmbValue
-        coglmp.Item10 = ToolItems10.CmbValue
-        coglmp.Item11 = ToolItems11.CmbValue
-        coglmp.Item12 = ToolItems12.CmbValue
-        coglmp.Item13 = ToolItems13.CmbValue
-        coglmp.Item14 = ToolItems14.CmbValue
-        coglmp.Item15 = ToolItems15.CmbValue
+        coglmp.Item10 = ToolItems11.CmbValue
+        coglmp.Item11 = ToolItems10.CmbValue
+        coglmp.Item12 = ToolItems13.CmbValue
+        coglmp.Item13 = ToolItems12.CmbValue
+        coglmp.Item14 = ToolItems15.CmbValue
+        coglmp.Item15 = ToolItems14.CmbValue
         coglmp.Score = CalculateTotalScore()
         coglmp.Evaluation = ToolEvaluation.CmbValue
     End Sub
@@ -102,12 +102,12 @@ Public Class Sub인지기능장애
         ToolItems7.CmbValue = coglmp.Item7
         ToolItems8.CmbValue = coglmp.Item8
         ToolItems9.CmbValue = coglmp.Item9
-        ToolItems10.CmbValue = coglmp.Item10
-        ToolItems11.CmbValue = coglmp.Item11
-        ToolItems12.CmbValue = coglmp.Item12
-        ToolItems13.CmbValue = coglmp.Item13
-        ToolItems14.CmbValue = coglmp.Item14
-        ToolItems15.CmbValue = coglmp.Item15
+        ToolItems11.CmbValue = coglmp.Item10
+        ToolItems10.CmbValue = coglmp.Item11
+        ToolItems13.CmbValue = coglmp.Item12
+        ToolItems12.CmbValue = coglmp.Item13
+        ToolItems15.CmbValue = coglmp.Item14
+        ToolItems14.CmbValue = coglmp.Item15
         ToolScore.Value1 = coglmp.Score
         ' The evaluation is loaded after the items, so if item changes re-run the automatic
         ' evaluation, this stored one is what remains.
@@ -156,29 +156,29 @@ Public Class Sub인지기능장애
             Msg("인지기능장애(추가검진) 9 번째 항목을 확인해주세요..! ")
             errorCallback(ToolItems9.cmb)
             Return False
-        ElseIf (ToolItems10.CmbEnabled = True) AndAlso StringModule.IsEmpty(coglmp.Item10) Then
+        ElseIf (ToolItems11.CmbEnabled = True) AndAlso StringModule.IsEmpty(coglmp.Item10) Then
             Msg("인지기능장애(추가검진) 10 번째 항목을 확인해주세요..! ")
-            errorCallback(ToolItems10.cmb)
-            Return False
-        ElseIf (ToolItems11.CmbEnabled = True) AndAlso StringModule.IsEmpty(coglmp.Item11) Then
-            Msg("인지기능장애(추가검진) 11 번째 항목을 확인해주세요..! ")
             errorCallback(ToolItems11.cmb)
             Return False
-        ElseIf (ToolItems12.CmbEnabled = True) AndAlso StringModule.IsEmpty(coglmp.Item12) Then
-            Msg("인지기능장애(추가검진) 12 번째 항목을 확인해주세요..! ")
-            errorCallback(ToolItems12.cmb)
+        ElseIf (ToolItems10.CmbEnabled = True) AndAlso StringModule.IsEmpty(coglmp.Item11) Then
+            Msg("인지기능장애(추가검진) 11 번째 항목을 확인해주세요..! ")
+            errorCallback(ToolItems10.cmb)
             Return False
-        ElseIf (ToolItems13.CmbEnabled = True) AndAlso StringModule.IsEmpty(coglmp.Item13) Then
-            Msg("인지기능장애(추가검진) 13 번째 항목을 확인해주세요..! ")
+        ElseIf (ToolItems13.CmbEnabled = True) AndAlso StringModule.IsEmpty(coglmp.Item12) Then
+            Msg("인지기능장애(추가검진) 12 번째 항목을 확인해주세요..! ")
             errorCallback(ToolItems13.cmb)
             Return False
-        ElseIf (ToolItems14.CmbEnabled = True) AndAlso StringModule.IsEmpty(coglmp.Item14) Then
-            Msg("인지기능장애(추가검진) 14 번째 항목을 확인해주세요..! ")
-            errorCallback(ToolItems14.cmb)
+        ElseIf (ToolItems12.CmbEnabled = True) AndAlso StringModule.IsEmpty(coglmp.Item13) Then
+            Msg("인지기능장애(추가검진) 13 번째 항목을 확인해주세요..! ")
+            errorCallback(ToolItems12.cmb)
             Return False
-        ElseIf (ToolItems15.CmbEnabled = True) AndAlso StringModule.IsEmpty(coglmp.Item15) Then
+        ElseIf (ToolItems15.CmbEnabled = True) AndAlso StringModule.IsEmpty(coglmp.Item14) Then
             Msg("인지기능장애(추가검진) 14 번째 항목을 확인해주세요..! ")
             errorCallback(ToolItems15.cmb)
+            Return False
+        ElseIf (ToolItems14.CmbEnabled = True) AndAlso StringModule.IsEmpty(coglmp.Item15) Then
+            Msg("인지기능장애(추가검진) 15 번째 항목을 확인해주세요..! ")
+            errorCallback(ToolItems14.cmb)
             Return False
         ElseIf (ToolEvaluation.CmbEnabled = True) AndAlso StringModule.IsEmpty(coglmp.Evaluation) Then
             Msg("인지기능장애(추가검진) 14 번째 항목을 확인해주세요..! ")

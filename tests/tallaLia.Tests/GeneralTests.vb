@@ -164,7 +164,7 @@ Public Class GeneralTests
         End Using
     End Sub
 
-    ''' <summary>Job 18: the cognition answers saved with their score, status cog 1.</summary>
+    ''' <summary>Job 18: the cognition answers saved with their score, each under the number its row shows, status cog 1.</summary>
     <Fact>
     Public Sub CognitionSavesScore()
         Dim r = Reception.Enter("인지검", "4505051234567", "20261211", {"A0", "ZZ"}, "00011")
@@ -173,11 +173,18 @@ Public Class GeneralTests
             frm.Tab일반.SelectedTabPage = frm.TabPage일반추가검진
             frm.tabSub추가검진.SelectedTabPage = frm.TabPage인지기능장애
             Dim cog = MainScreen.Find(Of tallaLia.Sub인지기능장애)(frm)
-            cog.ToolItems1.CmbValue = "3"
-            cog.ToolItems15.CmbValue = "2"
+            ' Rows are found by the number they show, as the user answers them.
+            Dim row = Function(n As Integer) MainScreen.Find(Of tallaLia.ToolItems)(cog, Function(t) t.LbText.StartsWith($"{n}. "))
+            row(1).CmbValue = "3"
+            For n = 10 To 15
+                row(n).CmbValue = CStr((n - 10) Mod 3 + 1)
+            Next
             frm.cmdSave.PerformClick()
             Assert.Contains("[인지기능장애]가 저장되었습니다..!!", TakeMessages())
-            Assert.Equal("3", Scalar(Of String)("exam", "SELECT cl_score FROM exam_coglmp WHERE cl_eiauto = @ei", New With {.ei = r.EiAuto}))
+            Assert.Equal("8", Scalar(Of String)("exam", "SELECT cl_score FROM exam_coglmp WHERE cl_eiauto = @ei", New With {.ei = r.EiAuto}))
+            Assert.Equal("123123", Scalar(Of String)("exam", "SELECT CONCAT(cl_10, cl_11, cl_12, cl_13, cl_14, cl_15) FROM exam_coglmp WHERE cl_eiauto = @ei", New With {.ei = r.EiAuto}))
+            frm.btnLoad.PerformClick()
+            Assert.Equal("123123", String.Concat(Enumerable.Range(10, 6).Select(Function(n) row(n).CmbValue)))
             Assert.Equal("1", Scalar(Of String)("exam", "SELECT es_cog_pr FROM exam_status WHERE es_eiauto = @ei", New With {.ei = r.EiAuto}))
         End Using
     End Sub
