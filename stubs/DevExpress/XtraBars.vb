@@ -187,6 +187,7 @@ Namespace DevExpress.XtraBars.Navigation
             End Get
             Set(value As String)
                 _caption = value
+                TryCast(Parent, PageHost)?.UpdatePages()
             End Set
         End Property
         Public Sub New()
