@@ -277,6 +277,7 @@ Function() New CollectionEvents(cmb))
 
             _cmbEnabled = value
             cmb.Enabled = value
+            If Not value Then cmb.SetValue(0) ' A disabled row is emptied; an enabled row keeps its choice.
             ' TabStop follows whichever of CmbEnabled or TextEnabled was set last.
             Me.TabStop = value
         End Set

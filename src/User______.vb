@@ -605,7 +605,7 @@ Public Class User암검진문진표
     End Function
 
     ''' <summary>
-    ''' Only sets whether the women-only rows are enabled; it does not clear their values. Rows 4-3
+    ''' Sets whether the women-only rows are enabled; disabling empties 4-3 and 4-6, not 9 to 15. Rows 4-3
     ''' and 4-6 (mammography and cervical smear) follow the same sex test as questions 9 to 15.
     ''' </summary>
     Public Sub SetConditionEnabled(inJuk As ExamInjukModel)

@@ -224,7 +224,7 @@ Public Class sub흡연및전자담배관련문항
         Const NO_SMOKING6 As String = "1"
 
         Dim isAbleSmoking6 = (ToolItems6.CmbValue <> NO_SMOKING6)
-        ' Only the enabled state of 6-1 changes. Its value is kept, unlike 4-1 and 5-1.
+        ' Disabling 6-1 empties it (ToolItems.CmbEnabled), as 4-1 and 5-1 are emptied in their handlers.
         ToolItems6_1.AllEnabled = isAbleSmoking6
     End Sub
 

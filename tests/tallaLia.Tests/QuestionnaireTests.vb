@@ -41,16 +41,20 @@ End Module
 ''' <summary>Jobs 21–24: the general and cancer questionnaires and the web questionnaire import.</summary>
 <Collection("db")>
 Public Class QuestionnaireTests
-    ''' <summary>Job 21: 저장 on 문진표(일반) writes exam_genquestionnaire and es_gen_qn, and 불러오기 reloads it.</summary>
+    ''' <summary>Job 21: 저장 on 문진표(일반) writes exam_genquestionnaire and es_gen_qn, and 불러오기 reloads it; a 6-1 answer
+    ''' given before 6 is changed to "1. 아니요" is emptied and not stored.</summary>
     <Fact>
     Public Sub GeneralQuestionnaireSavesAndReloads()
         Dim r = Reception.Enter("일반문진", "8001011234567", "20261110", {"A0"})
         Using f = MainScreen.Open(r)
             Assert.Same(f.TabPage일반문진표, f.Tab일반.SelectedTabPage)
             Dim q = Answers.FillGeneral(f, smoker:=True)
+            q.Sub흡연및전자담배관련문항1.ToolItems6.CmbValue = "2"
+            q.Sub흡연및전자담배관련문항1.ToolItems6_1.CmbValue = "4"
+            q.Sub흡연및전자담배관련문항1.ToolItems6.CmbValue = "1"
             f.cmdSave.PerformClick()
             Assert.Contains("문진표[일반]가 저장되었습니다..!!", TakeMessages())
-            Assert.Equal("2|1|10|4|3", Db(Of String)("SELECT CONCAT_WS('|', gq_smoking4, gq_smoking4_1, gq_smoking_total4_1, gq_alcohol_jugi, gq_exday8_1) FROM exam_genquestionnaire WHERE gq_eiauto = @ei", r))
+            Assert.Equal("2|1|10|4|3|1|", Db(Of String)("SELECT CONCAT_WS('|', gq_smoking4, gq_smoking4_1, gq_smoking_total4_1, gq_alcohol_jugi, gq_exday8_1, gq_smoking6, gq_smoking6_1) FROM exam_genquestionnaire WHERE gq_eiauto = @ei", r))
             Assert.True(Db(Of Boolean)("SELECT es_gen_qn FROM exam_status WHERE es_eiauto = @ei", r))
             q.Clear()
             f.btnLoad.PerformClick()
