@@ -437,9 +437,9 @@ Module CostModule
     Public Function ClaimGan(gan As ExamGanModel)
         Dim result As New List(Of Integer)
 
-        ' A General value of "0" checks as the first-half liver exam. Any other value, including
+        ' A Gubun of "08" checks as the first-half liver exam. Any other value, including
         ' empty, checks as the second half.
-        If CheckCancerYmd(If(gan.General = "0", CancerType.간암상반기, CancerType.간암하반기), gan.Eiauto, gan.Ymd) AndAlso gan.Pwd = "1" Then
+        If CheckCancerYmd(If(gan.Gubun = "08", CancerType.간암상반기, CancerType.간암하반기), gan.Eiauto, gan.Ymd) AndAlso gan.Pwd = "1" Then
             result.Add(ExamHealthClaimRepository.FindOne("D", "1-3"))
         End If
 

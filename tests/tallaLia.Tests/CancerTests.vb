@@ -143,35 +143,43 @@ Public Class CancerTests
     ''' <summary>Job 35 (with 33, 41, 44): 간암 상반기 on D4 "08".</summary>
     <Fact>
     Public Sub LiverFirstHalfSavesReloadsRefusesAndConfirms()
-        Dim r = Reception.Enter("간암", "6803031234567", "20261105", {"D4:08"})
-        Questionnaire(r)
-        Using f = MainScreen.Open(r, "D4")
-            Assert.Same(f.TabPage간암, f.Tab암.SelectedTabPage)
-            Dim p = Panel(Of Sub간암)(f.TabPage간암)
-            p.Tool검진일자상반기.YmdValue = "20261105"
-            Choose(p.Tool초음파상반기.cmb1, "1")
-            f.cmdSave.PerformClick()
-            Assert.Equal("10", Status(r, "es_gan_up"))
-        End Using
-        Using f = MainScreen.Open(r, "D4")
-            Dim p = Panel(Of Sub간암)(f.TabPage간암)
-            Assert.Equal("20261105", p.Tool검진일자상반기.YmdValue)
-            Assert.Equal("1", p.Tool초음파상반기.CmbValue1)
-            Assert.Contains("판정일자", Confirm(f))
-            Assert.Same(p.Tool판정일자상반기.Ymd, FocusOf(f))
-            p.Tool판정일자상반기.YmdValue = "20261106"
-            Choose(p.ToolFee.cmbvalue1, "1")
-            Choose(p.Tool검진장소상반기.cmb, "2")
-            PickDoctor(AddressOf p.Tool검사의사상반기.btnsearch.PerformClick)
-            PickDoctor(AddressOf p.Tool판정의사상반기.btnsearch.PerformClick)
-            Choose(p.Tool소견상반기1.cmb1, "1")
-            Choose(p.Tool소견상반기1.Tool일반.cmbvalue1, "1")
-            Choose(p.ToolPanJeungGubun상반기.cmb1, "1")
-            p.ToolAdvisory상반기.Value = "정기검진 권고"
-            Assert.Contains("결과 확정", Confirm(f))
-            Assert.Equal("20", Status(r, "es_gan_up"))
-            Assert.NotEqual("", p.ToolClaim간암상반기.Tool총액.Value)
-        End Using
+        Exec("exam", "INSERT INTO exam_healthclaim (hc_ymd, hc_gubun, hc_code, hc_kumak) VALUES ('20991231', 'D4', '1-1', 33600), ('20991231', 'D4', '1-2', 7900), ('20991231', 'D', '1-3', 2300)")
+        Try
+            Dim r = Reception.Enter("간암", "6803031234567", "20261105", {"D4:08"})
+            Questionnaire(r)
+            Using f = MainScreen.Open(r, "D4")
+                Assert.Same(f.TabPage간암, f.Tab암.SelectedTabPage)
+                Dim p = Panel(Of Sub간암)(f.TabPage간암)
+                p.Tool검진일자상반기.YmdValue = "20261105"
+                Choose(p.Tool초음파상반기.cmb1, "1")
+                f.cmdSave.PerformClick()
+                Assert.Equal("10", Status(r, "es_gan_up"))
+            End Using
+            Using f = MainScreen.Open(r, "D4")
+                Dim p = Panel(Of Sub간암)(f.TabPage간암)
+                Assert.Equal("20261105", p.Tool검진일자상반기.YmdValue)
+                Assert.Equal("1", p.Tool초음파상반기.CmbValue1)
+                Assert.Contains("판정일자", Confirm(f))
+                Assert.Same(p.Tool판정일자상반기.Ymd, FocusOf(f))
+                p.Tool판정일자상반기.YmdValue = "20261106"
+                Choose(p.ToolFee.cmbvalue1, "1")
+                Dim pwd = p.Toolpwd.cmb
+                Choose(pwd, pwd.Items.OfType(Of DevExpressLib.ComboBoxEditL.ComboItem)().Single(Function(x) x.Text.EndsWith(". 해당")).Value)
+                Choose(p.Tool검진장소상반기.cmb, "2")
+                PickDoctor(AddressOf p.Tool검사의사상반기.btnsearch.PerformClick)
+                PickDoctor(AddressOf p.Tool판정의사상반기.btnsearch.PerformClick)
+                Choose(p.Tool소견상반기1.cmb1, "1")
+                Choose(p.Tool소견상반기1.Tool일반.cmbvalue1, "1")
+                Choose(p.ToolPanJeungGubun상반기.cmb1, "1")
+                p.ToolAdvisory상반기.Value = "정기검진 권고"
+                Assert.Contains("결과 확정", Confirm(f))
+                Assert.Equal("20", Status(r, "es_gan_up"))
+                Assert.NotEqual("", p.ToolClaim간암상반기.Tool총액.Value)
+                Assert.Equal(43800, Db(Of Integer)("SELECT ct_total FROM exam_cost WHERE ct_eiauto = @ei AND ct_yuhyung = 'D4' AND ct_sebuyuhyung = '08'", r))
+            End Using
+        Finally
+            Exec("exam", "DELETE FROM exam_healthclaim WHERE hc_ymd = '20991231'")
+        End Try
     End Sub
     ''' <summary>Job 37 (with 33, 41, 44): 유방암 on D3, the lesion boxes of CancerROrL.</summary>
     <Fact>
