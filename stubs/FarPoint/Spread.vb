@@ -186,6 +186,8 @@ Namespace FarPoint.Win.Spread
             If Grid.RowHeadersVisible Then Grid.RowHeadersWidth = Math.Max(CInt(sv.RowHeader.Columns.List.Sum(Function(c) If(c.Width < 0, 40, c.Width))), 4)
             ' A grid without columns holds no rows.
             Dim rowCount = If(sv.ColumnCount = 0, 0, sv.RowCount)
+            ' Mono keeps its first shown row past the rows that remain and drops the scroll bar: fewer rows show from the top.
+            If rowCount < Grid.RowCount AndAlso Grid.CurrentCell IsNot Nothing Then Grid.CurrentCell = Grid(Grid.CurrentCell.ColumnIndex, 0)
             If Grid.RowCount <> rowCount Then Grid.RowCount = rowCount
             For r = 0 To rowCount - 1
                 Dim row = sv.Rows.List(r), gr = Grid.Rows(r)
