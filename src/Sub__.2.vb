@@ -273,6 +273,10 @@ Partial Public Class Sub간암
 
         Me.chkUnKita7.Checked = SetChk(gan.Etc7)
         Me.txtUnkita7.Text = gan.Etc7Text
+
+        Me.ToolPanJeungGubun하반기.CmbValue1 = gan.PanGubun
+        Me.ToolPanJeungGubun하반기.TextValue = gan.PanText
+        Me.ToolAdvisory하반기.Value = gan.Memo
         ' These codes must stay distinct from the upper half's "D4" and "08".
         Me.ToolClaim간암하반기.LoadClaim(gan.Eiauto, "D6", "11")
 

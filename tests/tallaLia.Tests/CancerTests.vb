@@ -181,6 +181,24 @@ Public Class CancerTests
             Exec("exam", "DELETE FROM exam_healthclaim WHERE hc_ymd = '20991231'")
         End Try
     End Sub
+    ''' <summary>Job 35: a reopened 간암 하반기 (D6 "11") shows its saved 판정구분, 판정내용 and 권고사항.</summary>
+    <Fact>
+    Public Sub LiverSecondHalfReopensItsJudgement()
+        Dim r = Reception.Enter("간하반", "6904041234567", "20261105", {"D6:11"})
+        Using f = MainScreen.Open(r, "D6")
+            Dim p = Panel(Of Sub간암)(f.TabPage간암)
+            p.Tool검진일자하반기.YmdValue = "20261105"
+            Choose(p.ToolPanJeungGubun하반기.cmb1, "4")
+            p.ToolPanJeungGubun하반기.txtValue.Text = "추적검사"
+            p.ToolAdvisory하반기.Value = "정기검진 권고"
+            f.cmdSave.PerformClick()
+            Assert.Equal("10", Status(r, "es_gan_down"))
+        End Using
+        Using f = MainScreen.Open(r, "D6")
+            Dim p = Panel(Of Sub간암)(f.TabPage간암)
+            Assert.Equal("4|추적검사|정기검진 권고", String.Join("|", p.ToolPanJeungGubun하반기.CmbValue1, p.ToolPanJeungGubun하반기.TextValue, p.ToolAdvisory하반기.Value))
+        End Using
+    End Sub
     ''' <summary>Job 37 (with 33, 41, 44): 유방암 on D3, the lesion boxes of CancerROrL.</summary>
     <Fact>
     Public Sub BreastSavesReloadsRefusesAndConfirms()
