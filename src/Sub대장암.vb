@@ -273,6 +273,7 @@ Partial Public Class Sub대장암
     End Sub
 
     Private Sub Tool관찰소견_ChangedCmbValue(sender As Object, e As EventArgs) Handles Tool관찰소견1.ChangedCmbValue, Tool관찰소견2.ChangedCmbValue, Tool관찰소견3.ChangedCmbValue
+        txt대장용종.Enabled = {Tool관찰소견1, Tool관찰소견2, Tool관찰소견3}.Any(Function(t) t.CmbValue = "2")
         If Not _isLoaded Then Exit Sub
         Select Case True
             Case sender Is Tool관찰소견1.cmb : _cont.SetDaejang(SelPage, sogyeon1:=Tool관찰소견1.CmbValue)

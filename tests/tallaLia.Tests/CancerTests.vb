@@ -128,7 +128,8 @@ Public Class CancerTests
             Choose(p.Tool조직검사내시경.cmb, "2")
             Choose(p.Tool맹장삽입여부내시경.cmb, "1")
             Choose(p.Tool관찰소견1.cmb, "2")
-            p.txt대장용종.Text = "1개"
+            Assert.True(p.txt대장용종.Enabled AndAlso p.txt대장용종.Visible)
+            p.txt대장용종.Text = "12"
             Choose(p.Tool절제처치내시경.cmb, "1")
             Choose(p.Tool전처치재료내시경.cmb, "1")
             Choose(p.Sub대장암판정1.Tool판정.cmb, "1")
@@ -136,7 +137,7 @@ Public Class CancerTests
             p.ToolAdvisory내시경.Value = "추적검사 권고"
             Assert.Contains("결과 확정", Confirm(f))
             Assert.Equal("20", Status(r, "es_daegang_naesigyeong"))
-            Assert.Equal("1개", Db(Of String)("SELECT dj_polyp FROM exam_daejang WHERE dj_eiauto = @ei AND dj_gubun = '17'", r))
+            Assert.Equal("12", Db(Of String)("SELECT dj_polyp FROM exam_daejang WHERE dj_eiauto = @ei AND dj_gubun = '17'", r))
             Assert.NotEqual("", p.ToolClaim내시경.Tool총액.Value)
         End Using
     End Sub
