@@ -327,13 +327,13 @@ Partial Public Class Sub간암
     Private Sub Clear()
         ClearNavTabImage(Tab간암상반기)
         ClearNavTabImage(Tab간암하반기)
-        Me.Tab간암.SelectedPage = Me.Tab간암상반기
         Me.pnl간암상반기.Enabled = True
         Me.pnl간암하반기.Enabled = True
         Me.spnlTop.Enabled = True
 
         Me.Tab간암상반기.Enabled = True
         Me.Tab간암하반기.Enabled = True
+        Me.Tab간암.SelectedPage = Me.Tab간암상반기
 
 
         ' UpClear and UnClear both reset the shared fee and password fields. Running both is

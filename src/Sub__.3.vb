@@ -236,10 +236,12 @@ Partial Public Class Sub간암
     End Sub
 
     ''' <summary>
-    ''' Sets _isLoaded, so every handler forwards changes to the controller from Load onward.
+    ''' Sets _isLoaded, so every handler forwards changes to the controller from Load onward. The half may have
+    ''' been selected before Load, when Tab간암_SelectedPageChanged skipped the shared header, so it is filled here.
     ''' </summary>
     Private Sub Sub간암_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         _isLoaded = True
+        CommonTitle()
     End Sub
 
     ''' <summary>

@@ -181,22 +181,32 @@ Public Class CancerTests
             Exec("exam", "DELETE FROM exam_healthclaim WHERE hc_ymd = '20991231'")
         End Try
     End Sub
-    ''' <summary>Job 35: a reopened 간암 하반기 (D6 "11") shows its saved 판정구분, 판정내용 and 권고사항.</summary>
+    ''' <summary>Jobs 35 and 44: a reopened 간암 하반기 (D6 "11") shows its saved 판정구분, 판정내용 and 권고사항, and its
+    ''' 상담료 and 장애인 in the shared header, as the first examinee after a start and after another 하반기 examinee.</summary>
     <Fact>
     Public Sub LiverSecondHalfReopensItsJudgement()
-        Dim r = Reception.Enter("간하반", "6904041234567", "20261105", {"D6:11"})
+        Dim r = Reception.Enter("간하반", "6904041234567", Today.ToString("yyyyMMdd"), {"D6:11"})
+        Dim other = Reception.Enter("간하반타", "6905051234567", r.Ymd, {"D6:11"})
         Using f = MainScreen.Open(r, "D6")
             Dim p = Panel(Of Sub간암)(f.TabPage간암)
-            p.Tool검진일자하반기.YmdValue = "20261105"
+            p.Tool검진일자하반기.YmdValue = r.Ymd
             Choose(p.ToolPanJeungGubun하반기.cmb1, "4")
             p.ToolPanJeungGubun하반기.txtValue.Text = "추적검사"
             p.ToolAdvisory하반기.Value = "정기검진 권고"
+            Choose(p.ToolFee.cmbvalue1, "0")
+            Choose(p.Toolpwd.cmb, "1")
             f.cmdSave.PerformClick()
             Assert.Equal("10", Status(r, "es_gan_down"))
         End Using
-        Using f = MainScreen.Open(r, "D6")
+        Using f = MainScreen.Open()
+            ' The first examinee after a start, opened from the 암 검진 page, and then again after another 하반기 examinee.
+            f.AccordionControl1.Controls.OfType(Of Button)().Single(Function(b) b.Text = "암 검진").PerformClick()
+            OpenExaminee(f, r.Name)
             Dim p = Panel(Of Sub간암)(f.TabPage간암)
-            Assert.Equal("4|추적검사|정기검진 권고", String.Join("|", p.ToolPanJeungGubun하반기.CmbValue1, p.ToolPanJeungGubun하반기.TextValue, p.ToolAdvisory하반기.Value))
+            Assert.Equal("4|추적검사|정기검진 권고|0|1", String.Join("|", p.ToolPanJeungGubun하반기.CmbValue1, p.ToolPanJeungGubun하반기.TextValue, p.ToolAdvisory하반기.Value, p.ToolFee.CmbValue, p.Toolpwd.CmbValue))
+            OpenExaminee(f, other.Name)
+            OpenExaminee(f, r.Name)
+            Assert.Equal("0|1", p.ToolFee.CmbValue & "|" & p.Toolpwd.CmbValue)
         End Using
     End Sub
     ''' <summary>Job 37 (with 33, 41, 44): 유방암 on D3, the lesion boxes of CancerROrL.</summary>
