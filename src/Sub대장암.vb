@@ -4,8 +4,10 @@ Imports DevExpress.XtraBars.Navigation
 Partial Public Class Sub대장암
 
     Private Sub Sub대장암_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        ' Handlers below drop edits raised while the designer builds the screen.
+        ' Handlers below drop edits raised while the designer builds the screen. The tab may have been chosen before Load,
+        ' while Tab대장암_SelectedPageChanged skipped the judgement panel, so it is shown here.
         _isLoaded = True
+        Sub대장암판정1.Visible = SelPage = Sub대장암SelPage.내시경
     End Sub
 
     Private Sub HandleDaejangClear()
@@ -56,6 +58,7 @@ Partial Public Class Sub대장암
         Tool관찰소견기타.CheckValueKita = daeJang.Etc5_10
         Tool관찰소견기타.TextBoxKita = daeJang.Etc5_10Text
 
+        Sub대장암판정1.DataLoad(daeJang)
         Me.ToolClaim내시경.LoadClaim(daeJang.Eiauto, "D2", "17")
     End Sub
 
@@ -273,7 +276,11 @@ Partial Public Class Sub대장암
     End Sub
 
     Private Sub Tool관찰소견_ChangedCmbValue(sender As Object, e As EventArgs) Handles Tool관찰소견1.ChangedCmbValue, Tool관찰소견2.ChangedCmbValue, Tool관찰소견3.ChangedCmbValue
-        txt대장용종.Enabled = {Tool관찰소견1, Tool관찰소견2, Tool관찰소견3}.Any(Function(t) t.CmbValue = "2")
+        Dim sogyeons = {Tool관찰소견1, Tool관찰소견2, Tool관찰소견3}
+        txt대장용종.Enabled = sogyeons.Any(Function(t) t.CmbValue = "2")
+        ' A filled finding takes its location boxes, and "5. 기타" the 기타 boxes as well (ExamDaeJangModel requires them).
+        For Each t In sogyeons : t.CheckEnableds = t.CmbValue <> "" : Next
+        Tool관찰소견기타.CheckEnableds = sogyeons.Any(Function(t) t.CmbValue = "5")
         If Not _isLoaded Then Exit Sub
         Select Case True
             Case sender Is Tool관찰소견1.cmb : _cont.SetDaejang(SelPage, sogyeon1:=Tool관찰소견1.CmbValue)

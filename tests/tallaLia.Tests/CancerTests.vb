@@ -96,7 +96,7 @@ Public Class CancerTests
     ''' <summary>Job 36 (with 33, 41, 44): 대장 내시경 on D2 "17", the panel's own load and change handlers.</summary>
     <Fact>
     Public Sub ColonoscopySavesReloadsRefusesAndConfirms()
-        Dim r = Reception.Enter("대장내시경", "6502022345678", "20261105", {"D2:17"})
+        Dim r = Reception.Enter("대장내시경", "6502022345678", Today.ToString("yyyyMMdd"), {"D2:17"})
         Questionnaire(r)
         Using f = MainScreen.Open(r, "D2")
             Assert.Same(f.TabPage대장암, f.Tab암.SelectedTabPage)
@@ -105,6 +105,8 @@ Public Class CancerTests
             Assert.False(p.Tab분변잠혈검사.Enabled)
             p.Tool검진일자내시경.YmdValue = "20261105"
             Choose(p.Tool장정결도내시경.cmb, "1")
+            Choose(p.Tool관찰소견1.cmb, "1")
+            Assert.True(p.Tool관찰소견1.chk1.Enabled AndAlso Not p.txt대장용종.Enabled AndAlso Not p.Tool관찰소견2.chk1.Enabled)
             p.Tool관찰소견1.CheckValue1 = "1"
             f.cmdSave.PerformClick()
             Assert.Equal("10", Status(r, "es_daegang_naesigyeong"))
@@ -139,6 +141,14 @@ Public Class CancerTests
             Assert.Equal("20", Status(r, "es_daegang_naesigyeong"))
             Assert.Equal("12", Db(Of String)("SELECT dj_polyp FROM exam_daejang WHERE dj_eiauto = @ei AND dj_gubun = '17'", r))
             Assert.NotEqual("", p.ToolClaim내시경.Tool총액.Value)
+        End Using
+        Using f = MainScreen.Open()
+            ' The first examinee after a start, opened from the 암 검진 page's 완료 list: the judgement panel shows what was confirmed.
+            f.AccordionControl1.Controls.OfType(Of Button)().Single(Function(b) b.Text = "암 검진").PerformClick()
+            OpenExaminee(f, r.Name, 1)
+            Dim p = Panel(Of Sub대장암)(f.TabPage대장암)
+            Assert.True(p.Sub대장암판정1.Visible AndAlso p.txt대장용종.Enabled)
+            Assert.Equal("12|1|1", String.Join("|", p.txt대장용종.Text, p.Sub대장암판정1.Tool판정.CmbValue, p.Sub대장암판정1.Tool포셉.CmbValue))
         End Using
     End Sub
     ''' <summary>Job 35 (with 33, 41, 44): 간암 상반기 on D4 "08".</summary>
