@@ -36,7 +36,6 @@ Partial Public Class Sub대장암
         Me.Tool조직검사내시경.CmbValue = daeJang.Jojic
         Me.Tool장정결도내시경.CmbValue = daeJang.Bowel
         Me.Tool맹장삽입여부내시경.CmbValue = daeJang.Caecum
-        Me.txt대장용종.Text = daeJang.Polyp
         Me.Tool절제처치내시경.CmbValue = daeJang.Jeolje
         Me.Tool전처치재료내시경.CmbValue = daeJang.Materials
         Me.Tool판정구분내시경.CmbValue1 = daeJang.Pangubun
@@ -46,14 +45,17 @@ Partial Public Class Sub대장암
         Dim sogyeons = {Tool관찰소견1, Tool관찰소견2, Tool관찰소견3}
         Dim values = {daeJang.Sogyeon1, daeJang.Sogyeon2, daeJang.Sogyeon3}
         Dim checks = {
-            {daeJang.Sogyeon1_1, daeJang.Sogyeon1_2, daeJang.Sogyeon1_3, daeJang.Sogyeon1_4, daeJang.Sogyeon1_5, daeJang.Sogyeon1_6, daeJang.Sogyeon1_7, daeJang.Sogyeon1_8, daeJang.Sogyeon1_9},
-            {daeJang.Sogyeon2_1, daeJang.Sogyeon2_2, daeJang.Sogyeon2_3, daeJang.Sogyeon2_4, daeJang.Sogyeon2_5, daeJang.Sogyeon2_6, daeJang.Sogyeon2_7, daeJang.Sogyeon2_8, daeJang.Sogyeon2_9},
-            {daeJang.Sogyeon3_1, daeJang.Sogyeon3_2, daeJang.Sogyeon3_3, daeJang.Sogyeon3_4, daeJang.Sogyeon3_5, daeJang.Sogyeon3_6, daeJang.Sogyeon3_7, daeJang.Sogyeon3_8, daeJang.Sogyeon3_9}}
+            {daeJang.Sogyeon1_1, daeJang.Sogyeon1_2, daeJang.Sogyeon1_3, daeJang.Sogyeon1_4, daeJang.Sogyeon1_5, daeJang.Sogyeon1_6, daeJang.Sogyeon1_7, daeJang.Sogyeon1_8, daeJang.Sogyeon1_9, daeJang.Sogyeon1_10},
+            {daeJang.Sogyeon2_1, daeJang.Sogyeon2_2, daeJang.Sogyeon2_3, daeJang.Sogyeon2_4, daeJang.Sogyeon2_5, daeJang.Sogyeon2_6, daeJang.Sogyeon2_7, daeJang.Sogyeon2_8, daeJang.Sogyeon2_9, daeJang.Sogyeon2_10},
+            {daeJang.Sogyeon3_1, daeJang.Sogyeon3_2, daeJang.Sogyeon3_3, daeJang.Sogyeon3_4, daeJang.Sogyeon3_5, daeJang.Sogyeon3_6, daeJang.Sogyeon3_7, daeJang.Sogyeon3_8, daeJang.Sogyeon3_9, daeJang.Sogyeon3_10}}
         For i = 0 To 2
             Dim row = i
             sogyeons(row).CmbValue = values(row)
             SetCheckValues(sogyeons(row), Enumerable.Range(0, 9).Select(Function(k) checks(row, k)).ToArray())
+            sogyeons(row).CheckValue10 = checks(row, 9)
         Next
+        ' After the findings, which empty the count while none is "2".
+        Me.txt대장용종.Text = daeJang.Polyp
         SetCheckValues(Tool관찰소견기타, {daeJang.Etc5_1, daeJang.Etc5_2, daeJang.Etc5_3, daeJang.Etc5_4, daeJang.Etc5_5, daeJang.Etc5_6, daeJang.Etc5_7, daeJang.Etc5_8, daeJang.Etc5_9})
         Tool관찰소견기타.CheckValueKita = daeJang.Etc5_10
         Tool관찰소견기타.TextBoxKita = daeJang.Etc5_10Text
@@ -149,6 +151,7 @@ Partial Public Class Sub대장암
         For Each t In {Tool관찰소견1, Tool관찰소견2, Tool관찰소견3}
             t.CmbValue = ""
             SetCheckValues(t, zeros)
+            t.CheckValue10 = "0"
         Next
         SetCheckValues(Tool관찰소견기타, zeros)
         Tool관찰소견기타.CheckValueKita = "0"
@@ -277,10 +280,17 @@ Partial Public Class Sub대장암
 
     Private Sub Tool관찰소견_ChangedCmbValue(sender As Object, e As EventArgs) Handles Tool관찰소견1.ChangedCmbValue, Tool관찰소견2.ChangedCmbValue, Tool관찰소견3.ChangedCmbValue
         Dim sogyeons = {Tool관찰소견1, Tool관찰소견2, Tool관찰소견3}
+        Dim zeros = Enumerable.Repeat("0", 9).ToArray()
         txt대장용종.Enabled = sogyeons.Any(Function(t) t.CmbValue = "2")
-        ' A filled finding takes its location boxes, and "5. 기타" the 기타 boxes as well (ExamDaeJangModel requires them).
-        For Each t In sogyeons : t.CheckEnableds = t.CmbValue <> "" : Next
+        If Not txt대장용종.Enabled Then txt대장용종.Text = ""
+        ' A filled finding takes its location boxes, and "5. 기타" the 기타 boxes as well (ExamDaeJangModel requires them);
+        ' What is greyed is emptied too, and its handler passes that on, so no greyed value is saved.
+        For Each t In sogyeons
+            t.CheckEnableds = t.CmbValue <> ""
+            If Not t.CheckEnableds Then SetCheckValues(t, zeros) : t.CheckValue10 = "0"
+        Next
         Tool관찰소견기타.CheckEnableds = sogyeons.Any(Function(t) t.CmbValue = "5")
+        If Not Tool관찰소견기타.CheckEnableds Then SetCheckValues(Tool관찰소견기타, zeros) : Tool관찰소견기타.CheckValueKita = "0" : Tool관찰소견기타.TextBoxKita = ""
         If Not _isLoaded Then Exit Sub
         Select Case True
             Case sender Is Tool관찰소견1.cmb : _cont.SetDaejang(SelPage, sogyeon1:=Tool관찰소견1.CmbValue)
@@ -292,24 +302,24 @@ Partial Public Class Sub대장암
     ''' <summary>
     ''' Box k of finding row n goes to Sogyeon{n}_{k}; box k of the 기타 row to Etc5_{k}.
     ''' </summary>
-    Private Sub Tool관찰소견1_ChkChangedEditValue(sender As Object, e As EventArgs) Handles Tool관찰소견1.Chk1ChangedEditValue, Tool관찰소견1.Chk2ChangedEditValue, Tool관찰소견1.Chk3ChangedEditValue, Tool관찰소견1.Chk4ChangedEditValue, Tool관찰소견1.Chk5ChangedEditValue, Tool관찰소견1.Chk6ChangedEditValue, Tool관찰소견1.Chk7ChangedEditValue, Tool관찰소견1.Chk8ChangedEditValue, Tool관찰소견1.Chk9ChangedEditValue
+    Private Sub Tool관찰소견1_ChkChangedEditValue(sender As Object, e As EventArgs) Handles Tool관찰소견1.Chk1ChangedEditValue, Tool관찰소견1.Chk2ChangedEditValue, Tool관찰소견1.Chk3ChangedEditValue, Tool관찰소견1.Chk4ChangedEditValue, Tool관찰소견1.Chk5ChangedEditValue, Tool관찰소견1.Chk6ChangedEditValue, Tool관찰소견1.Chk7ChangedEditValue, Tool관찰소견1.Chk8ChangedEditValue, Tool관찰소견1.Chk9ChangedEditValue, Tool관찰소견1.Chk10ChangedEditValue
         If Not _isLoaded Then Exit Sub
         With Tool관찰소견1
-            _cont.SetDaejang(SelPage, sogyeon1_1:= .CheckValue1, sogyeon1_2:= .CheckValue2, sogyeon1_3:= .CheckValue3, sogyeon1_4:= .CheckValue4, sogyeon1_5:= .CheckValue5, sogyeon1_6:= .CheckValue6, sogyeon1_7:= .CheckValue7, sogyeon1_8:= .CheckValue8, sogyeon1_9:= .CheckValue9)
+            _cont.SetDaejang(SelPage, sogyeon1_1:= .CheckValue1, sogyeon1_2:= .CheckValue2, sogyeon1_3:= .CheckValue3, sogyeon1_4:= .CheckValue4, sogyeon1_5:= .CheckValue5, sogyeon1_6:= .CheckValue6, sogyeon1_7:= .CheckValue7, sogyeon1_8:= .CheckValue8, sogyeon1_9:= .CheckValue9, sogyeon1_10:= .CheckValue10)
         End With
     End Sub
 
-    Private Sub Tool관찰소견2_ChkChangedEditValue(sender As Object, e As EventArgs) Handles Tool관찰소견2.Chk1ChangedEditValue, Tool관찰소견2.Chk2ChangedEditValue, Tool관찰소견2.Chk3ChangedEditValue, Tool관찰소견2.Chk4ChangedEditValue, Tool관찰소견2.Chk5ChangedEditValue, Tool관찰소견2.Chk6ChangedEditValue, Tool관찰소견2.Chk7ChangedEditValue, Tool관찰소견2.Chk8ChangedEditValue, Tool관찰소견2.Chk9ChangedEditValue
+    Private Sub Tool관찰소견2_ChkChangedEditValue(sender As Object, e As EventArgs) Handles Tool관찰소견2.Chk1ChangedEditValue, Tool관찰소견2.Chk2ChangedEditValue, Tool관찰소견2.Chk3ChangedEditValue, Tool관찰소견2.Chk4ChangedEditValue, Tool관찰소견2.Chk5ChangedEditValue, Tool관찰소견2.Chk6ChangedEditValue, Tool관찰소견2.Chk7ChangedEditValue, Tool관찰소견2.Chk8ChangedEditValue, Tool관찰소견2.Chk9ChangedEditValue, Tool관찰소견2.Chk10ChangedEditValue
         If Not _isLoaded Then Exit Sub
         With Tool관찰소견2
-            _cont.SetDaejang(SelPage, sogyeon2_1:= .CheckValue1, sogyeon2_2:= .CheckValue2, sogyeon2_3:= .CheckValue3, sogyeon2_4:= .CheckValue4, sogyeon2_5:= .CheckValue5, sogyeon2_6:= .CheckValue6, sogyeon2_7:= .CheckValue7, sogyeon2_8:= .CheckValue8, sogyeon2_9:= .CheckValue9)
+            _cont.SetDaejang(SelPage, sogyeon2_1:= .CheckValue1, sogyeon2_2:= .CheckValue2, sogyeon2_3:= .CheckValue3, sogyeon2_4:= .CheckValue4, sogyeon2_5:= .CheckValue5, sogyeon2_6:= .CheckValue6, sogyeon2_7:= .CheckValue7, sogyeon2_8:= .CheckValue8, sogyeon2_9:= .CheckValue9, sogyeon2_10:= .CheckValue10)
         End With
     End Sub
 
-    Private Sub Tool관찰소견3_ChkChangedEditValue(sender As Object, e As EventArgs) Handles Tool관찰소견3.Chk1ChangedEditValue, Tool관찰소견3.Chk2ChangedEditValue, Tool관찰소견3.Chk3ChangedEditValue, Tool관찰소견3.Chk4ChangedEditValue, Tool관찰소견3.Chk5ChangedEditValue, Tool관찰소견3.Chk6ChangedEditValue, Tool관찰소견3.Chk7ChangedEditValue, Tool관찰소견3.Chk8ChangedEditValue, Tool관찰소견3.Chk9ChangedEditValue
+    Private Sub Tool관찰소견3_ChkChangedEditValue(sender As Object, e As EventArgs) Handles Tool관찰소견3.Chk1ChangedEditValue, Tool관찰소견3.Chk2ChangedEditValue, Tool관찰소견3.Chk3ChangedEditValue, Tool관찰소견3.Chk4ChangedEditValue, Tool관찰소견3.Chk5ChangedEditValue, Tool관찰소견3.Chk6ChangedEditValue, Tool관찰소견3.Chk7ChangedEditValue, Tool관찰소견3.Chk8ChangedEditValue, Tool관찰소견3.Chk9ChangedEditValue, Tool관찰소견3.Chk10ChangedEditValue
         If Not _isLoaded Then Exit Sub
         With Tool관찰소견3
-            _cont.SetDaejang(SelPage, sogyeon3_1:= .CheckValue1, sogyeon3_2:= .CheckValue2, sogyeon3_3:= .CheckValue3, sogyeon3_4:= .CheckValue4, sogyeon3_5:= .CheckValue5, sogyeon3_6:= .CheckValue6, sogyeon3_7:= .CheckValue7, sogyeon3_8:= .CheckValue8, sogyeon3_9:= .CheckValue9)
+            _cont.SetDaejang(SelPage, sogyeon3_1:= .CheckValue1, sogyeon3_2:= .CheckValue2, sogyeon3_3:= .CheckValue3, sogyeon3_4:= .CheckValue4, sogyeon3_5:= .CheckValue5, sogyeon3_6:= .CheckValue6, sogyeon3_7:= .CheckValue7, sogyeon3_8:= .CheckValue8, sogyeon3_9:= .CheckValue9, sogyeon3_10:= .CheckValue10)
         End With
     End Sub
 

@@ -132,6 +132,8 @@ Public Class CancerTests
             Choose(p.Tool관찰소견1.cmb, "2")
             Assert.True(p.txt대장용종.Enabled AndAlso p.txt대장용종.Visible)
             p.txt대장용종.Text = "12"
+            Choose(p.Tool관찰소견2.cmb, "3")
+            p.Tool관찰소견2.CheckValue10 = "1"
             Choose(p.Tool절제처치내시경.cmb, "1")
             Choose(p.Tool전처치재료내시경.cmb, "1")
             Choose(p.Sub대장암판정1.Tool판정.cmb, "1")
@@ -139,7 +141,7 @@ Public Class CancerTests
             p.ToolAdvisory내시경.Value = "추적검사 권고"
             Assert.Contains("결과 확정", Confirm(f))
             Assert.Equal("20", Status(r, "es_daegang_naesigyeong"))
-            Assert.Equal("12", Db(Of String)("SELECT dj_polyp FROM exam_daejang WHERE dj_eiauto = @ei AND dj_gubun = '17'", r))
+            Assert.Equal("12|1", Db(Of String)("SELECT CONCAT(dj_polyp, '|', dj_sogyeon2_10) FROM exam_daejang WHERE dj_eiauto = @ei AND dj_gubun = '17'", r))
             Assert.NotEqual("", p.ToolClaim내시경.Tool총액.Value)
         End Using
         Using f = MainScreen.Open()
@@ -148,7 +150,11 @@ Public Class CancerTests
             OpenExaminee(f, r.Name, 1)
             Dim p = Panel(Of Sub대장암)(f.TabPage대장암)
             Assert.True(p.Sub대장암판정1.Visible AndAlso p.txt대장용종.Enabled)
-            Assert.Equal("12|1|1", String.Join("|", p.txt대장용종.Text, p.Sub대장암판정1.Tool판정.CmbValue, p.Sub대장암판정1.Tool포셉.CmbValue))
+            Assert.Equal("12|1|1|1", String.Join("|", p.txt대장용종.Text, p.Sub대장암판정1.Tool판정.CmbValue, p.Sub대장암판정1.Tool포셉.CmbValue, p.Tool관찰소견2.CheckValue10))
+            ' Emptying the only "2" finding (Backspace) takes its count and its ticks away with it.
+            MainScreen.Raise(p.Tool관찰소견1.cmb, "KeyDown", New KeyEventArgs(Keys.Back))
+            f.cmdSave.PerformClick()
+            Assert.Equal("|0", Db(Of String)("SELECT CONCAT(dj_polyp, '|', dj_sogyeon1_1) FROM exam_daejang WHERE dj_eiauto = @ei AND dj_gubun = '17'", r))
         End Using
     End Sub
     ''' <summary>Job 35 (with 33, 41, 44): 간암 상반기 on D4 "08".</summary>
