@@ -284,7 +284,7 @@ Partial Public Class Sub대장암
         txt대장용종.Enabled = sogyeons.Any(Function(t) t.CmbValue = "2")
         If Not txt대장용종.Enabled Then txt대장용종.Text = ""
         ' A filled finding takes its location boxes, and "5. 기타" the 기타 boxes as well (ExamDaeJangModel requires them);
-        ' What is greyed is emptied too, and its handler passes that on, so no greyed value is saved.
+        ' what is greyed is emptied too, and its handler passes that on, so no greyed value is saved.
         For Each t In sogyeons
             t.CheckEnableds = t.CmbValue <> ""
             If Not t.CheckEnableds Then SetCheckValues(t, zeros) : t.CheckValue10 = "0"
