@@ -96,18 +96,7 @@ Public Class AgreementTests
             frm.Show()
             frm.btnPrint.PerformClick()
         End Using
-        Dim text = ""
-        Dim sw = Stopwatch.StartNew()
-        Do Until text.Contains("동의무") OrElse sw.ElapsedMilliseconds > 30000
-            Threading.Thread.Sleep(500)
-            Dim dir = IO.Path.Combine(Environment.GetEnvironmentVariable("HOME"), "PDF")
-            For Each pdf In If(IO.Directory.Exists(dir), IO.Directory.GetFiles(dir, "*.pdf"), New String() {}).Where(Function(f) IO.File.GetLastWriteTime(f) >= since)
-                Using p = Process.Start(New ProcessStartInfo("pdftotext", $"""{pdf}"" -") With {.UseShellExecute = False, .RedirectStandardOutput = True})
-                    Dim t = p.StandardOutput.ReadToEnd()
-                    If t.Contains("동의무") Then text = t
-                End Using
-            Next
-        Loop
+        Dim text = PrintedText(since, "동의무")
         Assert.Contains("건강검진 사후관리를 위한 결과활용 동의서", text)
         Assert.Contains("850505-1******", text)
         Assert.Contains($"{Date.Now.Year}년", text)

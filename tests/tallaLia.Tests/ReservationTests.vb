@@ -377,11 +377,21 @@ VALUES ('D8', '20000101', @tomorrow, '정의사', '88888', '1', '1', 1), ('D9', 
         r.ParentForm.Close()
     End Sub
 
+    ''' <summary>Job 60: the day list prints as 건강검진 예약현황, with today's 출력일자 and its bookings (the PDF printer's page).</summary>
     <Fact>
     Public Sub PrintPrintsTheDaySchedule()
+        Dim chart = Patient("인쇄예", "6409091234567", "D1", "유방암")
+        Dim day = Date.Today.AddDays(10)
         Dim r = Open()
+        Book(r, chart, day, "1030", "chk유방암")
+        r.dateYmd.EditValue = day
+        Dim since = Date.Now.AddSeconds(-1)
         r.Print(True)
         r.ParentForm.Close()
+        Dim text = PrintedText(since, "인쇄예")
+        Assert.Contains("건강검진 예약현황", text)
+        Assert.Contains("출력일자 " & Date.Today.ToString("yyyy-MM-dd"), text)
+        Assert.Matches($"10:30\s+내원 전\s+대기\s+{chart}\s+인쇄예", text)
     End Sub
 
     ''' <summary>Job 58 on the screen: the month view's heading shows, as wide as its "yyyy년M월", inside its bar.</summary>

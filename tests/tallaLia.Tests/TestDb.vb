@@ -55,4 +55,22 @@ Public Module TestDb
             Return list
         End SyncLock
     End Function
+
+    ''' <summary>The text (pdftotext) of a page the PDF printer (~/PDF) wrote since the given time that holds the given
+    ''' text, waiting up to 30 s for it; "" if none came.</summary>
+    Public Function PrintedText(since As Date, holds As String) As String
+        Dim text = ""
+        Dim sw = Stopwatch.StartNew()
+        Do Until text.Contains(holds) OrElse sw.ElapsedMilliseconds > 30000
+            Threading.Thread.Sleep(500)
+            Dim dir = IO.Path.Combine(Environment.GetEnvironmentVariable("HOME"), "PDF")
+            For Each pdf In If(IO.Directory.Exists(dir), IO.Directory.GetFiles(dir, "*.pdf"), New String() {}).Where(Function(f) IO.File.GetLastWriteTime(f) >= since)
+                Using p = Process.Start(New ProcessStartInfo("pdftotext", $"""{pdf}"" -") With {.UseShellExecute = False, .RedirectStandardOutput = True})
+                    Dim t = p.StandardOutput.ReadToEnd()
+                    If t.Contains(holds) Then text = t
+                End Using
+            Next
+        Loop
+        Return text
+    End Function
 End Module
