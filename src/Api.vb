@@ -67,7 +67,7 @@ Public Class Api
         Dim seleniumManager As New SeleniumManager()
         Dim success = Await Task.Run(Function() seleniumManager.Start(True))
         If success Then
-            Return Await ApiBase.PostAsync(Of Object, T)(url, data)
+            Return Await ApiBase.PostAsync(Of Object, T)(url, DirectCast(data, Dictionary(Of String, String)))
         End If
         Return Nothing
     End Function

@@ -68,7 +68,7 @@ Module Program
         End If
     End Sub
 
-    ''' <summary>Fields of a form-encoded body, or of a flat JSON object body (the program's retry sends JSON).</summary>
+    ''' <summary>Fields of a form-encoded body, or of a flat JSON object body.</summary>
     Function ReadForm(req As HttpListenerRequest) As Dictionary(Of String, String)
         Dim body As String
         Using r As New StreamReader(req.InputStream, Encoding.UTF8)
