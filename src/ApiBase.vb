@@ -123,7 +123,7 @@ Public Class ApiBase
                 reqErrorDtoWrapper = CType(serializer.Deserialize(reader), ErrorResponseDtoList)
             End Using
             Dim errorDto As ErrorResponseDto = reqErrorDtoWrapper.RowData
-            errorDto.StatusCode = response.StatusCode
+            If errorDto IsNot Nothing Then errorDto.StatusCode = response.StatusCode
             ' An empty ERROR_CODE means the body is a normal answer.
             If errorDto IsNot Nothing AndAlso Not String.IsNullOrEmpty(errorDto.ErrorCode) Then
                 Dim msg = $"API Error - Code: {errorDto.ErrorCode}, Message: {errorDto.ErrorMessage}"
