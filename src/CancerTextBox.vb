@@ -85,11 +85,13 @@ Public Class CancerTextBox
                 ' rounds to 2, giving (2, 2, Width - 3, Height - 3).
                 Dim borderRect As Rectangle = New Rectangle(NoTextBorderWidth / 2, NoTextBorderWidth / 2, txtValue.Width - NoTextBorderWidth, txtValue.Height - NoTextBorderWidth)
                 Dim cornerRadius As Integer = 4
-                Dim path As System.Drawing.Drawing2D.GraphicsPath = DrawModule.GetRoundedRectanglePath(borderRect, cornerRadius)
-                Using brush As New SolidBrush(cancerColor)
-                    e.Graphics.FillPath(brush, path)
-                    Dim pen = New Pen(If(hasFocus, FocusBorderColor, NoTextBackground), NoTextBorderWidth)
-                    e.Graphics.DrawPath(pen, path)
+                Using path As System.Drawing.Drawing2D.GraphicsPath = DrawModule.GetRoundedRectanglePath(borderRect, cornerRadius)
+                    Using brush As New SolidBrush(cancerColor)
+                        e.Graphics.FillPath(brush, path)
+                        Using pen As New Pen(If(hasFocus, FocusBorderColor, NoTextBackground), NoTextBorderWidth)
+                            e.Graphics.DrawPath(pen, path)
+                        End Using
+                    End Using
                 End Using
             End If
         End If
