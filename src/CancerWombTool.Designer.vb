@@ -264,7 +264,7 @@ Partial Class CancerWombTool
         ItemsCollection15.Data = Nothing
         ItemsCollection15.ItemName = "침윤성 편평세포암종"
         ItemsCollection15.Score = 0
-        ItemsCollection15.Text = "4. 참윤성 편평세포암종"
+        ItemsCollection15.Text = "4. 침윤성 편평세포암종"
         ItemsCollection15.Value = "4"
         Me.Tool편평상피.Items.Add(ItemsCollection12)
         Me.Tool편평상피.Items.Add(ItemsCollection13)
