@@ -619,9 +619,9 @@ Public Class CancersModelCreator
         _cancer.DupWombYujindan = womb.Jyujindan
         _cancer.DupWombPsangpi = womb.Jpsangpi
         _cancer.DupWombPsangpicell = womb.Jpsangpicell
-        _cancer.DupWombSsangpi = womb.Ssangpi
-        _cancer.DupWombSsangpicell = womb.Ssangpicell
-        _cancer.DupWombYujindanText = womb.Yujindantext
+        _cancer.DupWombSsangpi = womb.Jssangpi
+        _cancer.DupWombSsangpicell = womb.Jssangpicell
+        _cancer.DupWombYujindanText = womb.Jyujindantext
         _cancer.DupWombAddSogyeon = womb.Jsogyeon
         _cancer.DupWombAddSogyeonText = womb.JsogyeonText
 
