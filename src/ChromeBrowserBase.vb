@@ -36,6 +36,7 @@ Public MustInherit Class ChromeBrowserBase
 
     Protected ReadOnly Property Frame As IFrame
         Get
+            If CWeb Is Nothing Then Return Nothing
             Return CWeb.GetMainFrame()
         End Get
     End Property
