@@ -35,6 +35,15 @@ Public Class CollectionEvents
                 ' Items.Clear() raises Reset without OldItems, so the list is emptied wholesale.
                 _comboBox.Properties.Items.Clear()
             Case NotifyCollectionChangedAction.Replace
+                Dim oldItem As ItemsCollection = CType(e.OldItems(0), ItemsCollection)
+                Dim newItem As ItemsCollection = CType(e.NewItems(0), ItemsCollection)
+                Dim index As Integer = _comboBox.Properties.Items.Cast(Of ComboItem)().ToList().FindIndex(Function(it) it.Value = oldItem.Value)
+                _comboBox.Properties.Items.RemoveAt(index)
+                _comboBox.AddItem(newItem.Value, newItem.Text, New ItemData() With {.Name = newItem.ItemName, .Score = newItem.Score})
+                Dim last As Integer = _comboBox.Properties.Items.Count - 1
+                Dim added As Object = _comboBox.Properties.Items(last)
+                _comboBox.Properties.Items.RemoveAt(last)
+                _comboBox.Properties.Items.Insert(index, added)
             Case NotifyCollectionChangedAction.Move
         End Select
     End Sub
