@@ -72,13 +72,13 @@ AND ej.ej_ymd <= @eymd "
 
         ' Split points are ej_auto for the reception and eg_auto for the gumjin columns, so ej.*
         ' must come before eg.*.
-        Dim data = DatabaseModule.Query(Of ExamInjukModel, ExamJupsuModel, List(Of ExamGumJinModel), CombinedInjukJupsuGumJinList)(sql, Function(injuk, jupsu, gumJin)
+        Dim data = DatabaseModule.Query(Of ExamInjukModel, ExamJupsuModel, ExamGumJinModel, CombinedInjukJupsuGumJinList)(sql, Function(injuk, jupsu, gumJin)
 
                                                                                                                     Return New CombinedInjukJupsuGumJinList With
                                                                                                                     {
                                                                                                                         .Injuk = injuk,
                                                                                                                         .Jupsu = jupsu,
-                                                                                                                        .GumJinList = gumJin
+                                                                                                                        .GumJinList = New List(Of ExamGumJinModel) From {gumJin}
                                                                                                                     }
                                                                                                                 End Function, New With {symd, eymd, targetGunbun, yuhyung, state}, splitOn:="ej_auto, eg_auto")
 
