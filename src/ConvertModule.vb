@@ -29,11 +29,11 @@ Module ConvertModule
     End Function
 
     ''' <summary>
-    ''' No return type is declared, so the result is Object: Nothing when input equals "0",
+    ''' No return type is declared, so the result is Object: Nothing when input is Nothing or equals "0",
     ''' otherwise its text.
     ''' </summary>
     Public Function ConvertEmpty(input As Object)
-        Return If(input <> "0", input.ToString(), Nothing)
+        Return If(input IsNot Nothing AndAlso input <> "0", input.ToString(), Nothing)
     End Function
 
     ''' <summary>
@@ -141,8 +141,8 @@ Module ConvertModule
                 Return phoneNumber.Insert(3, "-")
             Case 10
                 ' The second insert index counts the first dash. "0311234567" gives
-                ' "031-1234-567", and an 11-digit "01012345678" gives "010-1234-5678".
-                Return phoneNumber.Insert(3, "-").Insert(8, "-")
+                ' "031-123-4567", and an 11-digit "01012345678" gives "010-1234-5678".
+                Return phoneNumber.Insert(3, "-").Insert(7, "-")
             Case 11
                 If phoneNumber.StartsWith("00") Then
                     ' "00123456789" gives "00-123-456789".
@@ -711,9 +711,9 @@ Module ConvertModule
                     Return "미입력"
                 End If
             Case "D4", "D6"
-                ' Compared without UCase, so only an upper-case "D4" reads GanUp state. A
-                ' lower-case "d4" passes the outer UCase test and lands on the GanDown branch.
-                If yuhyung = "D4" Then
+                ' Compared with UCase, so "D4" in either case reads GanUp state, and "D6"
+                ' reads GanDown state.
+                If UCase(yuhyung) = "D4" Then
 
                     If status.IsGanUpStatus(0) Then
                         Return "문진표 완료"
