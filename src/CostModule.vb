@@ -696,7 +696,7 @@ Module CostModule
 
     ''' <summary>
     ''' gumjin must not be Nothing because it is read without a check. Bone density here uses the
-    ''' "B" 2-x items, unlike the 3-x items in GeneralClaim.
+    ''' "C" 2-x items, unlike the "B" 3-x items in GeneralClaim.
     ''' </summary>
     Public Function LifeGeneralClaim(general As ExamGeneralModel, gumjin As ExamGumJinModel) As Integer
         Dim result As New List(Of Integer)
@@ -705,23 +705,23 @@ Module CostModule
 
         If gumjin.골밀도대상 Then
             If general.G_Bonemethod = "1" Then
-                result.Add(ExamHealthClaimRepository.FindOne("B", "2-1"))
+                result.Add(ExamHealthClaimRepository.FindOne("C", "2-1"))
             End If
 
             If general.G_Bonemethod = "2" Then
-                result.Add(ExamHealthClaimRepository.FindOne("B", "2-2"))
+                result.Add(ExamHealthClaimRepository.FindOne("C", "2-2"))
             End If
 
             If general.G_Bonemethod = "3" Then
-                result.Add(ExamHealthClaimRepository.FindOne("B", "2-3"))
+                result.Add(ExamHealthClaimRepository.FindOne("C", "2-3"))
             End If
 
             If general.G_Bonemethod = "4" Then
-                result.Add(ExamHealthClaimRepository.FindOne("B", "2-4"))
+                result.Add(ExamHealthClaimRepository.FindOne("C", "2-4"))
             End If
 
             If general.G_Bonemethod = "5" Then
-                result.Add(ExamHealthClaimRepository.FindOne("B", "2-5"))
+                result.Add(ExamHealthClaimRepository.FindOne("C", "2-5"))
             End If
         End If
 

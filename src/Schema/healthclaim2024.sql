@@ -34,15 +34,15 @@ INSERT IGNORE INTO exam_healthclaim (hc_ymd, hc_gubun, hc_code, hc_kumak) VALUES
 ('20240101', 'A', '4-6', 0),
 -- B 1: 이상지질혈증. NOT FOUND, amount 0
 ('20240101', 'B', '1', 0),
--- B 2-1: B형간염 검사유형 1 (생애: 골밀도 방법 1). NOT FOUND, amount 0
+-- B 2-1: B형간염 검사유형 1. NOT FOUND, amount 0
 ('20240101', 'B', '2-1', 0),
--- B 2-2: B형간염 검사유형 2 (생애: 골밀도 방법 2). NOT FOUND, amount 0
+-- B 2-2: B형간염 검사유형 2. NOT FOUND, amount 0
 ('20240101', 'B', '2-2', 0),
--- B 2-3: B형간염 검사유형 3 (생애: 골밀도 방법 3). NOT FOUND, amount 0
+-- B 2-3: B형간염 검사유형 3. NOT FOUND, amount 0
 ('20240101', 'B', '2-3', 0),
--- B 2-4: B형간염 항체 검사유형 1 (생애: 골밀도 방법 4). NOT FOUND, amount 0
+-- B 2-4: B형간염 항체 검사유형 1. NOT FOUND, amount 0
 ('20240101', 'B', '2-4', 0),
--- B 2-5: B형간염 항체 검사유형 2 (생애: 골밀도 방법 5). NOT FOUND, amount 0
+-- B 2-5: B형간염 항체 검사유형 2. NOT FOUND, amount 0
 ('20240101', 'B', '2-5', 0),
 -- B 2-6: B형간염 항체 검사유형 3. NOT FOUND, amount 0
 ('20240101', 'B', '2-6', 0),
@@ -70,6 +70,16 @@ INSERT IGNORE INTO exam_healthclaim (hc_ymd, hc_gubun, hc_code, hc_kumak) VALUES
 ('20240101', 'C', '1-1', 0),
 -- C 1-2: 생애 일반검진: 검진일이 GhRepository에 없을 때 추가. NOT FOUND, amount 0
 ('20240101', 'C', '1-2', 0),
+-- C 2-1: 생애: 골밀도 검사방법 1. NOT FOUND, amount 0
+('20240101', 'C', '2-1', 0),
+-- C 2-2: 생애: 골밀도 검사방법 2. NOT FOUND, amount 0
+('20240101', 'C', '2-2', 0),
+-- C 2-3: 생애: 골밀도 검사방법 3. NOT FOUND, amount 0
+('20240101', 'C', '2-3', 0),
+-- C 2-4: 생애: 골밀도 검사방법 4. NOT FOUND, amount 0
+('20240101', 'C', '2-4', 0),
+-- C 2-5: 생애: 골밀도 검사방법 5. NOT FOUND, amount 0
+('20240101', 'C', '2-5', 0),
 -- C 3: 생애: 인지기능장애검사. NOT FOUND, amount 0
 ('20240101', 'C', '3', 0),
 -- C 4: 생애: 정신건강검사(우울증). NOT FOUND, amount 0
