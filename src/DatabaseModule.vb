@@ -154,7 +154,7 @@ Public Class TableCom
     Public Property 접수 As String = "exam_jupsu"
     Public Property 인적 As String = "exam_injuk"
     Public Property 검진 As String = "exam_gumjin"
-    Public Property 일반문진표 As String = "exam_gen_questionnaire"
+    Public Property 일반문진표 As String = "exam_genquestionnaire"
 
     Public Property 일반검진 As String = "exam_general"
     Public Property 진찰상담 As String = "exam_generaljindan"
