@@ -29,12 +29,14 @@ Public Module DrawModule
 
                 ' Hiding is done by painting the border in RGB 238,238,246, so it only vanishes on
                 ' a parent of that colour.
-                Dim p As New Pen(Color.FromArgb(238, 238, 246), 3.0F)
-                g.DrawRectangle(p, rect)
+                Using p As New Pen(Color.FromArgb(238, 238, 246), 3.0F)
+                    g.DrawRectangle(p, rect)
+                End Using
 
             Else
-                Dim p As New Pen(Color.Blue, 3.0F)
-                g.DrawRectangle(p, rect)
+                Using p As New Pen(Color.Blue, 3.0F)
+                    g.DrawRectangle(p, rect)
+                End Using
 
             End If
 
@@ -50,8 +52,9 @@ Public Module DrawModule
             Dim rect As New Rectangle(controls.Left - 1, controls.Top - 1,
                     controls.Width + 1, controls.Height + 1)
 
-            Dim p As New Pen(Color.Red, 3.0F)
-            g.DrawRectangle(p, rect)
+            Using p As New Pen(Color.Red, 3.0F)
+                g.DrawRectangle(p, rect)
+            End Using
 
         End Using
     End Sub
@@ -130,8 +133,8 @@ Public Module DrawModule
         If ctrl.GetType() = GetType(DevExpressLib.TextEditL.TextEditCst) Then
             Dim textEdit As DevExpressLib.TextEditL.TextEditCst = CType(ctrl, DevExpressLib.TextEditL.TextEditCst)
             ' 다시 그려서 테두리 해제
-            textEdit.Invalidate()
-            textEdit.Refresh()
+            textEdit.Parent.Invalidate()
+            textEdit.Parent.Refresh()
         End If
     End Sub
 
