@@ -325,6 +325,7 @@ Public Class ExaMineeSearch
 	Private Sub SearchName()
 		' Filters the registrations from the last load rather than querying again. It matches the
 		' name or the ID number, with dashes removed.
+		If _combineds Is Nothing Then SearchKinds()
 		Dim filtered = _combineds.Where(Function(c) c.Injuk.Name.Contains(SearchText) OrElse c.Injuk.Jumin.Contains(SearchText)).ToList
 		Select Case sprChkUp.ActiveSheetIndex
 			Case 0
@@ -373,15 +374,15 @@ Public Class ExaMineeSearch
 			gum = CType(If(sprChkUp.ActiveSheetIndex = 0, CellX(Sv, Sv.ActiveRowIndex, "검진구분").Tag, CellX(Svc, Svc.ActiveRowIndex, "검진구분").Tag), ExamGumJinModel)
 
 			If Msg($"건강검진 {sInfo.Injuk.Name}님의 [{ConvertGumJinName(gum.Yuhyung, gum.SebuCode)}]를 취소 하시겠습니까 ?", MessageBoxButtons.YesNo, 2, "") = DialogResult.Yes Then
-				Dim orders = ExamGumjinOrderRepository.FindGumJinOrderList(sInfo.Jupsu.Auto)
 				Dim gumjins As List(Of String) = New List(Of String) From {"D1", "D2", "D3", "D4", "D5", "D6", "D7"}
 				' Any cancer subtype becomes "D", so every cancer order of the registration is
 				' cancelled together. This also overwrites the model held in the cell tag.
 				If gumjins.Any(Function(y) y = gum.Yuhyung) Then gum.Yuhyung = "D"
 
 				ExamGumjinOrderRepository.UpdateDcYuhyung(sInfo.Jupsu.Auto, gum.Yuhyung)
-				' The order list was read before the update above. The registration itself is
-				' cancelled only when that list was empty.
+				' The order list is read after the update above. The registration itself is
+				' cancelled only when that list is empty.
+				Dim orders = ExamGumjinOrderRepository.FindGumJinOrderList(sInfo.Jupsu.Auto)
 				If orders.Count = 0 Then ExamJupsuRepository.UpdateDc(sInfo.Jupsu.Auto)
 
 				ListLoadExaminee()
