@@ -245,7 +245,7 @@ WHERE eg_eiauto = @eiAuto
     End Sub
 
     ''' <summary>
-    ''' Overwrites every listed column, eg_auto included, on all rows whose eg_eiauto matches.
+    ''' Overwrites every listed column on all rows whose eg_eiauto matches; eg_auto is left as is.
     ''' eg_inuser and eg_indate keep their values. eg_upuser is taken from the model's InUser, not
     ''' from the logged-in user.
     ''' </summary>
@@ -253,7 +253,7 @@ WHERE eg_eiauto = @eiAuto
         ' Resident numbers are escaped, encrypted and spliced in the same way as in Save's insert.
         ' An empty value becomes ''.
         Execute($"UPDATE {TABLE일반검진} SET
-eg_auto = @Auto, eg_eiauto = @EiAuto, eg_status = @Status, eg_a_height = @A_Height, eg_a_weight = @A_Weight,
+eg_eiauto = @EiAuto, eg_status = @Status, eg_a_height = @A_Height, eg_a_weight = @A_Weight,
 eg_a_lvision = @A_LVision, eg_a_rvision = @A_RVision, eg_a_vision_status = @A_VisionStatus, eg_a_lhearing = @A_LHearing, eg_a_rhearing = @A_RHearing,
 eg_a_hearing_status = @A_HearingStatus, eg_a_waist = @A_Waist, eg_a_bmi = @A_Bmi, eg_a_pressure_max = @A_PressureMax, eg_a_pressure_min = @A_PressureMin,
 eg_b_yodanbaeg = @B_Yodanbaeg, eg_c_hemoglobin = @C_Hemoglobin, eg_c_fasting_glucose = @C_FastingGlucose, eg_c_total_cholesterol = @C_TotalCholesterol, eg_c_neutral_fat = @C_NeutralFat,
