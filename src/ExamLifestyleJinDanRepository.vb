@@ -59,7 +59,7 @@ VALUES
     Public Shared Sub Update(lifestyleJinDan As ExamLifestyleJinDanModel)
         DatabaseModule.Execute($"
 UPDATE {TABLE생활습관진단}  SET 
-lj_status = @lj_status,
+lj_status = @Status,
 lj_rxsmoking_status = @RxsmokingStatus,
 lj_rxalcohol_status = @RxalcoholStatus,
 lj_rxexercise_status = @RxexerciseStatus,
