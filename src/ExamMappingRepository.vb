@@ -13,7 +13,7 @@ SELECT gs.gs_code, gs.gs_subcode, gs.gs_myung, gs.gs_submyung
 FROM {TABLE검사항목} gs
 LEFT JOIN {TABLE약수가등록} ys 
 ON gs.gs_code = ys.ys_code
-WHERE (ys.ys_jungji = '' OR ys.ys_code >= '{yyyyMMdd}')
+WHERE (ys.ys_jungji = '' OR ys.ys_jungji >= '{yyyyMMdd}')
 AND gs.gs_code <> ''
 AND gs.gs_subcode <> ''
 AND gs.gs_myung <> ''
@@ -103,7 +103,7 @@ VALUES (@Gubun, @Code, @Exam, @YCode, @SubCode, @Myung, @SubMyung)"
         ' here fall back to their defaults.
         Execute(sSql, mapping)
 
-        If existCheck Then
+        If Not existCheck Then
             SaveLog(SaveLogKind.Change, TABLE맵핑, "mp_gubun", "mp_code", mapping.Gubun, mapping.Code, MUsrR.ID)
         Else
             SaveLog(SaveLogKind.Insert, TABLE맵핑, "mp_gubun", "mp_code", mapping.Gubun, mapping.Code, MUsrR.ID)
