@@ -139,6 +139,7 @@ Public Module FormCallerModule
             ' Opens only when ListLoad returns True; otherwise the sub returns without showing
             ' anything.
             If Not frm.ListLoad(chart) Then
+                frm.Dispose()
                 Exit Sub
             End If
             frm.ShowDialog()
