@@ -109,8 +109,8 @@ Public Class GeneralDelete
 
 
         If hasDeleted Then
-            ' The status is read once, before anything is deleted, so every later status check in
-            ' this method sees the values as they were before this call.
+            ' The status is read once, before anything is deleted, so the prescription status checks
+            ' below see the values as they were before this call.
             Dim status = ExamStatusRepository.FindByEiAuto(_info.Injuk.Auto)
 
             If chk일반문진표.Checked Then
@@ -181,8 +181,8 @@ Public Class GeneralDelete
                 End If
 
                 ' The lifestyle info record and the "ZZ" progress are cleared only when the
-                ' snapshot says so, not because of which item boxes were checked.
-                If status.IsLifeStyleStatus() = True Then
+                ' status read after the item deletions says so, not because of which item boxes were checked.
+                If ExamStatusRepository.FindByEiAuto(_info.Injuk.Auto).IsLifeStyleStatus() = True Then
                     ExamLifestyleInfoRepository.Delete(_info.Injuk.Auto)
 
                     Call ConvertModule.SaveStatusPr(_info.Injuk.Auto, "ZZ", "0", "")
@@ -220,20 +220,20 @@ Public Class GeneralDelete
                     Call ConvertModule.SaveAllLifeStyleStatus(_info.Injuk.Auto, "운동처방전", "0")
                 End If
 
-            End If
+                If chk영양처방전.Checked Then
+                    Dim IsNutrition = status.IsNutritionStatus()
+                    ExamRxLifeStyleRepository.DeleteUpdateNutrition(_info.Injuk.Auto, IsNutrition)
 
-            If chk영양처방전.Checked Then
-                Dim IsNutrition = status.IsNutritionStatus()
-                ExamRxLifeStyleRepository.DeleteUpdateNutrition(_info.Injuk.Auto, IsNutrition)
+                    Call ConvertModule.SaveAllLifeStyleStatus(_info.Injuk.Auto, "영양처방전", "0")
+                End If
 
-                Call ConvertModule.SaveAllLifeStyleStatus(_info.Injuk.Auto, "영양처방전", "0")
-            End If
+                If chk비만처방전.Checked Then
+                    Dim IsOverweight = status.IsOverweightStatus()
+                    ExamRxLifeStyleRepository.DeleteUpdateOverWeight(_info.Injuk.Auto, IsOverweight)
 
-            If chk비만처방전.Checked Then
-                Dim IsOverweight = status.IsOverweightStatus()
-                ExamRxLifeStyleRepository.DeleteUpdateOverWeight(_info.Injuk.Auto, IsOverweight)
+                    Call ConvertModule.SaveAllLifeStyleStatus(_info.Injuk.Auto, "비만처방전", "0")
+                End If
 
-                Call ConvertModule.SaveAllLifeStyleStatus(_info.Injuk.Auto, "비만처방전", "0")
             End If
         End If
 
