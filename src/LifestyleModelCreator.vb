@@ -154,14 +154,14 @@ Public Class LifestyleModelCreator
 
     ''' <summary>
     ''' Fills the exam dates, place, result method and doctor fields. general only decides whether
-    ''' these fields are copied or blanked; its own properties are never read. lsInfo is
-    ''' dereferenced on every path, so it must not be Nothing even when general is.
+    ''' these fields are copied or blanked; its own properties are never read. A Nothing lsInfo
+    ''' blanks them as well.
     ''' </summary>
     Public Sub SetDoctorJupsuYmd(lsInfo As ExamLifestyleInfoModel, general As ExamGeneralModel)
 
-        ' With no general-exam record, every exam date, place and doctor field is written as "" so
-        ' none holds an earlier value.
-        If general Is Nothing Then
+        ' With no general-exam record or no lifestyle info, every exam date, place and doctor field
+        ' is written as "" so none holds an earlier value.
+        If general Is Nothing OrElse lsInfo Is Nothing Then
             _lifestyle.GumJinYmd = ""
             _lifestyle.PanjeungYmd = ""
             _lifestyle.GumJinPlace = ""
@@ -183,9 +183,9 @@ Public Class LifestyleModelCreator
             ' copied exactly as stored.
             _lifestyle.GumJinDoctorJumin = FormatJuminBrith(lsInfo.Doctorjumin)
         End If
-        ' This runs after the If on both branches, so LifeStyleDoctorName always ends up as
-        ' lsInfo.Doctorname.
-        _lifestyle.LifeStyleDoctorName = lsInfo.Doctorname
+        ' This runs after the If on both branches, so LifeStyleDoctorName ends up as
+        ' lsInfo.Doctorname whenever lsInfo exists.
+        If lsInfo IsNot Nothing Then _lifestyle.LifeStyleDoctorName = lsInfo.Doctorname
 
     End Sub
 
@@ -516,8 +516,8 @@ Public Class LifestyleModelCreator
     ''' </summary>
     Public Function SetJson(info As CombinedIjEj, fl As ExamFileListModel) As String
 
-        ' Any lookup may come back Nothing. Each one is checked before use, except lsInfo, which
-        ' SetDoctorJupsuYmd always dereferences.
+        ' Any lookup may come back Nothing. Each one is checked before use; lsInfo is checked
+        ' inside SetDoctorJupsuYmd.
         Dim general = ExamGeneralRepository.FindByEiAuto(fl.EiAuto)
         Dim lsInfo = ExamLifestyleInfoRepository.FindByEiAuto(fl.EiAuto)
 
