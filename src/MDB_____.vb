@@ -83,7 +83,8 @@ ej_update = DATE_FORMAT(now(),'%Y%m%d%H%i%s')
 WHERE ej_auto = @Auto
 "
 
-        Return QueryFirstOrDefault(Of ExamJupsuModel)(sql, New With {.Auto = auto, .state = state})
+        Execute(sql, New With {.Auto = auto, .state = state, .upUser = MUsrR.ID})
+        Return FindMyAuto(auto)
     End Function
 
 
