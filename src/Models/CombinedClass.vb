@@ -74,7 +74,7 @@ Public Class CombinedSearchKind
     ''' Listing also writes: examinees without a status row get one saved here.
     ''' </summary>
     Public Function AddOrderList(symd As String, eymd As String, saup As String, Optional dc As String = Nothing) As List(Of CombinedSearchKind)
-        Dim InJupList = CombinedInJukJupsuRepository.GetCombinedInjukJupsuList(symd, eymd, saup, Nothing)
+        Dim InJupList = CombinedInJukJupsuRepository.GetCombinedInjukJupsuList(symd, eymd, saup, dc)
 
         Dim Result As New List(Of CombinedSearchKind)
 
