@@ -146,6 +146,7 @@ Namespace Models
                    Jindanmeonheo = daeJang.Jindanmeonheo AndAlso
                    Method = daeJang.Method AndAlso
                    Result = daeJang.Result AndAlso
+                   Value = daeJang.Value AndAlso
                    Chamgo = daeJang.Chamgo AndAlso
                    Jojic = daeJang.Jojic AndAlso
                    Bowel = daeJang.Bowel AndAlso
