@@ -242,6 +242,11 @@ Public Class ExamGanModel
             PanDoctor = gan.PanDoctor AndAlso
             PanMeonheo = gan.PanMeonheo AndAlso
             Panjumin = gan.Panjumin AndAlso
+            AFP = gan.AFP AndAlso
+            General = gan.General AndAlso
+            PrecisionValue = gan.PrecisionValue AndAlso
+            PrecisionUnit = gan.PrecisionUnit AndAlso
+            Standards = gan.Standards AndAlso
             Sogyeon1 = gan.Sogyeon1 AndAlso
             Sogyeon2 = gan.Sogyeon2 AndAlso
             Sogyeon3 = gan.Sogyeon3 AndAlso
@@ -256,6 +261,7 @@ Public Class ExamGanModel
             Liver1_5 = gan.Liver1_5 AndAlso
             Liver1_6 = gan.Liver1_6 AndAlso
             Liver1_7 = gan.Liver1_7 AndAlso
+            Liver1_8 = gan.Liver1_8 AndAlso
             Liver2_1 = gan.Liver2_1 AndAlso
             Liver2_2 = gan.Liver2_2 AndAlso
             Liver2_3 = gan.Liver2_3 AndAlso
@@ -263,6 +269,7 @@ Public Class ExamGanModel
             Liver2_5 = gan.Liver2_5 AndAlso
             Liver2_6 = gan.Liver2_6 AndAlso
             Liver2_7 = gan.Liver2_7 AndAlso
+            Liver2_8 = gan.Liver2_8 AndAlso
             LesionSize1 = gan.LesionSize1 AndAlso
             LesionSize2 = gan.LesionSize2 AndAlso
             LesionSize3 = gan.LesionSize3 AndAlso
@@ -294,12 +301,12 @@ Public Class ExamGanModel
         Dim pageStrName As String = If(page = Sub간암SelPage.상반기, "간암(상반기)", "간암(하반기)")
 
         ' Ymd and PanYmd are tested here before the GanEErrorType checks below. An empty date is
-        ' therefore always reported with the WiEErrorType category.
+        ' reported with its GanEErrorType date category.
         If StringModule.IsEmpty(Me.Ymd) Then
-            Throw New CancerException($"{pageStrName} [검진일자]를 확인해주세요.", CancerException.WiEErrorType.판정구분)
+            Throw New CancerException($"{pageStrName} [검진일자]를 확인해주세요.", CancerException.GanEErrorType.검진일자)
         End If
         If StringModule.IsEmpty(Me.PanYmd) Then
-            Throw New CancerException($"{pageStrName} [판정일자]를 확인해주세요.", CancerException.WiEErrorType.판정내용)
+            Throw New CancerException($"{pageStrName} [판정일자]를 확인해주세요.", CancerException.GanEErrorType.판정일자)
         End If
         Me.ThrowCancerIfEmpty(Me.Ymd, CancerException.GanEErrorType.검진일자, $"{pageStrName} [검진일자]를 확인해주세요.")
         Me.ThrowCancerIfEmpty(Me.PanYmd, CancerException.GanEErrorType.판정일자, $"{pageStrName} [검진일자]를 확인해주세요.")
