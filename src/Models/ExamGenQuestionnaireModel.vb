@@ -490,7 +490,7 @@ Public Class ExamGenQuestionnaireModel
         Dim count = ParseAny(Of Integer)(Alcohol7)
 
         Dim result1 = CalculateTotalSumDrinks1(jugi, info.Item1, info.Item2, count)
-        Dim result2 = CalculateTotalSumDrinks2(jugi, info.Item2)
+        Dim result2 = CalculateTotalSumDrinks2(TermType.주, info.Item2)
 
         Return result1 And result2
     End Function
@@ -512,7 +512,7 @@ Public Class ExamGenQuestionnaireModel
 
     ''' <summary>
     ''' Uses count 1 and age 0, so these amounts are measured against the per-occasion limit of 4
-    ''' glasses for "M" and 3 otherwise. That limit is still multiplied by the period from GetJugi.
+    ''' glasses for "M" and 3 otherwise. IsAlcohol passes the weekly term, so that limit is not scaled.
     ''' </summary>
     Private Function CalculateTotalSumDrinks2(jugi As TermType, sex As String) As Boolean
         Dim soju = CalculateTotalRows(DrinkType.소주, Sojuj7_2, Sojub7_2, Sojuc7_2, Sojucc7_2, jugi, 1, 0, sex)
