@@ -301,7 +301,7 @@ Namespace Models
             If Pandoctor <> pye.Pandoctor Then Return False
             If Panmeonheo <> pye.Panmeonheo Then Return False
             If Panjumin <> pye.Panjumin Then Return False
-            If Ct <> pye.Ct Then Return False
+            If Not Nullable.Equals(Ct, pye.Ct) Then Return False
             If Prevct <> pye.Prevct Then Return False
             If Prevyear <> pye.Prevyear Then Return False
             If Prevmonth <> pye.Prevmonth Then Return False
@@ -309,48 +309,48 @@ Namespace Models
             If Position1 <> pye.Position1 Then Return False
             If Point1 <> pye.Point1 Then Return False
             If Seongsang1 <> pye.Seongsang1 Then Return False
-            If Size1 <> pye.Size1 Then Return False
-            If Sizemm1 <> pye.Sizemm1 Then Return False
+            If Not Nullable.Equals(Size1, pye.Size1) Then Return False
+            If Not Nullable.Equals(Sizemm1, pye.Sizemm1) Then Return False
             If Gumsa1 <> pye.Gumsa1 Then Return False
             If GumsaStatus1 <> pye.GumsaStatus1 Then Return False
             If Yumu2 <> pye.Yumu2 Then Return False
             If Position2 <> pye.Position2 Then Return False
             If Point2 <> pye.Point2 Then Return False
             If Seongsang2 <> pye.Seongsang2 Then Return False
-            If Size2 <> pye.Size2 Then Return False
-            If Sizemm2 <> pye.Sizemm2 Then Return False
+            If Not Nullable.Equals(Size2, pye.Size2) Then Return False
+            If Not Nullable.Equals(Sizemm2, pye.Sizemm2) Then Return False
             If Gumsa2 <> pye.Gumsa2 Then Return False
             If GumsaStatus2 <> pye.GumsaStatus2 Then Return False
             If Yumu3 <> pye.Yumu3 Then Return False
             If Position3 <> pye.Position3 Then Return False
             If Point3 <> pye.Point3 Then Return False
             If Seongsang3 <> pye.Seongsang3 Then Return False
-            If Size3 <> pye.Size3 Then Return False
-            If Sizemm3 <> pye.Sizemm3 Then Return False
+            If Not Nullable.Equals(Size3, pye.Size3) Then Return False
+            If Not Nullable.Equals(Sizemm3, pye.Sizemm3) Then Return False
             If Gumsa3 <> pye.Gumsa3 Then Return False
             If GumsaStatus3 <> pye.GumsaStatus3 Then Return False
             If Yumu4 <> pye.Yumu4 Then Return False
             If Position4 <> pye.Position4 Then Return False
             If Point4 <> pye.Point4 Then Return False
             If Seongsang4 <> pye.Seongsang4 Then Return False
-            If Size4 <> pye.Size4 Then Return False
-            If Sizemm4 <> pye.Sizemm4 Then Return False
+            If Not Nullable.Equals(Size4, pye.Size4) Then Return False
+            If Not Nullable.Equals(Sizemm4, pye.Sizemm4) Then Return False
             If Gumsa4 <> pye.Gumsa4 Then Return False
             If GumsaStatus4 <> pye.GumsaStatus4 Then Return False
             If Yumu5 <> pye.Yumu5 Then Return False
             If Position5 <> pye.Position5 Then Return False
             If Point5 <> pye.Point5 Then Return False
             If Seongsang5 <> pye.Seongsang5 Then Return False
-            If Size5 <> pye.Size5 Then Return False
-            If Sizemm5 <> pye.Sizemm5 Then Return False
+            If Not Nullable.Equals(Size5, pye.Size5) Then Return False
+            If Not Nullable.Equals(Sizemm5, pye.Sizemm5) Then Return False
             If Gumsa5 <> pye.Gumsa5 Then Return False
             If GumsaStatus5 <> pye.GumsaStatus5 Then Return False
             If Yumu6 <> pye.Yumu6 Then Return False
             If Position6 <> pye.Position6 Then Return False
             If Point6 <> pye.Point6 Then Return False
             If Seongsang6 <> pye.Seongsang6 Then Return False
-            If Size6 <> pye.Size6 Then Return False
-            If Sizemm6 <> pye.Sizemm6 Then Return False
+            If Not Nullable.Equals(Size6, pye.Size6) Then Return False
+            If Not Nullable.Equals(Sizemm6, pye.Sizemm6) Then Return False
             If Gumsa6 <> pye.Gumsa6 Then Return False
             If GumsaStatus6 <> pye.GumsaStatus6 Then Return False
             If Gidoyumu <> pye.Gidoyumu Then Return False
