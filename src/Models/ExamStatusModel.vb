@@ -253,8 +253,8 @@ Public Class ExamStatusModel
     End Function
     Public Function IsWiStatus(value As Integer) As Boolean
         If Me.CancerQn AndAlso
-            ParseInteger(Me.WiJoyeong) <= value OrElse
-            ParseInteger(Me.WiNaesigyeong) <= value Then
+            (ParseInteger(Me.WiJoyeong) <= value OrElse
+            ParseInteger(Me.WiNaesigyeong) <= value) Then
             Return True
         Else
             Return False
@@ -283,8 +283,8 @@ Public Class ExamStatusModel
 
     Public Function IsDaegangStatus(value As Integer) As Boolean
         If Me.CancerQn AndAlso
-            ParseInteger(Me.DaegangBunbyeon) <= value OrElse
-            ParseInteger(Me.DaegangNaesigyeong) <= value Then
+            (ParseInteger(Me.DaegangBunbyeon) <= value OrElse
+            ParseInteger(Me.DaegangNaesigyeong) <= value) Then
             Return True
         Else
             Return False
@@ -309,8 +309,8 @@ Public Class ExamStatusModel
 
     Public Function IsGanStatus(value As Integer) As Boolean
         If Me.CancerQn AndAlso
-            ParseInteger(Me.GanUp) <= value OrElse
-            ParseInteger(Me.GanDown) <= value Then
+            (ParseInteger(Me.GanUp) <= value OrElse
+            ParseInteger(Me.GanDown) <= value) Then
             Return True
         Else
             Return False
