@@ -482,7 +482,7 @@ Namespace Models
                         ' Judgment "8" needs at least one Etc8_ box. Other judgment codes need no
                         ' box.
                         If Etc8_1 = "0" AndAlso Etc8_2 = "0" AndAlso Etc8_3 = "0" AndAlso Etc8_4 = "0" AndAlso Etc8_5 = "0" AndAlso Etc8_6 = "0" AndAlso Etc8_7 = "0" AndAlso Etc8_8 = "0" Then
-                            Throw New CancerException("위암(내시경) 조직진단 [8. 기타]를 한개 이상 체크해주세요.", CancerException.WiEErrorType.소견3)
+                            Throw New CancerException("위암(내시경) 조직진단 [8. 기타]를 한개 이상 체크해주세요.", CancerException.WiEErrorType.판정)
                         End If
                     End If
                     ' This check runs for any judgment code once 조직검사 is "1". An Etc8_8 left at
