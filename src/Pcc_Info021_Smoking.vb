@@ -81,7 +81,7 @@ Public Class Sub생활습관흡연
     Public Function Save(inJuk As ExamInjukModel, Optional question As ExamGenQuestionnaireModel = Nothing, Optional onValidError As Action(Of Control) = Nothing) As Boolean
 
         Dim validError As Boolean = onValidError IsNot Nothing
-        If Not question.Is흡연 Then
+        If question IsNot Nothing AndAlso Not question.Is흡연 Then
             Msg("생활습관[흡연] 대상자가 아닙니다..!", MessageBoxButtons.OK, 1, "")
             Return False
         End If
