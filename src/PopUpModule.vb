@@ -67,7 +67,7 @@ Module PopUpModule
                 End If
 
                 If ctrl.Controls.Count > 0 Then
-                    Dim returnValue As PopUpEditModel = CheckAllCells(ctrl, value, 0)
+                    Dim returnValue As PopUpEditModel = CheckAllCells(ctrl, value, sheetsNumber)
                     If returnValue IsNot Nothing Then
                         Return returnValue
                     End If
