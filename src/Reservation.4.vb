@@ -68,7 +68,7 @@ Partial Public Class Reservation
         If TabPageIndex = 0 Then
             yk = CType(CellX(DSv, DSv.ActiveRowIndex, "Auto").Tag, Models.YkModel)
         Else
-            yk = CType(Sv.Cells(Sv.ActiveRowIndex, Sv.ActiveColumnIndex).Tag, Models.YkModel)
+            yk = TryCast(Sv.Cells(Sv.ActiveRowIndex, Sv.ActiveColumnIndex).Tag, Models.YkModel)
         End If
 
         If TypeOf yk Is Models.YkModel Then
@@ -228,7 +228,6 @@ Partial Public Class Reservation
         End If
 
         sprDay.SafePrint(sprDay, 0)
-        sprDay.Sheets(0).Dispose()
     End Sub
 
     Private Sub sprDay_CellDoubleClick(sender As Object, e As sp.CellClickEventArgs) Handles sprDay.CellDoubleClick
