@@ -310,8 +310,6 @@ Partial Class Sub간암
         txtUnkita7.Properties.AutoHeight = False
         txtUnkita7.Properties.LookAndFeel.SkinName = "WXI"
         txtUnkita7.Properties.LookAndFeel.UseDefaultLookAndFeel = False
-        txtUnkita7.Properties.MaskSettings.Set("MaskManagerType", GetType(DevExpress.Data.Mask.NumericMaskManager))
-        txtUnkita7.Properties.MaskSettings.Set("MaskManagerSignature", "allowNull=False")
         txtUnkita7.Size = New Size(438, 28)
         txtUnkita7.TabIndex = 114
         '
@@ -328,8 +326,6 @@ Partial Class Sub간암
         txtUnkita6.Properties.AutoHeight = False
         txtUnkita6.Properties.LookAndFeel.SkinName = "WXI"
         txtUnkita6.Properties.LookAndFeel.UseDefaultLookAndFeel = False
-        txtUnkita6.Properties.MaskSettings.Set("MaskManagerType", GetType(DevExpress.Data.Mask.NumericMaskManager))
-        txtUnkita6.Properties.MaskSettings.Set("MaskManagerSignature", "allowNull=False")
         txtUnkita6.Size = New Size(438, 28)
         txtUnkita6.TabIndex = 112
         '
