@@ -246,8 +246,8 @@ Partial Public Class Sub간암
 
     ''' <summary>
     ''' Keeps each code to a single combo within one half. A changed combo that repeats another
-    ''' combo's value is emptied, and nothing is sent to the controller. For example, if cmb1 holds
-    ''' "3" and the user picks "3" in cmb2, cmb2 is reset to Nothing.
+    ''' combo's value is emptied. For example, if cmb1 holds "3" and the user picks "3" in cmb2,
+    ''' cmb2 is reset to Nothing.
     ''' </summary>
     Private Sub CheckDuplicateValues(changedComboBox As ComboBoxEdit, comboBoxList As List(Of ComboBoxEdit))
         Dim changedValue = changedComboBox.GetValue()
@@ -260,9 +260,9 @@ Partial Public Class Sub간암
             changedComboBox.SetValue(Nothing)
         End If
 
-        ' An empty or rejected selection stops here, so clearing a combo never updates the
-        ' controller from this method.
-        If changedComboBox.GetValue() Is Nothing Then Return
+        ' An empty or rejected selection stops here for the second half, whose own handlers write
+        ' the value. The first half has no such handlers, so the emptied value is sent below.
+        If changedComboBox.GetValue() Is Nothing AndAlso SelPage <> Sub간암SelPage.상반기 Then Return
 
         ' Dispatch relies on the combo control names "cmb1" to "cmb7" inside the ultrasound tool.
         ' Renaming those controls silently stops these updates.
