@@ -546,9 +546,9 @@ Partial Class Sub간암
         Items14.Text = "4. 간경변"
         Items14.Value = CType("4", String)
         Items15.Data = Nothing
-        Items15.ItemName = "간남종"
+        Items15.ItemName = "간낭종"
         Items15.Score = CType(0, Short)
-        Items15.Text = "5. 간남종"
+        Items15.Text = "5. 간낭종"
         Items15.Value = CType("5", String)
         Items16.Data = Nothing
         Items16.ItemName = "1cm 미만 종괴"
@@ -594,9 +594,9 @@ Partial Class Sub간암
         Items22.Text = "4. 간경변"
         Items22.Value = CType("4", String)
         Items23.Data = Nothing
-        Items23.ItemName = "간남종"
+        Items23.ItemName = "간낭종"
         Items23.Score = CType(0, Short)
-        Items23.Text = "5. 간남종"
+        Items23.Text = "5. 간낭종"
         Items23.Value = CType("5", String)
         Items24.Data = Nothing
         Items24.ItemName = "1cm 미만 종괴"
