@@ -65,11 +65,12 @@ Partial Public Class Sub위암
         Dim cmbVal2 = Tool관찰소견내시경2.CmbValue
         Dim cmbVal3 = Tool관찰소견내시경3.CmbValue
         ' With "9" this slot's checkboxes are disabled and the 기타 group is enabled. Any other code
-        ' reverses both. TabStop follows, so keyboard focus reaches 기타 only when it is in use.
+        ' re-enables this slot's checkboxes, and 기타 stays enabled only while another slot holds "9".
+        ' TabStop follows, so keyboard focus reaches 기타 only when it is in use.
         Tool관찰소견내시경1.CheckEnableds = cmbVal1 <> "9"
-        Tool관찰소견내시경기타.CheckEnableds = cmbVal1 = "9"
+        Tool관찰소견내시경기타.CheckEnableds = cmbVal1 = "9" OrElse cmbVal2 = "9" OrElse cmbVal3 = "9"
 
-        Tool관찰소견내시경기타.TabStop = (cmbVal1 = "9")
+        Tool관찰소견내시경기타.TabStop = (cmbVal1 = "9" OrElse cmbVal2 = "9" OrElse cmbVal3 = "9")
 
 
         ' If slot 1 repeats the code held in slot 2 or slot 3, slot 1 is cleared. For example,
@@ -95,9 +96,9 @@ Partial Public Class Sub위암
         Dim cmbVal2 = Tool관찰소견내시경2.CmbValue
         Dim cmbVal3 = Tool관찰소견내시경3.CmbValue
         Tool관찰소견내시경2.CheckEnableds = cmbVal2 <> "9"
-        Tool관찰소견내시경기타.CheckEnableds = cmbVal2 = "9"
+        Tool관찰소견내시경기타.CheckEnableds = cmbVal1 = "9" OrElse cmbVal2 = "9" OrElse cmbVal3 = "9"
 
-        Tool관찰소견내시경기타.TabStop = (cmbVal2 = "9")
+        Tool관찰소견내시경기타.TabStop = (cmbVal1 = "9" OrElse cmbVal2 = "9" OrElse cmbVal3 = "9")
 
 
         If cmbVal2 = cmbVal1 OrElse cmbVal2 = cmbVal3 Then
@@ -117,9 +118,9 @@ Partial Public Class Sub위암
         Dim cmbVal2 = Tool관찰소견내시경2.CmbValue
         Dim cmbVal3 = Tool관찰소견내시경3.CmbValue
         Tool관찰소견내시경3.CheckEnableds = cmbVal3 <> "9"
-        Tool관찰소견내시경기타.CheckEnableds = cmbVal3 = "9"
+        Tool관찰소견내시경기타.CheckEnableds = cmbVal1 = "9" OrElse cmbVal2 = "9" OrElse cmbVal3 = "9"
 
-        Tool관찰소견내시경기타.TabStop = (cmbVal3 = "9")
+        Tool관찰소견내시경기타.TabStop = (cmbVal1 = "9" OrElse cmbVal2 = "9" OrElse cmbVal3 = "9")
 
 
         If cmbVal3 = cmbVal1 OrElse cmbVal3 = cmbVal2 Then
@@ -377,19 +378,20 @@ Partial Public Class Sub위암
 
 #Region " 조영 "
     ''' <summary>
-    ''' The contrast finding combos have no _isLoaded check, and they send the value before the
+    ''' The contrast finding combos send the value before the
     ''' duplicate check. The "9" and duplicate rules match the endoscopy slots.
     ''' </summary>
     Private Sub Tool관찰소견조영1_ChangedCmbValue(sender As Object, e As EventArgs) Handles Tool관찰소견조영1.ChangedCmbValue
+        If Not _isLoaded Then Exit Sub
         _cont.SetWiIndex1_sogyeon1(Tool관찰소견조영1.CmbValue)
 
         Dim cmbVal1 = Tool관찰소견조영1.CmbValue
         Dim cmbVal2 = Tool관찰소견조영2.CmbValue
         Dim cmbVal3 = Tool관찰소견조영3.CmbValue
         Tool관찰소견조영1.CheckEnableds = cmbVal1 <> "9"
-        Tool관찰소견조영기타.CheckEnableds = cmbVal1 = "9"
+        Tool관찰소견조영기타.CheckEnableds = cmbVal1 = "9" OrElse cmbVal2 = "9" OrElse cmbVal3 = "9"
 
-        Tool관찰소견조영기타.TabStop = (cmbVal1 = "9")
+        Tool관찰소견조영기타.TabStop = (cmbVal1 = "9" OrElse cmbVal2 = "9" OrElse cmbVal3 = "9")
 
         ' A code already chosen in slot 2 or 3 clears slot 1 here, after the controller has
         ' already received it.
@@ -399,14 +401,15 @@ Partial Public Class Sub위암
 
     End Sub
     Private Sub Tool관찰소견조영2_ChangedCmbValue(sender As Object, e As EventArgs) Handles Tool관찰소견조영2.ChangedCmbValue
+        If Not _isLoaded Then Exit Sub
         _cont.SetWiIndex1_sogyeon2(Tool관찰소견조영2.CmbValue)
         Dim cmbVal1 = Tool관찰소견조영1.CmbValue
         Dim cmbVal2 = Tool관찰소견조영2.CmbValue
         Dim cmbVal3 = Tool관찰소견조영3.CmbValue
         Tool관찰소견조영2.CheckEnableds = cmbVal2 <> "9"
-        Tool관찰소견조영기타.CheckEnableds = cmbVal2 = "9"
+        Tool관찰소견조영기타.CheckEnableds = cmbVal1 = "9" OrElse cmbVal2 = "9" OrElse cmbVal3 = "9"
 
-        Tool관찰소견조영기타.TabStop = (cmbVal2 = "9")
+        Tool관찰소견조영기타.TabStop = (cmbVal1 = "9" OrElse cmbVal2 = "9" OrElse cmbVal3 = "9")
 
         ' A code already chosen in slot 1 or 3 clears slot 2, after the send above.
         If cmbVal2 = cmbVal1 OrElse cmbVal2 = cmbVal3 Then
@@ -415,14 +418,15 @@ Partial Public Class Sub위암
 
     End Sub
     Private Sub Tool관찰소견조영3_ChangedCmbValue(sender As Object, e As EventArgs) Handles Tool관찰소견조영3.ChangedCmbValue
+        If Not _isLoaded Then Exit Sub
         _cont.SetWiIndex1_sogyeon3(Tool관찰소견조영3.CmbValue)
         Dim cmbVal1 = Tool관찰소견조영1.CmbValue
         Dim cmbVal2 = Tool관찰소견조영2.CmbValue
         Dim cmbVal3 = Tool관찰소견조영3.CmbValue
         Tool관찰소견조영3.CheckEnableds = cmbVal3 <> "9"
-        Tool관찰소견조영기타.CheckEnableds = cmbVal3 = "9"
+        Tool관찰소견조영기타.CheckEnableds = cmbVal1 = "9" OrElse cmbVal2 = "9" OrElse cmbVal3 = "9"
 
-        Tool관찰소견조영기타.TabStop = (cmbVal3 = "9")
+        Tool관찰소견조영기타.TabStop = (cmbVal1 = "9" OrElse cmbVal2 = "9" OrElse cmbVal3 = "9")
 
         ' A code already chosen in slot 1 or 2 clears slot 3, after the send above.
         If cmbVal3 = cmbVal1 OrElse cmbVal3 = cmbVal2 Then
