@@ -64,7 +64,7 @@ Public Class Sub생활습관음주 : Inherits DevExpress.XtraEditors.XtraUserCon
     Public Function Save(inJuk As Models.ExamInjukModel, Optional question As Models.ExamGenQuestionnaireModel = Nothing, Optional onValidError As Action(Of Control) = Nothing)
         ' The value "1" marks a patient outside the drinking questionnaire, so nothing is saved
         ' and False is returned.
-        If question.IsAlcohol = "1" Then
+        If question IsNot Nothing AndAlso question.IsAlcohol = "1" Then
             Msg("생활습관(음주/절주) 대상자가 아닙니다..!", MessageBoxButtons.OK, 1, "")
             Return False
         End If
