@@ -125,18 +125,20 @@ Public Class ToolAdvisory
                 Dim cornerRadius As Integer = 4
 
                 ' ✅ 모서리 둥근 사각형 경로 생성
-                Dim path = DrawModule.GetRoundedRectanglePath(fillRect, cornerRadius)
+                Using path = DrawModule.GetRoundedRectanglePath(fillRect, cornerRadius)
 
-                ' ✅ 배경색 채우기
-                Using fillBrush As New SolidBrush(fillColor)
-                    e.Graphics.FillPath(fillBrush, path)
+                    ' ✅ 배경색 채우기
+                    Using fillBrush As New SolidBrush(fillColor)
+                        e.Graphics.FillPath(fillBrush, path)
 
-                    ' ✅ 테두리 그리기 (포커스에 따라 색 변경)
-                    Dim borderPen As New Pen(If(hasFocus, FocusBorderColor, NoTextBackground), NoTextBorderWidth)
-                    ' The pen is centred on the path, which was inset by half NoTextBorderWidth,
-                    ' so the stroke stays inside txtValue. With width 3, CInt(1.5) gives 2, and a
-                    ' 324x163 box yields a 321x160 path at (2,2).
-                    e.Graphics.DrawPath(borderPen, path)
+                        ' ✅ 테두리 그리기 (포커스에 따라 색 변경)
+                        Using borderPen As New Pen(If(hasFocus, FocusBorderColor, NoTextBackground), NoTextBorderWidth)
+                            ' The pen is centred on the path, which was inset by half NoTextBorderWidth,
+                            ' so the stroke stays inside txtValue. With width 3, CInt(1.5) gives 2, and a
+                            ' 324x163 box yields a 321x160 path at (2,2).
+                            e.Graphics.DrawPath(borderPen, path)
+                        End Using
+                    End Using
                 End Using
             End If
         End If
