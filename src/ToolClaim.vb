@@ -34,6 +34,8 @@ Public Class ToolClaim
         ' Uses the last visible pixel row: a height of 33 gives y = 32, since y = 33 falls outside
         ' the panel.
         Dim y = StackPanel1.Height - 1
-        e.Graphics.DrawLine(New Pen(UnderlineColor, 1), New Point(0, y), New Point(StackPanel1.Width, y))
+        Using underlinePen As New Pen(UnderlineColor, 1)
+            e.Graphics.DrawLine(underlinePen, New Point(0, y), New Point(StackPanel1.Width, y))
+        End Using
     End Sub
 End Class

@@ -56,6 +56,8 @@ Module ToolEditModule
     ''' </summary>
     Public Sub DrawUnderline(panel As Control, color As Color, e As PaintEventArgs)
         Dim y As Integer = panel.Height - 1
-        e.Graphics.DrawLine(New Pen(color, 1), New Point(0, y), New Point(panel.Width, y))
+        Using pen As New Pen(color, 1)
+            e.Graphics.DrawLine(pen, New Point(0, y), New Point(panel.Width, y))
+        End Using
     End Sub
 End Module
