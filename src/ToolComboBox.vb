@@ -15,7 +15,7 @@ Public Class ToolComboBox
     Private _CustomSize As Size = New Size(100, 30)
     Private _headerSize As Size = New Size(128, 36)
     ''<Summary> 컨트롤 사이즈</Summary>
-    <DefaultValue(GetType(Size), "100, 20")>
+    <DefaultValue(GetType(Size), "100, 30")>
     Public Property CustomSize As Size
         Get
             Return _CustomSize
@@ -101,7 +101,9 @@ Public Class ToolComboBox
     Private Sub lbTop_Paint(sender As Object, e As PaintEventArgs) Handles StackPanel1.Paint
         ' The underline sits on the panel's last pixel row, e.g. height 36 gives y = 35.
         Dim y As Integer = Me.StackPanel1.Height - 1
-        e.Graphics.DrawLine(New Pen(Me.UnderlineColor, 1), New Point(0, y), New Point(Me.StackPanel1.Width, y))
+        Using pen As New Pen(Me.UnderlineColor, 1)
+            e.Graphics.DrawLine(pen, New Point(0, y), New Point(Me.StackPanel1.Width, y))
+        End Using
     End Sub
 
     Private Sub cmb_KeyDown(sender As Object, e As KeyEventArgs) Handles cmb.KeyDown
