@@ -151,7 +151,9 @@ Public Class ToolDoctors
     Private Sub lbTop_Paint(sender As Object, e As PaintEventArgs) Handles StackPanel1.Paint
         ' Height - 1 keeps the underline on the last row the panel paints.
         Dim y As Integer = Me.StackPanel1.Height - 1
-        e.Graphics.DrawLine(New Pen(Me.UnderlineColor, 1), New Point(0, y), New Point(Me.StackPanel1.Width, y))
+        Using pen As New Pen(Me.UnderlineColor, 1)
+            e.Graphics.DrawLine(pen, New Point(0, y), New Point(Me.StackPanel1.Width, y))
+        End Using
     End Sub
 
     Private Sub txtValue_EditValueChanged(sender As Object, e As EventArgs) Handles txtNumber.EditValueChanged
@@ -159,7 +161,7 @@ Public Class ToolDoctors
     End Sub
 
     Private Sub txtNumber_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtNumber.KeyPress
-        If (Not Char.IsControl(e.KeyChar) AndAlso Not Char.IsDigit(e.KeyChar)) AndAlso e.KeyChar <> "." AndAlso e.KeyChar = "-" Then
+        If (Not Char.IsControl(e.KeyChar) AndAlso Not Char.IsDigit(e.KeyChar)) AndAlso e.KeyChar <> "." AndAlso e.KeyChar <> "-" Then
             e.Handled = True
         End If
     End Sub
