@@ -110,7 +110,6 @@ Public Class Toolcheckup
 
     ''' <summary>
     ''' VB compares Nothing as an empty string here, so both Nothing and "" take the clear branch.
-    ''' The clear branch does not change _Mask1.
     ''' </summary>
     Public Property Mask1 As String
         Get
@@ -121,6 +120,7 @@ Public Class Toolcheckup
                 _Mask1 = value
                 MaskSetting(txtValue1, value)
             Else
+                _Mask1 = value
                 MaskSettingClear(txtValue1)
             End If
         End Set
@@ -135,6 +135,7 @@ Public Class Toolcheckup
                 _Mask2 = value
                 MaskSetting(txtValue2, value)
             Else
+                _Mask2 = value
                 MaskSettingClear(txtValue2)
             End If
         End Set

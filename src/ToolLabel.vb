@@ -46,6 +46,7 @@ Public Class ToolLabel
                 _Mask1 = value
                 MaskSetting(txtValue, value)
             Else
+                _Mask1 = value
                 MaskSettingClear(txtValue)
             End If
         End Set
@@ -125,7 +126,7 @@ Public Class ToolLabel
         End If
     End Sub
 
-    <DefaultValue(GetType(Drawing.Size), "100, 20")>
+    <DefaultValue(GetType(Drawing.Size), "598, 23")>
     Public Property CustomSize() As Size
         Get
             Return lbunit.Size
