@@ -220,7 +220,7 @@ Partial Class ToolLiverSogyeon
         Me.Tool일반.ComboBoxSize = New System.Drawing.Size(150, 26)
         Me.Tool일반.FistLbText = "일반"
         ItemsCollection_3.Data = Nothing
-        ItemsCollection_3.ItemName = "1"
+        ItemsCollection_3.ItemName = "음성"
         ItemsCollection_3.Score = 0
         ItemsCollection_3.Text = "1. 음성"
         ItemsCollection_3.Value = "1"
