@@ -18,8 +18,9 @@ Public Class ToolPatientinfo
     End Sub
     Sub ListLoad(inJuk As ExamInjukModel, yuhyung As String)
 
-        ' Returning here skips Clear, so the previous patient's details stay on screen.
+        ' With no patient, the labels are cleared before returning.
         If inJuk Is Nothing Then
+            Clear()
             Msg("환자 장보가 없습니다..!!", MessageBoxButtons.OK, 1, "")
             Exit Sub
         End If
