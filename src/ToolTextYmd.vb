@@ -145,6 +145,7 @@ Public Class ToolTextYmd
                 _Mask1 = value
                 MaskSetting(Me.txtTime, value)
             Else
+                _Mask1 = value
                 MaskSettingClear(Me.txtTime)
             End If
         End Set
@@ -158,6 +159,7 @@ Public Class ToolTextYmd
                 _Mask2 = value
                 MaskSetting(txtMinute, value)
             Else
+                _Mask2 = value
                 MaskSettingClear(txtMinute)
             End If
         End Set
@@ -171,6 +173,7 @@ Public Class ToolTextYmd
                 _Mask3 = value
                 MaskSetting(Me.txtDay, value)
             Else
+                _Mask3 = value
                 MaskSettingClear(Me.txtDay)
             End If
         End Set
@@ -374,7 +377,9 @@ Public Class ToolTextYmd
         ' Drawing at Height - 1 keeps the line on the last visible pixel row. For example, a
         ' height of 49 puts it at y = 48.
         Dim location As Integer = StackPanel1.Height - 1
-        e.Graphics.DrawLine(New Pen(UnderlineColor, 1), New Point(0, location), New Point(StackPanel1.Width, location))
+        Using underlinePen As New Pen(UnderlineColor, 1)
+            e.Graphics.DrawLine(underlinePen, New Point(0, location), New Point(StackPanel1.Width, location))
+        End Using
     End Sub
 
     ''' <summary>
