@@ -178,10 +178,10 @@ Public Class User일반검진
                                             Dim code As String = mp.Code
                                             Dim intCode As Integer = 0
                                             If Not Integer.TryParse(code, intCode) Then
-                                                Return mp.Code
+                                                Return Integer.MaxValue
                                             End If
                                             Return Integer.Parse(mp.Code)
-                                        End Function).ToList()
+                                        End Function).ThenBy(Function(mp) mp.Code).ToList()
 
 
         Dim isResult = cspModCommon.modCommon.Msg("[Yes] 결과입력칸이 비어있는곳만 데이터를 불러오시겠습니까?" + vbCrLf + "[No] 일반검진 데이터를 덮어 쓰시겠습니까?" + vbCrLf + "[Cancel] 취소", MessageBoxButtons.YesNoCancel, 1, "")
@@ -223,6 +223,7 @@ Public Class User일반검진
         _setModelObserver.Clear()
         Sub진찰및상담1.Clear()
         Tool종합판정1.Clear()
+        Tool총액.Value = ""
     End Sub
 
     ''' <summary>
