@@ -22,6 +22,9 @@ Public Class User암검진문진표
     Public Function Save(inJuk As ExamInjukModel, Optional validate As Boolean = False) As Object
         ' The model is built from the current control values before validation. Validation does
         ' not change the controls, so what is checked is what gets saved.
+        If inJuk Is Nothing Then
+            Return False
+        End If
         Dim model As ExamCancerQuestionnaireModel = CreateModel(inJuk.Auto).SetInjuk(inJuk)
 
         ' Validation runs before the model is checked or saved. Any missing answer leaves as a
