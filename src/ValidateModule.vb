@@ -1,6 +1,6 @@
 Public Module ValidateModule
     Public Function ValidNumericAndNonNegative(inputvalue As String, inputname As String, Optional sartrange As Double = 0, Optional endrange As Double = 0) As Boolean
-        If inputvalue = "0" OrElse Not IsNumeric(inputvalue) Then
+        If inputvalue = "0" OrElse Not IsNumeric(inputvalue) OrElse CDbl(inputvalue) < 0 Then
 
             Return ErrMsg($"{inputname} 입력하세요.")
 
