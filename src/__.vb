@@ -253,8 +253,9 @@ Partial Public Class Sub위암
                 wi.Pangubun = ToolPanJeungGubun내시경.CmbValue1
                 wi.PanText = ToolPanJeungGubun내시경.TextValue
 
-                wi.Method = Tool조직검사내시경.CmbValue
+                wi.Jojic = Tool조직검사내시경.CmbValue
                 wi.Panymd = Tool판정일자내시경.YmdValue
+                wi.Memo = ToolAdvisory내시경.Value
                 wi.Pandoctor = ToolPDoctors내시경.DoctorName
                 wi.Panmeonheo = ToolPDoctors내시경.DoctorNumber
                 wi.PanJumin = ToolPDoctors내시경.DoctorJumin
@@ -316,6 +317,7 @@ Partial Public Class Sub위암
                 wi.PanText = ToolPanjeungGubun조영.TextValue
                 wi.Method = Tool검사방법조영.CmbValue
                 wi.Panymd = Tool판정일자조영.YmdValue
+                wi.Memo = ToolAdvisory조영.Value
                 wi.Pandoctor = ToolPDoctors조영.DoctorName
                 wi.Panmeonheo = ToolPDoctors조영.DoctorNumber
                 wi.PanJumin = ToolPDoctors조영.DoctorJumin
