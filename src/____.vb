@@ -274,13 +274,13 @@ Partial Public Class Tool종합판정
         If bmiFloat = 0 Then
         Else
             'bmiFloat에 숫자 값이 들어있다면
-            If (bmiFloat >= 18.5 AndAlso bmiFloat <= 24.9) OrElse general.A_Waist < waistSpec Then
+            If (bmiFloat >= 18.5 AndAlso bmiFloat <= 24.9) AndAlso general.A_Waist < waistSpec Then
                 '정상 체크 할 것
             Else
-                ' Reached only when BMI is outside 18.5–24.9 and the waist is at or above the
-                ' limit. For a man, BMI 27 with waist 80 counts as normal, while BMI 27 with waist
-                ' 95 checks 2_1. BMI 16 also checks 2_1. Anything not caught here, such as BMI
-                ' 30+, checks 3_9.
+                ' Reached when BMI is outside 18.5–24.9 or the waist is at or above the limit.
+                ' For a man, BMI 27 with waist 80 or 95 checks 2_1. BMI 16 also checks 2_1.
+                ' Anything not caught here, such as BMI 30+ or a normal BMI with a waist at or
+                ' above the limit, checks 3_9.
                 If bmiFloat < 18.5 OrElse (general.A_Bmi >= 25 AndAlso bmiFloat <= 29.9) Then
                     chk비만2_1.Checked = True
                 ElseIf general.A_Bmi >= 30 OrElse general.A_Waist >= waistSpec Then
@@ -294,10 +294,10 @@ Partial Public Class Tool종합판정
         '----------------------------------빈혈 판정 할겁니다---------------------------------------
         If injukM = True Then
             '남성일 경우
-            If general.C_Hemoglobin >= 12 AndAlso general.C_Hemoglobin <= 16.5 Then
-                ' Men: 12–16.5 checks 2_7, below 12 checks 3_6, and above 16.5 checks neither.
+            If general.C_Hemoglobin >= 12 AndAlso general.C_Hemoglobin <= 12.9 Then
+                ' Men: 12–12.9 checks 2_7, below 12 checks 3_6, and 13 or more or 0 checks neither.
                 chk빈혈2_7.Checked = True
-            ElseIf general.C_Hemoglobin < 12 Then
+            ElseIf general.C_Hemoglobin <> 0 AndAlso general.C_Hemoglobin < 12 Then
                 chk빈혈증3_6.Checked = True
             End If
         Else
@@ -378,7 +378,7 @@ Partial Public Class Tool종합판정
         '---------------------------간기능 판정 할겨------------------------------------------
         If injukM = True Then
             '남자일 경우 with 아스파라긴산아미노전달효소 / 알라닌 아미노전달효소 / 감마 글루타밀전달효소
-            If general.C_Ast <> 0 OrElse general.C_Gtp = 0 Then
+            If general.C_Ast <> 0 OrElse general.C_Alt <> 0 OrElse general.C_Gtp <> 0 Then
                 ' Men: AST 41–50, ALT 36–45 or GTP 64–77 checks 2_4. AST 51+, ALT 46+ or GTP 78+
                 ' checks 3_4. A borderline value wins over a high one.
                 If (general.C_Ast >= 41 AndAlso general.C_Ast <= 50) OrElse (general.C_Alt >= 36 AndAlso general.C_Alt <= 45) OrElse (general.C_Gtp >= 64 AndAlso general.C_Gtp <= 77) Then
@@ -389,7 +389,7 @@ Partial Public Class Tool종합판정
             End If
         Else
             '여자일 경우
-            If general.C_Ast <> 0 OrElse general.C_Gtp = 0 Then
+            If general.C_Ast <> 0 OrElse general.C_Alt <> 0 OrElse general.C_Gtp <> 0 Then
                 ' Women share the AST and ALT limits. Only GTP differs: 36–45, then 46+.
                 If (general.C_Ast >= 41 AndAlso general.C_Ast <= 50) OrElse (general.C_Alt >= 36 AndAlso general.C_Alt <= 45) OrElse (general.C_Gtp >= 36 AndAlso general.C_Gtp <= 45) Then
                     chk간기능2_4.Checked = True
@@ -566,15 +566,16 @@ Partial Public Class Tool종합판정
     End Sub
 
     ''' <summary>
-    ''' Groups 3 and 4 share txt의심질환 and its panel. Each handler sets the panel from its own group
-    ''' only, so the handler that runs last decides whether the note is kept or blanked.
+    ''' Groups 3 and 4 share txt의심질환 and its panel. Each handler keeps the panel enabled and the
+    ''' note kept while either group has a checked box.
     ''' </summary>
     Private Sub chk일반질환의심_CheckedChanged(sender As Object, e As EventArgs) Handles chk폐결핵3_1.CheckedChanged, chk기타흉부질환3_2.CheckedChanged, chk이상지질혈증3_3.CheckedChanged, chk간질환3_4.CheckedChanged, chk신장질환3_5.CheckedChanged, chk빈혈증3_6.CheckedChanged, chk골다공증3_7.CheckedChanged, chk난청3_8.CheckedChanged, chk비만3_9.CheckedChanged, chk기타질환3_10.CheckedChanged
         Dim isChecks As Boolean = DevExpressModule.isCheckControls(pnlTwo, True)
         chk일반질환의심3.Checked = isChecks
-        pnlText의심질환.Enabled = isChecks
+        Dim isNote As Boolean = isChecks OrElse DevExpressModule.isCheckControls(pnlThree, True)
+        pnlText의심질환.Enabled = isNote
 
-        If isChecks = False Then
+        If isNote = False Then
             txt의심질환.EditValue = ""
         End If
         ' Moves the cursor to an empty note so it can be filled in right after a box is checked.
@@ -586,9 +587,10 @@ Partial Public Class Tool종합판정
     Private Sub chk고혈압당뇨병질환의심_CheckedChanged(sender As Object, e As EventArgs) Handles chk고혈압4_1.CheckedChanged, chk당뇨병4_2.CheckedChanged
         Dim isChecks As Boolean = DevExpressModule.isCheckControls(pnlThree, True)
         chk고혈압당뇨병질환의심4.Checked = isChecks
-        pnlText의심질환.Enabled = isChecks
+        Dim isNote As Boolean = isChecks OrElse DevExpressModule.isCheckControls(pnlTwo, True)
+        pnlText의심질환.Enabled = isNote
 
-        If isChecks = False Then
+        If isNote = False Then
             txt의심질환.EditValue = ""
         End If
         If isChecks AndAlso StringModule.IsEmpty(txt의심질환.EditValue) Then
