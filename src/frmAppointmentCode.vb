@@ -22,14 +22,14 @@ Public Class frmAppointmentCode
 
         Dim itemList = ExamCrRepository.FindByRegister(gumjin, subgubun)
         If itemList IsNot Nothing Then
-            ' Numeric codes sort by value, so "2" comes before "10". Keys are boxed as Object, so
-            ' an Integer key and a String key cannot be compared with each other.
+            ' Numeric codes sort by value, so "2" comes before "10", and come before other codes.
+            ' Every key is a Tuple of the same type, so all keys can be compared with each other.
             itemList = itemList.OrderBy(Function(cr) As Object
                                             Dim code As Integer = 0
                                             If Integer.TryParse(cr.Code, code) = False Then
-                                                Return cr.Code
+                                                Return Tuple.Create(1, 0, cr.Code)
                                             Else
-                                                Return Integer.Parse(cr.Code)
+                                                Return Tuple.Create(0, code, "")
                                             End If
                                         End Function).ToList
             For Each itemInfo In itemList
@@ -75,6 +75,9 @@ Public Class frmAppointmentCode
                 End If
 
                 lbValue.Text = size.ToString
+            Else
+                lbValue.ForeColor = Color.Blue
+                lbValue.Text = "0"
             End If
         Catch ex As Exception
             modCommon.Msg(ex.ToString, MessageBoxButtons.OK, 1, "")
@@ -131,7 +134,7 @@ Public Class frmAppointmentCode
             txtEdit.EditValue &= selectedName
         Else
             ' 문자열에서 선택된 항목 부분을 찾아서 삭제
-            Dim strPanjeong As Integer = txtEdit.EditValue.IndexOf(selectedName)
+            Dim strPanjeong As Integer = FindEntryIndex(txtEdit.EditValue, selectedName)
             ' Only the first match is removed. If the name was edited out of the text, nothing is
             ' removed even though the box is unticked.
             If strPanjeong <> -1 Then
@@ -142,6 +145,16 @@ Public Class frmAppointmentCode
             End If
         End If
     End Sub
+
+    Private Function FindEntryIndex(text As String, entry As String) As Integer
+        Dim idx As Integer = text.IndexOf(entry)
+        While idx <> -1
+            Dim after As Integer = idx + entry.Length
+            If after = text.Length OrElse text.Substring(after).StartsWith(" * ", StringComparison.Ordinal) Then Return idx
+            idx = text.IndexOf(entry, idx + 1)
+        End While
+        Return -1
+    End Function
 
     Private Function CountCheckedItems(sheet As FarPoint.Win.Spread.SheetView) As Integer
         Dim count As Integer = 0
