@@ -56,6 +56,10 @@ Partial Public Class frmMain
     ''' is not inside an XtraTabControl, and it stops at a control with no parent.
     ''' </summary>
     Private Sub AdjustScrollPositionRecursive(ctrl As Control)
+        AdjustScrollPositionRecursive(ctrl, ctrl)
+    End Sub
+
+    Private Sub AdjustScrollPositionRecursive(ctrl As Control, focusedControl As Control)
         ' 만약 부모가 없다면 종료
         If ctrl.Parent Is Nothing Then Return
 
@@ -67,13 +71,13 @@ Partial Public Class frmMain
             If targetTabPage.Parent IsNot Nothing AndAlso TypeOf targetTabPage.Parent Is DevExpress.XtraTab.XtraTabControl Then
                 Dim tabControl As DevExpress.XtraTab.XtraTabControl = CType(targetTabPage.Parent, DevExpress.XtraTab.XtraTabControl)
 
-                AdjustScrollPosition(targetTabPage, ctrl)
+                AdjustScrollPosition(targetTabPage, focusedControl)
 
                 Return
             End If
         Else
             ' 부모가 XtraTabPage가 아니라면, 재귀적으로 부모를 찾아가며 확인
-            AdjustScrollPositionRecursive(ctrl.Parent)
+            AdjustScrollPositionRecursive(ctrl.Parent, focusedControl)
         End If
     End Sub
 
@@ -217,7 +221,7 @@ Partial Public Class frmMain
             If _cancerTabPageMap.ContainsKey(yuhyungKey) Then
                 _cancerTabPageMap(yuhyungKey).PageEnabled = True
 
-                Select Case order.Yuhyung
+                Select Case yuhyungKey
                     Case "D1"
                         IsCheckCancerStatus(_cancerTabPageMap(yuhyungKey), status.WiJoyeong, status.WiNaesigyeong)
                         ' Only these detailed-type codes open an inner test page. Any other code
@@ -421,22 +425,25 @@ Partial Public Class frmMain
         Get
             If _Sub위암1 Is Nothing Then
                 modCommon.LockWindowUpdate(Me.Handle)
-                Dim newSub위암 = New Sub위암
-                newSub위암.BackColor = Color.Transparent
-                newSub위암.Location = New Point(0, 0)
-                ' The field is set before LoadWi runs, so if the load reads Sub위암 again it gets
-                ' this instance instead of building a second one.
-                _Sub위암1 = newSub위암
+                Try
+                    Dim newSub위암 = New Sub위암
+                    newSub위암.BackColor = Color.Transparent
+                    newSub위암.Location = New Point(0, 0)
+                    ' The field is set before LoadWi runs, so if the load reads Sub위암 again it gets
+                    ' this instance instead of building a second one.
+                    _Sub위암1 = newSub위암
 
-                ' The controller is attached before the control is added and loaded, so LoadWi can
-                ' reach the panel.
-                _Sub위암1.SetController(_cont)
-                TabPage위암.Controls.Add(newSub위암)
-                FocusTest(newSub위암)
+                    ' The controller is attached before the control is added and loaded, so LoadWi can
+                    ' reach the panel.
+                    _Sub위암1.SetController(_cont)
+                    TabPage위암.Controls.Add(newSub위암)
+                    FocusTest(newSub위암)
 
-                _cont.LoadWi()
+                    _cont.LoadWi()
 
-                modCommon.LockWindowUpdate(IntPtr.Zero)
+                Finally
+                    modCommon.LockWindowUpdate(IntPtr.Zero)
+                End Try
             End If
 
             Return _Sub위암1
@@ -447,17 +454,20 @@ Partial Public Class frmMain
         Get
             If _Sub간암1 Is Nothing Then
                 modCommon.LockWindowUpdate(Me.Handle)
-                Dim newSub간암 = New Sub간암
-                newSub간암.BackColor = Color.Transparent
-                newSub간암.Location = New Point(0, 0)
-                _Sub간암1 = newSub간암
+                Try
+                    Dim newSub간암 = New Sub간암
+                    newSub간암.BackColor = Color.Transparent
+                    newSub간암.Location = New Point(0, 0)
+                    _Sub간암1 = newSub간암
 
-                _Sub간암1.SetController(_cont)
-                TabPage간암.Controls.Add(newSub간암)
-                FocusTest(newSub간암)
+                    _Sub간암1.SetController(_cont)
+                    TabPage간암.Controls.Add(newSub간암)
+                    FocusTest(newSub간암)
 
-                _cont.LoadGan()
-                modCommon.LockWindowUpdate(IntPtr.Zero)
+                    _cont.LoadGan()
+                Finally
+                    modCommon.LockWindowUpdate(IntPtr.Zero)
+                End Try
             End If
 
             Return _Sub간암1
@@ -468,18 +478,21 @@ Partial Public Class frmMain
         Get
             If _Sub대장암1 Is Nothing Then
                 modCommon.LockWindowUpdate(Me.Handle)
-                Dim newSub대장암 = New Sub대장암
-                newSub대장암.BackColor = Color.Transparent
-                newSub대장암.Location = New Point(0, 0)
-                _Sub대장암1 = newSub대장암
+                Try
+                    Dim newSub대장암 = New Sub대장암
+                    newSub대장암.BackColor = Color.Transparent
+                    newSub대장암.Location = New Point(0, 0)
+                    _Sub대장암1 = newSub대장암
 
-                _Sub대장암1.SetController(_cont)
-                TabPage대장암.Controls.Add(newSub대장암)
+                    _Sub대장암1.SetController(_cont)
+                    TabPage대장암.Controls.Add(newSub대장암)
 
-                FocusTest(newSub대장암)
+                    FocusTest(newSub대장암)
 
-                _cont.LoadDaejang()
-                modCommon.LockWindowUpdate(IntPtr.Zero)
+                    _cont.LoadDaejang()
+                Finally
+                    modCommon.LockWindowUpdate(IntPtr.Zero)
+                End Try
             End If
 
             Return _Sub대장암1
@@ -490,17 +503,20 @@ Partial Public Class frmMain
         Get
             If _Sub유방암1 Is Nothing Then
                 modCommon.LockWindowUpdate(Me.Handle)
-                Dim newSub유방암 = New Sub유방암
-                newSub유방암.BackColor = Color.Transparent
-                newSub유방암.Location = New Point(0, 0)
-                _Sub유방암1 = newSub유방암
+                Try
+                    Dim newSub유방암 = New Sub유방암
+                    newSub유방암.BackColor = Color.Transparent
+                    newSub유방암.Location = New Point(0, 0)
+                    _Sub유방암1 = newSub유방암
 
-                _Sub유방암1.SetController(_cont)
-                TabPage유방암.Controls.Add(newSub유방암)
-                FocusTest(newSub유방암)
+                    _Sub유방암1.SetController(_cont)
+                    TabPage유방암.Controls.Add(newSub유방암)
+                    FocusTest(newSub유방암)
 
-                _cont.LoadYubang()
-                modCommon.LockWindowUpdate(IntPtr.Zero)
+                    _cont.LoadYubang()
+                Finally
+                    modCommon.LockWindowUpdate(IntPtr.Zero)
+                End Try
             End If
 
             Return _Sub유방암1
@@ -511,17 +527,20 @@ Partial Public Class frmMain
         Get
             If _Sub자궁경부암1 Is Nothing Then
                 modCommon.LockWindowUpdate(Me.Handle)
-                Dim newSub자궁경부암 = New Sub자궁경부암
-                newSub자궁경부암.BackColor = Color.Transparent
-                newSub자궁경부암.Location = New Point(0, 0)
-                _Sub자궁경부암1 = newSub자궁경부암
+                Try
+                    Dim newSub자궁경부암 = New Sub자궁경부암
+                    newSub자궁경부암.BackColor = Color.Transparent
+                    newSub자궁경부암.Location = New Point(0, 0)
+                    _Sub자궁경부암1 = newSub자궁경부암
 
-                _Sub자궁경부암1.SetController(_cont)
-                TabPage자궁경부암.Controls.Add(newSub자궁경부암)
-                FocusTest(newSub자궁경부암)
-                _cont.LoadWomb()
+                    _Sub자궁경부암1.SetController(_cont)
+                    TabPage자궁경부암.Controls.Add(newSub자궁경부암)
+                    FocusTest(newSub자궁경부암)
+                    _cont.LoadWomb()
 
-                modCommon.LockWindowUpdate(IntPtr.Zero)
+                Finally
+                    modCommon.LockWindowUpdate(IntPtr.Zero)
+                End Try
             End If
 
             Return _Sub자궁경부암1
@@ -532,18 +551,21 @@ Partial Public Class frmMain
         Get
             If _Sub폐암1 Is Nothing Then
                 modCommon.LockWindowUpdate(Me.Handle)
-                Dim newSub폐암 = New Sub폐암
-                newSub폐암.BackColor = Color.Transparent
-                newSub폐암.Location = New Point(0, 0)
-                _Sub폐암1 = newSub폐암
+                Try
+                    Dim newSub폐암 = New Sub폐암
+                    newSub폐암.BackColor = Color.Transparent
+                    newSub폐암.Location = New Point(0, 0)
+                    _Sub폐암1 = newSub폐암
 
 
-                _Sub폐암1.SetController(_cont)
-                TabPage폐암.Controls.Add(newSub폐암)
-                FocusTest(newSub폐암)
-                _cont.LoadPye()
+                    _Sub폐암1.SetController(_cont)
+                    TabPage폐암.Controls.Add(newSub폐암)
+                    FocusTest(newSub폐암)
+                    _cont.LoadPye()
 
-                modCommon.LockWindowUpdate(IntPtr.Zero)
+                Finally
+                    modCommon.LockWindowUpdate(IntPtr.Zero)
+                End Try
             End If
 
             Return _Sub폐암1
