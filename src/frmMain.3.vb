@@ -242,7 +242,7 @@ Partial Public Class frmMain
             Case "P1", "Q1", "R1"
         End Select
 
-        Call PatientinfoTools1.ListLoad(info.Injuk, _gumJin.Yuhyung)
+        Call PatientinfoTools1.ListLoad(info.Injuk, gumjin.Yuhyung)
 
         CheckInputState(gumjin)
     End Sub
