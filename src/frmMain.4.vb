@@ -23,7 +23,7 @@ Partial Public Class frmMain
                 If msgrst = DialogResult.No Then
                     Return False
                 End If
-                If CDbl(_status.GeneralPr) = 10 Then    '## 결과확인 상태라면 임시로 변경 후 돌려보냄
+                If CDbl(statusModel.GeneralPr) = 20 Then    '## 결과확인 상태라면 임시로 변경 후 돌려보냄
                     ExamGeneralRepository.UpdateStatus(_info.Injuk.Auto, "1")
                     SaveStatusPr(_info.Injuk.Auto, _gumJin.Yuhyung, 10)
                 End If
