@@ -133,13 +133,13 @@ Public Class subB형간염표면
 	Private Sub AddComboBoxItems()
 		B형간염표면항원.AddCmbItem1("1", "1. 일반", "일반")
 		B형간염표면항원.AddCmbItem1("2", "2. 정밀", "정밀")
-		B형간염표면항원.AddCmbItem1("2", "3. 핵의학적방법", "핵의학적방법")
+		B형간염표면항원.AddCmbItem1("3", "3. 핵의학적방법", "핵의학적방법")
 		B형간염표면항원.AddCmbItem2("1", "1. 음성", "음성")
 		B형간염표면항원.AddCmbItem2("2", "2. 양성", "양성")
 
 		B형간염표면항체.AddCmbItem1("1", "1. 일반", "일반")
 		B형간염표면항체.AddCmbItem1("2", "2. 정밀", "정밀")
-		B형간염표면항체.AddCmbItem1("2", "3. 핵의학적방법", "핵의학적방법")
+		B형간염표면항체.AddCmbItem1("3", "3. 핵의학적방법", "핵의학적방법")
 		B형간염표면항체.AddCmbItem2("1", "1. 음성", "음성")
 		B형간염표면항체.AddCmbItem2("2", "2. 양성", "양성")
 
