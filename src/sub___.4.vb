@@ -42,8 +42,9 @@ Public Class sub질환력
                                       controls.Top - 1,
                                       controls.Width + 1,
                                       controls.Height + 1)
-            Dim aPen As New Pen(Color.Blue, 3)
-            g.DrawRectangle(aPen, rect)
+            Using aPen As New Pen(Color.Blue, 3)
+                g.DrawRectangle(aPen, rect)
+            End Using
         End Using
     End Sub
 
