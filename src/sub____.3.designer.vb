@@ -226,7 +226,7 @@ Partial Class sub혈액검사
         '혈액검사혈청크레아티닌
         '
         Me.혈액검사혈청크레아티닌.AllEnabled = True
-        Me.혈액검사혈청크레아티닌.AllowDecimal = False
+        Me.혈액검사혈청크레아티닌.AllowDecimal = True
         Me.혈액검사혈청크레아티닌.Appearance.BackColor = System.Drawing.Color.Transparent
         Me.혈액검사혈청크레아티닌.Appearance.Options.UseBackColor = True
         Me.혈액검사혈청크레아티닌.CheckEnabled = True
