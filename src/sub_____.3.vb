@@ -53,7 +53,7 @@ Public Class sub골밀도검사
             Return False
         ElseIf 골밀도검사T점수.TxtEnabled1 _
         AndAlso general.G_Bonemethod = "1" _
-        AndAlso Not ValidateModule.ValidNumericAndNonNegative(general.G_Scoret, "T 점수") Then
+        AndAlso Not ValidateModule.ValidNumericAndNonNegative(general.G_Scoret.ToString().TrimStart("-"c), "T 점수") Then
             errorCallback(골밀도검사T점수.txtValue1)
             Return False
 
@@ -96,12 +96,12 @@ Public Class sub골밀도검사
 
         If general.G_Bonemethod = "1" Then '골밀도 검사 T점수
             골밀도검사T점수.TxtEnabled1 = True
+            골밀도검사T점수.Value1 = If(general.G_Scoret.ToString().Replace(".", "") = "00", Nothing, general.G_Scoret.ToString())
         Else
             골밀도검사T점수.TxtEnabled1 = False
             골밀도검사T점수.Value1 = Nothing
         End If
 
-        골밀도검사T점수.Value1 = If(general.G_Scoret.ToString().Replace(".", "") = "00", Nothing, general.G_Scoret.ToString())
         골밀도검사검사결과.CmbValue = general.G_Boneresult
 
         Return True
