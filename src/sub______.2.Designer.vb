@@ -641,9 +641,9 @@ Partial Class Sub생활습관영양
         Me.ToolItems8.CustomSize = New System.Drawing.Size(901,23)
         Me.ToolItems8.Dock = System.Windows.Forms.DockStyle.Top
         ItemsCollection19.Data = Nothing
-        ItemsCollection19.ItemName = "항상 그런 편이다(5점)"
-        ItemsCollection19.Score = 5
-        ItemsCollection19.Text = "1. 항상 그런 편이다(5점)"
+        ItemsCollection19.ItemName = "항상 그런 편이다(1점)"
+        ItemsCollection19.Score = 1
+        ItemsCollection19.Text = "1. 항상 그런 편이다(1점)"
         ItemsCollection19.Value = "1"
         ItemsCollection20.Data = Nothing
         ItemsCollection20.ItemName = "보통이다(3점)"
@@ -651,9 +651,9 @@ Partial Class Sub생활습관영양
         ItemsCollection20.Text = "2. 보통이다(3점)"
         ItemsCollection20.Value = "2"
         ItemsCollection21.Data = Nothing
-        ItemsCollection21.ItemName = "아닌 편이다(1점)"
-        ItemsCollection21.Score = 1
-        ItemsCollection21.Text = "3. 아닌 편이다(1점)"
+        ItemsCollection21.ItemName = "아닌 편이다(5점)"
+        ItemsCollection21.Score = 5
+        ItemsCollection21.Text = "3. 아닌 편이다(5점)"
         ItemsCollection21.Value = "3"
         Me.ToolItems8.Items.Add(ItemsCollection19)
         Me.ToolItems8.Items.Add(ItemsCollection20)
@@ -683,9 +683,9 @@ Partial Class Sub생활습관영양
         Me.ToolItems7.CustomSize = New System.Drawing.Size(901,23)
         Me.ToolItems7.Dock = System.Windows.Forms.DockStyle.Top
         ItemsCollection22.Data = Nothing
-        ItemsCollection22.ItemName = "항상 그런 편이다(5점)"
-        ItemsCollection22.Score = 5
-        ItemsCollection22.Text = "1. 항상 그런 편이다(5점)"
+        ItemsCollection22.ItemName = "항상 그런 편이다(1점)"
+        ItemsCollection22.Score = 1
+        ItemsCollection22.Text = "1. 항상 그런 편이다(1점)"
         ItemsCollection22.Value = "1"
         ItemsCollection23.Data = Nothing
         ItemsCollection23.ItemName = "보통이다(3점)"
@@ -693,9 +693,9 @@ Partial Class Sub생활습관영양
         ItemsCollection23.Text = "2. 보통이다(3점)"
         ItemsCollection23.Value = "2"
         ItemsCollection24.Data = Nothing
-        ItemsCollection24.ItemName = "아닌 편이다(1점)" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10)
-        ItemsCollection24.Score = 1
-        ItemsCollection24.Text = "3. 아닌 편이다(1점)"
+        ItemsCollection24.ItemName = "아닌 편이다(5점)" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10)
+        ItemsCollection24.Score = 5
+        ItemsCollection24.Text = "3. 아닌 편이다(5점)"
         ItemsCollection24.Value = "3"
         Me.ToolItems7.Items.Add(ItemsCollection22)
         Me.ToolItems7.Items.Add(ItemsCollection23)
