@@ -44,9 +44,9 @@ Public Class sub흉부방사선검사
 
         End If
 
-        If 흉부방사선검사판독결과2.CmbEnabled Then
+        If 흉부방사선검사판독결과.PopEnabled Then
             If Not ValidateModule.ValidNumericAndNonNegative(general.F_Pandogresult, "흉부방사선검사 판독결과", 0, 0) Then
-                errorCallback(흉부방사선검사판독결과2.cmbvalue1)
+                errorCallback(흉부방사선검사판독결과.txtValue1)
                 Return False
             End If
         End If
