@@ -98,11 +98,11 @@ Public Class sub노인신체기능검사
             Else
                 노인신체기능검사보행장애.CmbValue = "1"
             End If
-            Me.lbunit.Visible = Not isEmpty
             Dim value As Decimal = ConvertModule.ParseDecimal(노인신체기능검사하지기능.Value1)
             Me.lbunit.Text = ConvertModule.EvaluateLegFunctionality(value)
 
         End If
+        Me.lbunit.Visible = Not isEmpty
 
     End Sub
 
