@@ -61,7 +61,7 @@ Public Class sub흡연및전자담배관련문항
         ' "2" is the code for 예 from AddComboBoxItems. The 4-1 follow-ups are checked only for
         ' that answer.
         If question.Smoking4 = "2" Then
-            If IsEmpty(question.Smoking4_1) AndAlso IsEmpty(question.SmokingTotal4_1) AndAlso IsEmpty(question.Smokingg4_1) Then
+            If IsEmpty(question.Smoking4_1) OrElse IsEmpty(question.SmokingTotal4_1) OrElse IsEmpty(question.Smokingg4_1) Then
                 If IsEmpty(question.Smoking4_1) Then
                     Msg("문진표(일반) 흡연 관련 문항 4-1 번을 확인해주세요..! ")
                     errorCallback(ToolItems4_1.cmb)
@@ -103,7 +103,7 @@ Public Class sub흡연및전자담배관련문항
                 Return False
             End If
 
-            If IsEmpty(question.SmokingTotal5_1) AndAlso IsEmpty(question.Smokingg5_1) Then
+            If IsEmpty(question.SmokingTotal5_1) OrElse IsEmpty(question.Smokingg5_1) Then
                 If IsEmpty(question.SmokingTotal5_1) Then
                     Msg("문진표(일반) 흡연 관련 문항 5-1 [총 몇년]을 확인해주세요..! ")
                     errorCallback(ToolTextYmd5_1.txtTime)
