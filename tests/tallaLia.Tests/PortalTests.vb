@@ -145,5 +145,13 @@ Public Class PortalTests
         NhisStandIn.Post("/nhisapi/expire", "x=1")
         Dim result = Fetch("6606061234567")
         Assert.Equal("대장암", result.RowData.Rows.Single().YuhyungMyung)
+
+        ' The repeated request is read as the first one is: a mistyped web-questionnaire password shows the insurer's message.
+        IO.File.WriteAllText(Path.Combine(NhisStandIn.Data, "6606061234567", "password.txt"), "4321")
+        NhisStandIn.Post("/nhisapi/expire", "x=1")
+        TakeMessages()
+        Dim injuk As New tallaLia.Models.ExamInjukModel With {.Jumin = "6606061234567", .Yyyy = CStr(Date.Today.Year)}
+        Assert.Null(Task.Run(Function() New tallaLia.Api().FetchMunjinAPI(injuk, "0000")).Result)
+        Assert.Equal({"문진 비밀번호가 일치하지 않습니다."}, TakeMessages())
     End Sub
 End Class
