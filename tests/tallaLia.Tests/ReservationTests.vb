@@ -130,6 +130,10 @@ WHERE yk_chart = @chart AND yk_ykymd = @ymd AND yk_dc <> '1' ORDER BY ey_sebu", 
         Assert.Equal({chart, "박예약", "1980·01·01", "010-1234-5678", "서울"}, {r.txtChart.Text, r.txtName.Text, r.txtBirth.Text, r.txtNumber.Text, r.txtJuso.Text})
         Assert.StartsWith("M / ", r.txtAgeSex.Text)
         Assert.Equal("D2", CType(r.ToolDoctor.CmbGetItem().Data, tallaLia.Models.DoctorModel).Code)
+        ' Without a mobile number the landline shows, a ten-digit one split 3-3-4.
+        Exec(WSREC.DBDir, "UPDATE wj SET wj_hptel = '', wj_tel = '0311234567' WHERE wj_chart = @chart", New With {chart})
+        Search(r, chart)
+        Assert.Equal("031-123-4567", r.txtNumber.Text)
         r.ParentForm.Close()
     End Sub
 
