@@ -131,6 +131,12 @@ Public Class ListTests
             search.sprChkUp.ActiveSheetIndex = 2
             search.ListLoadExaminee()
             Assert.Equal(2, MainScreen.Names(search).Where(Function(n) n = r.Name).Count())
+            ' Cancelling the last order left cancels the reception too.
+            search.sprChkUp.ActiveSheetIndex = 0
+            search.ListLoadExaminee()
+            search.Sv.ActiveRowIndex = MainScreen.RowOf(search, r.Name)
+            search.btnJupsuCanel.PerformClick()
+            Assert.Equal("1", Scalar(Of String)("exam", "SELECT ej_dc FROM exam_jupsu WHERE ej_auto = @ej", New With {.ej = r.JupsuAuto}))
         End Using
     End Sub
 
