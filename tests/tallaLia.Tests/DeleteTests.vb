@@ -42,6 +42,26 @@ Public Class DeleteTests
         End Using
     End Sub
 
+    ''' <summary>Job 51: ticking each of the five lifestyle items, not the whole box, also removes the lifestyle info and its progress.</summary>
+    <Fact>
+    Public Sub GeneralDeleteOfEveryLifestyleItemClearsTheLifestyleInfo()
+        Dim r = Reception.Enter("생활삭제", "6806061234567", "20261208", {"A0"})
+        Exec("exam", "INSERT INTO exam_lifestyleinfo (li_eiauto) VALUES (@ei)", New With {.ei = r.EiAuto})
+        Exec("exam", "INSERT INTO exam_cost (ct_eiauto, ct_yuhyung, ct_sebuyuhyung) VALUES (@ei, 'ZZ', '')", New With {.ei = r.EiAuto})
+        Exec("exam", "INSERT INTO exam_status (es_eiauto, es_ls_pr, es_ls_smoking, es_ls_alcohol, es_ls_exercise, es_ls_nutrition, es_ls_overweight) VALUES (@ei, '10', '10', '10', '10', '10', '10')", New With {.ei = r.EiAuto})
+        Using frm = MainScreen.Open(r)
+            PressDelete(frm, Sub(dlg)
+                                 Dim d = MainScreen.Find(Of tallaLia.GeneralDelete)(dlg)
+                                 For Each chk In {d.chk흡연, d.chk음주, d.chk운동, d.chk영양, d.chk비만}
+                                     chk.Checked = True
+                                 Next
+                             End Sub)
+            TakeMessages()
+        End Using
+        Assert.Equal(0L, Count("exam_lifestyleinfo", "li_eiauto", r))
+        Assert.Equal("0", Scalar(Of String)("exam", "SELECT es_ls_pr FROM exam_status WHERE es_eiauto = @ei", New With {.ei = r.EiAuto}))
+    End Sub
+
     Private Shared Function Find(frm As tallaLia.frmMain) As tallaLia.User일반검진
         Return MainScreen.Find(Of tallaLia.User일반검진)(frm)
     End Function
