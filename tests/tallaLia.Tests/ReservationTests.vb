@@ -304,6 +304,10 @@ VALUES ('D8', '20000101', @tomorrow, '정의사', '88888', '1', '1', 1), ('D9', 
         Assert.Equal(Color.Blue, sv.Cells(cell.Item1, cell.Item2 + 2).ForeColor)
         ' Wednesday in black, the holiday after it in red.
         Assert.Equal({Color.Black, Color.Red}, {sv.Cells(cell.Item1, cell.Item2).ForeColor, sv.Cells(at(day.AddDays(1)).Item1, at(day.AddDays(1)).Item2).ForeColor})
+        ' 예약취소 on a day's heading cancels nothing.
+        sv.SetActiveCell(cell.Item1, cell.Item2)
+        r.예약취소.PerformClick()
+        Assert.Equal(1L, Scalar(Of Long)(WSREC.DBDir, "SELECT COUNT(*) FROM yk WHERE yk_chart = @c AND yk_dc <> '1'", New With {c}))
         r.btnPost.PerformClick()
         Assert.Equal($"{month.AddMonths(-1).Year}년{month.AddMonths(-1).Month}월", r.lbYmd.Text)
         r.btnToday.PerformClick()
