@@ -68,6 +68,27 @@ Public Class LifestyleTests
             Assert.Equal(0L, Db(Of Long)("SELECT (SELECT COUNT(*) FROM exam_smoking WHERE sk_eiauto = @ei) + (SELECT COUNT(*) FROM exam_alcohol WHERE ac_eiauto = @ei)", r))
         End Using
     End Sub
+    ''' <summary>Job 27: eight glasses of soju at one time is past the one-occasion limit also for one who drinks once a month, so 음주 saves.</summary>
+    <Fact>
+    Public Sub MonthlyDrinkerPastTheOneOccasionLimitIsADrinker()
+        Dim r = Reception.Enter("생활월음주", "7505051234567", "20261111", {"A0", "ZZ"}, flags:="000001")
+        Using f = MainScreen.Open(r)
+            With Answers.FillGeneral(f, drinker:=True).Sub음주관련문항1
+                .cmb7.SetValue("2")
+                .txt횟수7.Text = "1"
+                .Tool음주량7_1.txt소주잔.Text = "8"
+                .Tool음주량7_2.txt소주잔.Text = "8"
+            End With
+            f.cmdSave.PerformClick()
+            Assert.Contains("문진표[일반]가 저장되었습니다..!!", TakeMessages())
+            f.Tab일반.SelectedTabPage = f.TabPage생활습관
+            f.TabSub생활습관.SelectedTabPage = f.TabPage음주
+            TakeMessages()
+            AnswerAll(f.TabPage음주.Controls(0))
+            f.cmdSave.PerformClick()
+            Assert.Contains("생활습관[음주]이 저장되었습니다..!!", TakeMessages())
+        End Using
+    End Sub
     ''' <summary>Every answer list of a panel set to its entry "2" (the "no" or second choice) and every box given 1, as the user enters them.</summary>
     Private Shared Sub AnswerAll(c As Control)
         For Each x As Control In c.Controls
