@@ -171,6 +171,10 @@ Public Class CancerTests
                 Choose(p.Tool초음파상반기.cmb1, "1")
                 f.cmdSave.PerformClick()
                 Assert.Equal("10", Status(r, "es_gan_up"))
+                ' A change of the 관찰소견 alone is saved too.
+                Choose(p.Tool소견상반기1.cmb1, "1")
+                f.cmdSave.PerformClick()
+                Assert.Equal("1", Db(Of String)("SELECT gan_afp FROM exam_gan WHERE gan_eiauto = @ei", r))
             End Using
             Using f = MainScreen.Open(r, "D4")
                 Dim p = Panel(Of Sub간암)(f.TabPage간암)
