@@ -80,7 +80,11 @@ Public Class CancerTests
             PickDoctor(AddressOf p.ToolDoctors내시경.btnsearch.PerformClick)
             p.Tool판정일자내시경.YmdValue = "20261106"
             PickDoctor(AddressOf p.ToolPDoctors내시경.btnsearch.PerformClick)
+            Choose(p.Tool관찰소견내시경2.cmb, "9")
             Choose(p.Tool관찰소견내시경1.cmb, "1")
+            ' Slot 2 still holds "9", so its 기타 boxes stay open for the finding it needs.
+            Assert.True(p.Tool관찰소견내시경기타.chk1.Enabled)
+            p.Tool관찰소견내시경기타.chk1.Checked = True
             Assert.Contains("권고사항", Confirm(f))
             Assert.Same(p.ToolAdvisory내시경.txtValue, FocusOf(f))
             ConfirmSeen(f)
