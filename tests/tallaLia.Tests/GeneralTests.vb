@@ -276,6 +276,12 @@ Public Class GeneralTests
             press("130", "85")
             Assert.True(tool.chk혈압2_2.Checked)
             Assert.False(tool.chk고혈압4_1.Checked)
+            ' A man's normal haemoglobin is no anaemia; a high GTP counts while AST is left empty.
+            user.Sub혈액검사1.혈액검사혈색소.Value1 = "14"
+            user.Sub혈액검사1.혈액검사GTP.Value1 = "90"
+            press("110", "70")
+            Assert.False(tool.chk빈혈2_7.Checked)
+            Assert.True(tool.chk간질환3_4.Checked)
         End Using
     End Sub
 
