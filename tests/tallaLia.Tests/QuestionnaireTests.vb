@@ -73,6 +73,9 @@ Public Class QuestionnaireTests
             q.Sub흡연및전자담배관련문항1.ToolItems4.CmbValue = "2"
             f.cmdSave.PerformClick()
             Assert.Equal({"문진표(일반) 흡연 관련 문항 4-1 번을 확인해주세요..! "}, TakeMessages())
+            q.Sub흡연및전자담배관련문항1.ToolItems4_1.CmbValue = "1"
+            f.cmdSave.PerformClick()
+            Assert.Equal({"문진표(일반) 흡연 관련 문항 4-1 [총 몇년]을 확인해주세요..! "}, TakeMessages())
             q.Sub흡연및전자담배관련문항1.ToolItems4.CmbValue = "1"
             q.Sub음주관련문항1.cmb7.SetValue("1")
             f.cmdSave.PerformClick()
