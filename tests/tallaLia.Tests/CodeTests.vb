@@ -53,7 +53,7 @@ Public Class CodeTests
     Public Sub AppointmentCodeTakesUpToThreeCodesWithin600Bytes()
         TestDb.Start()
         Dim l = Function(c As Char) New String(c, 100)
-        For Each cr In {("1", l("가"c)), ("2", l("나"c)), ("3", l("다"c)), ("4", "짧은코드")}
+        For Each cr In {("1", l("가"c)), ("2", l("나"c)), ("3", l("다"c)), ("4", "짧은코드"), ("A", "기타")}
             Exec("exam", "REPLACE INTO exam_cr (cr_gumjingubun, cr_subgubun, cr_code, cr_myung) VALUES ('01', '02', @code, @myung)", New With {.code = cr.Item1, .myung = cr.Item2})
         Next
         Dim stillOpen As Boolean
