@@ -354,6 +354,28 @@ VALUES ('D78', '20200101', '박의사', '23456', '6801011234567', 'Q1', 1)")
         End Using
     End Sub
 
+    ''' <summary>Job 40 with bone density (DEXA): a T-score below zero, as most are, is taken.</summary>
+    <Fact>
+    Public Sub ConfirmTakesANegativeTScore()
+        Dim r = Reception.Enter("골밀도", "6601012234567", "20261212", {"A0", "ZZ"}, flags:="001")
+        Using frm = MainScreen.Open(r)
+            Answer(frm)
+            Measure(frm)
+            TakeMessages()
+        End Using
+        Using frm = MainScreen.Open(r)
+            Dim user = Consult(frm, r)
+            With user.Sub골밀도검사1
+                .골밀도검사검사의뢰여부.CmbValue = "1" : .골밀도검사의뢰기관기호.Value1 = "12345678"
+                .골밀도검사검사방법.CmbValue = "1" : .골밀도검사측정부위.CmbValue = "1"
+                .골밀도검사T점수.Value1 = "-2.7" : .골밀도검사검사결과.CmbValue = "3"
+            End With
+            frm.btnPanjeung.PerformClick()
+            Assert.Contains("[결과]가 확정되었습니다..!!", TakeMessages())
+            Assert.Equal("20", Status(r))
+        End Using
+    End Sub
+
     ''' <summary>Job 40 on an examinee with nothing saved yet: 진찰및상담 lists the host's doctors, so both can be picked.</summary>
     <Fact>
     Public Sub DoctorsListedBeforeTheFirstSave()
