@@ -86,6 +86,14 @@ Public Class ListTests
     End Sub
 
     <Fact>
+    Public Sub DoubleClickOpensAnOralExaminee()
+        Dim r = Reception.Enter("구강환자", "7612121234567", Today.ToString("yyyyMMdd"), {"C1"})
+        Using main = MainScreen.Open(r, "C1")
+            Assert.Equal(r.Name, main.PatientinfoTools1.lbName.Text)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub CancerOrdersEnableTheirTabs()
         Dim r = Reception.Enter("암환자", "6812121234567", Today.ToString("yyyyMMdd"), {"D1:15", "D3"})
         Using main = MainScreen.Open()
