@@ -1,7 +1,7 @@
 Imports cspModCommon
 Imports cspModComSpread.modComSpread
 
-''' <summary>Jobs 46, 61–63: the consent form and the fee table, as the hospital program opens them.</summary>
+''' <summary>The consent form and the fee table, as the hospital program opens them.</summary>
 <Collection("db")>
 Public Class AgreementTests
     Private Shared _chart As Integer = 5000
@@ -32,7 +32,7 @@ Public Class AgreementTests
         Return If(d Is Nothing, Nothing, New Dictionary(Of String, Object)(d))
     End Function
 
-    ''' <summary>Job 61: the patient and institution fill the form; 전체 동의 keeps every consent as agreed (as the form and
+    ''' <summary>The patient and institution fill the form; 전체 동의 keeps every consent as agreed (as the form and
     ''' its printout show), today for two years, with the signatures, and closes.</summary>
     <Fact>
     Public Sub SaveKeepsTheTickedConsentsForTwoYears()
@@ -54,7 +54,7 @@ Public Class AgreementTests
         Assert.Equal(r("ef_symd"), tallaLia.ExamFormRepository.FindByJumin("8101011234567")?.Symd)
     End Sub
 
-    ''' <summary>Job 61: without the examinee's signature nothing is saved and the form stays open.</summary>
+    ''' <summary>Without the examinee's signature nothing is saved and the form stays open.</summary>
     <Fact>
     Public Sub ConsentWithoutSignatureIsRefused()
         Dim chart = Patient("동의을", "8202022345678")
@@ -71,7 +71,7 @@ Public Class AgreementTests
         Assert.Null(Row("동의을"))
     End Sub
 
-    ''' <summary>Job 62: ListLoad finds the saved consent of the chart (and none for a patient without one).</summary>
+    ''' <summary>ListLoad finds the saved consent of the chart (and none for a patient without one).</summary>
     <Fact>
     Public Sub ListLoadShowsTheSavedConsent()
         Dim chart = Patient("동의병", "8303031234567")
@@ -87,7 +87,7 @@ Public Class AgreementTests
         End Using
     End Sub
 
-    ''' <summary>Job 63: 출력 prints the filled form: the page the PDF printer (~/PDF) makes carries its texts.</summary>
+    ''' <summary>출력 prints the filled form: the page the PDF printer (~/PDF) makes carries its texts.</summary>
     <Fact>
     Public Sub PrintPrintsTheForm()
         Dim since = Date.Now.AddSeconds(-1)
@@ -104,7 +104,7 @@ Public Class AgreementTests
         Assert.Contains("인지기능 저하 등이 의심되거나 질환이", System.Text.RegularExpressions.Regex.Replace(text, "\s+", " "))
     End Sub
 
-    ''' <summary>Jobs 46, 61, 62 from a hospital program that never opened the screening window (its own process, here
+    ''' <summary>The fee table and the consent form, saved and reloaded, from a hospital program that never opened the screening window (its own process, here
     ''' an AppDomain): the fee table shows the rows' codes and the saved consent reloads through CallLoadAgreement.</summary>
     <Fact>
     Public Sub HostEntriesWithoutTheScreeningWindow()
@@ -135,7 +135,7 @@ Public Class AgreementTests
         End Function
     End Class
 
-    ''' <summary>Job 46: frmHealthClaim lists the 2024 fee rows.</summary>
+    ''' <summary>frmHealthClaim lists the 2024 fee rows.</summary>
     <Fact>
     Public Sub FeeTableListsThe2024Fees()
         Dim fees = Scalar(Of Long)("exam", "SELECT COUNT(*) FROM exam_healthclaim WHERE hc_ymd = '20240101'")

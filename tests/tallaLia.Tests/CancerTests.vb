@@ -2,7 +2,7 @@ Imports System.Reflection
 Imports DevExpress.XtraTab
 Imports tallaLia
 
-''' <summary>Jobs 33–39, 41, 44: the 암 검진 page, its panels, confirm and cost.</summary>
+''' <summary>The 암 검진 page, its panels, confirm and cost.</summary>
 <Collection("db")>
 Public Class CancerTests
 
@@ -55,7 +55,7 @@ Public Class CancerTests
         End Try
     End Sub
 
-    ''' <summary>Job 34 (with 33, 41, 44): 위 내시경 on D1 "15".</summary>
+    ''' <summary>위 내시경 on D1 "15".</summary>
     <Fact>
     Public Sub StomachEndoscopySavesReloadsRefusesAndConfirms()
         Dim r = Reception.Enter("위내시경", "7001011234567", "20261105", {"D1:15", "D2:05", "D4:08"})
@@ -97,7 +97,7 @@ Public Class CancerTests
             Assert.NotEqual("", p.ToolClaim내시경.Tool총액.Value)
         End Using
     End Sub
-    ''' <summary>Job 36 (with 33, 41, 44): 대장 내시경 on D2 "17", the panel's own load and change handlers.</summary>
+    ''' <summary>대장 내시경 on D2 "17", the panel's own load and change handlers.</summary>
     <Fact>
     Public Sub ColonoscopySavesReloadsRefusesAndConfirms()
         Dim r = Reception.Enter("대장내시경", "6502022345678", Today.ToString("yyyyMMdd"), {"D2:17"})
@@ -161,7 +161,7 @@ Public Class CancerTests
             Assert.Equal("|0", Db(Of String)("SELECT CONCAT(dj_polyp, '|', dj_sogyeon1_1) FROM exam_daejang WHERE dj_eiauto = @ei AND dj_gubun = '17'", r))
         End Using
     End Sub
-    ''' <summary>Job 35 (with 33, 41, 44): 간암 상반기 on D4 "08".</summary>
+    ''' <summary>간암 상반기 on D4 "08".</summary>
     <Fact>
     Public Sub LiverFirstHalfSavesReloadsRefusesAndConfirms()
         Exec("exam", "INSERT INTO exam_healthclaim (hc_ymd, hc_gubun, hc_code, hc_kumak) VALUES ('20991231', 'D4', '1-1', 33600), ('20991231', 'D4', '1-2', 7900), ('20991231', 'D', '1-3', 2300)")
@@ -206,7 +206,7 @@ Public Class CancerTests
             Exec("exam", "DELETE FROM exam_healthclaim WHERE hc_ymd = '20991231'")
         End Try
     End Sub
-    ''' <summary>Jobs 35 and 44: a reopened 간암 하반기 (D6 "11") shows its saved 판정구분, 판정내용 and 권고사항, and its
+    ''' <summary>A reopened 간암 하반기 (D6 "11") shows its saved 판정구분, 판정내용 and 권고사항, and its
     ''' 상담료 and 장애인 in the shared header, as the first examinee after a start and after another 하반기 examinee.</summary>
     <Fact>
     Public Sub LiverSecondHalfReopensItsJudgement()
@@ -234,7 +234,7 @@ Public Class CancerTests
             Assert.Equal("0|1", p.ToolFee.CmbValue & "|" & p.Toolpwd.CmbValue)
         End Using
     End Sub
-    ''' <summary>Job 37 (with 33, 41, 44): 유방암 on D3, the lesion boxes of CancerROrL.</summary>
+    ''' <summary>유방암 on D3, the lesion boxes of CancerROrL.</summary>
     <Fact>
     Public Sub BreastSavesReloadsRefusesAndConfirms()
         Dim r = Reception.Enter("유방암", "7004042234567", "20261105", {"D3:06"})
@@ -272,7 +272,7 @@ Public Class CancerTests
             Assert.NotEqual("", p.ToolClaim유방암.Tool총액.Value)
         End Using
     End Sub
-    ''' <summary>Job 38 (with 33, 41, 44): 자궁경부암 on D5, CancerWombTool.</summary>
+    ''' <summary>자궁경부암 on D5, CancerWombTool.</summary>
     <Fact>
     Public Sub CervixSavesReloadsRefusesAndConfirms()
         Dim r = Reception.Enter("자궁경부암", "7505052234567", "20261105", {"D5:07"})
@@ -309,7 +309,7 @@ Public Class CancerTests
             Assert.NotEqual("", p.ToolClaim자궁경부암.Tool총액.Value)
         End Using
     End Sub
-    ''' <summary>Job 38 on the screen: every answer list of CancerWombTool, the 추가소견 one that 결과확정 asks for among them, lies
+    ''' <summary>On the screen: every answer list of CancerWombTool, the 추가소견 one that 결과확정 asks for among them, lies
     ''' where the user sees it or scrolls to it.</summary>
     <Fact>
     Public Sub CervixAnswersLieOnScreen()
@@ -319,7 +319,7 @@ Public Class CancerTests
             Assert.All(All(Of ComboBox)(Panel(Of Sub자궁경부암)(f.TabPage자궁경부암).Tool자궁), Sub(c) Assert.True(OnScreen(c), c.Parent.Parent.Name))
         End Using
     End Sub
-    ''' <summary>Job 39 (with 33, 41, 44): 폐암 low-dose CT on D7 "09", the new Sub폐암.</summary>
+    ''' <summary>폐암 low-dose CT on D7 "09", the new Sub폐암.</summary>
     <Fact>
     Public Sub LungSavesReloadsRefusesAndConfirms()
         Dim r = Reception.Enter("폐암", "6006061234567", "20261105", {"D7:09"})
@@ -368,7 +368,7 @@ Public Class CancerTests
             Assert.NotEqual("", p.ToolClaim.Tool총액.Value)
         End Using
     End Sub
-    ''' <summary>Job 33: the tabs follow the orders and their sub-types (조영 "04", 잠혈 "05", 하반기 "11").</summary>
+    ''' <summary>The tabs follow the orders and their sub-types (조영 "04", 잠혈 "05", 하반기 "11").</summary>
     <Fact>
     Public Sub OrdersEnableTheirTabsAndSubTypePages()
         Dim r = Reception.Enter("탭", "5507071234567", "20261105", {"D1:04", "D2:05", "D6:11"})
@@ -387,7 +387,7 @@ Public Class CancerTests
             Assert.False(gan.Tab간암상반기.Enabled)
         End Using
     End Sub
-    ''' <summary>Job 44: fee table amounts, the 진찰료 (D 1-2 only on a day not in gh) and the split by payment ratio, as CancerClaim shows them.</summary>
+    ''' <summary>Fee table amounts, the 진찰료 (D 1-2 only on a day not in gh) and the split by payment ratio, as CancerClaim shows them.</summary>
     <Fact>
     Public Sub CostSplitsByPaymentRatioAndDay()
         Exec("exam", "INSERT INTO exam_healthclaim (hc_ymd, hc_gubun, hc_code, hc_kumak) VALUES ('20991231', 'D', '1-1', 10000), ('20991231', 'D', '1-2', 2000), ('20991231', 'D1', '2', 50000)")
@@ -414,7 +414,7 @@ Public Class CancerTests
         End Try
     End Sub
 
-    ''' <summary>Job 44: the 폐암 상담료 the user picks as "포함" is the one billed (CancerController bills fee "1").</summary>
+    ''' <summary>The 폐암 상담료 the user picks as "포함" is the one billed (CancerController bills fee "1").</summary>
     <Fact>
     Public Sub LungFeeShownAsIncludedIsBilled()
         Exec("exam", "INSERT INTO exam_healthclaim (hc_ymd, hc_gubun, hc_code, hc_kumak) VALUES ('20991231', 'D', '1-1', 10000), ('20991231', 'D', '1-2', 2000)")
@@ -433,7 +433,7 @@ Public Class CancerTests
         End Try
     End Sub
 
-    ''' <summary>Job 44: the 간암 상담료 the user picks as "포함" is the one billed, as on the other panels.</summary>
+    ''' <summary>The 간암 상담료 the user picks as "포함" is the one billed, as on the other panels.</summary>
     <Fact>
     Public Sub LiverFeeShownAsIncludedIsBilled()
         Exec("exam", "INSERT INTO exam_healthclaim (hc_ymd, hc_gubun, hc_code, hc_kumak) VALUES ('20991231', 'D', '1-1', 10000), ('20991231', 'D', '1-2', 2000)")
@@ -452,7 +452,7 @@ Public Class CancerTests
         End Try
     End Sub
 
-    ''' <summary>Job 44: 대장암 bills on its first save, 내시경 and 잠혈 alike; 잠혈's 장애인 안전편의관리 picked as "해당" bills the add-on (job 36).</summary>
+    ''' <summary>대장암 bills on its first save, 내시경 and 잠혈 alike; 잠혈's 장애인 안전편의관리 picked as "해당" bills the add-on.</summary>
     <Fact>
     Public Sub ColorectalBillsOnItsFirstSave()
         Exec("exam", "INSERT INTO exam_healthclaim (hc_ymd, hc_gubun, hc_code, hc_kumak) VALUES ('20991231', 'D2', '1-1', 5000), ('20991231', 'D2', '2-1', 80000), ('20991231', 'D2', '2-7', 4900), ('20991231', 'D', '1-3', 2300)")
@@ -476,7 +476,7 @@ Public Class CancerTests
         End Try
     End Sub
 
-    ''' <summary>Job 41: 결과확정 needs the cancer questionnaire; the status gate refuses a downloaded exam (40) and asks before a confirmed one (20) goes back to 10.</summary>
+    ''' <summary>결과확정 needs the cancer questionnaire; the status gate refuses a downloaded exam (40) and asks before a confirmed one (20) goes back to 10.</summary>
     <Fact>
     Public Sub ConfirmNeedsQuestionnaireAndSaveRespectsTheStatusGate()
         Dim r = Reception.Enter("상태", "6304041234567", "20261105", {"D4:08"})
@@ -497,7 +497,7 @@ Public Class CancerTests
         End Using
     End Sub
 
-    ''' <summary>Job 41: among the cancer exams of one day exactly one charges the 상담료 (fee "1").</summary>
+    ''' <summary>Among the cancer exams of one day exactly one charges the 상담료 (fee "1").</summary>
     <Fact>
     Public Sub SameDayConsultationFeeIsChargedOnce()
         Dim r = Reception.Enter("상담료", "6405051234567", "20261105", {"D1:15", "D4:08"})
@@ -520,7 +520,7 @@ Public Class CancerTests
             Assert.Contains("중복", Confirm(f))
         End Using
     End Sub
-    ''' <summary>Job 36: with both colorectal orders each tab saves and reloads its own record (잠혈 "05" beside 내시경 "17").</summary>
+    ''' <summary>With both colorectal orders each tab saves and reloads its own record (잠혈 "05" beside 내시경 "17").</summary>
     <Fact>
     Public Sub ColorectalTabsKeepTheirOwnRecords()
         Dim r = Reception.Enter("대장둘", "6606061234567", "20261105", {"D2:05", "D2:17"})
@@ -541,7 +541,7 @@ Public Class CancerTests
             Assert.Equal("20261106", p.Tool검진일자내시경.YmdValue)
         End Using
     End Sub
-    ''' <summary>Jobs 36, 41: 분변잠혈 by 정량검사 ("2") takes its value and reference value, confirms, and reloads them editable.</summary>
+    ''' <summary>분변잠혈 by 정량검사 ("2") takes its value and reference value, confirms, and reloads them editable.</summary>
     <Fact>
     Public Sub StoolQuantitativeTestTakesItsValues()
         Dim r = Reception.Enter("정량", "6707071234567", "20261105", {"D2:05"})
@@ -572,7 +572,7 @@ Public Class CancerTests
             Assert.True(p.Tool검사결과잠혈.txtValue2.Enabled AndAlso p.Tool참고치잠혈.txtValue2.Enabled)
         End Using
     End Sub
-    ''' <summary>Job 34: 위장조영 on D1 "04" is its own page, record ("04") and status; once confirmed it is on the list's 완료 sheet (job 9).</summary>
+    ''' <summary>위장조영 on D1 "04" is its own page, record ("04") and status; once confirmed it is on the list's 완료 sheet.</summary>
     <Fact>
     Public Sub StomachContrastRefusesAndConfirms()
         Dim r = Reception.Enter("위조영", "5808081234567", "20261105", {"D1:04"})
@@ -604,7 +604,7 @@ Public Class CancerTests
         End Using
     End Sub
 
-    ''' <summary>Jobs 34–36 on the screen: the 검진일자 and 검사의사 row of 간암, 대장암 and 위암 lies below the 상담료/장애인 strip, where clicks reach it.</summary>
+    ''' <summary>On the screen: the 검진일자 and 검사의사 row of 간암, 대장암 and 위암 lies below the 상담료/장애인 strip, where clicks reach it.</summary>
     <Fact>
     Public Sub DateAndDoctorRowsLieBelowTheFeeStrip()
         Dim r = Reception.Enter("탭머리", "5708081234567", "20261105", {"D4:08", "D2:05", "D1:15"})
@@ -622,7 +622,7 @@ Public Class CancerTests
         End Using
     End Sub
 
-    ''' <summary>Job 34 on the screen: the doctor picked on 위암 shows in the middle of its name box, as the box centres it.</summary>
+    ''' <summary>On the screen: the doctor picked on 위암 shows in the middle of its name box, as the box centres it.</summary>
     <Fact>
     Public Sub PickedDoctorShowsInItsNameBox()
         Dim r = Reception.Enter("위의사", "5909091234567", "20261105", {"D1:15"})
@@ -638,7 +638,7 @@ Public Class CancerTests
         End Using
     End Sub
 
-    ''' <summary>Jobs 34, 38 on the screen: the date boxes (ToolDate, a plain UserControl scaled by its font) keep their designed 217×32
+    ''' <summary>On the screen: the date boxes (ToolDate, a plain UserControl scaled by its font) keep their designed 217×32
     ''' on 위암, so 검사의사 follows right after; on 자궁경부암 the 병리진단 row ends inside the page.</summary>
     <Fact>
     Public Sub DateBoxesKeepTheirDesignedSize()

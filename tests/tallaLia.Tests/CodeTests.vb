@@ -2,7 +2,7 @@ Imports System.Reflection
 Imports cspModCommon
 Imports FarPoint.Win.Spread
 
-''' <summary>Jobs 64–67: phrase codes (코드등록, 약속코드), the doctor search and the lab-item mapping (맵핑).</summary>
+''' <summary>Phrase codes (코드등록, 약속코드), the doctor search and the lab-item mapping (맵핑).</summary>
 <Collection("db")>
 Public Class CodeTests
 
@@ -120,7 +120,7 @@ VALUES ('D77', '20200101', '이의사', '12345', '7001011234567', 'Q1', 1)")
         Assert.Equal("14.2", tallaLia.ExamMappingRepository.FindOfMapping(info, mp))
     End Sub
 
-    ''' <summary>Job 64 on the screen: 코드등록's 검진구분 and 구분 stay where clicks reach them as the form sizes itself for the category.</summary>
+    ''' <summary>On the screen: 코드등록's 검진구분 and 구분 stay where clicks reach them as the form sizes itself for the category.</summary>
     <Fact>
     Public Sub CodeRegisterCategoryListsStayOnTheForm()
         TestDb.Start()
@@ -135,7 +135,7 @@ VALUES ('D77', '20200101', '이의사', '12345', '7001011234567', 'Q1', 1)")
         End Using
     End Sub
 
-    ''' <summary>Job 65 on the screen: the search button beside 권고사항 takes clicks over its whole face, and 약속코드 shows its byte count.</summary>
+    ''' <summary>On the screen: the search button beside 권고사항 takes clicks over its whole face, and 약속코드 shows its byte count.</summary>
     <Fact>
     Public Sub AdvisorySearchButtonAndByteCountShow()
         TestDb.Start()
@@ -155,7 +155,7 @@ VALUES ('D77', '20200101', '이의사', '12345', '7001011234567', 'Q1', 1)")
         End Using
     End Sub
 
-    ''' <summary>Job 64: 구분 shows its value though the form rebuilds its list on each change: on opening from 코드, after a pick, and
+    ''' <summary>구분 shows its value though the form rebuilds its list on each change: on opening from 코드, after a pick, and
     ''' after 검진구분 goes back to 01, the cancer entry kept, which 저장 then writes.</summary>
     <Fact>
     Public Sub CodeRegisterSubCategoryShowsItsValue()

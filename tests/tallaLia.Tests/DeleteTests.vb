@@ -1,4 +1,4 @@
-''' <summary>Jobs 51–52: 삭제 on the 일반검진 and 암 검진 pages through frmDeleteScreen.</summary>
+''' <summary>삭제 on the 일반검진 and 암 검진 pages through frmDeleteScreen.</summary>
 <Collection("db")>
 Public Class DeleteTests
     ''' <summary>Presses 삭제 on frmMain and, once frmDeleteScreen is up, lets tick tick its parts and presses its 삭제.</summary>
@@ -20,7 +20,7 @@ Public Class DeleteTests
         Return Scalar(Of Long)("exam", $"SELECT COUNT(*) FROM {table} WHERE {col} = @ei", New With {.ei = r.EiAuto})
     End Function
 
-    ''' <summary>Job 51: the ticked 일반검진 part is deleted and its status reset (no result entered); the unticked questionnaire stays.</summary>
+    ''' <summary>The ticked 일반검진 part is deleted and its status reset (no result entered); the unticked questionnaire stays.</summary>
     <Fact>
     Public Sub GeneralDeleteRemovesTickedParts()
         Dim r = Reception.Enter("삭제일", "6801011234567", "20261208", {"A0"})
@@ -42,7 +42,7 @@ Public Class DeleteTests
         End Using
     End Sub
 
-    ''' <summary>Job 51: ticking each of the five lifestyle items, not the whole box, also removes the lifestyle info and its progress.</summary>
+    ''' <summary>Ticking each of the five lifestyle items, not the whole box, also removes the lifestyle info and its progress.</summary>
     <Fact>
     Public Sub GeneralDeleteOfEveryLifestyleItemClearsTheLifestyleInfo()
         Dim r = Reception.Enter("생활삭제", "6806061234567", "20261208", {"A0"})
@@ -66,7 +66,7 @@ Public Class DeleteTests
         Return MainScreen.Find(Of tallaLia.User일반검진)(frm)
     End Function
 
-    ''' <summary>Job 51's gates: status 40 refuses the deletion, 20 asks first (No keeps the record).</summary>
+    ''' <summary>The gates: status 40 refuses the deletion, 20 asks first (No keeps the record).</summary>
     <Fact>
     Public Sub GeneralDeleteRefusedAtFortyAskedAtTwenty()
         Dim r = Reception.Enter("확정삭", "6902021234567", "20261209", {"A0"})
@@ -94,7 +94,7 @@ Public Class DeleteTests
         End Using
     End Sub
 
-    ''' <summary>Job 52: deleting 유방암 removes its record and clears its own fee; the unticked 대장암 keeps record and fee;
+    ''' <summary>Deleting 유방암 removes its record and clears its own fee; the unticked 대장암 keeps record and fee;
     ''' the tabs still follow the orders.</summary>
     <Fact>
     Public Sub CancerDeleteKeepsUntickedTypesAndTheirFees()
@@ -116,7 +116,7 @@ Public Class DeleteTests
         Assert.Equal("0", Scalar(Of String)("exam", "SELECT es_yubang FROM exam_status WHERE es_eiauto = @ei", New With {.ei = r.EiAuto}))
     End Sub
 
-    ''' <summary>Job 52: deleting 위암 and 대장암 clears their fees and priors, as for the other types; the cleared 위암 panel shows no 상담료.</summary>
+    ''' <summary>Deleting 위암 and 대장암 clears their fees and priors, as for the other types; the cleared 위암 panel shows no 상담료.</summary>
     <Fact>
     Public Sub CancerDeleteClearsStomachAndColonFees()
         Dim r = Reception.Enter("위대삭제", "6705052234567", "20261210", {"D1:15", "D2:05"})
@@ -138,7 +138,7 @@ Public Class DeleteTests
         Assert.Equal("/0//0/0", Scalar(Of String)("exam", ci))
     End Sub
 
-    ''' <summary>Job 52's gate: a cancer type downloaded (40) on the current tab refuses the deletion.</summary>
+    ''' <summary>The gate: a cancer type downloaded (40) on the current tab refuses the deletion.</summary>
     <Fact>
     Public Sub CancerDeleteRefusedAtFortyOnItsTab()
         Dim r = Reception.Enter("암사십", "6604042234567", "20261210", {"D3"})

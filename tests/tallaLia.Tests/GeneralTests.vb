@@ -1,6 +1,6 @@
 Imports System.Reflection
 
-''' <summary>Jobs 14–20, 40, 42, 43: the 일반검진 page of frmMain.</summary>
+''' <summary>The 일반검진 page of frmMain.</summary>
 <Collection("db")>
 Public Class GeneralTests
 
@@ -14,7 +14,7 @@ Public Class GeneralTests
         Return Scalar(Of String)("exam", "SELECT es_gen_pr FROM exam_status WHERE es_eiauto = @ei", New With {.ei = r.EiAuto})
     End Function
 
-    ''' <summary>Job 14 (with 19's BMI and 43's cost): typed results saved as status 10, the cost stored and shown.</summary>
+    ''' <summary>Typed results saved as status 10, the cost stored and shown.</summary>
     <Fact>
     Public Sub SaveStoresResultsStatusAndCost()
         Exec("exam", "UPDATE exam_healthclaim SET hc_kumak = CASE hc_code WHEN '1-1' THEN 1000 WHEN '1-2' THEN 200 ELSE 0 END WHERE hc_gubun = 'A'")
@@ -37,7 +37,7 @@ Public Class GeneralTests
         End Using
     End Sub
 
-    ''' <summary>Jobs 14 and 43 for an examinee eligible for cognition and depression, neither test saved yet: the save
+    ''' <summary>Saving and its cost for an examinee eligible for cognition and depression, neither test saved yet: the save
     ''' stores and shows the cost, the two tests not charged.</summary>
     <Fact>
     Public Sub SaveChargesNoUnsavedCognitionOrDepressionTest()
@@ -55,7 +55,7 @@ Public Class GeneralTests
         End Using
     End Sub
 
-    ''' <summary>Job 43's day rule: a date in the hospital's gh table drops fee 1-2.</summary>
+    ''' <summary>The day rule: a date in the hospital's gh table drops fee 1-2.</summary>
     <Fact>
     Public Sub GeneralCostLeavesOutFeeOneTwoOnGhDays()
         Exec("exam", "UPDATE exam_healthclaim SET hc_kumak = CASE hc_code WHEN '1-1' THEN 1000 WHEN '1-2' THEN 200 ELSE 0 END WHERE hc_gubun = 'A'")
@@ -95,7 +95,7 @@ Public Class GeneralTests
         End Using
     End Sub
 
-    ''' <summary>Job 15: 불러오기 fills fields from the hospital's lab rows through exam_mapping; Yes fills only empty fields, No overwrites.</summary>
+    ''' <summary>불러오기 fills fields from the hospital's lab rows through exam_mapping; Yes fills only empty fields, No overwrites.</summary>
     <Fact>
     Public Sub LoadMappingFillsEmptyOrOverwrites()
         Dim ymd = Date.Today.ToString("yyyyMM") & "07"
@@ -125,7 +125,7 @@ Public Class GeneralTests
         End Using
     End Sub
 
-    ''' <summary>Jobs 17 and 16: the depression answers saved with their score (추가검진 저장), status dep 1, and 불러오기 brings them back.</summary>
+    ''' <summary>The depression answers saved with their score (추가검진 저장), status dep 1, and 불러오기 brings them back.</summary>
     <Fact>
     Public Sub DepressionSavesScoreAndReloads()
         Dim r = Reception.Enter("우울검", "6704041234567", "20261211", {"A0", "ZZ"}, "00011")
@@ -147,7 +147,7 @@ Public Class GeneralTests
         End Using
     End Sub
 
-    ''' <summary>Jobs 17 and 40 on the screen: the 정신건강검사 answer lists and the 진찰및상담 doctor lists lie where the user sees them
+    ''' <summary>On the screen: the 정신건강검사 answer lists and the 진찰및상담 doctor lists lie where the user sees them
     ''' or scrolls to them.</summary>
     <Fact>
     Public Sub AnswersLieOnScreen()
@@ -164,7 +164,7 @@ Public Class GeneralTests
         End Using
     End Sub
 
-    ''' <summary>Job 18: the cognition answers saved with their score, each under the number its row shows, status cog 1.</summary>
+    ''' <summary>The cognition answers saved with their score, each under the number its row shows, status cog 1.</summary>
     <Fact>
     Public Sub CognitionSavesScore()
         Dim r = Reception.Enter("인지검", "4505051234567", "20261211", {"A0", "ZZ"}, "00011")
@@ -189,7 +189,7 @@ Public Class GeneralTests
         End Using
     End Sub
 
-    ''' <summary>Job 19 on the screen: LDL from total cholesterol, triglycerides and HDL as they are typed.</summary>
+    ''' <summary>On the screen: LDL from total cholesterol, triglycerides and HDL as they are typed.</summary>
     <Fact>
     Public Sub LdlFollowsTheTypedLipids()
         Dim r = Reception.Enter("지질값", "6606061234567", "20261211", {"A0", "ZZ"}, "1")
@@ -202,7 +202,7 @@ Public Class GeneralTests
         End Using
     End Sub
 
-    ''' <summary>Job 19 on a first visit: eGFR from the typed creatinine and 3.CKD-EPI (a man of about 56, Cr 1.3: about 61),
+    ''' <summary>On a first visit: eGFR from the typed creatinine and 3.CKD-EPI (a man of about 56, Cr 1.3: about 61),
     ''' saved as shown.</summary>
     <Fact>
     Public Sub GfrFollowsCreatinineOnTheFirstVisit()
@@ -220,7 +220,7 @@ Public Class GeneralTests
         End Using
     End Sub
 
-    ''' <summary>Job 19's formulas (CalculateModule) against worked values.</summary>
+    ''' <summary>The formulas (CalculateModule) against worked values.</summary>
     <Fact>
     Public Sub CalculateModuleFormulas()
         Assert.Equal(22.9D, tallaLia.CalculateModule.CalculateBMI(70D, 175D))
@@ -236,7 +236,7 @@ Public Class GeneralTests
         Assert.Equal({"1", "2"}, {"5", "6"}.Select(Function(v) CStr(tallaLia.CalculateModule.CoglmpEvaluationValue(v))))
     End Sub
 
-    ''' <summary>Job 20: clicking the reading opens its popup; a picked cell writes its code and closes it.</summary>
+    ''' <summary>Clicking the reading opens its popup; a picked cell writes its code and closes it.</summary>
     <Fact>
     Public Sub ChestXrayReadingPickedFromPopup()
         Dim r = Reception.Enter("흉부검", "6407071234567", "20261211", {"A0"})
@@ -255,7 +255,7 @@ Public Class GeneralTests
         End Using
     End Sub
 
-    ''' <summary>Job 42: the group header button proposes the judgment from the values on screen (blood pressure bands).</summary>
+    ''' <summary>The group header button proposes the judgment from the values on screen (blood pressure bands).</summary>
     <Fact>
     Public Sub OverallJudgmentFromScreenValues()
         Dim r = Reception.Enter("판정검", "6308081234567", "20261211", {"A0"})
@@ -326,7 +326,7 @@ VALUES ('D78', '20200101', '박의사', '23456', '6801011234567', 'Q1', 1)")
         Return user
     End Function
 
-    ''' <summary>Job 40: 결과확정 saves with validation (the 생활습관 필요 answers chosen on the editable record; creatinine 0 refused,
+    ''' <summary>결과확정 saves with validation (the 생활습관 필요 answers chosen on the editable record; creatinine 0 refused,
     ''' 0.95 taken), sets status 20 and eg_status 2 and clears the page; 취소 leaves it editable.</summary>
     <Fact>
     Public Sub ConfirmSetsTwentyAndClearsThePage()
@@ -354,7 +354,7 @@ VALUES ('D78', '20200101', '박의사', '23456', '6801011234567', 'Q1', 1)")
         End Using
     End Sub
 
-    ''' <summary>Job 40 with bone density (DEXA): a T-score below zero, as most are, is taken.</summary>
+    ''' <summary>결과확정 with bone density (DEXA): a T-score below zero, as most are, is taken.</summary>
     <Fact>
     Public Sub ConfirmTakesANegativeTScore()
         Dim r = Reception.Enter("골밀도", "6601012234567", "20261212", {"A0", "ZZ"}, flags:="001")
@@ -376,7 +376,7 @@ VALUES ('D78', '20200101', '박의사', '23456', '6801011234567', 'Q1', 1)")
         End Using
     End Sub
 
-    ''' <summary>Job 40 on an examinee with nothing saved yet: 진찰및상담 lists the host's doctors, so both can be picked.</summary>
+    ''' <summary>On an examinee with nothing saved yet: 진찰및상담 lists the host's doctors, so both can be picked.</summary>
     <Fact>
     Public Sub DoctorsListedBeforeTheFirstSave()
         Dim r = Reception.Enter("의사목", "6011111234567", "20261212", {"A0"})
@@ -389,7 +389,7 @@ VALUES ('D78', '20200101', '박의사', '23456', '6801011234567', 'Q1', 1)")
         End Using
     End Sub
 
-    ''' <summary>Job 40 refused for a field low on the page (no judging doctor): the page scrolls to it, within its range, so it can be clicked, focuses it and shows the refusal alone.</summary>
+    ''' <summary>결과확정 refused for a field low on the page (no judging doctor): the page scrolls to it, within its range, so it can be clicked, focuses it and shows the refusal alone.</summary>
     <Fact>
     Public Sub RefusedConfirmFocusesFieldLowOnThePage()
         Dim r = Reception.Enter("확정불", "6110101234567", "20261212", {"A0"})
@@ -430,7 +430,7 @@ VALUES ('D78', '20200101', '박의사', '23456', '6801011234567', 'Q1', 1)")
         frm.cmdSave.PerformClick()
     End Sub
 
-    ''' <summary>Job 20 on the screen: 판독결과's list opens whole over the form, not inside its 128-px group.</summary>
+    ''' <summary>On the screen: 판독결과's list opens whole over the form, not inside its 128-px group.</summary>
     <Fact>
     Public Sub ChestReadingListOpensWholeOverTheForm()
         Dim r = Reception.Enter("흉부판독", "7104041234567", "20261207", {"A0"})
@@ -447,7 +447,7 @@ VALUES ('D78', '20200101', '박의사', '23456', '6801011234567', 'Q1', 1)")
         End Using
     End Sub
 
-    ''' <summary>Job 42 on the screen: 종합판정's header shows its 판정 button, whose click judges the values on screen.</summary>
+    ''' <summary>On the screen: 종합판정's header shows its 판정 button, whose click judges the values on screen.</summary>
     <Fact>
     Public Sub JudgmentButtonShowsInTheGroupHeader()
         Dim r = Reception.Enter("판정단추", "7205051234567", "20261207", {"A0"})

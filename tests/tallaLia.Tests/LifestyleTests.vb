@@ -1,4 +1,4 @@
-''' <summary>Jobs 25–32 and 45: the 생활습관 and 생활습관 처방전 tabs of a 생활습관평가대상.</summary>
+''' <summary>The 생활습관 and 생활습관 처방전 tabs of a 생활습관평가대상.</summary>
 <Collection("db")>
 Public Class LifestyleTests
     ''' <summary>A 생활습관평가대상 opened with its general questionnaire saved, on the 생활습관 tab.</summary>
@@ -11,7 +11,7 @@ Public Class LifestyleTests
         Return f
     End Function
 
-    ''' <summary>Jobs 25, 26 and 45: 저장 on 흡연 writes exam_smoking with its score, the 흡연 status, after asking the
+    ''' <summary>저장 on 흡연 writes exam_smoking with its score, the 흡연 status, after asking the
     ''' prescription's nicotine dependence, and the lifestyle info with the doctor picked and the ZZ cost.</summary>
     <Fact>
     Public Sub SmokingSavesWithInfoCostAndPrescription()
@@ -37,7 +37,7 @@ Public Class LifestyleTests
         End Using
     End Sub
 
-    ''' <summary>Jobs 26–30, 32 and 66 on the screen: every answer list and check box of the tabs, the 처방전's 비만 part and the doctor search
+    ''' <summary>On the screen: every answer list and check box of the tabs, the 처방전's 비만 part and the doctor search
     ''' lie where the user sees them or scrolls to them.</summary>
     <Fact>
     Public Sub AnswersLieOnScreen()
@@ -54,7 +54,7 @@ Public Class LifestyleTests
         End Using
     End Sub
 
-    ''' <summary>Jobs 26 and 27's refusals: a non-smoker's 흡연 and a non-drinker's 음주 save nothing.</summary>
+    ''' <summary>The refusals: a non-smoker's 흡연 and a non-drinker's 음주 save nothing.</summary>
     <Fact>
     Public Sub NonSmokerAndNonDrinkerAreRefused()
         Dim r = Reception.Enter("생활비흡연", "7707071234567", "20261111", {"A0", "ZZ"}, flags:="000001")
@@ -68,7 +68,7 @@ Public Class LifestyleTests
             Assert.Equal(0L, Db(Of Long)("SELECT (SELECT COUNT(*) FROM exam_smoking WHERE sk_eiauto = @ei) + (SELECT COUNT(*) FROM exam_alcohol WHERE ac_eiauto = @ei)", r))
         End Using
     End Sub
-    ''' <summary>Job 27: eight glasses of soju at one time is past the one-occasion limit also for one who drinks once a month, so 음주 saves.</summary>
+    ''' <summary>Eight glasses of soju at one time is past the one-occasion limit also for one who drinks once a month, so 음주 saves.</summary>
     <Fact>
     Public Sub MonthlyDrinkerPastTheOneOccasionLimitIsADrinker()
         Dim r = Reception.Enter("생활월음주", "7505051234567", "20261111", {"A0", "ZZ"}, flags:="000001")
@@ -102,7 +102,7 @@ Public Class LifestyleTests
         Next
     End Sub
 
-    ''' <summary>Jobs 27–30: 저장 on 음주 (a drinker's), 운동, 영양 and 비만 writes each table and its lifestyle status; and job 31: leaving a
+    ''' <summary>저장 on 음주 (a drinker's), 운동, 영양 and 비만 writes each table and its lifestyle status; and leaving a
     ''' changed sub-tab asks to save it first.</summary>
     <Fact>
     Public Sub ExerciseNutritionAndObesitySave()
@@ -118,10 +118,10 @@ Public Class LifestyleTests
                 Assert.Equal(1L, Db(Of Long)($"SELECT COUNT(*) FROM {c.Item3} WHERE {c.Item4}_eiauto = @ei", r))
                 Assert.Equal(c.Item2 & "1", c.Item2 & Db(Of String)($"SELECT {c.Item5} FROM exam_status WHERE es_eiauto = @ei", r))
             Next
-            ' Job 45: four assessments cost the first fee (B 6-1) and three further ones (B 6-2).
+            ' Four assessments cost the first fee (B 6-1) and three further ones (B 6-2).
             Assert.Equal(Scalar(Of Integer)("exam", "SELECT (SELECT hc_kumak FROM exam_healthclaim WHERE hc_gubun = 'B' AND hc_code = '6-1' ORDER BY hc_ymd DESC LIMIT 1) + 3 * (SELECT hc_kumak FROM exam_healthclaim WHERE hc_gubun = 'B' AND hc_code = '6-2' ORDER BY hc_ymd DESC LIMIT 1)"),
                          Db(Of Integer)("SELECT ct_total FROM exam_cost WHERE ct_eiauto = @ei AND ct_yuhyung = 'ZZ'", r))
-            ' Job 31: a change on 비만 left unsaved is saved on leaving the tab (the host answers Yes).
+            ' A change on 비만 left unsaved is saved on leaving the tab (the host answers Yes).
             Dim p = f.TabPage비만.Controls.OfType(Of tallaLia.Sub생활습관비만)().First()
             p.ToolItems1.CmbValue = "1"
             f.TabSub생활습관.SelectedTabPage = f.TabPage운동
@@ -129,7 +129,7 @@ Public Class LifestyleTests
             Assert.Equal("1", Db(Of String)("SELECT ow_1 FROM exam_overweight WHERE ow_eiauto = @ei", r))
         End Using
     End Sub
-    ''' <summary>Job 32: 저장 on 생활습관 처방전 refuses a prescription with no part written, and saves the parts written
+    ''' <summary>저장 on 생활습관 처방전 refuses a prescription with no part written, and saves the parts written
     ''' into exam_rxlifestyle with the ZZ progress.</summary>
     <Fact>
     Public Sub PrescriptionNeedsOnePartAndSavesIt()
@@ -149,7 +149,7 @@ Public Class LifestyleTests
             Assert.Equal(10, Db(Of Integer)("SELECT es_ls_pr FROM exam_status WHERE es_eiauto = @ei", r))
         End Using
     End Sub
-    ''' <summary>Job 32's rule: 결과확정 checks each written part of the prescription (저장 alone keeps it); an exercise
+    ''' <summary>The rule: 결과확정 checks each written part of the prescription (저장 alone keeps it); an exercise
     ''' part without its time is refused there and the 처방전 tab comes up.</summary>
     <Fact>
     Public Sub ConfirmRefusesAnIncompletePrescription()
@@ -176,7 +176,7 @@ Public Class LifestyleTests
             Assert.NotEqual("20", GeneralTests.Status(r))
         End Using
     End Sub
-    ''' <summary>Job 32 on the screen: 금연 처방전's title, headings and check-box captions are drawn in a colour that shows.</summary>
+    ''' <summary>On the screen: 금연 처방전's title, headings and check-box captions are drawn in a colour that shows.</summary>
     <Fact>
     Public Sub SmokingPrescriptionTextShows()
         Dim r = Reception.Enter("생활금연", "7212121234567", "20261111", {"A0", "ZZ"}, flags:="000001")

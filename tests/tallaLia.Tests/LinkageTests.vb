@@ -1,7 +1,7 @@
 Imports cspModComSpread.modComSpread
 Imports tallaLia.Models
 
-''' <summary>Jobs 47–50: the 검진결과 자료연계 page (ExamDataLinkage).</summary>
+''' <summary>The 검진결과 자료연계 page (ExamDataLinkage).</summary>
 <Collection("db")>
 Public Class LinkageTests
     Private Shared ReadOnly Today As String = Format(Date.Now, "yyyyMMdd")
@@ -35,7 +35,7 @@ Public Class LinkageTests
         CellX(sv, Rows(sv, column).IndexOf(value), "C").Value = True
     End Sub
 
-    ''' <summary>Jobs 47/48: the page opens from the menu; 조회 finds the confirmed examinees; 취소 clears it.</summary>
+    ''' <summary>The page opens from the menu; 조회 finds the confirmed examinees; 취소 clears it.</summary>
     <Fact>
     Public Sub MenuOpensThePageThatFindsConfirmedExaminees()
         Dim a = Confirmed("연계갑", "7001011234567", "170")
@@ -56,7 +56,7 @@ Public Class LinkageTests
         End Try
     End Sub
 
-    ''' <summary>Jobs 49/50: 연계자료 생성 files both examinees (30), the list shows the file, the download
+    ''' <summary>연계자료 생성 files both examinees (30), the list shows the file, the download
     ''' writes their records as JSON (40), and one is deleted from the file (back to 20).</summary>
     <Fact>
     Public Sub CreateListDownloadAndDelete()

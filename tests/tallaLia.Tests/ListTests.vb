@@ -1,4 +1,4 @@
-''' <summary>Jobs 9–13: the examinee list of a period.</summary>
+''' <summary>The examinee list of a period.</summary>
 <Collection("db")>
 Public Class ListTests
     <Fact>
@@ -172,7 +172,7 @@ Public Class ListTests
              New With {.ei = r.EiAuto, genQn, genPr, cancerPr})
     End Sub
 
-    ''' <summary>Job 9 on the screen: 전체, 일반 and 암 each take clicks over their whole face and pick their kind.</summary>
+    ''' <summary>On the screen: 전체, 일반 and 암 each take clicks over their whole face and pick their kind.</summary>
     <Fact>
     Public Sub KindRadiosEachTakeClicks()
         Using main = MainScreen.Open()

@@ -78,7 +78,7 @@ Public Module NhisStandIn
     End Sub
 End Module
 
-''' <summary>Issue 14 (the insurer's stand-in) and jobs 68–69 (portal sign-in, re-login on an expired session).</summary>
+''' <summary>The insurer's stand-in: portal sign-in, and re-login on an expired session.</summary>
 <Collection("db")>
 Public Class PortalTests
     Public Sub New()

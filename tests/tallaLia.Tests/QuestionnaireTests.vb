@@ -38,10 +38,10 @@ Friend Module Answers
     End Function
 End Module
 
-''' <summary>Jobs 21–24: the general and cancer questionnaires and the web questionnaire import.</summary>
+''' <summary>The general and cancer questionnaires and the web questionnaire import.</summary>
 <Collection("db")>
 Public Class QuestionnaireTests
-    ''' <summary>Job 21: 저장 on 문진표(일반) writes exam_genquestionnaire and es_gen_qn, and 불러오기 reloads it; a 6-1 answer
+    ''' <summary>저장 on 문진표(일반) writes exam_genquestionnaire and es_gen_qn, and 불러오기 reloads it; a 6-1 answer
     ''' given before 6 is changed to "1. 아니요" is emptied and not stored.</summary>
     <Fact>
     Public Sub GeneralQuestionnaireSavesAndReloads()
@@ -63,7 +63,7 @@ Public Class QuestionnaireTests
         End Using
     End Sub
 
-    ''' <summary>Job 21's validation: each section refuses a missing answer with its message and nothing is written;
+    ''' <summary>The validation: each section refuses a missing answer with its message and nothing is written;
     ''' the elderly section is asked only of a 노인신체기능대상.</summary>
     <Fact>
     Public Sub GeneralQuestionnaireRefusesMissingAnswers()
@@ -113,7 +113,7 @@ Public Class QuestionnaireTests
         Return q
     End Function
 
-    ''' <summary>Jobs 22 and 23: 저장 on 문진표(암) writes exam_cancerquestionnaire and es_cancer_qn; 불러오기 reloads it.</summary>
+    ''' <summary>저장 on 문진표(암) writes exam_cancerquestionnaire and es_cancer_qn; 불러오기 reloads it.</summary>
     <Fact>
     Public Sub CancerQuestionnaireSavesAndReloads()
         Dim r = Reception.Enter("암문진", "7001011234567", "20261110", {"D1:15"})
@@ -134,7 +134,7 @@ Public Class QuestionnaireTests
         End Using
     End Sub
 
-    ''' <summary>Job 22's rule: the women's items are disabled and not asked for a man, and asked for a woman.</summary>
+    ''' <summary>The rule: the women's items are disabled and not asked for a man, and asked for a woman.</summary>
     <Fact>
     Public Sub CancerQuestionnaireAsksWomenOnlyOfWomen()
         Dim r = Reception.Enter("암문진여", "7202022234567", "20261110", {"D1:15"})
@@ -150,7 +150,7 @@ Public Class QuestionnaireTests
             Assert.False(q.ToolItems4_3.AllEnabled OrElse q.CancerTools9.AllEnabled)
         End Using
     End Sub
-    ''' <summary>Jobs 22 and 23: a woman's saved 4-3 유방촬영 and 4-6 자궁경부세포검사 show when she is opened again after
+    ''' <summary>A woman's saved 4-3 유방촬영 and 4-6 자궁경부세포검사 show when she is opened again after
     ''' another examinee, and 저장 without a change is accepted.</summary>
     <Fact>
     Public Sub CancerQuestionnaireKeepsAWomansAnswersOnReopening()
@@ -171,7 +171,7 @@ Public Class QuestionnaireTests
             Assert.Equal({"문진표[암]이 저장되었습니다..!!"}, TakeMessages())
         End Using
     End Sub
-    ''' <summary>Jobs 21 and 22 on the screen: the smoking and physical activity answers of 문진표(일반) and every answer of a
+    ''' <summary>On the screen: the smoking and physical activity answers of 문진표(일반) and every answer of a
     ''' woman's 문진표(암), [9]–[15] among them, lie where the user sees them or scrolls to them.</summary>
     <Fact>
     Public Sub AnswersLieOnScreen()
@@ -186,7 +186,7 @@ Public Class QuestionnaireTests
             Assert.All(All(Of ComboBox)(f.TabPage암문진표), Sub(c) Assert.True(OnScreen(c), c.Parent.Parent.Name))
         End Using
     End Sub
-    ''' <summary>Jobs 21 and 40: 문진표(일반) saved while scrolled down keeps its scroll range when the next examinee opens (on
+    ''' <summary>문진표(일반) saved while scrolled down keeps its scroll range when the next examinee opens (on
     ''' 일반검진, the questionnaire handed in): back on the page, the wheel brings its last question into view and Q1 back.</summary>
     <Fact>
     Public Sub PageScrollsWholeForTheNextExaminee()
@@ -210,7 +210,7 @@ Public Class QuestionnaireTests
             Assert.True(inView(q.Sub질환력1))
         End Using
     End Sub
-    ''' <summary>Job 22 on the screen: in [3] 과거 병력 the headings 유무…자녀 show over their combos, and 위암…폐암 each beside its row.</summary>
+    ''' <summary>On the screen: in [3] 과거 병력 the headings 유무…자녀 show over their combos, and 위암…폐암 each beside its row.</summary>
     <Fact>
     Public Sub CancerHistoryHeadingsAndLabelsLineUp()
         Dim r = Reception.Enter("병력칸", "7212122234567", "20261110", {"D1:15"})
@@ -251,7 +251,7 @@ Public Class QuestionnaireTests
         Return TakeMessages()
     End Function
 
-    ''' <summary>Job 24: the web answers the insurer holds come into the page (codes converted, a blank code taken from
+    ''' <summary>The web answers the insurer holds come into the page (codes converted, a blank code taken from
     ''' the value) and are saved only with 저장; a wrong password shows the API's error.</summary>
     <Fact>
     Public Sub WebQuestionnaireImportsTheInsurersAnswers()
@@ -282,7 +282,7 @@ Public Class QuestionnaireTests
         End Using
     End Sub
 
-    ''' <summary>Job 24 on 암 검진 → 문진표(암): the insurer's cancer answers come into the page, and 저장 keeps them.</summary>
+    ''' <summary>The web import on 암 검진 → 문진표(암): the insurer's cancer answers come into the page, and 저장 keeps them.</summary>
     <Fact>
     Public Sub WebQuestionnaireFillsTheCancerPage()
         NhisStandIn.Start()

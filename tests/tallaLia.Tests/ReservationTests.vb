@@ -2,7 +2,7 @@ Imports System.Reflection
 Imports cspModCommon
 Imports cspModComSpread.modComSpread
 
-''' <summary>Jobs 53–60: the Reservation control of the 메인화면 page.</summary>
+''' <summary>The Reservation control of the 메인화면 page.</summary>
 <Collection("db")>
 Public Class ReservationTests
     Private Shared _chart As Integer = 7000
@@ -333,7 +333,7 @@ VALUES ('D8', '20000101', @tomorrow, '정의사', '88888', '1', '1', 1), ('D9', 
         r.ParentForm.Close()
     End Sub
 
-    ''' <summary>Jobs 59 and 55: a booking opened from the day list or the month grid keeps its own 사유, and no exam ticked
+    ''' <summary>A booking opened from the day list or the month grid keeps its own 사유, and no exam ticked
     ''' before the form was cleared or another booking opened is added to the next 사유.</summary>
     <Fact>
     Public Sub ReasonNamesOnlyTheExamsOfThisBooking()
@@ -366,7 +366,7 @@ VALUES ('D8', '20000101', @tomorrow, '정의사', '88888', '1', '1', 1), ('D9', 
         r.ParentForm.Close()
     End Sub
 
-    ''' <summary>Job 55: booking the same day again with no doctor chosen is refused before the day's booking is cancelled.</summary>
+    ''' <summary>Booking the same day again with no doctor chosen is refused before the day's booking is cancelled.</summary>
     <Fact>
     Public Sub RebookingWithoutADoctorKeepsTheBooking()
         Dim chart = Patient("의사무", "6512121234567", "D1", "유방암")
@@ -385,7 +385,7 @@ VALUES ('D8', '20000101', @tomorrow, '정의사', '88888', '1', '1', 1), ('D9', 
         r.ParentForm.Close()
     End Sub
 
-    ''' <summary>Job 60: the day list prints as 건강검진 예약현황, with today's 출력일자 and its bookings (the PDF printer's page).</summary>
+    ''' <summary>The day list prints as 건강검진 예약현황, with today's 출력일자 and its bookings (the PDF printer's page).</summary>
     <Fact>
     Public Sub PrintPrintsTheDaySchedule()
         Dim chart = Patient("인쇄예", "6409091234567", "D1", "유방암")
@@ -402,7 +402,7 @@ VALUES ('D8', '20000101', @tomorrow, '정의사', '88888', '1', '1', 1), ('D9', 
         Assert.Matches($"10:30\s+내원 전\s+대기\s+{chart}\s+인쇄예", text)
     End Sub
 
-    ''' <summary>Job 58 on the screen: the month view's heading shows, as wide as its "yyyy년M월", inside its bar.</summary>
+    ''' <summary>On the screen: the month view's heading shows, as wide as its "yyyy년M월", inside its bar.</summary>
     <Fact>
     Public Sub MonthHeadingShowsTheWholeMonth()
         Dim r = Open()

@@ -1,7 +1,7 @@
 Imports System.Reflection
 Imports cspModCommon
 
-''' <summary>Jobs 1–8: the start path, ShowMain's gates, the audit row of a write.</summary>
+''' <summary>The start path, ShowMain's gates, the audit row of a write.</summary>
 <Collection("db")>
 Public Class StartTests
     <Fact>
