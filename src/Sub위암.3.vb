@@ -378,8 +378,8 @@ Partial Public Class Sub위암
 
 #Region " 조영 "
     ''' <summary>
-    ''' The contrast finding combos send the value before the
-    ''' duplicate check. The "9" and duplicate rules match the endoscopy slots.
+    ''' The contrast finding combos send the value before the duplicate check. The "9" and
+    ''' duplicate rules match the endoscopy slots.
     ''' </summary>
     Private Sub Tool관찰소견조영1_ChangedCmbValue(sender As Object, e As EventArgs) Handles Tool관찰소견조영1.ChangedCmbValue
         If Not _isLoaded Then Exit Sub
