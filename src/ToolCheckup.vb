@@ -116,11 +116,10 @@ Public Class Toolcheckup
             Return _Mask1
         End Get
         Set(value As String)
+            _Mask1 = value
             If value <> Nothing Then
-                _Mask1 = value
                 MaskSetting(txtValue1, value)
             Else
-                _Mask1 = value
                 MaskSettingClear(txtValue1)
             End If
         End Set
@@ -131,11 +130,10 @@ Public Class Toolcheckup
             Return _Mask2
         End Get
         Set(value As String)
+            _Mask2 = value
             If value <> Nothing Then
-                _Mask2 = value
                 MaskSetting(txtValue2, value)
             Else
-                _Mask2 = value
                 MaskSettingClear(txtValue2)
             End If
         End Set

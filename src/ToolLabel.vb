@@ -42,11 +42,10 @@ Public Class ToolLabel
         End Get
         Set(value As String)
             ' A VB string comparison treats Nothing as "", so both Nothing and "" remove the mask.
+            _Mask1 = value
             If value <> Nothing Then
-                _Mask1 = value
                 MaskSetting(txtValue, value)
             Else
-                _Mask1 = value
                 MaskSettingClear(txtValue)
             End If
         End Set

@@ -141,11 +141,10 @@ Public Class ToolTextYmd
         End Get
         Set(ByVal value As String)
             ' VB's = treats Nothing and "" as equal, so both of them take the clear branch.
+            _Mask1 = value
             If Not value = Nothing Then
-                _Mask1 = value
                 MaskSetting(Me.txtTime, value)
             Else
-                _Mask1 = value
                 MaskSettingClear(Me.txtTime)
             End If
         End Set
@@ -155,11 +154,10 @@ Public Class ToolTextYmd
             Return _Mask2
         End Get
         Set(ByVal value As String)
+            _Mask2 = value
             If Not value = Nothing Then
-                _Mask2 = value
                 MaskSetting(txtMinute, value)
             Else
-                _Mask2 = value
                 MaskSettingClear(txtMinute)
             End If
         End Set
@@ -169,11 +167,10 @@ Public Class ToolTextYmd
             Return _Mask3
         End Get
         Set(ByVal value As String)
+            _Mask3 = value
             If Not value = Nothing Then
-                _Mask3 = value
                 MaskSetting(Me.txtDay, value)
             Else
-                _Mask3 = value
                 MaskSettingClear(Me.txtDay)
             End If
         End Set
