@@ -68,9 +68,10 @@ Partial Public Class Sub위암
         ' re-enables this slot's checkboxes, and 기타 stays enabled only while another slot holds "9".
         ' TabStop follows, so keyboard focus reaches 기타 only when it is in use.
         Tool관찰소견내시경1.CheckEnableds = cmbVal1 <> "9"
-        Tool관찰소견내시경기타.CheckEnableds = cmbVal1 = "9" OrElse cmbVal2 = "9" OrElse cmbVal3 = "9"
+        Dim is기타 As Boolean = cmbVal1 = "9" OrElse cmbVal2 = "9" OrElse cmbVal3 = "9"
+        Tool관찰소견내시경기타.CheckEnableds = is기타
 
-        Tool관찰소견내시경기타.TabStop = (cmbVal1 = "9" OrElse cmbVal2 = "9" OrElse cmbVal3 = "9")
+        Tool관찰소견내시경기타.TabStop = is기타
 
 
         ' If slot 1 repeats the code held in slot 2 or slot 3, slot 1 is cleared. For example,
@@ -96,9 +97,10 @@ Partial Public Class Sub위암
         Dim cmbVal2 = Tool관찰소견내시경2.CmbValue
         Dim cmbVal3 = Tool관찰소견내시경3.CmbValue
         Tool관찰소견내시경2.CheckEnableds = cmbVal2 <> "9"
-        Tool관찰소견내시경기타.CheckEnableds = cmbVal1 = "9" OrElse cmbVal2 = "9" OrElse cmbVal3 = "9"
+        Dim is기타 As Boolean = cmbVal1 = "9" OrElse cmbVal2 = "9" OrElse cmbVal3 = "9"
+        Tool관찰소견내시경기타.CheckEnableds = is기타
 
-        Tool관찰소견내시경기타.TabStop = (cmbVal1 = "9" OrElse cmbVal2 = "9" OrElse cmbVal3 = "9")
+        Tool관찰소견내시경기타.TabStop = is기타
 
 
         If cmbVal2 = cmbVal1 OrElse cmbVal2 = cmbVal3 Then
@@ -118,9 +120,10 @@ Partial Public Class Sub위암
         Dim cmbVal2 = Tool관찰소견내시경2.CmbValue
         Dim cmbVal3 = Tool관찰소견내시경3.CmbValue
         Tool관찰소견내시경3.CheckEnableds = cmbVal3 <> "9"
-        Tool관찰소견내시경기타.CheckEnableds = cmbVal1 = "9" OrElse cmbVal2 = "9" OrElse cmbVal3 = "9"
+        Dim is기타 As Boolean = cmbVal1 = "9" OrElse cmbVal2 = "9" OrElse cmbVal3 = "9"
+        Tool관찰소견내시경기타.CheckEnableds = is기타
 
-        Tool관찰소견내시경기타.TabStop = (cmbVal1 = "9" OrElse cmbVal2 = "9" OrElse cmbVal3 = "9")
+        Tool관찰소견내시경기타.TabStop = is기타
 
 
         If cmbVal3 = cmbVal1 OrElse cmbVal3 = cmbVal2 Then
@@ -389,9 +392,10 @@ Partial Public Class Sub위암
         Dim cmbVal2 = Tool관찰소견조영2.CmbValue
         Dim cmbVal3 = Tool관찰소견조영3.CmbValue
         Tool관찰소견조영1.CheckEnableds = cmbVal1 <> "9"
-        Tool관찰소견조영기타.CheckEnableds = cmbVal1 = "9" OrElse cmbVal2 = "9" OrElse cmbVal3 = "9"
+        Dim is기타 As Boolean = cmbVal1 = "9" OrElse cmbVal2 = "9" OrElse cmbVal3 = "9"
+        Tool관찰소견조영기타.CheckEnableds = is기타
 
-        Tool관찰소견조영기타.TabStop = (cmbVal1 = "9" OrElse cmbVal2 = "9" OrElse cmbVal3 = "9")
+        Tool관찰소견조영기타.TabStop = is기타
 
         ' A code already chosen in slot 2 or 3 clears slot 1 here, after the controller has
         ' already received it.
@@ -407,9 +411,10 @@ Partial Public Class Sub위암
         Dim cmbVal2 = Tool관찰소견조영2.CmbValue
         Dim cmbVal3 = Tool관찰소견조영3.CmbValue
         Tool관찰소견조영2.CheckEnableds = cmbVal2 <> "9"
-        Tool관찰소견조영기타.CheckEnableds = cmbVal1 = "9" OrElse cmbVal2 = "9" OrElse cmbVal3 = "9"
+        Dim is기타 As Boolean = cmbVal1 = "9" OrElse cmbVal2 = "9" OrElse cmbVal3 = "9"
+        Tool관찰소견조영기타.CheckEnableds = is기타
 
-        Tool관찰소견조영기타.TabStop = (cmbVal1 = "9" OrElse cmbVal2 = "9" OrElse cmbVal3 = "9")
+        Tool관찰소견조영기타.TabStop = is기타
 
         ' A code already chosen in slot 1 or 3 clears slot 2, after the send above.
         If cmbVal2 = cmbVal1 OrElse cmbVal2 = cmbVal3 Then
@@ -424,9 +429,10 @@ Partial Public Class Sub위암
         Dim cmbVal2 = Tool관찰소견조영2.CmbValue
         Dim cmbVal3 = Tool관찰소견조영3.CmbValue
         Tool관찰소견조영3.CheckEnableds = cmbVal3 <> "9"
-        Tool관찰소견조영기타.CheckEnableds = cmbVal1 = "9" OrElse cmbVal2 = "9" OrElse cmbVal3 = "9"
+        Dim is기타 As Boolean = cmbVal1 = "9" OrElse cmbVal2 = "9" OrElse cmbVal3 = "9"
+        Tool관찰소견조영기타.CheckEnableds = is기타
 
-        Tool관찰소견조영기타.TabStop = (cmbVal1 = "9" OrElse cmbVal2 = "9" OrElse cmbVal3 = "9")
+        Tool관찰소견조영기타.TabStop = is기타
 
         ' A code already chosen in slot 1 or 2 clears slot 3, after the send above.
         If cmbVal3 = cmbVal1 OrElse cmbVal3 = cmbVal2 Then
