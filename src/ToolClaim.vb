@@ -31,11 +31,6 @@ Public Class ToolClaim
     End Property
 
     Private Sub lbTop_Paint(sender As Object, e As PaintEventArgs) Handles StackPanel1.Paint
-        ' Uses the last visible pixel row: a height of 33 gives y = 32, since y = 33 falls outside
-        ' the panel.
-        Dim y = StackPanel1.Height - 1
-        Using underlinePen As New Pen(UnderlineColor, 1)
-            e.Graphics.DrawLine(underlinePen, New Point(0, y), New Point(StackPanel1.Width, y))
-        End Using
+        DrawUnderline(StackPanel1, UnderlineColor, e)
     End Sub
 End Class

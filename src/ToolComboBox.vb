@@ -99,11 +99,7 @@ Public Class ToolComboBox
     ''' </summary>
     Private ReadOnly _obCollectionLazy As New Lazy(Of CollectionEvents)(Function() New CollectionEvents(cmb))
     Private Sub lbTop_Paint(sender As Object, e As PaintEventArgs) Handles StackPanel1.Paint
-        ' The underline sits on the panel's last pixel row, e.g. height 36 gives y = 35.
-        Dim y As Integer = Me.StackPanel1.Height - 1
-        Using pen As New Pen(Me.UnderlineColor, 1)
-            e.Graphics.DrawLine(pen, New Point(0, y), New Point(Me.StackPanel1.Width, y))
-        End Using
+        DrawUnderline(Me.StackPanel1, Me.UnderlineColor, e)
     End Sub
 
     Private Sub cmb_KeyDown(sender As Object, e As KeyEventArgs) Handles cmb.KeyDown

@@ -66,10 +66,7 @@ Public Class ToolDate
     ''' <param name="sender"></param>
     ''' <param name="e"></param>
     Private Sub lbTop_Paint(sender As Object, e As PaintEventArgs) Handles StackPanel1.Paint
-        Dim y As Integer = Me.StackPanel1.Height - 1
-        Using p As New Pen(UnderlineColor, 1)
-            e.Graphics.DrawLine(p, New Point(0, y), New Point(Me.StackPanel1.Width, y))
-        End Using
+        DrawUnderline(Me.StackPanel1, Me.UnderlineColor, e)
     End Sub
     ''' <summary>
     ''' Date가 null 혹은 빈문자로 들어오면 TODAY 가 자동으로 들어온다.

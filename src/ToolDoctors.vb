@@ -149,11 +149,7 @@ Public Class ToolDoctors
     End Sub
 
     Private Sub lbTop_Paint(sender As Object, e As PaintEventArgs) Handles StackPanel1.Paint
-        ' Height - 1 keeps the underline on the last row the panel paints.
-        Dim y As Integer = Me.StackPanel1.Height - 1
-        Using pen As New Pen(Me.UnderlineColor, 1)
-            e.Graphics.DrawLine(pen, New Point(0, y), New Point(Me.StackPanel1.Width, y))
-        End Using
+        DrawUnderline(Me.StackPanel1, Me.UnderlineColor, e)
     End Sub
 
     Private Sub txtValue_EditValueChanged(sender As Object, e As EventArgs) Handles txtNumber.EditValueChanged

@@ -194,11 +194,7 @@ Function() New CollectionEvents(cmb))
 
     '============= Paint =============
     Private Sub StackPanel1_Paint(sender As Object, e As PaintEventArgs) Handles StackPanel1.Paint
-        ' Height - 1 keeps the underline on the last visible pixel row.
-        Dim y = StackPanel1.Height - 1
-        Using underlinePen As New Pen(UnderlineColor, 1)
-            e.Graphics.DrawLine(underlinePen, New Point(0, y), New Point(StackPanel1.Width, y))
-        End Using
+        DrawUnderline(StackPanel1, UnderlineColor, e)
     End Sub
     Private Sub LabelControl1_Resize(sender As Object, e As EventArgs) Handles lb.Resize
         ' The row is 13 pixels taller than the caption, e.g. a 23-pixel label gives 36; the

@@ -371,12 +371,7 @@ Public Class ToolTextYmd
     ''' <param name="sender"></param>
     ''' <param name="e"></param>
     Private Sub StackPanel1_Paint(sender As Object, e As PaintEventArgs) Handles StackPanel1.Paint
-        ' Drawing at Height - 1 keeps the line on the last visible pixel row. For example, a
-        ' height of 49 puts it at y = 48.
-        Dim location As Integer = StackPanel1.Height - 1
-        Using underlinePen As New Pen(UnderlineColor, 1)
-            e.Graphics.DrawLine(underlinePen, New Point(0, location), New Point(StackPanel1.Width, location))
-        End Using
+        DrawUnderline(StackPanel1, UnderlineColor, e)
     End Sub
 
     ''' <summary>
