@@ -65,9 +65,10 @@ Public Class Sub생활습관비만
             Return False
         End If
 
-        ' This check comes after validation, so an unchanged screen skips the repository save, the
-        ' status update and the prescription prompt.
+        ' This check comes after validation, so an unchanged screen skips the repository save and the
+        ' prescription prompt; a validated save still raises the status of a complete record to "2".
         If CheckDataChanged(inJuk) = False Then
+            If useValid AndAlso model.SaveCheckData(model) Then ConvertModule.SaveAllLifeStyleStatus(inJuk.Auto, "비만", "2")
             Return True
         End If
 
