@@ -91,9 +91,10 @@ Public Class Sub생활습관흡연
         If validError AndAlso Not ValidModel(smoking, onValidError) Then
             Return False
         End If
-        ' An unchanged form returns success without writing, so the completion status and the
-        ' prescription prompt are skipped too.
+        ' An unchanged form returns success without writing, so the prescription prompt is skipped
+        ' too; a validated save still raises the completion status of a complete record to "2".
         If Not CheckDataChanged(inJuk) Then
+            If validError AndAlso smoking.SaveCheckData(smoking) Then ConvertModule.SaveAllLifeStyleStatus(inJuk.Auto, "흡연", "2")
             Return True
         End If
         ExamSmokingRepository.Save(smoking)
