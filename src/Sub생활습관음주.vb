@@ -80,8 +80,12 @@ Public Class Sub생활습관음주 : Inherits DevExpress.XtraEditors.XtraUserCon
         End If
 
         ' When nothing differs from the last loaded or saved record, this returns True early, so
-        ' it skips the repository save, the status update and the prescription prompt.
-        If CheckDataChanged(inJuk) = False Then Return True
+        ' it skips the repository save and the prescription prompt. A validated save still raises
+        ' the status of a complete record to "2".
+        If CheckDataChanged(inJuk) = False Then
+            If isCheck AndAlso alcohol.SaveCheckData(alcohol) Then ConvertModule.SaveAllLifeStyleStatus(inJuk.Auto, "음주", "2")
+            Return True
+        End If
 
         ExamAlcoholRepository.Save(alcohol)
 
