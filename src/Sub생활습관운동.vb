@@ -72,7 +72,12 @@ Public Class Sub생활습관운동
         Dim hasValidCheck = onValidError IsNot Nothing
         Dim exercise As ExamExerciseModel = SetModel(inJuk)
         If hasValidCheck AndAlso Not ValidModel(exercise, onValidError) Then Return False
-        If Not CheckDataChanged(inJuk) Then Return True
+        ' An unchanged screen is not written again, but a validated save still raises the status of
+        ' a complete record to "2".
+        If Not CheckDataChanged(inJuk) Then
+            If hasValidCheck AndAlso exercise.SaveCheckData(exercise) Then ConvertModule.SaveAllLifeStyleStatus(inJuk.Auto, "운동", "2")
+            Return True
+        End If
 
         ExamExerciseRepository.Save(exercise)
 
