@@ -79,9 +79,12 @@ Public Class Sub생활습관영양
         ' Validation runs before the change check, so a validated save still blocks an incomplete
         ' sheet even when nothing was edited.
         If hasValidCheck AndAlso Not ValidModel(nutrition, onValidError) Then Return False
-        ' An unchanged sheet returns True without writing, without touching the nutrition status,
-        ' and without the lifestyle prompt.
-        If Not CheckDataChanged(inJuk) Then Return True
+        ' An unchanged sheet returns True without writing and without the lifestyle prompt; a
+        ' validated save still raises the nutrition status of a complete sheet to "2".
+        If Not CheckDataChanged(inJuk) Then
+            If hasValidCheck AndAlso nutrition.SaveCheckData(nutrition) Then ConvertModule.SaveAllLifeStyleStatus(inJuk.Auto, "영양", "2")
+            Return True
+        End If
 
         ExamNutritionRepository.Save(nutrition)
 
