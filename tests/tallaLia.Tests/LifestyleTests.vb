@@ -150,16 +150,24 @@ Public Class LifestyleTests
         End Using
     End Sub
     ''' <summary>The rule: 결과확정 checks each written part of the prescription (저장 alone keeps it); an exercise
-    ''' part without its time is refused there and the 처방전 tab comes up.</summary>
+    ''' part without its time is refused there and the 처방전 tab comes up. The five assessments, stored by 저장
+    ''' (status 1) and not edited since, are checked by 결과확정 before the prescription and raised to status 2.</summary>
     <Fact>
     Public Sub ConfirmRefusesAnIncompletePrescription()
         Dim r = Reception.Enter("생활확정", "7410101234567", "20261111", {"A0", "ZZ"}, flags:="000001")
-        Using f = OpenLifestyle(r, smoker:=False)
+        Using f = OpenLifestyle(r, smoker:=True, drinker:=True)
             f.sub생활습관정보.검진정보검진일자.YmdValue = "20261111"
             f.sub생활습관정보.검진정보검진장소.CmbValue = "1"
             PickDoctor(AddressOf f.sub생활습관정보.btnDoctorSearch.PerformClick)
-            f.TabSub생활습관.SelectedTabPage = f.TabPage운동
-            f.cmdSave.PerformClick()
+            For Each p In {f.TabPage흡연, f.TabPage음주, f.TabPage운동, f.TabPage영양, f.TabPage비만}
+                f.TabSub생활습관.SelectedTabPage = p
+                AnswerAll(p.Controls(0))
+                For Each t In All(Of tallaLia.Toolcheckup)(p).Where(Function(c) c.CmbValue1Visible AndAlso c.Enabled AndAlso c.CmbValue = "")
+                    t.CmbValue = "1"
+                Next
+                f.cmdSave.PerformClick()
+            Next
+            Assert.Equal("1|1|1|1|1", Db(Of String)("SELECT CONCAT_WS('|', es_ls_smoking, es_ls_alcohol, es_ls_exercise, es_ls_nutrition, es_ls_overweight) FROM exam_status WHERE es_eiauto = @ei", r))
             f.Tab일반.SelectedTabPage = f.TabPage생활습관처방전
             Dim rx = f.TabPage생활습관처방전.Controls.OfType(Of tallaLia.Sub생활습관처방전)().First()
             rx.Sub운동처방전1.chkStatus.Checked = True
@@ -174,6 +182,7 @@ Public Class LifestyleTests
             Assert.Contains("생활습관처방전(운동) 2-2 번 [운동 시간]항목을 확인해주세요..! ", TakeMessages())
             Assert.Same(f.TabPage생활습관처방전, f.Tab일반.SelectedTabPage)
             Assert.NotEqual("20", GeneralTests.Status(r))
+            Assert.Equal("2|2|2|2|2", Db(Of String)("SELECT CONCAT_WS('|', es_ls_smoking, es_ls_alcohol, es_ls_exercise, es_ls_nutrition, es_ls_overweight) FROM exam_status WHERE es_eiauto = @ei", r))
         End Using
     End Sub
     ''' <summary>On the screen: 금연 처방전's title, headings and check-box captions are drawn in a colour that shows.</summary>
