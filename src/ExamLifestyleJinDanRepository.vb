@@ -81,7 +81,7 @@ UPDATE {TABLE생활습관진단}  SET
 lj_rxsmoking_status = @RxsmokingStatus,
 lj_upuser = @UpUser,
 lj_update = DATE_FORMAT(now(),'%Y%m%d%H%i%s')
-WHERE lj_eiauto = @eiAuto", New With {.eiAuto = eiAuto, .RxsmokingStatus = RxsmokingStatus})
+WHERE lj_eiauto = @eiAuto", New With {.eiAuto = eiAuto, .RxsmokingStatus = RxsmokingStatus, .UpUser = MUsrR.ID})
     End Sub
 
     Public Shared Sub UpdateStatusAlcohol(eiAuto As Integer, rxAlcoholStatus As String)
