@@ -90,7 +90,7 @@ UPDATE {TABLE생활습관진단}  SET
 lj_rxalcohol_status = @RxalcoholStatus,
 lj_upuser = @UpUser,
 lj_update = DATE_FORMAT(now(),'%Y%m%d%H%i%s')
-WHERE lj_eiauto = @eiAuto", New With {.eiAuto = eiAuto, .RxalcoholStatus = rxAlcoholStatus})
+WHERE lj_eiauto = @eiAuto", New With {.eiAuto = eiAuto, .RxalcoholStatus = rxAlcoholStatus, .UpUser = MUsrR.ID})
     End Sub
     Public Shared Sub UpdateStatusExercise(eiAuto As Integer, rxExerciseStatus As String)
         DatabaseModule.Execute($"
