@@ -98,7 +98,7 @@ UPDATE {TABLE생활습관진단}  SET
 lj_rxexercise_status = @RxexerciseStatus,
 lj_upuser = @UpUser,
 lj_update = DATE_FORMAT(now(),'%Y%m%d%H%i%s')
-WHERE lj_eiauto = @eiAuto", New With {.eiAuto = eiAuto, .RxexerciseStatus = rxExerciseStatus})
+WHERE lj_eiauto = @eiAuto", New With {.eiAuto = eiAuto, .RxexerciseStatus = rxExerciseStatus, .UpUser = MUsrR.ID})
     End Sub
 
     Public Shared Sub UpdateStatusNutrition(eiAuto As Integer, rxNutritionStatus As String)
