@@ -107,7 +107,7 @@ UPDATE {TABLE생활습관진단}  SET
 lj_rxnutrition_status = @RxnutritionStatus,
 lj_upuser = @UpUser,
 lj_update = DATE_FORMAT(now(),'%Y%m%d%H%i%s')
-WHERE lj_eiauto = @eiAuto", New With {.eiAuto = eiAuto, .RxnutritionStatus = rxNutritionStatus})
+WHERE lj_eiauto = @eiAuto", New With {.eiAuto = eiAuto, .RxnutritionStatus = rxNutritionStatus, .UpUser = MUsrR.ID})
     End Sub
 
     Public Shared Sub UpdateStatusOverweight(eiAuto As Integer, rxOverweightStatus As String)
