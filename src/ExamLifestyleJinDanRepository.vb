@@ -116,7 +116,7 @@ UPDATE {TABLE생활습관진단}  SET
 lj_rxoverweight_status = @RxoverweightStatus,
 lj_upuser = @UpUser,
 lj_update = DATE_FORMAT(now(),'%Y%m%d%H%i%s')
-WHERE lj_eiauto = @eiAuto", New With {.eiAuto = eiAuto, .RxoverweightStatus = rxOverweightStatus})
+WHERE lj_eiauto = @eiAuto", New With {.eiAuto = eiAuto, .RxoverweightStatus = rxOverweightStatus, .UpUser = MUsrR.ID})
     End Sub
 
     ''' <summary>
