@@ -62,7 +62,7 @@ Public Class GeneralDelete
             chk일반문진표.Enabled = True
         End If
 
-        If ConvertModule.ParseInteger(status.GeneralPr) <> 0 OrElse ConvertModule.ParseInteger(status.DepressPr) <> 0 OrElse ConvertModule.ParseInteger(status.DepressPr) <> 0 Then
+        If ConvertModule.ParseInteger(status.GeneralPr) <> 0 OrElse ConvertModule.ParseInteger(status.DepressPr) <> 0 OrElse ConvertModule.ParseInteger(status.CoglmpPr) <> 0 Then
             chk일반추가.Enabled = True
         End If
 
