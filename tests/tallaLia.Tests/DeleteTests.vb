@@ -20,7 +20,8 @@ Public Class DeleteTests
         Return Scalar(Of Long)("exam", $"SELECT COUNT(*) FROM {table} WHERE {col} = @ei", New With {.ei = r.EiAuto})
     End Function
 
-    ''' <summary>The ticked 일반검진 part is deleted and its status reset (no result entered); the unticked questionnaire stays.</summary>
+    ''' <summary>The ticked 일반검진 part is deleted and its status reset (no result entered); the unticked questionnaire stays;
+    ''' an examinee with progress only in 인지기능장애 can have it deleted.</summary>
     <Fact>
     Public Sub GeneralDeleteRemovesTickedParts()
         Dim r = Reception.Enter("삭제일", "6801011234567", "20261208", {"A0"})
@@ -40,6 +41,16 @@ Public Class DeleteTests
             Assert.False(Scalar(Of Boolean)("exam", "SELECT es_gen_gumsa FROM exam_status WHERE es_eiauto = @ei", New With {.ei = r.EiAuto}))
             Assert.Equal("", Find(frm).Sub계측검사1.계측검사신장.Value1)
         End Using
+        ' Progress only in 인지기능장애: 전체선택 ticks 일반+추가, and 삭제 removes that record.
+        Dim c = Reception.Enter("인지삭제", "6803031234567", "20261208", {"A0"})
+        Exec("exam", "INSERT INTO exam_coglmp (cl_eiauto) VALUES (@ei)", New With {.ei = c.EiAuto})
+        Exec("exam", "INSERT INTO exam_status (es_eiauto, es_cog_pr) VALUES (@ei, '10')", New With {.ei = c.EiAuto})
+        Using frm = MainScreen.Open(c)
+            PressDelete(frm, Sub(dlg) dlg.btnAllSelect.PerformClick())
+            TakeMessages()
+        End Using
+        Assert.Equal(0L, Count("exam_coglmp", "cl_eiauto", c))
+        Assert.Equal("0", Scalar(Of String)("exam", "SELECT es_cog_pr FROM exam_status WHERE es_eiauto = @ei", New With {.ei = c.EiAuto}))
     End Sub
 
     ''' <summary>Ticking each of the five lifestyle items, not the whole box, also removes the lifestyle info and its progress.</summary>
