@@ -14,14 +14,14 @@ Partial Public Class frmMain
     'Windows Form 디자이너에 필요합니다.
 
     Private Sub ListLoadCancer(info As Models.CombinedSearchKind, gumjin As Models.ExamGumJinModel, status As ExamStatusModel, orderList As List(Of ExamGumjinOrderModel))
-        ' Both the examinee record and the reception record are required. Returning here happens
-        ' before ClearCancer, so the previous examinee's cancer data stays on screen.
-        If info.Injuk Is Nothing OrElse info.Jupsu Is Nothing Then
-            Exit Sub
-        End If
         ' Uses the default isClear = False, so only tab contents are cleared. Tab enabled state
         ' and tab images are left as they were.
         ClearCancer()
+        ' Both the examinee record and the reception record are required. Returning here happens
+        ' after ClearCancer, so no previous examinee's cancer data stays on screen.
+        If info.Injuk Is Nothing OrElse info.Jupsu Is Nothing Then
+            Exit Sub
+        End If
         _info = info
         _gumJin = gumjin
 
