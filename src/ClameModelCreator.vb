@@ -180,10 +180,8 @@ Public Class ClameModelCreator
         _claim.R1_9 = general.P_R1_9
         _claim.R1_10 = general.P_R1_10
         _claim.R1_10KitaText = general.P_R1KitaText
-        _claim.R2Diabetes = general.P_R2HyperDiabetesConcern
+        _claim.DiabetesR2 = general.P_R2HyperDiabetesConcern
         _claim.R2Hyper = general.P_R2Hyper
-        ' This assignment to R2Diabetes runs after the one two lines above, so P_R2Diabetes is
-        ' the value that ends up in the claim.
         _claim.R2Diabetes = general.P_R2Diabetes
         _claim.DYouConcern = general.P_DYouConcern
         _claim.D1 = general.P_D1
