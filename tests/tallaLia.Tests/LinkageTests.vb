@@ -63,6 +63,8 @@ Public Class LinkageTests
         Dim a = Confirmed("연계병", "6803031234567", "171.5")
         Dim b = Confirmed("연계정", "6904042345678", "158.5")
         Dim other = Confirmed("연계무", "6505051234567", "150")
+        ' a is judged 고혈압·당뇨병 질환의심 with neither disease ticked.
+        Exec("exam", "UPDATE exam_general SET eg_p_r2_concern = '1' WHERE eg_eiauto = @ei", New With {.ei = a.EiAuto})
         Dim frm As tallaLia.frmMain = Nothing
         Dim dl = OpenLinkage(frm)
         Try
@@ -85,6 +87,7 @@ Public Class LinkageTests
             Dim items = Newtonsoft.Json.Linq.JArray.Parse(IO.File.ReadAllText(path)).Cast(Of Newtonsoft.Json.Linq.JObject)().ToList()
             Assert.Equal("171.5", CStr(items.First(Function(x) CStr(x("ITEM2")) = a.Jumin)("ITEM4")))
             Assert.Equal("158.5", CStr(items.First(Function(x) CStr(x("ITEM2")) = b.Jumin)("ITEM4")))
+            Assert.Equal({"1", "0"}, {CStr(items.First(Function(x) CStr(x("ITEM2")) = a.Jumin)("ITEM91")), CStr(items.First(Function(x) CStr(x("ITEM2")) = a.Jumin)("ITEM116"))})
             Assert.Equal({"40", "40"}, {GenPr(a), GenPr(b)})
             dl.ListFiles(Today, Today)
             Assert.Contains(name, Rows(dl.sprFile_Sheet2, "파일명"))
