@@ -253,13 +253,13 @@ Partial Public Class Tool종합판정
         If isB1 = True Then
             chk고혈압5_1.Checked = isB1
         Else
-            ' The borderline test runs first, so a borderline value wins over a high one. For
-            ' example, 150/85 checks 2_2 because 85 is within 80–89. 4_1 needs systolic 140+ or
-            ' diastolic 90+ with neither value borderline. 0/0 checks nothing.
-            If (general.A_PressureMax >= 120 AndAlso general.A_PressureMax <= 139) OrElse (general.A_PressureMin >= 80 AndAlso general.A_PressureMin <= 89) Then
-                chk혈압2_2.Checked = True
-            ElseIf general.A_PressureMax >= 140 OrElse general.A_PressureMin >= 90 Then
+            ' The high test runs first, so a high value wins over a borderline one. For example,
+            ' 150/85 checks 4_1 because 150 is 140 or more. 2_2 needs systolic 120–139 or
+            ' diastolic 80–89 with neither value high. 0/0 checks nothing.
+            If general.A_PressureMax >= 140 OrElse general.A_PressureMin >= 90 Then
                 chk고혈압4_1.Checked = True
+            ElseIf (general.A_PressureMax >= 120 AndAlso general.A_PressureMax <= 139) OrElse (general.A_PressureMin >= 80 AndAlso general.A_PressureMin <= 89) Then
+                chk혈압2_2.Checked = True
             End If
         End If
         '------------------------------------------------------------------------------------------
