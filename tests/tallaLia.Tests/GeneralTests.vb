@@ -276,6 +276,10 @@ Public Class GeneralTests
             press("130", "85")
             Assert.True(tool.chk혈압2_2.Checked)
             Assert.False(tool.chk고혈압4_1.Checked)
+            ' A high systolic value is suspected hypertension even with a borderline diastolic one.
+            press("150", "85")
+            Assert.True(tool.chk고혈압4_1.Checked)
+            Assert.False(tool.chk혈압2_2.Checked)
             ' A man's normal haemoglobin is no anaemia; a high GTP counts while AST is left empty.
             user.Sub혈액검사1.혈액검사혈색소.Value1 = "14"
             user.Sub혈액검사1.혈액검사GTP.Value1 = "90"
