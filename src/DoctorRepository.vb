@@ -16,7 +16,7 @@ Public Class DoctorRepository
     Public Shared Function FindDoctors() As List(Of DoctorModel)
         Dim sqlQuery As String = $"SELECT  *  FROM {의사등록} 
 WHERE (( doctor_jungji = '' AND doctor_ymd <= '{Ymd}' )
-OR ( doctor_jungji <> '' AND doctor_jungji >= '{Ymd}'))
+OR ( doctor_jungji <> '' AND doctor_ymd <= '{Ymd}' AND doctor_jungji >= '{Ymd}'))
 AND doctor_etc4 != ''
 AND doctor_etc2 <> ''
 AND doctor_gumjin <> 0
