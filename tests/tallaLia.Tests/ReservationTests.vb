@@ -140,14 +140,17 @@ WHERE yk_chart = @chart AND yk_ykymd = @ymd AND yk_dc <> '1' ORDER BY ey_sebu", 
     <Fact>
     Public Sub DoctorListsKeepADoctorUntilTheStopDate()
         Exec(WSREC.DBDir, "REPLACE INTO doctor (doctor_code, doctor_ymd, doctor_jungji, doctor_name, doctor_meonheo, doctor_etc2, doctor_etc4, doctor_gumjin)
-VALUES ('D8', '20000101', @tomorrow, '정의사', '88888', '1', '1', 1), ('D9', '20000101', @yesterday, '종의사', '99999', '1', '1', 1)",
-             New With {.tomorrow = Ymd(Date.Today.AddDays(1)), .yesterday = Ymd(Date.Today.AddDays(-1))})
+VALUES ('D8', '20000101', @tomorrow, '정의사', '88888', '1', '1', 1), ('D9', '20000101', @yesterday, '종의사', '99999', '1', '1', 1),
+('D6', @tomorrow, @later, '후의사', '77777', '1', '1', 1)",
+             New With {.tomorrow = Ymd(Date.Today.AddDays(1)), .yesterday = Ymd(Date.Today.AddDays(-1)), .later = Ymd(Date.Today.AddDays(30))})
         Try
             Dim codes = tallaLia.DoctorRepository.FindDoctors().Select(Function(d) d.Code).ToList()
             Assert.Contains("D8", codes)
             Assert.DoesNotContain("D9", codes)
+            ' Registered only from tomorrow: not listed yet, stop date or not.
+            Assert.DoesNotContain("D6", codes)
         Finally
-            Exec(WSREC.DBDir, "DELETE FROM doctor WHERE doctor_code IN ('D8', 'D9')")
+            Exec(WSREC.DBDir, "DELETE FROM doctor WHERE doctor_code IN ('D6', 'D8', 'D9')")
         End Try
     End Sub
 
