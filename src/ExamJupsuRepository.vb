@@ -36,7 +36,7 @@ Public Class ExamJupsuRepository
         Return data
     End Function
 
-    Public Shared Sub Update(eiAuto As Integer)
+    Public Shared Sub Update(jupsu As ExamJupsuModel)
         Dim sql =
 $"
 UPDATE {TABLE접수} 
@@ -52,7 +52,7 @@ ej_update = DATE_FORMAT(now(),'%Y%m%d%H%i%s')
 WHERE ej_eiauto = @eiAuto
 "
 
-        Execute(sql, New With {.eiAuto = eiAuto})
+        Execute(sql, jupsu)
     End Sub
 
     Public Shared Sub UpdateDc(auto As Integer)
