@@ -5,7 +5,7 @@ Public Class SugumSeachKindRepository
     ''' Here a non-empty dc keeps only receptions whose ej_dc equals it. Dates are ascending, and
     ''' within a date, ej_auto is descending.
     ''' </summary>
-    Public Shared Function GetCombinedInjukJupsuList(symd As String, eymd As String, Optional dc As String = Nothing) As List(Of DataSugumSeachKind)
+    Public Shared Function GetCombinedInjukJupsuList(symd As String, eymd As String, Optional dc As String = Nothing) As List(Of CombinedSearchKind)
         Dim sql As String
         sql = $"
 SELECT DISTINCT ei.*, 
@@ -32,6 +32,6 @@ AND ej.ej_ymd <= @eymd"
                                                                                                     End Function, New With {symd, eymd, dc}, splitOn:="ej_auto")
 
 
-        Return CType(data, List(Of DataSugumSeachKind))
+        Return CType(data, List(Of CombinedSearchKind))
     End Function
 End Class
