@@ -163,6 +163,12 @@ Public Class ListTests
             search.sprChkUp.ActiveSheetIndex = 2
             search.ListLoadExaminee()
             Assert.Contains(r.Name, MainScreen.Names(search))
+            ' Updating the reception from its record writes the record's values back.
+            Dim jupsu = tallaLia.ExamJupsuRepository.FindMyAuto(r.JupsuAuto)
+            jupsu.Dc = "0"
+            jupsu.UpUser = "tester"
+            tallaLia.ExamJupsuRepository.Update(jupsu)
+            Assert.Equal($"0,{r.Ymd},{r.Chart},tester", Scalar(Of String)("exam", "SELECT CONCAT_WS(',', ej_dc, ej_ymd, ej_chart, ej_upuser) FROM exam_jupsu WHERE ej_auto = @ej", New With {.ej = r.JupsuAuto}))
         End Using
     End Sub
 
