@@ -14,6 +14,9 @@ Public Class ListTests
             Assert.Contains("홍길동", names)
             Assert.Contains("김영희", names)
         End Using
+        ' The combined reception list of the same day holds both receptions.
+        Dim combined = tallaLia.SugumSeachKindRepository.GetCombinedInjukJupsuList(ymd, ymd)
+        Assert.Equal({a.JupsuAuto, b.JupsuAuto}.OrderBy(Function(x) x), combined.Select(Function(c) c.Jupsu.Auto).Where(Function(x) x = a.JupsuAuto OrElse x = b.JupsuAuto).OrderBy(Function(x) x))
     End Sub
 
     <Fact>
